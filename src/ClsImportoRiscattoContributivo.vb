@@ -1,0 +1,3 @@
+Public Class ClsImportoRiscattoContributivo
+
+End Class

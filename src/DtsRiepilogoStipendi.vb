@@ -1,0 +1,6 @@
+Partial Class DtsRiepilogoStipendi
+
+    Partial Class ImpStipMensPreruoloDataTable
+
+    End Class
+End Class

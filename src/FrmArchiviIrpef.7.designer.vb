@@ -1,0 +1,4 @@
+Partial Class FrmArchiviIrpef
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FrmResoconti
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FrmRiepilogoPensione
+    Inherits System.Windows.Forms.Form
+
+End Class
