@@ -53,6 +53,8 @@ Partial Public Class ClsAnagrafe
     Friend Flag18_Contributivo As Boolean = True
     Friend BeneficiariReversibilita As String = ""
     Friend PercentualeReversibilita As String = ""
+    Friend BloccoNumeroRate As String = ""
+    Friend FlagFineRapporto As Integer = 0
 
     ''' <summary>
     ''' Date returned by DataInizioTFR when no TFR start applies.
@@ -91,9 +93,18 @@ Partial Public Class ClsAnagrafe
             End Select
 
             'CHECK ANAGRAFE
-            C_Carriera.CodiceMansioneImmissione = CodiceMansioneImmissione
+            C_Carriera.CodiceMansione = CodiceMansioneImmissione
 
         End Set
+    End Property
+
+    ''' <summary>
+    ''' DatiAnagrafe(True) reads the role code, the same value as CodiceMansioneImmissione.
+    ''' </summary>
+    Default Friend ReadOnly Property Item(ByVal EffettuaRicalcolo As Boolean) As Integer
+        Get
+            Return CodiceMansioneImmissione(EffettuaRicalcolo)
+        End Get
     End Property
 
     Friend Property CodiceTipoPensione() As String
@@ -302,7 +313,7 @@ Partial Public Class ClsAnagrafe
 
     Friend ReadOnly Property OreMansioneImmissione() As Integer
         Get
-            Return Oremansione(C_Carriera.CodiceMansioneImmissione())
+            Return Oremansione(C_Carriera.CodiceMansione())
         End Get
     End Property
 

@@ -49,13 +49,13 @@ Public Class ClsDatiFormAnagrafe
     Private _TipoLavoro As Integer = 1	' 1 statale 2 parastato 3 enti locali
     Private _PercentualeMassimaRetributivo As Single
     Friend Domicilio As String
-    Friend CodiceComuneNasc As String
+    Friend Property CodiceComuneNasc As String
     Friend CodiceComuneRes As String
-    Friend CodiceFiscale As String
-    Friend CodiceTipoCessazione As String
-    Friend Nome As String = ""
+    Friend Property CodiceFiscale As String
+    Friend Property CodiceTipoCessazione As String
+    Friend Property Nome As String = ""
     Friend Cognome As String = " "
-    Friend DatoConiuge As Integer = 1
+    Friend Property DatoConiuge As Integer = 1
     Friend NumeroFamiliari As Integer = 0
     Friend NumeroFigliMag3 As Integer = 0
     Friend NumeroFigliMin3 As Integer = 0

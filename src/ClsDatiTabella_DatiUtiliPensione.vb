@@ -179,6 +179,18 @@ Public Class CslTabellaDatiUtiliPensione
         End Set
     End Property
 
+    ''' <summary>
+    ''' C_TabellaDatiUtili(True) = data sets the role start, as DataInizioruolo does.
+    ''' </summary>
+    Default Public Property Item(ByVal CkRicalcola As Boolean) As Date
+        Get
+            Return DataInizioruolo(CkRicalcola)
+        End Get
+        Set(value As Date)
+            DataInizioruolo(CkRicalcola) = value
+        End Set
+    End Property
+
     Public Property DataTermineRuolo(Optional ByVal CkRicalcola As Boolean = True) As Date
         Get
             Return Me._DataTermineRuolo

@@ -118,12 +118,12 @@ Public Class Clscarriera
             ' rows are written: 102 on the legal date and 103 on the economic date.
             If DataImGiuridica = DataImEconomica Then
                 FlagCalcolo = 101
-                SalvaCarrieraRuolo(DataImGiuridica, ServizProvenienza, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
+                SalvaCarrieraRuolo(DataImGiuridica, CodiceMansione, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
             Else
                 FlagCalcolo = 102
-                SalvaCarrieraRuolo(DataImGiuridica, ServizProvenienza, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
+                SalvaCarrieraRuolo(DataImGiuridica, CodiceMansione, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
                 FlagCalcolo = 103
-                SalvaCarrieraRuolo(DataImEconomica, ServizProvenienza, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
+                SalvaCarrieraRuolo(DataImEconomica, CodiceMansione, 0, 0, 0, 0, 0, 0, 0, 0, 0, FlagCalcolo)
 
             End If
 
@@ -142,7 +142,7 @@ Public Class Clscarriera
             NomeClasseStip = NomeClasseAssegnataRicostruzione
             ' CodiceClasse95 has not been assigned yet, so this row carries class 0 and only the
             ' assigned class name.
-            SalvaCarrieraRuolo(DataConfermainruolo, ServizProvenienza, CodiceClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonamS, FlagCalcolo)
+            SalvaCarrieraRuolo(DataConfermainruolo, CodiceMansione, CodiceClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonamS, FlagCalcolo)
 
             DataSupporto = DataConfermainruolo
 
@@ -170,7 +170,7 @@ Public Class Clscarriera
 
                 ' If VbInquadramenti.ControllaAnzianita accepts the new total, the economic-only
                 ' days are dropped from then on.
-                If GiorniEconomici > 0 And VbInquadramenti.ControllaAnzianita(ServizProvenienza, GiorniTotConfERuolo, New Date(1900, 1, 1)) Then GiorniEconomici = 0
+                If GiorniEconomici > 0 And VbInquadramenti.ControllaAnzianita(CodiceMansione, GiorniTotConfERuolo, New Date(1900, 1, 1)) Then GiorniEconomici = 0
                 DataSupporto = _DataProssimoCambioClasse
             End If
             ' Reset so that the pre-1996 loop fills in its own next change date through the ByRef
@@ -209,7 +209,7 @@ Public Class Clscarriera
 
                 AnniTotConfERuolo = 0
                 MesiTotConfERuolo = 0
-                InquadramentoDopoConfermaRuolo(DataConfermainruolo, New Date(1995, 12, 31), ServizProvenienza, AnniTotConfERuolo, MesiTotConfERuolo)
+                InquadramentoDopoConfermaRuolo(DataConfermainruolo, New Date(1995, 12, 31), CodiceMansione, AnniTotConfERuolo, MesiTotConfERuolo)
 
                 ' The fourth ByRef argument of InquadramentoDopoConfermaRuolo returns total days.
                 ' AnniTotConfERuolo therefore holds days here, not years.
@@ -236,7 +236,7 @@ Public Class Clscarriera
                 RigaClasse96 = VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Rows.Add()
                 ' The same month total is passed as both the stipend months and the function
                 ' months. AppoggioGiorni is passed as the economic months.
-                Inquadramento96(ServizProvenienza, ServizProvenienza, XAnno, AppoggioGiorni, XAnno, RigaClasse96)
+                Inquadramento96(CodiceMansione, CodiceMansione, XAnno, AppoggioGiorni, XAnno, RigaClasse96)
 
                 CodiceClasse96 = RigaClasse96("Classe96")
                 ClasseMancante96 = RigaClasse96("AnniMancanti")
@@ -261,7 +261,7 @@ Public Class Clscarriera
 
                     FlagCalcolo = 110
                     VBGenerali.DividiGiorni(GiorniTotConfERuolo - GiorniEconomici, Anni, Mesi, GiorniGiuridici, 0)
-                    SalvaCarrieraRuolo(DataSupporto, ServizProvenienza, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
+                    SalvaCarrieraRuolo(DataSupporto, CodiceMansione, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
 
                     ' Adds a half-year accrual step on 1 Jul 1996. Each month between the two
                     ' dates adds 30 days. Starting from 1 Jan 1996, DateDiff counts 6 months, so
@@ -277,7 +277,7 @@ Public Class Clscarriera
                         DataSupporto = DateSerial(1996, 7, 1)
 
                         VBGenerali.DividiGiorni(GiorniTotConfERuolo - GiorniEconomici, Anni, Mesi, GiorniGiuridici, 0)
-                        SalvaCarrieraRuolo(DataSupporto, ServizProvenienza, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
+                        SalvaCarrieraRuolo(DataSupporto, CodiceMansione, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
 
                     End If
 
@@ -290,7 +290,7 @@ Public Class Clscarriera
                         AdPersonamS = AdPersonamS + (RigaClasse96("Rateo97Annuale") \ 12)
                         GiorniTotConfERuolo = GiorniTotConfERuolo + (Mesi * 30)
                         VBGenerali.DividiGiorni(GiorniTotConfERuolo - GiorniEconomici, Anni, Mesi, GiorniGiuridici, 0)
-                        SalvaCarrieraRuolo(DataSupporto, ServizProvenienza, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
+                        SalvaCarrieraRuolo(DataSupporto, CodiceMansione, CodiceClasse95, NomeClasseStip, Anni, Mesi, GiorniGiuridici, AnniEcon, MesiEcon, DurataScatto, AdPersonamS, FlagCalcolo)
 
                     End If
 
@@ -344,7 +344,7 @@ Public Class Clscarriera
                     AnniEcon = TabellaCarriera.DefaultView(0)("AnniEconomici")
                     MesiEcon = TabellaCarriera.DefaultView(0)("MesiEconomici")
                     AdPersonamA = TabellaCarriera.DefaultView(0)("Adpersonam")
-                    SalvaCarrieraRuolo(_DataCalcoloRicostruzione, ServizProvenienza, CodiceClasse95, NomeClasseStip, AnniClasse, MesiClasse, 0, AnniEcon, MesiEcon, DurataScatto, AdPersonamA, FlagCalcolo)
+                    SalvaCarrieraRuolo(_DataCalcoloRicostruzione, CodiceMansione, CodiceClasse95, NomeClasseStip, AnniClasse, MesiClasse, 0, AnniEcon, MesiEcon, DurataScatto, AdPersonamA, FlagCalcolo)
                 Catch ex As Exception
                     VBGenerali.ShowError()
 
@@ -403,12 +403,12 @@ Public Class Clscarriera
 
                 CodiceMotivazione = 107
                 DataCalcolo = DataRecuperoAnzianita
-                GiorniTotali = GiorniCompletaAnzianita(ServizProvenienza)
+                GiorniTotali = GiorniCompletaAnzianita(CodiceMansione)
                 Giornieconomici = 0
 
                 Dim scattoS As Integer = 0, MotivazioneS As String = ""
 
-                If Not CalcolaPosizStipGiorni(DataCalcolo, GiorniTotali, Giornieconomici, ServizProvenienza, scattoS, MotivazioneS, Scatti, MesiMancTot, MesiMancEcon, DataProssima, AvanzoMeso, 0) Then
+                If Not CalcolaPosizStipGiorni(DataCalcolo, GiorniTotali, Giornieconomici, CodiceMansione, scattoS, MotivazioneS, Scatti, MesiMancTot, MesiMancEcon, DataProssima, AvanzoMeso, 0) Then
 
                     MotivazioneS = "calcolo non fatto"
                 End If
@@ -417,7 +417,7 @@ Public Class Clscarriera
                 VBGenerali.DividiGiorni(Giornieconomici, AnniEcon, MesiEcon, Giorni, AvanzoMeso)
 
                 'Prima di salvare la carriera va ridiviso nei campi anni, mesi e giorni giuridici e economici.
-                SalvaCarrieraRuolo(DataCalcolo, ServizProvenienza, scattoS, MotivazioneS, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonaPrima96, CodiceMotivazione)
+                SalvaCarrieraRuolo(DataCalcolo, CodiceMansione, scattoS, MotivazioneS, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonaPrima96, CodiceMotivazione)
 
                 ' Cleared so the recovery is applied only once.
                 DataRecuperoAnzianita = DataErrata
@@ -459,7 +459,7 @@ Public Class Clscarriera
 
             Dim DSP0 As Integer = 0, DMP0 As String = ""
 
-            If Not CalcolaPosizStipGiorni(DataCalcolo, GiorniTotali, Giornieconomici, ServizProvenienza, DSP0, DMP0, Scatti, MesiMancTot, MesiMancEcon, DataProssima, AvanzoMeso, 0) Then
+            If Not CalcolaPosizStipGiorni(DataCalcolo, GiorniTotali, Giornieconomici, CodiceMansione, DSP0, DMP0, Scatti, MesiMancTot, MesiMancEcon, DataProssima, AvanzoMeso, 0) Then
 
                 DMP0 = "calcolo non fatto"
             End If
@@ -474,7 +474,7 @@ Public Class Clscarriera
             '#### Prima di salvare la carriera va ridiviso nei campi anni, mesi e giorni giuridici e economici.
             '#############################################################
 
-            SalvaCarrieraRuolo(DataCalcolo, ServizProvenienza, DSP0, DMP0, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonaPrima96, CodiceMotivazione)
+            SalvaCarrieraRuolo(DataCalcolo, CodiceMansione, DSP0, DMP0, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Scatti, AdPersonaPrima96, CodiceMotivazione)
         Loop
         Return True
     End Function
@@ -504,7 +504,7 @@ Public Class Clscarriera
         ContaLibera = True
         CodiceMotivazione = 137
         MesiDifferenza = 0
-        Anni95 = ServizProvenienza
+        Anni95 = CodiceMansione
         'LOOP GENERALE Dopo
         If DataCalcolo < New Date(1995, 12, 31) Then
             Return False
@@ -705,17 +705,17 @@ Public Class Clscarriera
 
                     DataCalcolo = DataRecuperoAnzianita
 
-                    GiorniTotali = GiorniCompletaAnzianita(ServizProvenienza)
+                    GiorniTotali = GiorniCompletaAnzianita(CodiceMansione)
 
 
                     Giornieconomici = 0
 
-                    AnnoClasse95 = CalcolaClasseDopo95(DataRecuperoAnzianita, GiorniTotali, Giornieconomici, ServizProvenienza, DatoVecchio, AnniNellaClasse, _DataProssimoCambioClasse, DurataScatto, NomeClasseStip)
+                    AnnoClasse95 = CalcolaClasseDopo95(DataRecuperoAnzianita, GiorniTotali, Giornieconomici, CodiceMansione, DatoVecchio, AnniNellaClasse, _DataProssimoCambioClasse, DurataScatto, NomeClasseStip)
 
                     VBGenerali.DividiGiorni(GiorniTotali - Giornieconomici, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, SupportoGiorni)
                     VBGenerali.DividiGiorni(Giornieconomici, AnniEcon, MesiEcon, Giorni, SupportoGiorni)
 
-                    SalvaCarrieraRuolo(DataRecuperoAnzianita, ServizProvenienza, AnnoClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Contadoppi, SupportoAdPerson, CodiceMotivazione)
+                    SalvaCarrieraRuolo(DataRecuperoAnzianita, CodiceMansione, AnnoClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Contadoppi, SupportoAdPerson, CodiceMotivazione)
                     DataRecuperoAnzianita = DataErrata
                     CodiceMotivazione = 137
                 End If

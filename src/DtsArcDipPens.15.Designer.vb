@@ -586,6 +586,12 @@ Partial Public Class DtsArcDipPens
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNomeClasseStipendioNull() As Boolean
+            Return Me.IsNull(Me.tableServiziRuolo.NomeClasseStipendioColumn)
+        End Function
+        
     End Class
     
 End Class

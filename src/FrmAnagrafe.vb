@@ -227,7 +227,7 @@ Public Class FrmAnagrafe
         CmbMesePensione.SelectedIndex = Convert.ToInt16(DatiAnagrafe.MesePensione(True)) - 1
         CmbAnnoPensione.Text = DatiAnagrafe.AnnoPensione(True)
 
-        Select Case DatiAnagrafe.CodiceQualificaDip(True)
+        Select Case DatiAnagrafe.CodiceMansioneImmissione(True)
             ' For 30 to 33 the combo is hidden and EtiAltroSettore, placed at the same Top in New,
             ' shows in its place.
             Case 30 To 33
@@ -236,8 +236,8 @@ Public Class FrmAnagrafe
             Case Else
                 CmbMansione.Visible = True
                 EtiAltroSettore.Visible = False
-                CmbMansione.SelectedValue = DatiAnagrafe.CodiceQualificaDip(True)
-                If DatiAnagrafe.CodiceQualificaDip(True) = 14 Then 'ata
+                CmbMansione.SelectedValue = DatiAnagrafe.CodiceMansioneImmissione(True)
+                If DatiAnagrafe.CodiceMansioneImmissione(True) = 14 Then 'ata
                     MdiFrmBase.CmdUtiliStipendi.Enabled = False
                 Else
                     MdiFrmBase.CmdUtiliStipendi.Enabled = True
@@ -341,7 +341,7 @@ Public Class FrmAnagrafe
         MyDataP = DatiAnagrafe.DataPensione
         Try
             If MtxtDataNascita.Focused Then
-                DatiAnagrafe.Data(True) = Dato
+                DatiAnagrafe.DataNascitaP(True) = Dato
                 ' A birth date counts as accepted only if it yields a valid old-age pension date.
                 ' Otherwise the error goes to the status bar and the box turns red.
                 If DatiAnagrafe.DataPensioneVecchiaia > DatiAnagrafe.DataErrata Then
@@ -586,16 +586,16 @@ Public Class FrmAnagrafe
             ' ones made from code. Only a change made by the user is stored.
             If sender.focused = False Then Exit Sub
 
-            ' Codes 13, 14 and 30 to 32 are stored through CodiceQualificaDip(False) and all
+            ' Codes 13, 14 and 30 to 32 are stored through CodiceMansioneImmissione(False) and all
             ' others through (True). The check below reads back (True) and restores Riga if they
             ' differ.
             Select Case Riga
                 Case 13, 14, 30 To 32
-                    DatiAnagrafe.CodiceQualificaDip(False) = Riga
+                    DatiAnagrafe.CodiceMansioneImmissione(False) = Riga
                 Case Else
-                    DatiAnagrafe.CodiceQualificaDip(True) = Riga
+                    DatiAnagrafe.CodiceMansioneImmissione(True) = Riga
             End Select
-            If CmbMansione.SelectedValue <> DatiAnagrafe.CodiceQualificaDip(True) Then
+            If CmbMansione.SelectedValue <> DatiAnagrafe.CodiceMansioneImmissione(True) Then
                 MsgBox("Errore nella mansione", MsgBoxStyle.Critical, "Attenzione")
                 CmbMansione.SelectedValue = Riga
             End If

@@ -248,7 +248,7 @@ Public Class FrmCalcolaDateGradoni
 
         Select Case PosGradone
             Case -1
-                lcCodMan = VbAvvioPensione.DatiAnagrafe.CodiceMansione
+                lcCodMan = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione
                 Return False
             Case 31
                 PosGradone = 30

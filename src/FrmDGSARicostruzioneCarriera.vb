@@ -78,7 +78,7 @@ Public Class FrmDGSARicostruzioneCarriera
         '1 verifica mansione tra anagrafe e Carriera 
         Try
             ' Any exception here skips the warning silently and loading continues.
-            If Not FrmAnagrafe.CmbMansione.SelectedValue = DatiAnagrafe(0)(1).ToString Then
+            If Not FrmAnagrafe.CmbMansione.SelectedValue = DatiAnagrafe(0).ToString Then
                 MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Attenzione")
             End If
         Catch ex As Exception

@@ -42,7 +42,7 @@ Public Class FrmImmissioneRuolo
     CkPreruoloRidotto.Checked = False
     Try
       ' Any failure in this comparison is ignored, and only the warning is skipped.
-      If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe.C_Carriera.C_Mansione(True) Then
+      If FrmAnagrafe.CmbMansione.SelectedValue <> DatiAnagrafe.C_Carriera.CodiceMansione(True) Then
         MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe", MsgBoxStyle.Critical, "Attenzione")
       End If
     Catch ex As Exception
@@ -54,7 +54,7 @@ Public Class FrmImmissioneRuolo
     ' A confirmation date before the legal entry date is replaced by the default derived from
     ' seniority.
     If DatiAnagrafe.C_Carriera.DataConfermainruolo < DatiAnagrafe.DataImmissioneGiuridica Then
-      DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(DatiAnagrafe.Anzianita)
+      DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita(True) = DatiAnagrafe.C_Carriera.TrovaDataConfermaInRuoloPredefinita(DatiAnagrafe.CodiceMansioneImmissione)
     End If
     'aggiorno la finestra
     MsgBarra("Aggiorna Controlli Testo", 0, Me)
@@ -202,7 +202,7 @@ Public Class FrmImmissioneRuolo
       Exit Sub
     End If
 
-    If CmbMansione.SelectedValue <> DatiAnagrafe.C_Carriera.C_Mansione(True) Then
+    If CmbMansione.SelectedValue <> DatiAnagrafe.C_Carriera.CodiceMansione(True) Then
       If MsgBox("Attenzione la mansione della carriera è diversa da quella del quadro anagrafe, continuo?", MsgBoxStyle.OkCancel, "Attenzione") = MsgBoxResult.Cancel Then
         Exit Sub
       End If
@@ -421,7 +421,7 @@ Public Class FrmImmissioneRuolo
     TxtMesiMilitare.Text = DatiAnagrafe.MesiMilitare
     TxtGiorniMIlitare.Text = DatiAnagrafe.GiorniMilitare
     'tipo mansione
-    CmbMansione.SelectedValue = DatiAnagrafe.C_Carriera.C_Mansione(True)
+    CmbMansione.SelectedValue = DatiAnagrafe.C_Carriera.CodiceMansione(True)
   End Sub
 
   Private Sub AggiornaEtichette()

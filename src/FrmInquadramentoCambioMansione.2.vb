@@ -12,11 +12,11 @@ Partial Public Class FrmInquadramentoCambioMansione
 
     End Sub
 
-    Private Sub Form_Load()
+    Private Sub Form_Load() Handles Me.Load
 
         Dim TemporizzazioneAttuale As TipoDatiTemporizzazione
         With TemporizzazioneAttuale
-            .CodiceMansionePrecedente = VbAvvioPensione.DatiAnagrafe(MansionePrecedente)
+            .CodiceMansionePrecedente = VbAvvioPensione.DatiAnagrafe(True)
             .CodiceMansioneSuccessiva = 8
             ' With Option Strict Off, this string is converted to Date using the current culture's
             ' day and month order.
@@ -152,7 +152,7 @@ Partial Public Class FrmInquadramentoCambioMansione
 
     End Sub
 
-    Private Sub CmdCalcola_Click()
+    Private Sub CmdCalcola_Click() Handles CmdCalcola.Click
         ' If the date box doesn't convert, DataCalcolo keeps the default Date value, which then
         ' fails the earliest-date check below. Labels for fields left at zero come out empty,
         ' because the "#" format prints nothing for 0.

@@ -6,7 +6,7 @@ Partial Class FrmResoconti
     ''' is. The bindings below are added only here, because adding a second "Text" binding to the
     ''' same label throws.
     ''' </summary>
-    Private Sub FrmResoconti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmResoconti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Left = FrmAnagrafe.Left
 
         ' Each binding method is called in turn. A failure in one method does not stop the ones

@@ -176,6 +176,8 @@ Partial Public Class FrmRiepilogoPensione
     ''' shown again on the same instance.
     ''' </summary>
     Private FlagStampaTabella As Integer = 0
+    Private NumeroPagina As Integer = 0
+    Private IndiceTabella As Integer = 0
 
     ''' <summary>
     ''' Every control field below is Nothing until InitializeComponent runs. Any code added to this

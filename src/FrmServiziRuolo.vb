@@ -93,7 +93,7 @@ Public Class FrmServiziRuolo
     Private Sub FrmServiziRuolo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' These role codes take only allowances, not periods; the stipend command is disabled and
         ' the allowances command enabled.
-        Select Case DatiAnagrafe.CodiceMansione
+        Select Case DatiAnagrafe.CodiceMansioneImmissione
             Case 14, 30, 31, 32
                 MsgBox("Per questa mansione si devono fornire solo emolumenti", MsgBoxStyle.Exclamation, "Attenzione")
                 MdiFrmBase.CmdUtiliStipendi.Enabled = False
@@ -101,7 +101,7 @@ Public Class FrmServiziRuolo
                 Me.Close()
         End Select
 
-        _CodiceMansioneAnagrafe = CInt(DatiAnagrafe.CodiceMansione)  'Legge dati dell'anagrafe relative all'ultima mansione
+        _CodiceMansioneAnagrafe = CInt(DatiAnagrafe.CodiceMansioneImmissione)  'Legge dati dell'anagrafe relative all'ultima mansione
         _CodiceDipende = DatiAnagrafe.CodiceDipende
 
         TrovaDatiMansione(_CodiceMansioneAnagrafe, _NomeMansioneAnagrafe, _OrarioMansioneAnagrafe, 0)
@@ -152,7 +152,7 @@ Public Class FrmServiziRuolo
         NumeroLivello = VBLeggeImporti.LivelloStipendio(CodiceMansione)
         Select Case NumeroLivello
             Case -1
-                CodiceMansione = DatiAnagrafe.CodiceMansione
+                CodiceMansione = DatiAnagrafe.CodiceMansioneImmissione
                 Return False
             Case 31
                 ' Level 31 uses the level-30 positions.

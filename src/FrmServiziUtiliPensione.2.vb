@@ -10,10 +10,9 @@ Partial Public Class FrmServiziUtiliPensione
     ''' <summary>
     ''' Sized 16 so that the row number can be used directly as the index.
     ''' </summary>
-    Dim TxtAnni(15) As System.Windows.Forms.TextBox
-    Dim TxtMesi(15) As System.Windows.Forms.TextBox
-    Dim TxtGiorni(15) As System.Windows.Forms.TextBox
-    Dim mPrintDocument As System.Drawing.Printing.PrintDocument = New System.Drawing.Printing.PrintDocument
+    Friend TxtAnni(15) As System.Windows.Forms.TextBox
+    Friend TxtMesi(15) As System.Windows.Forms.TextBox
+    Friend TxtGiorni(15) As System.Windows.Forms.TextBox
 
     ''' <summary>
     ''' The cells must exist before binding and loading, which find them by name inside
@@ -431,7 +430,7 @@ MtxtAnni_In.KeyDown, MtxtMesi_In.KeyDown, MtxtGiorni_In.KeyDown
 
     End Sub
     ''' <summary>
-    ''' Fills the cells and the CkPens_n and CkBuo_n check boxes from CAV_Pensione_CalcoliDatiUtili.
+    ''' Fills the cells and the CkPens_n and CkBuo_n check boxes from C_Pensione_CalcoliDatiUtili.
     ''' Every TextBox and CheckBox in Quadro_Testi needs a "_" in its name. For a CheckBox and for a
     ''' TextBox not ending in "_In", the part after "_" must be a number, or the whole load stops
     ''' and the method returns False.
@@ -467,19 +466,19 @@ MtxtAnni_In.KeyDown, MtxtMesi_In.KeyDown, MtxtGiorni_In.KeyDown
                                 ' A cell is cleared first, so a zero value leaves it empty rather
                                 ' than showing the previous text.
                                 Cmp.Text = ""
-                                If CAV_Pensione_CalcoliDatiUtili.Anni(Indice1) <> 0 Then
-                                    Cmp.Text = CAV_Pensione_CalcoliDatiUtili.Anni(Indice1).ToString
+                                If DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(Indice1) <> 0 Then
+                                    Cmp.Text = DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(Indice1).ToString
                                 End If
                             Case "TXTMESI"
                                 Cmp.Text = ""
-                                If CAV_Pensione_CalcoliDatiUtili.Mesi(Indice1) <> 0 Then
-                                    Cmp.Text = CAV_Pensione_CalcoliDatiUtili.Mesi(Indice1).ToString
+                                If DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Mesi(Indice1) <> 0 Then
+                                    Cmp.Text = DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Mesi(Indice1).ToString
                                 End If
 
                             Case "TXTGIORNI"
                                 Cmp.Text = ""
-                                If CAV_Pensione_CalcoliDatiUtili.Giorni(Indice1) <> 0 Then
-                                    Cmp.Text = CAV_Pensione_CalcoliDatiUtili.Giorni(Indice1).ToString
+                                If DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Giorni(Indice1) <> 0 Then
+                                    Cmp.Text = DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Giorni(Indice1).ToString
                                 End If
                         End Select
                     End If
@@ -492,15 +491,15 @@ MtxtAnni_In.KeyDown, MtxtMesi_In.KeyDown, MtxtGiorni_In.KeyDown
 
                     Select Case NomeCampoperc
                         Case "CkPens"
-                            CType(Cmp, CheckBox).Checked = CAV_Pensione_CalcoliDatiUtili.ValidoPensione(Indice1Perc)
+                            CType(Cmp, CheckBox).Checked = DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPensione(Indice1Perc)
                         Case "CkBuo"
-                            CType(Cmp, CheckBox).Checked = CAV_Pensione_CalcoliDatiUtili.ValidoBuonuscita(Indice1Perc)
+                            CType(Cmp, CheckBox).Checked = DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoBuonuscita(Indice1Perc)
                     End Select
 
                 End If
             Next
-            ' The orphan-of-war flag is copied from CbOrfanoGuerra when the cells are loaded.
-            CkOrfanoDiGuerra.Checked = CbOrfanoGuerra.Checked
+            ' The orphan-of-war flag is copied from DatiAnagrafe when the cells are loaded.
+            CkOrfanoDiGuerra.Checked = DatiAnagrafe.OrfanoGuerra
         Catch ex As Exception
             MostraErrore(ex, "Errore in Aggiorna Controlli", "")
             Return False

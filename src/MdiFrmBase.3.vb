@@ -32,7 +32,7 @@ Partial Public Class MdiFrmBase
 
             Case "MnuUtiliStipendio", "CmdUtiliStipendi"
                 'Utili Ai Fini Stipendio
-                If VbAvvioPensione.DatiAnagrafe.IdMansione = EnumMansione.BirnarioECappellano Then
+                If VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = EnumMansione.BirnarioECappellano Then
                     MsgBox("Per queste mansioni necessario utilizzare gli emolumenti", MsgBoxStyle.Critical, "Attenzione")
                 End If
                 If ControllaValiditaValori() Then
@@ -337,7 +337,7 @@ Partial Public Class MdiFrmBase
                 FrmCalcolaPeriodi.ShowDialog()
             Case "MnuCalcolatrice"
                 ' Calc.exe starts as a separate process; the program does not wait for it.
-                Dim MyProcessStartInfo As New ProcessStartInfo("Calc.exe", SW_SHOWNORMAL)
+                Dim MyProcessStartInfo As New ProcessStartInfo("Calc.exe") With {.WindowStyle = ProcessWindowStyle.Normal}
                 Process.Start(MyProcessStartInfo)
             Case "MnuInforma"
                 FrmInforma.ShowDialog()
@@ -362,6 +362,9 @@ Partial Public Class MdiFrmBase
                 MsgBox("Comando non presente", MsgBoxStyle.Critical, "Attenzione")
         End Select
     End Sub
+
+    Private contatore_pagine As Integer = 0
+    Private riga_init As Integer = 0
 
     ''' <summary>
     ''' riga_init and contatore_pagine keep their values between PrintPage calls and are reset only
@@ -434,9 +437,9 @@ Partial Public Class MdiFrmBase
             .PrintController = AcceptButton
 
 
-            AddHandler DocumentoStampa.QueryPageSettings, AddressOf DocumentoStampa_QuerySettaggiPagina
-            AddHandler DocumentoStampa.EndPrint, AddressOf DocumentoStampa_FinitaStampa
-            AddHandler DocumentoStampa.BeginPrint, AddressOf DocumentoStampa_InizioStampa
+            AddHandler DocumentoStampa.QueryPageSettings, AddressOf DocumentoStampa_SettaPaginaStampa
+            AddHandler DocumentoStampa.EndPrint, AddressOf DocumentoStampa_FineStampa
+            AddHandler DocumentoStampa.BeginPrint, AddressOf DocumentoStampa_IniziaStampa
             AddHandler DocumentoStampa.PrintPage, AddressOf DocumentoStampa_StampaPagina
 
         End With

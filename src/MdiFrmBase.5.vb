@@ -281,7 +281,7 @@ Errore:
         If Mese >= 9 Then AnnoP += 1
         VbAvvioPensione.DatiAnagrafe.Cognome = "AAAAPROVA"
         VbAvvioPensione.DatiAnagrafe.Nome = "BBBBBProva"
-        VbAvvioPensione.DatiAnagrafe.DataNascita = DateSerial(1950, 1, 1).ToShortDateString
+        VbAvvioPensione.DatiAnagrafe.DataNascitaP = DateSerial(1950, 1, 1).ToShortDateString
         VbAvvioPensione.DatiAnagrafe.MesePensione = MeseP.ToString
         VbAvvioPensione.DatiAnagrafe.AnnoPensione = AnnoP.ToString
         VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio = Mese.ToString
@@ -345,11 +345,11 @@ Errore:
             End If
             ' Non-school sectors all get job code 14; the school sector takes the code selected in
             ' the job combo box.
-            VbAvvioPensione.DatiAnagrafe.CodMansionePrivati = 14
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 14
         Else
             TlpScuola.Visible = True
             VbAvvioPensione.FlagSettoreLavoro = "Scuola"
-            VbAvvioPensione.DatiAnagrafe.CodMansionePrivati = FrmAnagrafe.CmbMansione.SelectedValue
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = FrmAnagrafe.CmbMansione.SelectedValue
         End If
     End Sub
     Private Sub CkSettorePubblico_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CkSettorePubblico.CheckedChanged, _
@@ -358,13 +358,13 @@ Errore:
         ' button; both calls read the current checked state, so the result is the same.
         If sender.focused = False Then Exit Sub
         If CkSettorePubblico.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodMansionePrivati = 30
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 30
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Pubblico"
         ElseIf CkSettorePrivato.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodMansionePrivati = 31
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 31
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Privato"
         ElseIf CkSettoreAutonomo.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodMansionePrivati = 32
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 32
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Autonomo"
         End If
 

@@ -67,7 +67,7 @@ Module VBGenerali
 
     End Sub
 
-    Friend Sub MsgBar(ByRef rsMsg As String, ByRef rPauseFlag As Short)
+    Friend Sub MsgBar(ByRef rsMsg As String, Optional ByRef rPauseFlag As Short = 0)
         'Show message rsMsg and add ", please wait..." if
         'rPauseFlag holds 1.
 
@@ -159,7 +159,7 @@ Module VBGenerali
             MsgBox(Messaggio, MsgBoxStyle.OkOnly, "Errore in esecuzione")
         End If
     End Sub
-    Public Sub MostraErrore(ByVal ex As System.Exception, ByVal Posizione As String, Optional ByVal NomeFunzione As String = "")
+    Public Sub MostraErrore(ByVal ex As System.Exception, Optional ByVal Posizione As String = "", Optional ByVal NomeFunzione As String = "")
         Dim Messaggio As String
         If Posizione = "" Then
             Messaggio = "Errore Generico "

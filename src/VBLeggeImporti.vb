@@ -37,6 +37,13 @@ Module VBLeggeImporti
     Friend Const SetPri As Integer = 31
     Friend Const SetAut As Integer = 32
 
+    ''' <summary>
+    ''' Roles whose salary is given only as emoluments (code 14, as FrmServiziRuolo checks).
+    ''' </summary>
+    Friend Enum EnumMansione
+        BirnarioECappellano = AltraAmm
+    End Enum
+
     '''''''''''''''''''
     '   ASSEGNI UNA TANTUM----------------------------
     Public Function ImpAumentiFunz(ByVal DataCalcolo As Date, ByVal Mansione As Integer, ByVal Conta As Byte) As Decimal
@@ -346,7 +353,7 @@ L0:
     ''''''''''''''''''''''''''''''''
     '   CONTINGENZA
     ''''''''''''''''''''''''''''''''
-    Public Function ImpContingenza(ByVal CodiceMansione As Integer, ByVal DataCalcolo As Date, ByRef Stato As Integer) As Decimal
+    Public Function ImpContingenza(ByVal CodiceMansione As Integer, ByVal DataCalcolo As Date, Optional ByRef Stato As Integer = 0) As Decimal
         ' Codes outside 0..Inferm (20) set Stato to -1. From 2002 DirigSco sets Stato to 1. In
         ' every other case Stato is left as passed in.
         If CodiceMansione < 0 Or CodiceMansione > Inferm Then
@@ -1052,7 +1059,7 @@ L0:
     ''' ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     '   ELEMENTO AD PERSONAM
     ''' ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Public Function ImpAdPersona(ByVal DataCalcolo As Date, ByVal Stato As Integer) As Decimal
+    Public Function ImpAdPersona(ByVal DataCalcolo As Date, Optional ByVal Stato As Integer = 0) As Decimal
         ' Always 0.
         Return 0
     End Function

@@ -22,7 +22,7 @@ Module VbCarriera
         Dim CMesiPensFineAnno As Integer
         Dim CMesiPensInizioRuolo As Integer
         Dim CMesiPensCessaz As Integer
-        Dim C_CalcoliDatiUtiliPens As ClsCalcoli_Pensione
+        Dim C_CalcoliDatiUtiliPens As ClsPensione_CalcoloDatiUtili
         Dim Mesida92 As Integer
         Dim MesiBuonuscita As Integer
         Dim PercPensContrib As Single
@@ -171,7 +171,7 @@ Module VbCarriera
                 PercContributivo = PercPensTotRet
         End Select
 
-        Select Case VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+        Select Case VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
             Case 13, 14
                 VbAvvioPensione.DatiAnagrafe.DataInizioUsoEmolumenti = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
             Case Else
@@ -378,7 +378,7 @@ Module VbCarriera
         With C_DatePensionamento
             .Sesso(False) = VbAvvioPensione.DatiAnagrafe.Sesso
             .C_Eta.DataNascita(True) = VbAvvioPensione.DatiAnagrafe.DataNascita
-            .DataImmEconomica(False) = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
+            .DataImmissioneEconomica(False) = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
             .RicalcolaDatePensione()
         End With
 
@@ -402,7 +402,7 @@ Module VbCarriera
         DataImmGiuridica = VbAvvioPensione.DatiAnagrafe.D_DataImmissioneGiuridica
 
         CodiceDipende = VbAvvioPensione.DatiAnagrafe.CodiceDipende
-        DataIstruzione = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+        DataIstruzione = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
 
         Dim TotalePreruolo As Decimal = 0
         Dim TotaleMesiPreruolo As Decimal = 0
@@ -613,7 +613,7 @@ Module VbCarriera
 
         IndCodMotivazione = DVCarriera.Find("101")
         If IndCodMotivazione >= 0 Then
-            DVCarriera.Item(IndCodMotivazione).Item("MansioneStipendio") = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+            DVCarriera.Item(IndCodMotivazione).Item("MansioneStipendio") = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
         End If
 
         ' The order matters. Role codes and their full hours must be filled before classes and
@@ -744,7 +744,7 @@ Errore:
 
         CodMot = DatiCarr.Find("101")
         If CodMot >= 0 Then
-            DatiCarr.Item(CodMot).Item("MansioneStipendio") = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+            DatiCarr.Item(CodMot).Item("MansioneStipendio") = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
         End If
 
         If AggiornaMansioneInCarriera(DatiCarr) = False Then
@@ -1010,7 +1010,7 @@ errore:
         ' 14 and calculation type "C" return True without writing any DatiOreGiorno rows.
         If VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Rows.Count = 0 Then
 
-        ElseIf VbAvvioPensione.DatiAnagrafe.CodiceMansione(True) = 13 Or VbAvvioPensione.DatiAnagrafe.CodiceMansione(True) = 14 Then
+        ElseIf VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True) = 13 Or VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True) = 14 Then
             Return True
 
         ElseIf VbAvvioPensione.DatiAnagrafe.TipoCalcoloPensione = "C" Then
@@ -1033,12 +1033,12 @@ errore:
         QueServizi.Sort = "DataInizio Asc"
         Try
             'Più servizi immessi nello stesso giorno
-            SavRip = VBLeggeImporti.Oremansione(VbAvvioPensione.DatiAnagrafe.CodiceMansione(True))
+            SavRip = VBLeggeImporti.Oremansione(VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True))
             Dim NewRow As DataRow = QueServizi.Table.NewRow
             NewRow("codiceLavoratore") = VbAvvioPensione.DatiAnagrafe.CodiceDipende
             NewRow("codiceMotivazione") = 101
             NewRow("DataInizio") = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
-            NewRow("CodiceMansione") = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+            NewRow("CodiceMansione") = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
             NewRow("Oremansione") = SavRip
             NewRow("Orariosvolto") = SavRip
             NewRow("AnnoClasseStipendio") = 0
@@ -1295,7 +1295,7 @@ errore:
         ' 11/01/2010 - data preruolo < data immissione ruolo
         Dim DataPreruoloEffettiva As Date = VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica
         Dim DataRuoloEffettiva As Date = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
-        Dim CodMansioneAttuale As Integer = VbAvvioPensione.DatiAnagrafe.CodiceMansione(True)
+        Dim CodMansioneAttuale As Integer = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
         Dim DataFascia95 As Date = #12/31/1995#.AddDays(1)
         Dim Fascia95 As Integer = 0
         Dim ScatoFinale As Integer = 0
@@ -2113,7 +2113,7 @@ errore:
             MsgAnomalia = "ERRORE: La data di pensionamento deve essere successiva a quella di termine servizio -CAR"
             TipoMsg = 0 : MsgBar(MsgAnomalia, TipoMsg)
 
-        ElseIf (VbAvvioPensione.DatiAnagrafe.CodiceMansione(True) = 13 Or VbAvvioPensione.DatiAnagrafe.CodiceMansione(True) = 14) And VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.Rows.Count = 0 Then
+        ElseIf (VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True) = 13 Or VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True) = 14) And VbAvvioPensione.DsArcPensDip.CompensiMensiliTotali.Rows.Count = 0 Then
 
             PriErrore = 2
             MsgBar("Errore: Per il calcolo dei dirigenti è necessario inserire gli emolumenti", 0)

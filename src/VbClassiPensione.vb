@@ -46,6 +46,19 @@ Partial Module VbClassiPensione
             End Set
         End Property
 
+        ''' <summary>
+        ''' The application date is the later date of the age: CAV_Eta(True) and DataDomanda(True)
+        ''' both set DataSuccessiva.
+        ''' </summary>
+        Default Public Property DataDomanda(ByVal EffettuaRicalcolo As Boolean) As Date
+            Get
+                Return DataSuccessiva(EffettuaRicalcolo)
+            End Get
+            Set(value As Date)
+                DataSuccessiva(EffettuaRicalcolo) = value
+            End Set
+        End Property
+
         Public Property DataNascita(Optional ByVal EffettuaRicalcolo As Boolean = True) As Date
             Get
                 Return _DataNascita

@@ -347,7 +347,7 @@ Module VBLeggeArchivi
         VbAvvioPensione.DatiAnagrafe.NumeroFigliMag3 = RigaAnagrafe.Item("figlimaggiori3anni")
         VbAvvioPensione.DatiAnagrafe.NumeroFigliMin3 = RigaAnagrafe.Item("figliminori3anni")
         VbAvvioPensione.DatiAnagrafe.Sesso = RigaAnagrafe.Item("Sesso")
-        VbAvvioPensione.DatiAnagrafe.DataNascita() = RigaAnagrafe.Item("Datanascita")
+        VbAvvioPensione.DatiAnagrafe.DataNascitaP() = RigaAnagrafe.Item("Datanascita")
 
         If RigaAnagrafe.IsNull("DataImmissioneGiuridica") = False Then VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridicaP = RigaAnagrafe.Item("DataImmissioneGiuridica")
         If RigaAnagrafe.IsNull("DataImmissioneEconomica") = False Then VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomicaP = RigaAnagrafe.Item("DataImmissioneEconomica")
@@ -416,7 +416,7 @@ Module VBLeggeArchivi
 
         For Each RigaCorrente In RigheServizi
 
-            ' CodiceDato indexes the Anni, Mesi and Giorni arrays. ValidoPer is read for index 0
+            ' CodiceDato indexes the Anni, Mesi and Giorni arrays. Validity is read for index 0
             ' and for 2 and above, never for 1. SalvaDatiUtiliPensione only writes indices 2 to
             ' 15.
             IndiceRuolo = CType(RigaCorrente.Item("CodiceDato"), Short)
@@ -426,17 +426,17 @@ Module VBLeggeArchivi
 
             If RigaCorrente.IsNull("giorni") = False Then VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Giorni(IndiceRuolo) = RigaCorrente.Item("Giorni")
             If IndiceRuolo > 1 Or IndiceRuolo = 0 Then
-                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpPensione, IndiceRuolo) = RigaCorrente.Item("validopensione")
-                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpBuonuscita, IndiceRuolo) = RigaCorrente.Item("validobuonuscita")
+                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPensione(IndiceRuolo) = RigaCorrente.Item("validopensione")
+                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoBuonuscita(IndiceRuolo) = RigaCorrente.Item("validobuonuscita")
             End If
         Next RigaCorrente
 
         ' Rows.Count - 3 leaves the last two rows of TipoDatiUtiliPensione out. With 18 rows, only
-        ' rows 0 to 15 set a TipoServizio.
+        ' rows 0 to 15 set a TipoServizi.
         For IndiceServizi = 0 To VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows.Count - 3
 
             LimiteCiclo1 = CType(VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("CodiceDatiUtili"), Short)
-            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TipoServizio(LimiteCiclo1) = VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("DescrizioneDatiUtili")
+            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TipoServizi(LimiteCiclo1) = VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("DescrizioneDatiUtili")
 
         Next IndiceServizi
 
@@ -927,15 +927,15 @@ L0:
 
             If RigaCorrente.IsNull("giorni") = False Then VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Giorni(IndiceRuolo) = RigaCorrente.Item("Giorni")
             If IndiceRuolo > 1 Or IndiceRuolo = 0 Then
-                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpPensione, IndiceRuolo) = RigaCorrente.Item("validopensione")
-                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpBuonuscita, IndiceRuolo) = RigaCorrente.Item("validobuonuscita")
+                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPensione(IndiceRuolo) = RigaCorrente.Item("validopensione")
+                VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoBuonuscita(IndiceRuolo) = RigaCorrente.Item("validobuonuscita")
             End If
         Next RigaCorrente
 
         For IndiceServizi = 0 To VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows.Count - 3
 
             LimiteCiclo1 = CType(VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("CodiceDatiUtili"), Short)
-            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TipoServizio(LimiteCiclo1) = VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("DescrizioneDatiUtili")
+            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TipoServizi(LimiteCiclo1) = VbAvvioPensione.DsArcPensDip.Tables("TipoDatiUtiliPensione").Rows(IndiceServizi).Item("DescrizioneDatiUtili")
 
         Next IndiceServizi
 
@@ -1019,8 +1019,8 @@ L0:
                 RigaNuova("anni") = Anni
                 RigaNuova("mesi") = Mesi
                 RigaNuova("giorni") = Giorni
-                RigaNuova("validopensione") = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpPensione, IndiceRuolo, True)
-                RigaNuova("validobuonuscita") = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPer(VdpBuonuscita, IndiceRuolo, True)
+                RigaNuova("validopensione") = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoPensione(IndiceRuolo, True)
+                RigaNuova("validobuonuscita") = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.ValidoBuonuscita(IndiceRuolo, True)
 
                 VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Rows.Add(RigaNuova)
             End If
@@ -1679,7 +1679,7 @@ L0:
 
         VbAvvioPensione.DatiAnagrafe.CodiceComuneNasc() = RigaAnagrafe.Item("Codicecomunenasc").ToString
 
-        VbAvvioPensione.DatiAnagrafe.DataNascita() = RigaAnagrafe.Item("DataNascita")
+        VbAvvioPensione.DatiAnagrafe.DataNascitaP() = RigaAnagrafe.Item("DataNascita")
 
         VbAvvioPensione.DatiAnagrafe.Sesso() = RigaAnagrafe.Item("Sesso").ToString
 
