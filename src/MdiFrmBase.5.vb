@@ -255,6 +255,9 @@ Errore:
         FrmTipoRiscatto.ShowDialog()
     End Sub
     Private Sub TlpScuola_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TlpScuola.VisibleChanged
+        ' Mono raises this already when InitializeComponent adds the panel to the hidden form, where
+        ' it would turn the sector to "Pubblico": only a change on the shown form counts.
+        If Not Me.Visible Then Exit Sub
         TlpAltraAmministrazione.Visible = Not TlpScuola.Visible
         FrmAnagrafe.CmbMansione.Visible = TlpScuola.Visible
         FrmAnagrafe.EtiAltroSettore.Visible = TlpAltraAmministrazione.Visible
