@@ -55,6 +55,17 @@ Friend Module Programma
     Friend Sub Avvia()
         If Avviato Then Return
         Avviato = True
+        ' The first block of Sub Main, as it stands.
+        AltriAnni = AltriAnniDopoIndice
+        DataSca = DateSerial(2022, 3, 1)
+        RegSezione = "ProgrammiEvdaDorNET"
+        RegApplicazione = "Pensioni2021"
+        RegApplicazioneSicurezza = "Pensioni2021\Sicurezza"
+        ProPro.Registrazione = True
+        ProPro.NomeProgramma = "ProgrammaPensione"
+        ProPro.GiorniTotali = 30
+        ProPro.GiorniUtilizzo = 29
+        AliquotaPensioneContributiva = 33
         CopiaArchivi(IO.Path.Combine(Application.StartupPath, "Archivi"))
         IO.File.Delete(IO.Path.Combine(Application.StartupPath, "PensSET.dat"))
         Assert.True(SettaggioInizialePosizioneArchivi())
