@@ -686,6 +686,7 @@ Public Class FrmEmolumenti
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
         End With
 
+        RemoveHandler StampaTabella.PrintPage, AddressOf StampaTabella_PrintPage
         AddHandler StampaTabella.PrintPage, AddressOf StampaTabella_PrintPage
 
 

@@ -585,6 +585,7 @@ ChkErr:
             With StampaCambioMansione
                 .PrinterSettings = DocumentoCampione.PrinterSettings
                 .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+                RemoveHandler StampaCambioMansione.PrintPage, AddressOf StampaCambioMansione_StampaPagina
                 AddHandler StampaCambioMansione.PrintPage, AddressOf StampaCambioMansione_StampaPagina
             End With
 

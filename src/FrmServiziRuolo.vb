@@ -325,7 +325,7 @@ Public Class FrmServiziRuolo
         CmdElimina.Enabled = True
     End Sub
 
-    Private Sub CmbTipoMansione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbTipoMansione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DbcMansione.SelectedIndexChanged
         If sender.focused = False Then
             Exit Sub
         End If

@@ -310,7 +310,7 @@ Partial Public Class FrmServiziUtiliPensione
         Ricalcola()
     End Sub
 
-    Private Sub CkOrfanoDiGuerra_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CkOrfanoDiGuerra_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkOrfanoDiGuerra.CheckedChanged
         If sender.focused = False Then
             Exit Sub
         End If

@@ -114,7 +114,7 @@ Public Class FrmTipoPensione
         End If
     End Sub
 
-    Private Sub CmbPensione_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CmbPensione_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbAnnoPensione.SelectedIndexChanged, CmbMesePensione.SelectedIndexChanged
         ' Late-bound Focused check. Selections made from code, such as in Form_Activate, are
         ' ignored, so only user actions write back to DatiAnagrafe.
         If sender.focused = False Then Exit Sub

@@ -239,6 +239,7 @@ Partial Public Class MdiFrmBase
                         .PrinterSettings = DocumentoCampione.PrinterSettings
                         .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
                         .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " Pensione e Buonuscita "
+                        RemoveHandler StampaPensioneBuonuscita.PrintPage, AddressOf StampaPensioneBuonuscita_StampaPagina
                         AddHandler StampaPensioneBuonuscita.PrintPage, AddressOf StampaPensioneBuonuscita_StampaPagina
 
                     End With
@@ -434,9 +435,9 @@ Partial Public Class MdiFrmBase
         With DocumentoStampa
             .PrinterSettings = DocumentoCampione.PrinterSettings
             .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
-            .PrintController = AcceptButton
 
 
+            RemoveHandler DocumentoStampa.PrintPage, AddressOf DocumentoStampa_StampaPagina
             AddHandler DocumentoStampa.QueryPageSettings, AddressOf DocumentoStampa_SettaPaginaStampa
             AddHandler DocumentoStampa.EndPrint, AddressOf DocumentoStampa_FineStampa
             AddHandler DocumentoStampa.BeginPrint, AddressOf DocumentoStampa_IniziaStampa

@@ -3415,7 +3415,7 @@ Errore:
 
         If NumRecordPreruolo = 0 Then
 
-            Return ImpMontantePreruoloDaDataFigurativa(Montanteiniziale)
+            Return MontanteDaRestituire
 
         End If
 

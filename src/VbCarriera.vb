@@ -66,7 +66,7 @@ Module VbCarriera
         '' Calcolo dati utili per Pensione
 
         With VbAvvioPensione.CAV_Eta
-            .DataNascita(True) = VbAvvioPensione.DatiAnagrafe.DataPensione
+            .DataDomanda(True) = VbAvvioPensione.DatiAnagrafe.DataPensione
         End With
 
         ' The age calculator is fed the pension date; nothing further is written if it reports no
