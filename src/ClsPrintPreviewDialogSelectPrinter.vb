@@ -20,9 +20,28 @@ Public Class ClsPrintPreviewDialogSelectPrinter
         Dim DialogoStampante As New PrintDialog
         DialogoStampante.Document = Me.Document
         If DialogoStampante.ShowDialog() = DialogResult.OK Then
-            ' The preview leaves its own controller on the Document; printing needs the standard one.
-            Me.Document.PrintController = New System.Drawing.Printing.StandardPrintController
+            ' Mono's printer output drops text drawn inside a clipping box, as every report draws
+            ' it: the pages are drawn as for the preview and printed as pictures.
+            Dim Anteprima As New System.Drawing.Printing.PreviewPrintController
+            Me.Document.PrintController = Anteprima
             Me.Document.Print()
+            Pagine = Anteprima.GetPreviewPageInfo()
+            NumeroPagina = 0
+            Dim Stampa As New System.Drawing.Printing.PrintDocument
+            Stampa.PrinterSettings = Me.Document.PrinterSettings
+            Stampa.DefaultPageSettings = Me.Document.DefaultPageSettings
+            Stampa.PrintController = New System.Drawing.Printing.StandardPrintController
+            AddHandler Stampa.PrintPage, AddressOf StampaPagina
+            Stampa.Print()
         End If
+    End Sub
+
+    Private Pagine() As System.Drawing.Printing.PreviewPageInfo
+    Private NumeroPagina As Integer
+
+    Private Sub StampaPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        e.Graphics.DrawImage(Pagine(NumeroPagina).Image, e.PageBounds)
+        NumeroPagina += 1
+        e.HasMorePages = NumeroPagina < Pagine.Length
     End Sub
 End Class

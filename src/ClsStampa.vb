@@ -222,10 +222,10 @@ Public Class ClsStampa
         NumeroColonneDati = VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Columns.Count
         NumeroRigheDati = VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count + 5
         ' This local TabellaDati shadows the class field of the same name inside this handler. It
-        ' is indexed (column, row) and has five spare rows. It is sized from the DatiCarriera
-        ' table but filled from GrdCarriera, so the grid must fit within that table's columns and
-        ' its rows plus five.
-        Dim TabellaDati(NumeroColonneDati, NumeroRigheDati) As VbStampaFunzioni.TipoDatiStampa
+        ' is indexed (row, column), as StampaCorpoCarriera fills it, and has five spare rows. It is
+        ' sized from the DatiCarriera table but filled from GrdCarriera, so the grid must fit within
+        ' that table's columns and its rows plus five.
+        Dim TabellaDati(NumeroRigheDati, NumeroColonneDati) As VbStampaFunzioni.TipoDatiStampa
 
         NumeroColonneNoteBene = 7
         Dim DatiNotaBene(NumeroColonneNoteBene) As VbStampaFunzioni.TipoDatiStampa
@@ -252,7 +252,7 @@ Public Class ClsStampa
         For R = 1 To NumeroRigheDati
             For C = 1 To NumeroColonneDati
 
-                Dim DatiStampa As VbStampaFunzioni.TipoDatiStampa = TabellaDati(C, R)
+                Dim DatiStampa As VbStampaFunzioni.TipoDatiStampa = TabellaDati(R, C)
                 If DatiStampa.Nome > "" Then
                     StampaTestoCor(DatiStampa, e)
                 End If

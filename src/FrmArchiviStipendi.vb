@@ -21,7 +21,8 @@ Public Class FrmArchiviStipendi
         CreaRecordsetSconnessi(1)
         InizializzaBinding()
         DbcTabelle.SelectedIndex = 0
-        Dim NomeCorrente As String = DbcTabelle.SelectedText
+        Dim NomeCorrente As String = Nometabella(DbcTabelle.Text)
+        DvImportiVariaTabelle.Table = Pensioni_2021.VbAvvioPensione.DsStipendi.Tables(NomeCorrente)
         AggiornaDate(NomeCorrente)
 
         If IsDate(DbcDate.Text) Then

@@ -16,7 +16,8 @@ Public Class FrmModificaStipendi
         InizializzaBinding()
         DbcTabelle.SelectedIndex = 0
 
-        TabellaScelta = DbcTabelle.SelectedText
+        TabellaScelta = Nometabella(DbcTabelle.Text)
+        DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(TabellaScelta)
         Call AggiornaDate(TabellaScelta)
         DataCorrente = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(TabellaScelta, DataCorrente)

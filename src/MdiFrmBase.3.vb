@@ -171,9 +171,9 @@ Partial Public Class MdiFrmBase
                     ' Single quotes in the worker code are doubled so the code cannot close the
                     ' string literal inside the Select filter.
                     Dim righe As DataRow() = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(appoggio)
-                    Dim tabellamostra As DataTable = New DataTable
+                    Dim tabellamostra As DataTable = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Clone
                     ' CopyToDataTable throws on an empty sequence, so when no period matches, the
-                    ' empty DataTable created above is kept.
+                    ' empty copy created above (the table's columns, no rows) is kept.
                     If righe.Length > 0 Then
                         tabellamostra = righe.CopyToDataTable
                     End If

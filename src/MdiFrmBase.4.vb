@@ -158,7 +158,7 @@ Partial Public Class MdiFrmBase
 		Dim dva As DataViewRowState
 		dv = New DataView()
 		Try
-			VbSceltaArchivi.ImpostaStringaPerConnessione(NoStringa, NomeArchivio, appo, "")
+			VbSceltaArchivi.ImpostaStringaPerConnessione(NoStringa, percorso, appo, "")
 			MyConXls.ConnectionString = appo
 			MyConXls.Open()
 			dtb = MyConXls.GetSchema("Tables")
@@ -170,6 +170,7 @@ Partial Public Class MdiFrmBase
 		Catch ex As Exception
 			MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
 			MyConXls.Close()
+			Exit Sub
 		End Try
 		' DataView.Find needs Sort on the searched column and returns -1 when no row matches.
 		' Excel worksheets appear through OLE DB with a trailing $, hence "Anagrafe$".
@@ -273,9 +274,9 @@ Partial Public Class MdiFrmBase
 	Public Function ControllaSePossibileMemorizza(Optional ByRef FlagControlli As Integer = 0) As Boolean
 
 
-		' Birth date must be a valid date on or after 1 Jan 1900. The later dates are rejected
+		' Birth date must be a valid date after 1 Jan 1900 (DataErrata, the unset value). The later dates are rejected
 		' only when they are valid dates on or before 1 Jan 1950.
-		If (Not (IsDate(VbAvvioPensione.DatiAnagrafe.DataNascita)) Or VbAvvioPensione.DatiAnagrafe.DataNascita < DateSerial(1900, 1, 1)) Then
+		If (Not (IsDate(VbAvvioPensione.DatiAnagrafe.DataNascita)) Or VbAvvioPensione.DatiAnagrafe.DataNascita <= DateSerial(1900, 1, 1)) Then
 			MsgBox("Dati incompleti: data di nascita necessaria, impossibile memorizzare", MsgBoxStyle.Critical, "Attenzione")
 			Return False
 		ElseIf VbAvvioPensione.DatiAnagrafe.Sesso = "" Then

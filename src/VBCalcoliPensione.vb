@@ -3400,8 +3400,8 @@ Errore:
     End Function
 
     ''' <summary>
-    ''' Chooses between the two pre-ruolo builders by whether any pre-ruolo salary rows exist;
-    ''' errors give -1.
+    ''' With no pre-ruolo salary rows the starting amount is returned unchanged; otherwise the
+    ''' pre-ruolo builder adds to it. Errors give -1.
     ''' </summary>
     Public Function ImpMontanteContributivoPreruolo(ByVal Montanteiniziale As Decimal) As Decimal
 

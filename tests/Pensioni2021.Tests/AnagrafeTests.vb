@@ -1,0 +1,237 @@
+Imports System.Reflection
+Imports Pensioni_2021
+Imports Pensioni_2021.VbAvvioPensione
+Imports Pensioni_2021.VBLeggeArchivi
+Imports Xunit
+
+''' <summary>
+''' The employee file: FrmAnagrafe data, Regione, Nuovo, Leggi (FrmScegliDipende), Salva and its
+''' checks, Cancella Dati "Nessuno", through the program's own classes, forms and archives.
+''' </summary>
+Public Class AnagrafeTests
+    Private Shared ReadOnly Property Base As MdiFrmBase
+        Get
+            Return Pensioni_2021.My.MyProject.Forms.MdiFrmBase
+        End Get
+    End Property
+
+    ''' <summary>Runs Azione, answers every MsgBox it opens with Risposta, returns their texts.</summary>
+    Private Shared Function Rispondi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
+        Dim Testi As String = ""
+        Dim Visti As New List(Of Form)
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Finestra.GetType().Name = "MessageBoxForm" AndAlso Not Visti.Contains(Finestra) Then
+                        Visti.Add(Finestra)
+                        Testi &= CStr(Finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Finestra)) & vbLf
+                        Finestra.DialogResult = Risposta
+                    End If
+                Next
+            End Sub
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+        End Try
+        Return Testi
+    End Function
+
+    ''' <summary>Rows of an archive table under a code, read from the archive file itself.</summary>
+    Private Shared Function RigheInArchivio(ByVal Tabella As String, ByVal Codice As String) As Integer
+        Dim Cmd As Common.DbCommand = CnPensDip.CreateCommand()
+        Cmd.CommandText = "SELECT COUNT(*) FROM " & Tabella & " WHERE CodiceLavoratore = ?"
+        Dim Parametro = Cmd.CreateParameter()
+        Parametro.Value = Codice
+        Cmd.Parameters.Add(Parametro)
+        CnPensDip.Open()
+        Try
+            Return CInt(Cmd.ExecuteScalar())
+        Finally
+            CnPensDip.Close()
+        End Try
+    End Function
+
+    ''' <summary>A new employee typed in (as NESSUNO), set as FrmAnagrafe's handlers set it.</summary>
+    Private Shared Sub Digita(ByVal Cognome As String, ByVal Sesso As String, ByVal Nascita As Date, ByVal Mansione As Integer, ByVal Immissione As Date)
+        Assert.True(CreaNuovoDipende())
+        DatiAnagrafe.Cognome = Cognome
+        DatiAnagrafe.Nome = "PROVA"
+        DatiAnagrafe.Sesso = Sesso
+        DatiAnagrafe.DataNascitaP(True) = Nascita.ToShortDateString
+        DatiAnagrafe.CodiceMansioneImmissione(True) = Mansione
+        DatiAnagrafe.DataImmissioneGiuridicaP = Immissione.ToShortDateString
+        DatiAnagrafe.DataImmissioneEconomicaP = Immissione.ToShortDateString
+    End Sub
+
+    ''' <summary>Job 2: typed personal data bring the pension dates into the status bar.</summary>
+    <Fact>
+    Public Sub DatiDigitatiMostranoDatePensioneInBarra()
+        Programma.Avvia()
+        Digita("NOVEVERDI", "F", #3/15/1962#, 1, #9/1/1990#)
+        AggiornaCarriera()
+        Base.AggiornaBarraStato()
+        Assert.True(CAV_DatePensionamento.DataPensioneVecchiaia > #1/1/2020#)
+        Assert.Equal("V - " & CAV_DatePensionamento.DataPensioneVecchiaia.ToShortDateString, Base.BarraStato.Panels.Item("BpDataPensioneVecchiaia").Text)
+    End Sub
+
+    ''' <summary>Job 3: FrmScegliRegione lists Irpef.Regioni; Scegli and Azzera write PensSET.dat.</summary>
+    <Fact>
+    Public Sub RegioneScegliEAzzeraScrivonoPensSET()
+        Programma.Avvia()
+        Dim PensSET = IO.Path.Combine(Application.StartupPath, "PensSET.dat")
+        Dim Frm = Pensioni_2021.My.MyProject.Forms.FrmScegliRegione
+        Frm.Show()
+        Try
+            Assert.True(Frm.LstRegione.Items.Count > 0)
+            Frm.LstRegione.SelectedIndex = Frm.LstRegione.FindStringExact("Lazio")
+            Frm.CmdScegli.PerformClick()
+            Assert.Equal({"12", "Lazio"}, IO.File.ReadAllLines(PensSET).Skip(8).Take(2).ToArray())
+            Assert.Equal("Lazio", Pensioni_2021.My.MyProject.Forms.FrmAnagrafe.EtiNomeRegione.Text)
+            Frm.CmdAzzera.PerformClick()
+            Assert.Equal({"", ""}, IO.File.ReadAllLines(PensSET).Skip(8).Take(2).ToArray())
+        Finally
+            Frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Job 4: Nuovo empties the employee and deletes the stored NESSUNO data.</summary>
+    <Fact>
+    Public Sub NuovoAzzeraDipendeECancellaNessuno()
+        Programma.Avvia()
+        Digita("NOVENERI", "M", #1/10/1960#, 8, #9/1/1985#)
+        Assert.True(SalvaDipende("NESSUNO", "", 0))
+        Assert.Equal(1, RigheInArchivio("Anagrafe", "NESSUNO"))
+        Base.mnuNuovo.PerformClick()
+        Assert.Equal("NESSUNO", DatiAnagrafe.CodiceDipende)
+        Assert.Equal("", DatiAnagrafe.Cognome.Trim)
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "NESSUNO"))
+    End Sub
+
+    ''' <summary>
+    ''' Jobs 5 and 6: two employees typed and saved under their codes; FrmScegliDipende lists
+    ''' them, the filter box narrows the list, Scegli loads the chosen one.
+    ''' </summary>
+    <Fact>
+    Public Sub SalvaPoiLeggeDaScegliDipende()
+        Programma.Avvia()
+        Digita("NOVEROSSI", "F", #3/15/1962#, 1, #9/1/1990#)
+        Assert.True(SalvaDipende("J9ROSSI", "NESSUNO", 0))
+        Digita("NOVEBIANCHI", "M", #7/20/1965#, 8, #9/1/1995#)
+        Assert.True(SalvaDipende("J9BIANC", "NESSUNO", 0))
+        Assert.Equal(1, RigheInArchivio("Anagrafe", "J9ROSSI"))
+        Assert.Equal(1, RigheInArchivio("Anagrafe", "J9BIANC"))
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "NESSUNO"))
+
+        ' Sub Main names the registry section that Scegli writes the chosen code to.
+        RegSezione = "ProgrammiEvdaDorNET"
+        RegApplicazione = Pensioni_2021.My.MyProject.Application.Info.ProductName
+        Dim Frm As New FrmScegliDipende
+        Frm.Show()
+        Try
+            Frm.ToolStripTextBox1.Text = "NOVER"
+            Assert.Equal(1, Frm.GrdDipende.Rows.Count)
+            Assert.Equal("", Rispondi(DialogResult.OK, Sub() Frm.CmdScegli.PerformClick()))
+        Finally
+            Frm.Dispose()
+        End Try
+        Assert.Equal("J9ROSSI", DatiAnagrafe.CodiceDipende)
+        Assert.Equal("NOVEROSSI", DatiAnagrafe.Cognome)
+        Assert.Equal("F", DatiAnagrafe.Sesso)
+        Assert.Equal(#3/15/1962#, DatiAnagrafe.DataNascita)
+        Assert.Equal(1, DatiAnagrafe.CodiceMansioneImmissione)
+        Assert.Equal(#9/1/1990#, DatiAnagrafe.DataImmissioneGiuridica)
+        Assert.Equal("J9ROSSI", Base.BarraStato.Panels(2).Text)
+    End Sub
+
+    ''' <summary>Job 5: Elimina, confirmed, removes the chosen employee from the archive.</summary>
+    <Fact>
+    Public Sub EliminaCancellaDipendeDallArchivio()
+        Programma.Avvia()
+        Digita("NOVEGIALLI", "M", #2/2/1961#, 8, #9/1/1988#)
+        Assert.True(SalvaDipende("J9GIALL", "NESSUNO", 0))
+        Dim Frm As New FrmScegliDipende
+        Frm.Show()
+        Try
+            Frm.ToolStripTextBox1.Text = "NOVEG"
+            Assert.Equal(1, Frm.GrdDipende.Rows.Count)
+            Assert.Equal("Sicuro di voler eliminare il dato " & vbLf, Rispondi(DialogResult.OK, Sub() Frm.CmdElimina.PerformClick()))
+        Finally
+            Frm.Dispose()
+        End Try
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "J9GIALL"))
+    End Sub
+
+    ''' <summary>
+    ''' Job 6: the employee typed in as NESSUNO keeps its periods and pay items under the code it
+    ''' is saved with, in the archive.
+    ''' </summary>
+    <Fact>
+    Public Sub NessunoSalvatoTienePeriodiEEmolumenti()
+        Programma.Avvia()
+        Digita("NOVEBRUNI", "F", #5/5/1963#, 1, #9/1/1991#)
+        Assert.True(SalvaDipende("NESSUNO", "", 0))
+        DsArcPensDip.Tables("DatiPeriodiPensione").Rows.Add("NESSUNO", 2, 3, 4, 5, True, True)
+        Dim Mese = DsArcPensDip.Tables("CompensiMensiliTotali").NewRow()
+        Mese("CodiceLavoratore") = "NESSUNO" : Mese("Anno") = 2020 : Mese("NumeroMese") = 1 : Mese("Stipendio") = 1500D
+        DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Add(Mese)
+        CnPensDip.Open()
+        Try
+            DaDatiPeriodiPensione.Update(DsArcPensDip, "DatiPeriodiPensione")
+            DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
+        Finally
+            CnPensDip.Close()
+        End Try
+        DsArcPensDip.AcceptChanges()
+
+        Assert.True(SalvaDipende("J9BRUNI", "NESSUNO", 0))
+        Assert.Equal(1, RigheInArchivio("DatiPeriodiPensione", "J9BRUNI"))
+        Assert.Equal(1, RigheInArchivio("CompensiMensiliTotali", "J9BRUNI"))
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "NESSUNO"))
+        Assert.Equal(1, DsArcPensDip.Tables("DatiPeriodiPensione").Select("CodiceLavoratore = 'J9BRUNI'").Length)
+    End Sub
+
+    ''' <summary>
+    ''' Job 6, the save checks: a missing birth date, a missing pension type and a code that is not
+    ''' 7 characters long are refused with their messages; complete data pass.
+    ''' </summary>
+    <Fact>
+    Public Sub ControlliSalvataggioRifiutanoDatiMancanti()
+        Programma.Avvia()
+        Assert.True(CreaNuovoDipende())
+        DatiAnagrafe.Cognome = "NOVEVIOLA"
+        Dim Esito As Boolean
+        Dim Testo = Rispondi(DialogResult.OK, Sub() Esito = Base.ControllaSePossibileMemorizza())
+        Assert.False(Esito)
+        Assert.Contains("data di nascita necessaria", Testo)
+
+        Digita("NOVEVIOLA", "F", #4/4/1964#, 1, #9/1/1992#)
+        DatiAnagrafe.CodiceTipoPensione = ""
+        Testo = Rispondi(DialogResult.OK, Sub() Esito = Base.ControllaSePossibileMemorizza())
+        Assert.False(Esito)
+        Assert.Contains("definire il tipo di pensione", Testo)
+
+        DatiAnagrafe.CodiceTipoPensione = "Ant"
+        Testo = Rispondi(DialogResult.OK, Sub() Esito = Base.ControllaSePossibileMemorizza())
+        Assert.True(Esito)
+        Assert.Equal("", Testo)
+
+        Testo = Rispondi(DialogResult.OK, Sub() Esito = SalvaDipende("J9VIO", "NESSUNO", 0))
+        Assert.False(Esito)
+        Assert.Contains("lunghezza errata", Testo)
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "J9VIO"))
+    End Sub
+
+    ''' <summary>Job 11: Cancella Dati "Nessuno", confirmed, deletes the stored NESSUNO data.</summary>
+    <Fact>
+    Public Sub CancellaDatiNessunoConfermato()
+        Programma.Avvia()
+        Digita("NOVEROSA", "F", #6/6/1966#, 1, #9/1/1996#)
+        Assert.True(SalvaDipende("NESSUNO", "", 0))
+        Assert.Equal(1, RigheInArchivio("Anagrafe", "NESSUNO"))
+        Rispondi(DialogResult.Yes, Sub() Base.MnuCancellaDatiNessuno.PerformClick())
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "NESSUNO"))
+    End Sub
+End Class

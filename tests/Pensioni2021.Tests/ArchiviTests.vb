@@ -1,0 +1,97 @@
+Imports Pensioni_2021
+Imports Xunit
+
+''' <summary>Jobs 47-59: the Archivi menu's tables, through the program's own forms.</summary>
+Public Class ArchiviTests
+
+    ''' <summary>
+    ''' Tabelle Stipendi opens on the first table (Stipendi) and shows its amounts for the first
+    ''' start date; Modifica's form opens on the same table and its dates.
+    ''' </summary>
+    <Fact>
+    Public Sub TabelleStipendiEModificaApronoSullaPrimaTabella()
+        Programma.Avvia()
+        Dim Archivi As New FrmArchiviStipendi
+        Archivi.Show()
+        Assert.True(Archivi.GrdImporti.Rows.Count > 0)
+        Assert.Equal(4760000D, CDec(CType(Archivi.GrdImporti.DataSource, DataTable).Rows(0)("20")))
+        Archivi.Close()
+
+        Dim Modifica As New FrmModificaStipendi
+        Modifica.Show()
+        Assert.Equal(#1/1/1980#, CDate(Modifica.DbcDate.SelectedValue))
+        Assert.Equal("LIRE", Modifica.EtiTipoImporto.Text)
+        Modifica.Close()
+    End Sub
+
+    ''' <summary>Pensione Superstiti: a percentage changed and saved is read back by a new form.</summary>
+    <Fact>
+    Public Sub SuperstitiSalvaScriveNellArchivio()
+        Programma.Avvia()
+        ImpostaPercentualeSuperstiti(61)
+        Try
+            Dim Rilettura As New FrmTabelleReversibilità
+            Rilettura.Show()
+            Dim Tabella = CType(Rilettura.GrdMisuraPensioneSuperstiti.DataSource, DataTable)
+            Assert.Equal(61.0F, CSng(Tabella.Rows(0)("Percentuale")))
+            Rilettura.Close()
+        Finally
+            ImpostaPercentualeSuperstiti(60)
+        End Try
+    End Sub
+
+    Private Sub ImpostaPercentualeSuperstiti(ByVal Valore As Single)
+        Dim Quadro As New FrmTabelleReversibilità
+        Quadro.Show()
+        Quadro.TabControl1.SelectedTab = Quadro.Tab01
+        CType(Quadro.GrdMisuraPensioneSuperstiti.DataSource, DataTable).Rows(0)("Percentuale") = Valore
+        Quadro.CmdSalva.PerformClick()
+        Quadro.Close()
+    End Sub
+
+    ''' <summary>Percentuali Contributivo: a changed percentage saved is in the archive after a reload.</summary>
+    <Fact>
+    Public Sub PercentualiContributivoSalvaScriveNellArchivio()
+        Programma.Avvia()
+        Dim Quadro As New FrmPercentualiContributivo
+        Quadro.Show()
+        Dim Riga = DsStipendi.Tables("PercentualePensioneContributivo").Rows(0)
+        Dim Originale As Single = Riga("0")
+        Riga("0") = 4.8F
+        Quadro.CmdSalva.PerformClick()
+        Try
+            Dim Ricarica As New DataSet
+            DaPercentualePensioneContributivo.Fill(Ricarica, "PercentualePensioneContributivo")
+            Dim Chiave() As Object = {Riga("DataInizio"), Riga("Eta")}
+            Assert.Equal(4.8F, CSng(Ricarica.Tables(0).Rows.Find(Chiave)("0")))
+        Finally
+            Riga("0") = Originale
+            Quadro.CmdSalva.PerformClick()
+            Quadro.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Indici PIL: a changed index saved is in the archive after a reload.</summary>
+    <Fact>
+    Public Sub IndiciPILSalvaScriveNellArchivio()
+        Programma.Avvia()
+        Dim Quadro As New FrmArchiviPIL
+        Quadro.Show()
+        Dim Riga = DsStipendi.Tables("IndicePIL").Rows(0)
+        Dim Originale As Single = Riga("IndicePIL")
+        Riga("IndicePIL") = 1.056F
+        Quadro.CmdSalva.PerformClick()
+        Try
+            ' The program's own OleDb adapter type (the test project also sees the framework's).
+            Dim Da As Object = Activator.CreateInstance(DaPercentualePensioneContributivo.GetType(), "SELECT * FROM IndicePIL", CnStipendi)
+            Da.MissingSchemaAction = MissingSchemaAction.AddWithKey
+            Dim Ricarica As New DataSet
+            Da.Fill(Ricarica, "IndicePIL")
+            Assert.Equal(1.056F, CSng(Ricarica.Tables(0).Rows.Find(Riga("Anno"))("IndicePIL")))
+        Finally
+            Riga("IndicePIL") = Originale
+            Quadro.CmdSalva.PerformClick()
+            Quadro.Close()
+        End Try
+    End Sub
+End Class
