@@ -367,9 +367,9 @@ Public Class FrmAnagrafe
                     End If
 
                 End If
-                ' The full consistency check runs only when the mask is complete (10 characters,
-                ' dd/mm/yyyy), not on every partial keystroke.
-                If Len(Dato) = 10 Then
+                ' The full consistency check runs only when the mask is complete (dd/mm/yyyy), not on
+                ' every partial keystroke (under Mono the text keeps its 10 places while typing).
+                If sender.MaskCompleted Then
                     If Not (DatiAnagrafe.ControllaEsattezzaDateImmissione()) Then
 
                         MsgBox(DatiAnagrafe.DatoErrore, MsgBoxStyle.Critical, "Attenzione")
@@ -389,7 +389,7 @@ Public Class FrmAnagrafe
                     End If
 
                 End If
-                If Len(Dato) = 10 Then
+                If sender.MaskCompleted Then
                     If Not (DatiAnagrafe.ControllaEsattezzaDateImmissione()) Then
 
                         MsgBox(DatiAnagrafe.DatoErrore, MsgBoxStyle.Critical, "Attenzione")

@@ -314,7 +314,6 @@ Public Class FrmImmissioneRuolo
             RigaNew("OreAggiuntive") = 0
             RigaNew("ImportoAdPersonam") = 0
             DsArcPensDip.ServiziRuolo.Rows.Add(RigaNew)
-            DsArcPensDip.ServiziRuolo.AcceptChanges()
 
           End If
         End If
@@ -421,7 +420,7 @@ Public Class FrmImmissioneRuolo
     TxtMesiMilitare.Text = DatiAnagrafe.MesiMilitare
     TxtGiorniMIlitare.Text = DatiAnagrafe.GiorniMilitare
     'tipo mansione
-    CmbMansione.SelectedValue = DatiAnagrafe.C_Carriera.CodiceMansione(True)
+    CmbMansione.SelectedValue = CShort(DatiAnagrafe.C_Carriera.CodiceMansione(True))
   End Sub
 
   Private Sub AggiornaEtichette()

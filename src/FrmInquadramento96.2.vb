@@ -56,7 +56,7 @@ Partial Public Class FrmInquadramento96
         CmbTipoMansione.DataSource = DsArcPensDip.Tables("TabMansione")
         CmbTipoMansione.DisplayMember = DsArcPensDip.Tables("TabMansione").Columns("NomeMansione").ToString
         CmbTipoMansione.ValueMember = DsArcPensDip.Tables("TabMansione").Columns("CodiceMansione").ToString
-        CmbTipoMansione.SelectedValue = DatiAnagrafe(True)
+        CmbTipoMansione.SelectedValue = CShort(DatiAnagrafe(True))
 
         MsgBar("Binding Tabella Iscritti", 0)
         Exit Sub

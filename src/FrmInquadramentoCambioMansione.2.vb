@@ -32,8 +32,8 @@ Partial Public Class FrmInquadramentoCambioMansione
 
             ' SelectedValue only matches once DataSource and ValueMember are set, so binding must
             ' come first.
-            Me.CmbMansionePrecedente.SelectedValue = .CodiceMansionePrecedente
-            CmbMansioneSuccessiva.SelectedValue = .CodiceMansioneSuccessiva
+            Me.CmbMansionePrecedente.SelectedValue = CShort(.CodiceMansionePrecedente)
+            CmbMansioneSuccessiva.SelectedValue = CShort(.CodiceMansioneSuccessiva)
 
             TDataCalcolo.Text = .DataCalcolo.ToShortDateString
 

@@ -122,7 +122,7 @@ Public Class FrmServiziRuolo
         ' The registry role is selected before positioning, so a first new row started by
         ' AggiungiNuovo takes that role.
         If DbcMansione.Items.Count > 0 Then
-            DbcMansione.SelectedValue = _CodiceMansioneAnagrafe
+            DbcMansione.SelectedValue = CShort(_CodiceMansioneAnagrafe)
         End If
 
         Try
@@ -296,6 +296,7 @@ Public Class FrmServiziRuolo
         End If
 
         Try
+            Me.ValidateChildren() ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does
             BmbServiziRuolo.EndCurrentEdit()
             CnPensDip.Open()
             DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
@@ -609,7 +610,7 @@ Public Class FrmServiziRuolo
         End Try
         Try
             If DbcMansione.Items.Count > 0 Then
-                DbcMansione.SelectedValue = CodiceAggiunto
+                DbcMansione.SelectedValue = CShort(CodiceAggiunto)
             End If
         Catch ex As Exception
             MostraErrore(ex, "Inserimento mansione", "")
@@ -618,7 +619,7 @@ Public Class FrmServiziRuolo
             TxtAdPersonam.Text = ""
             TxtAnnoClasseStipendio.Text = "0"
             TxtOre.Text = OreMansione.ToString
-            CmbAnnoClasseStipendio.SelectedValue = "0"
+            CmbAnnoClasseStipendio.SelectedValue = 0
             ' New and Delete stay disabled until Save or Cancel enables them again.
             CmdElimina.Enabled = False
             CmdNuovo.Enabled = False

@@ -1,0 +1,169 @@
+Imports Pensioni_2021
+Imports Xunit
+
+Public Class CalcolaTests
+    ''' <summary>Puts an employee and its services into the archive tables, as the forms save them.</summary>
+    Friend Shared Sub Inserisci(ByVal Codice As String, ByVal Nascita As Date, ByVal Sesso As String, ByVal Mansione As Short,
+                                ByVal Immissione As Date, ByVal Pensione As Date, ByVal Servizi As Object()())
+        Dim Ds = VbAvvioPensione.DsArcPensDip
+        Dim Vecchia = Ds.Tables("Anagrafe").Rows.Find(Codice)
+        If Vecchia IsNot Nothing Then Return
+        Dim R = Ds.Tables("Anagrafe").NewRow()
+        R("CodiceLavoratore") = Codice : R("Cognome") = "PROVA" : R("Nome") = Codice
+        R("DataNascita") = Nascita : R("Sesso") = Sesso
+        R("Codice_Coniuge") = 0 : R("FigliMinori3Anni") = 0 : R("FigliMaggiori3Anni") = 0 : R("AltriFamiliari") = 0
+        R("CodicePensione") = "Vec"
+        R("MesePensione") = Pensione.Month.ToString("00") : R("AnnoPensione") = Pensione.Year.ToString
+        R("DataPensione") = Pensione : R("DataCessazione") = Pensione.AddDays(-1)
+        R("MeseCalcoloStipendio") = Pensione.AddMonths(-1).Month.ToString("00") : R("AnnoCalcoloStipendio") = Pensione.AddMonths(-1).Year.ToString
+        R("DataImmissioneGiuridica") = Immissione : R("DataImmissioneEconomica") = Immissione
+        R("CodiceMansioneImmissione") = Mansione
+        Ds.Tables("Anagrafe").Rows.Add(R)
+        For Each S In Servizi
+            Dim RS = Ds.Tables("ServiziRuolo").NewRow()
+            RS("CodiceLavoratore") = Codice : RS("DataInizio") = S(0) : RS("CodiceMotivazione") = S(1)
+            RS("CodiceMansione") = Mansione : RS("AnnoClasseStipendio") = S(2) : RS("NomeClasseStipendio") = S(2).ToString
+            RS("PosizioneStipendio") = 0 : RS("OrarioSvolto") = S(3) : RS("OreAggiuntive") = 0
+            RS("ImportoAdPersonam") = 0 : RS("ImportoAggiuntivoPensione") = 0 : RS("ImportoAggiuntivoBuonuscita") = 0
+            Ds.Tables("ServiziRuolo").Rows.Add(RS)
+        Next
+        Ds.AcceptChanges()
+    End Sub
+
+    Private Shared Function Riga(ByVal Ds As DataSet, ByVal Tabella As String) As DataRow
+        Return Ds.Tables(Tabella).Rows(0)
+    End Function
+
+    ''' <summary>
+    ''' Job 23: a primary teacher born 1 May 1960, hired 1 September 1985, retiring 1 September 2025.
+    ''' Calcola fills career, salary, TFS and pension, and the figures follow the rules.
+    ''' </summary>
+    <Fact>
+    Public Sub CalcolaInsegnante1985()
+        Programma.Avvia()
+        Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
+                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
+        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+        Assert.True(VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count > 0)
+        Dim Date_ = Riga(VbAvvioPensione.DsResoconti, "DatePensione")
+        Assert.Equal(#5/1/2025#, CDate(Date_!DataCompimento65Anni))
+        Dim P = Riga(VbAvvioPensione.DsPensione, "Pensione")
+        Assert.Equal(40, CInt(P!AnniPensione))
+        ' 7 years 4 months before 1993 at 2.33 percent a year: quota A.
+        Assert.Equal(17.11, CDbl(P!PercentualeQuotaA), 2)
+        ' Monthly gross: the yearly quotas over 12; net: gross less the tax.
+        Assert.Equal(CDbl((P!ImpPensQuotaA + P!ImpPensQuotaB + P!ImpPensContributivo) / 12), CDbl(P!ImpPensioneTotaleLorda), 2)
+        Assert.Equal(CDbl(P!ImpPensioneTotaleLorda - P!IrpefSuPens), CDbl(P!ImpPensioneNetta), 2)
+        Assert.True(P!ImpPensioneNetta > 1000)
+        ' TFS: one twelfth of the useful yearly salary for each of the 40 years.
+        Dim T = Riga(VbAvvioPensione.DsResoconti, "TFS")
+        Assert.Equal(40, CInt(T!AnniBuonuscita))
+        Assert.Equal(CDbl(T!StipendioUtile * 40 / 12), CDbl(T!BuonuscitaLorda), 2)
+        Assert.Equal(CDbl(T!BuonuscitaLorda - T!ImportoIrpefBuon), CDbl(T!ImportoNettoBuon), 2)
+    End Sub
+
+    ''' <summary>
+    ''' Job 23, second employee: hired 1998 after three years of pre-tenure service, part-time from
+    ''' 2010, retiring 2032. All contributory; the pre-tenure months build their own balance.
+    ''' </summary>
+    <Fact>
+    Public Sub CalcolaPreruoloPartTime()
+        Programma.Avvia()
+        Inserisci("DOC1998", #3/10/1965#, "M", 7, #9/1/1998#, #9/1/2032#,
+                  {New Object() {#9/1/1998#, 101, 0, 18}, New Object() {#9/1/2010#, 100, 9, 9}})
+        If VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Select("CodiceLavoratore = 'DOC1998'").Length = 0 Then
+            Dim R = VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").NewRow()
+            R("CodiceLavoratore") = "DOC1998" : R("DataInizio") = #9/1/1995# : R("DataFine") = #8/31/1998#
+            R("CodiceMansione") = 7 : R("OrarioSvolto") = 18 : R("CodiceTipoPreruolo") = "EXSE" : R("CodiceTipoRuolo") = "DO"
+            R("Anni") = 3 : R("Mesi") = 0 : R("Giorni") = 0
+            VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Rows.Add(R)
+        End If
+        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1998"))
+        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+        Dim P = Riga(VbAvvioPensione.DsPensione, "Pensione")
+        Assert.Equal(0.0, CDbl(P!PercentualeQuotaA))
+        Assert.Equal(CDbl(P!ImpPensContributivo / 12), CDbl(P!ImpPensioneTotaleLorda), 2)
+        ' Pre-tenure years 1996-1998 (none before 1996) each get a balance row.
+        Assert.Equal(3, VbAvvioPensione.DsPensione.Tables("MontanteContributivoPreruolo").Rows.Count)
+        Assert.Equal(34, CInt(Riga(VbAvvioPensione.DsResoconti, "TFS")!AnniBuonuscita))
+    End Sub
+
+    ''' <summary>Job 24: the Quadri menus turn FrmResoconti to its tabs, which show the computed figures.</summary>
+    <Fact>
+    Public Sub QuadriMostranoICalcoli()
+        CalcolaInsegnante1985()
+        Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
+        Dim F = Pensioni_2021.My.MyProject.Forms.FrmResoconti
+        F.Show()
+        Base.MnuBuonuscita.PerformClick()
+        Assert.Equal(3, F.TabTabelle.SelectedIndex)
+        Assert.Equal("40", F.EtiBuonAnniValidi.Text)
+        Base.MnuPensione.PerformClick()
+        Assert.Equal(2, F.TabTabelle.SelectedIndex)
+        Assert.Contains("vecchiaia", F.EtiTipoPensione.Text)
+        Assert.Equal(CDbl(VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)!PercentualeQuotaA).ToString("N3"), F.EtiPercQuotaA.Text)
+    End Sub
+
+    ''' <summary>Opens a result form as the menu does, without the modal loop.</summary>
+    Private Shared Function Apri(Of T As Form)(ByVal F As T) As T
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    ''' <summary>Jobs 26 and 30: the salary summaries list the computed yearly and monthly rows.</summary>
+    <Fact>
+    Public Sub RiepiloghiStipendiMostranoLeRighe()
+        CalcolaInsegnante1985()
+        Dim F = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoStipendi)
+        Assert.Equal(VbAvvioPensione.DsCalcoli.Tables("RiepilogoImportiStipendi").Rows.Count, F.GrdRiepilogoStipendi.Rows.Count)
+        F.Close()
+        Dim M = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoStipendiMensili)
+        Assert.True(M.GrdStipendiMensili.Rows.Count > 300)
+        M.Close()
+    End Sub
+
+    ''' <summary>Jobs 27 and 31: average salary and yearly amounts shown as computed.</summary>
+    <Fact>
+    Public Sub RiepilogoPensioneEImportiAnnuali()
+        CalcolaInsegnante1985()
+        Dim P = VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)
+        Dim F = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoPensione)
+        Assert.Equal(30, F.GrdIndiciIstat.Rows.Count)
+        Assert.Equal(CDbl(P!StipendioMedioQuotaB).ToString("N2"), F.EtiStipendioMedio.Text)
+        F.Close()
+        Dim I = Apri(Pensioni_2021.My.MyProject.Forms.FrmPensioneIndpdap)
+        Assert.Equal(CDbl(P!ImpPensioneNetta).ToString("N2"), I.EtiPensioneFinaleAnno.Text)
+        Assert.Equal(CDbl(P!ImpPensQuotaA + P!ImpPensQuotaB + P!ImpPensContributivo).ToString("N2"), I.EtiImportoFinale.Text)
+        I.Close()
+    End Sub
+
+    ''' <summary>Jobs 28, 29 and 32: days and hours, TFR and old-age dates open on the computed data.</summary>
+    <Fact>
+    Public Sub GiorniOreTFRDatePensione()
+        CalcolaInsegnante1985()
+        Dim G = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoGiorniOre)
+        Assert.Equal("100", G.EtiPercentuale.Text)
+        G.Close()
+        Dim T = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoTFR)
+        Assert.Equal(1, T.GrdStipendiMensili.Rows.Count)
+        T.Close()
+        Dim D = Apri(Pensioni_2021.My.MyProject.Forms.FrmDatePensionamento)
+        Assert.True(D.GrdDateNascita.Rows.Count > 0)
+        D.Close()
+    End Sub
+
+    ''' <summary>Age arithmetic: birth date and a later date give whole years and months.</summary>
+    <Fact>
+    Public Sub EtaDaNascitaEDataSuccessiva()
+        Dim E As New VbClassiPensione.ClsEta
+        E.DataNascita(False) = #5/1/1960#
+        E.DataDomanda(True) = #9/1/2025#
+        Assert.True(E.CalcoloEffettuato)
+        Assert.Equal(65, E.Anni)
+        Assert.Equal(4, E.Mesi)
+        E.DataDomanda(True) = #4/1/1960#
+        Assert.False(E.CalcoloEffettuato)
+    End Sub
+End Class

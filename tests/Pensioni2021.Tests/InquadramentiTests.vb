@@ -1,0 +1,115 @@
+Imports Pensioni_2021
+Imports Xunit
+
+''' <summary>
+''' Jobs 34-39 (menu Inquadramenti): career reconstruction, 1996 placement, change of role, DSGA
+''' timing and reconstruction, initial career data; the forms are shown modeless and clicked.
+''' </summary>
+Public Class InquadramentiTests
+
+    ''' <summary>An employee as the anagrafe form leaves it: school sector, hire dates, role.</summary>
+    Private Shared Sub Dipendente(ByVal Assunto As Date, ByVal Mansione As Integer)
+        Programma.Avvia()
+        VbAvvioPensione.FlagSettoreLavoro = "Scuola"
+        With VbAvvioPensione.DatiAnagrafe
+            .CodiceDipende = "J12"
+            .Cognome = "PROVA"
+            .Nome = "INQUADRAMENTI"
+            .Sesso = "F"
+            .DataNascitaP = DateSerial(1960, 3, 15).ToShortDateString
+            .DataImmissioneGiuridicaP = Assunto.ToShortDateString
+            .DataImmissioneEconomicaP = Assunto.ToShortDateString
+            .CodiceMansioneImmissione = Mansione
+        End With
+    End Sub
+
+    Private Shared Function Riga(ByVal Tabella As DataTable, ByVal Motivazione As Integer, ByVal Data As Date) As DataRow
+        Return Tabella.Select("CodiceMotivazione = " & Motivazione & " AND DataCorrente = #" & Data.ToString("M/d/yyyy") & "#").Single()
+    End Function
+
+    ''' <summary>Job 34 and the class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001.</summary>
+    <Fact>
+    Public Sub RicostruzioneCarrieraDateDiClasse()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.TabellaCarriera = Carriera
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.CalcolaCarriera()
+        Riga(Carriera, 101, DateSerial(1985, 9, 1))
+        Riga(Carriera, 104, DateSerial(1986, 1, 1))
+        Assert.Equal("9-14", Riga(Carriera, 110, DateSerial(1996, 1, 1))("NomeClasseStip"))
+        Assert.Equal("15-20", Riga(Carriera, 137, DateSerial(2001, 1, 1))("NomeClasseStip"))
+        Assert.Equal(9, Carriera.Rows.Count)
+    End Sub
+
+    ''' <summary>Job 35: 12 years 6 months at 31/12/1995 place an administrative assistant at the 1996 salary, next class 15 on 1/1/1998.</summary>
+    <Fact>
+    Public Sub Inquadramento96Calcola()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Using Frm As New FrmInquadramento96
+            Frm.Show()
+            Frm.TxtAnniGiuridici.Text = "12"
+            Frm.TxtMesiGiuridici.Text = "6"
+            Frm.CmdCalcola.PerformClick()
+            Dim R = VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Rows(0)
+            Assert.Equal(17473000D, R("StipTot95"))
+            Assert.Equal(18757000D, R("Stip96"))
+            Assert.Equal(15, R("ClasseSuccessiva"))
+            Assert.Equal(DateSerial(1998, 1, 1), R("DataProssimoCambio"))
+        End Using
+    End Sub
+
+    ''' <summary>Job 36: the form's Load fills both roles and runs the timing for its 29 years 8 months.</summary>
+    <Fact>
+    Public Sub CambioMansioneCalcolaAlCaricamento()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Using Frm As New FrmInquadramentoCambioMansione
+            Frm.Show()
+            Assert.Equal(CShort(2), Frm.CmbMansionePrecedente.SelectedValue)
+            Assert.Equal(CShort(8), Frm.CmbMansioneSuccessiva.SelectedValue)
+            Assert.Equal("21", Frm.EtiClasseAssegnata.Text)
+        End Using
+    End Sub
+
+    ''' <summary>Job 37 and the DSGA timing: 14 years at 1/9/2000 give class 9 and 28,650,333 assigned.</summary>
+    <Fact>
+    Public Sub TemporizzazioneDSGA2000()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Using Frm As New FrmDSGATemporizzazione_2000
+            Frm.Show()
+            Frm.TxtAnniGiuridici.Text = "14"
+            Frm.CmdCalcola.PerformClick()
+            Dim R = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").Rows(0)
+            Assert.Equal(9, R("ClasseAssegnata"))
+            Assert.Equal(28650333D, Math.Round(CDec(R("StipTotAssegn"))))
+        End Using
+    End Sub
+
+    ''' <summary>Job 38: the DSGA reconstruction from 1/9/2000 with 14 years starts in class 9-14 and moves to 15-20.</summary>
+    <Fact>
+    Public Sub RicostruzioneCarrieraDSGA()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
+        Carriera.Clear()
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.TabellaCarriera = Carriera
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.CalcolaCarrieraDSGA_2000(14 * 12 * 30, 0)
+        Assert.Equal("9-14", Riga(Carriera, 115, DateSerial(2000, 9, 1))("NomeClasseStip"))
+        Assert.Equal("15-20", Carriera.Select("NomeClasseStip = '15-20'").Single()("NomeClasseStip"))
+    End Sub
+
+    ''' <summary>Job 39: Inserisci hands the typed years and months back in DatiInserimento.</summary>
+    <Fact>
+    Public Sub DatiInizialiInserisci()
+        Programma.Avvia()
+        VBStrutture.DatiInserimento.DataRiferimento = #12/31/1995#
+        Using Frm As New FrmDatiInizialiInput
+            Frm.Show()
+            Frm.TxtAnniGiuridici.Text = "12"
+            Frm.TxtMesiGiuridici.Text = "6"
+            Frm.TxtAnniEconomici.Text = "1"
+            Frm.CmdInserisci.PerformClick()
+        End Using
+        Assert.Equal(12, VBStrutture.DatiInserimento.AnniGiur)
+        Assert.Equal(6, VBStrutture.DatiInserimento.MesiGiur)
+        Assert.Equal(1, VBStrutture.DatiInserimento.AnniEcon)
+    End Sub
+End Class
