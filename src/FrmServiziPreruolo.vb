@@ -453,6 +453,7 @@ Public Class FrmServiziPreruolo
         Try
             ' EndCurrentEdit pushes the bound controls into the row. It must come before Update or
             ' the edits would not be sent.
+            Me.ValidateChildren() ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does
             BmbServiziPreRuolo.EndCurrentEdit()
             CnPensDip.Open()
             DaServiziPreRuolo.Update(DsArcPensDip, "ServiziPreRuolo")
@@ -623,7 +624,7 @@ Public Class FrmServiziPreruolo
             CmdNuovo.Enabled = False
 
             DbcTipoPreruolo.SelectedValue = preruolo
-            DbcMansione.SelectedValue = Mansione
+            DbcMansione.SelectedValue = CShort(Mansione)
             ' If the code matches no role, SelectedItem is Nothing and this throws, which is
             ' caught below.
             EtiOrarioMansione.Text = CType(DbcMansione.SelectedItem, DataRowView)("OreMansione").ToString

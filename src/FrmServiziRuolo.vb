@@ -53,7 +53,9 @@ Public Class FrmServiziRuolo
         CmbAnnoClasseStipendio.DisplayMember = "Posizione"
         CmbAnnoClasseStipendio.ValueMember = "Posizione"
         CmbAnnoClasseStipendio.DataSource = DvPosizioniRetributive
-        CmbAnnoClasseStipendio.DataBindings.Add("SelectedValue", DvServiziRuolo, "AnnoClasseStipendio")
+        ' The positions are Integer and the row column Short: the row value is shown as Integer so
+        ' that Mono finds it in the list.
+        AddHandler CmbAnnoClasseStipendio.DataBindings.Add("SelectedValue", DvServiziRuolo, "AnnoClasseStipendio").Format, Sub(s As Object, ev As ConvertEventArgs) If TypeOf ev.Value Is Short Then ev.Value = CInt(ev.Value)
 
         EtiNomeClasse.DataBindings.Add("Text", DvServiziRuolo, "NomeClasseStipendio")
         EtiCodiceMotivazione.DataBindings.Add("Text", DvServiziRuolo, "CodiceMotivazione")
@@ -61,7 +63,8 @@ Public Class FrmServiziRuolo
         EtiOreMansione.DataBindings.Add("Text", DvServiziRuolo, "Oremansione")
         MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio")
         TxtOre.DataBindings.Add("Text", DvServiziRuolo, "OrarioSvolto")
-        TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio")
+        ' An empty step box gives a null step, so Mono lets the focus leave it.
+        AddHandler TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio").Parse, Sub(s As Object, ev As ConvertEventArgs) If CStr(ev.Value) = "" Then ev.Value = DBNull.Value
         TxtAdPersonam.DataBindings.Add("Text", DvServiziRuolo, "ImportoAdPersonam")
         TxtOreAggiuntive.DataBindings.Add("Text", DvServiziRuolo, "oreaggiuntive")
 
@@ -195,7 +198,7 @@ Public Class FrmServiziRuolo
             Dim Mansione As Integer
             Dim Retvalue As Boolean = True
 
-            If DbcMansione.SelectedValue.ToString > "" Then
+            If CStr(DbcMansione.SelectedValue) > "" Then
                 Mansione = CInt(Val(DbcMansione.SelectedValue.ToString))
                 Retvalue = AggiornaTabellaPosizioni(Datacorrente, Mansione)
             End If

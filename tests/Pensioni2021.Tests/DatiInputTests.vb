@@ -36,6 +36,64 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
+    Private Sub CancellaServiziRuolo()
+        For Each R As DataRow In DsArcPensDip.Tables("ServiziRuolo").Select()
+            R.Delete()
+        Next
+        CnPensDip.Open()
+        DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
+        CnPensDip.Close()
+    End Sub
+
+    ''' <summary>Job 14: a stored row shows its pay position again, so a row change keeps it.</summary>
+    <Fact>
+    Public Sub ServiziRuolo_PosizioneRestaAlCambioRiga()
+        Dipendente()
+        Dim f = Forms.FrmServiziRuolo
+        f.Show()
+        Application.DoEvents()
+        If f.CmdNuovo.Enabled Then f.CmdNuovo.PerformClick()
+        f.MtxtDataIniziale.Text = DateSerial(1996, 3, 1).ToShortDateString
+        f.CmbAnnoClasseStipendio.SelectedValue = 9
+        f.CmdSalva.PerformClick()
+        Dim Bmb = f.BindingContext(f.DvServiziRuolo)
+        Dim Posizione = Bmb.Position
+        f.CmdNuovo.PerformClick()
+        f.MtxtDataIniziale.Text = DateSerial(2005, 3, 1).ToShortDateString
+        f.CmbAnnoClasseStipendio.SelectedValue = 15
+        f.CmdSalva.PerformClick()
+        Bmb.Position = Posizione
+        Application.DoEvents()
+        Assert.Equal(9, f.CmbAnnoClasseStipendio.SelectedValue)
+        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1996, 3, 1)})
+        Assert.Equal(CShort(9), Riga("AnnoClasseStipendio"))
+        f.Close()
+        CancellaServiziRuolo()
+    End Sub
+
+    ''' <summary>Job 14: Gradoni finds the next step from a start in position 0 and Inserisci stores it.</summary>
+    <Fact>
+    Public Sub CalcolaDateGradoni_CalcolaEInserisci()
+        Dipendente()
+        If Not ControllaMemorizzazioneCodice(DatiAnagrafe.CodiceDipende) Then SalvaDipende(DatiAnagrafe.CodiceDipende, "", 0)
+        Dim g = Forms.FrmCalcolaDateGradoni
+        g.CmbTipoMansione.SelectedValue = CShort(1)
+        g.MDataCorrente.Text = DateSerial(1997, 3, 1).ToShortDateString
+        g.EtiPosizioneStipendio.Text = "0"
+        g.Show()
+        Application.DoEvents()
+        g.CmdCalcola.PerformClick()
+        Dim Data = CDate(g.EtiDataTrovata.Text)
+        Dim Posizione = CShort(g.EtiPosizioneTrovata.Text)
+        Assert.True(Data > DateSerial(1997, 3, 1))
+        g.CmdInserisci.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, Data})
+        Assert.Equal(Posizione, Riga("AnnoClasseStipendio"))
+        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+        g.Close()
+        CancellaServiziRuolo()
+    End Sub
+
     ''' <summary>Job 15: a period typed in a row adds to the totals (30-day months) and Salva writes it.</summary>
     <Fact>
     Public Sub ServiziUtiliPensione_SommaPeriodoESalva()
@@ -70,6 +128,51 @@ Public Class DatiInputTests
         Application.DoEvents()
         f.CkOrfanoDiGuerra.Checked = True
         Assert.True(DatiAnagrafe.OrfanoGuerra)
+        f.Close()
+    End Sub
+
+    ''' <summary>Job 16: a new pre-role period takes the selected role and Salva stores it.</summary>
+    <Fact>
+    Public Sub ServiziPreruolo_SalvaEInserisci()
+        Dipendente()
+        Dim f = Forms.FrmServiziPreruolo
+        f.Show()
+        Application.DoEvents()
+        If f.CmdNuovo.Enabled Then f.CmdNuovo.PerformClick()
+        Dim Mansione = f.DbcMansione.SelectedValue
+        Assert.NotNull(Mansione)
+        f.MtxtDataIniziale.Text = DateSerial(1985, 9, 1).ToShortDateString
+        f.MtxtDataFinale.Text = DateSerial(1987, 6, 30).ToShortDateString
+        f.DbcTipoPreruolo.SelectedValue = "SERR"
+        f.MOrarioSvolto.Text = "36"
+        f.CmdSalva.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("ServiziPreruolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1985, 9, 1)})
+        Assert.Equal(Mansione, Riga("CodiceMansione"))
+        Assert.Equal("SERR", Riga("CodiceTipoPreruolo"))
+        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+        f.Close()
+    End Sub
+
+    ''' <summary>Job 17: a pay month added to the table is stored by Salva and Ricalcola totals its year.</summary>
+    <Fact>
+    Public Sub Emolumenti_SalvaERicalcola()
+        Dipendente()
+        DatiAnagrafe.MesePensione(False) = "9"
+        DatiAnagrafe.AnnoPensione(False) = "2027"
+        Dim f = Forms.FrmEmolumenti
+        f.Show()
+        Application.DoEvents()
+        Dim Nuova = DsArcPensDip.Tables("CompensiMensiliTotali").NewRow()
+        Nuova("CodiceLavoratore") = DatiAnagrafe.CodiceDipende
+        Nuova("Anno") = 2010 : Nuova("NumeroMese") = 1 : Nuova("Stipendio") = 1500D
+        Nuova("CodiceValuta") = "Eu" : Nuova("CodiceMotivazione") = 100
+        DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Add(Nuova)
+        f.CmdSalva.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, 2010, 1})
+        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+        f.CmdRicalcola.PerformClick()
+        Dim Totali = CType(CType(f.Controls.Find("GrdCompensiAnnuali", True)(0), DataGridView).DataSource, DataTable).Select("Anno = 2010")
+        Assert.Single(Totali)
         f.Close()
     End Sub
 
