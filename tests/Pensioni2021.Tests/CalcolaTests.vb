@@ -95,7 +95,10 @@ Public Class CalcolaTests
         CalcolaInsegnante1985()
         Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
         Dim F = Pensioni_2021.My.MyProject.Forms.FrmResoconti
-        F.Show()
+        ' The main window embeds FrmResoconti as the program does; shown on its own first, Mono
+        ' would load it again when the main window takes it in.
+        If Not Base.Visible Then Base.Show()
+        Application.DoEvents()
         Base.MnuBuonuscita.PerformClick()
         Assert.Equal(3, F.TabTabelle.SelectedIndex)
         Assert.Equal("40", F.EtiBuonAnniValidi.Text)
