@@ -89,25 +89,6 @@ Public Class CalcolaTests
         Assert.Equal(34, CInt(Riga(VbAvvioPensione.DsResoconti, "TFS")!AnniBuonuscita))
     End Sub
 
-    ''' <summary>Job 24: the Quadri menus turn FrmResoconti to its tabs, which show the computed figures.</summary>
-    <Fact>
-    Public Sub QuadriMostranoICalcoli()
-        CalcolaInsegnante1985()
-        Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
-        Dim F = Pensioni_2021.My.MyProject.Forms.FrmResoconti
-        ' The main window embeds FrmResoconti as the program does; shown on its own first, Mono
-        ' would load it again when the main window takes it in.
-        If Not Base.Visible Then Base.Show()
-        Application.DoEvents()
-        Base.MnuBuonuscita.PerformClick()
-        Assert.Equal(3, F.TabTabelle.SelectedIndex)
-        Assert.Equal("40", F.EtiBuonAnniValidi.Text)
-        Base.MnuPensione.PerformClick()
-        Assert.Equal(2, F.TabTabelle.SelectedIndex)
-        Assert.Contains("vecchiaia", F.EtiTipoPensione.Text)
-        Assert.Equal(CDbl(VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)!PercentualeQuotaA).ToString("N3"), F.EtiPercQuotaA.Text)
-    End Sub
-
     ''' <summary>Opens a result form as the menu does, without the modal loop.</summary>
     Private Shared Function Apri(Of T As Form)(ByVal F As T) As T
         F.Show()

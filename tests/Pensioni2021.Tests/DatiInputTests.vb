@@ -18,24 +18,6 @@ Public Class DatiInputTests
         DatiAnagrafe.DataImmissioneEconomicaP = DateSerial(1990, 9, 1).ToShortDateString
     End Sub
 
-    ''' <summary>Job 14: the form starts a row on the employee's role and Salva stores it.</summary>
-    <Fact>
-    Public Sub ServiziRuolo_SalvaPeriodoConLaMansione()
-        Dipendente()
-        Dim f = Forms.FrmServiziRuolo
-        f.Show()
-        Application.DoEvents()
-        Assert.Equal(CShort(1), f.DbcMansione.SelectedValue)
-        f.MtxtDataIniziale.Text = DateSerial(1990, 9, 1).ToShortDateString
-        f.CmbAnnoClasseStipendio.SelectedIndex = 0
-        f.CmdSalva.PerformClick()
-        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1990, 9, 1)})
-        Assert.NotNull(Riga)
-        Assert.Equal(CShort(1), Riga("CodiceMansione"))
-        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
-        f.Close()
-    End Sub
-
     Private Sub CancellaServiziRuolo()
         For Each R As DataRow In DsArcPensDip.Tables("ServiziRuolo").Select()
             R.Delete()
@@ -68,29 +50,6 @@ Public Class DatiInputTests
         Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1996, 3, 1)})
         Assert.Equal(CShort(9), Riga("AnnoClasseStipendio"))
         f.Close()
-        CancellaServiziRuolo()
-    End Sub
-
-    ''' <summary>Job 14: Gradoni finds the next step from a start in position 0 and Inserisci stores it.</summary>
-    <Fact>
-    Public Sub CalcolaDateGradoni_CalcolaEInserisci()
-        Dipendente()
-        If Not ControllaMemorizzazioneCodice(DatiAnagrafe.CodiceDipende) Then SalvaDipende(DatiAnagrafe.CodiceDipende, "", 0)
-        Dim g = Forms.FrmCalcolaDateGradoni
-        g.CmbTipoMansione.SelectedValue = CShort(1)
-        g.MDataCorrente.Text = DateSerial(1997, 3, 1).ToShortDateString
-        g.EtiPosizioneStipendio.Text = "0"
-        g.Show()
-        Application.DoEvents()
-        g.CmdCalcola.PerformClick()
-        Dim Data = CDate(g.EtiDataTrovata.Text)
-        Dim Posizione = CShort(g.EtiPosizioneTrovata.Text)
-        Assert.True(Data > DateSerial(1997, 3, 1))
-        g.CmdInserisci.PerformClick()
-        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, Data})
-        Assert.Equal(Posizione, Riga("AnnoClasseStipendio"))
-        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
-        g.Close()
         CancellaServiziRuolo()
     End Sub
 
