@@ -238,6 +238,9 @@ Public Class Clscarriera
                 ' months. AppoggioGiorni is passed as the economic months.
                 Inquadramento96(CodiceMansione, CodiceMansione, XAnno, AppoggioGiorni, XAnno, RigaClasse96)
 
+                ' In the first year of service (up to 12 months at the end of 1995) Inquadramento96
+                ' leaves the row empty: no 1996 placement, the classes after 1995 follow.
+                If Not IsDBNull(RigaClasse96("Classe96")) Then
                 CodiceClasse96 = RigaClasse96("Classe96")
                 ClasseMancante96 = RigaClasse96("AnniMancanti")
                 AnniInClasse96 = RigaClasse96("Anninellaclasse")
@@ -248,7 +251,6 @@ Public Class Clscarriera
                 Appoggio97 = GiorniTotConfERuolo
                 GiorniEconomici = 0
 
-                If Not IsNothing(RigaClasse96) Then
                     CodiceClasse95 = RigaClasse96("AnnoClasse96Assegnata")
 
                     ' Integer division drops the remainder. Example: 1,300,000 a year gives

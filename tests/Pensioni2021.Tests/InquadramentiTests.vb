@@ -20,6 +20,7 @@ Public Class InquadramentiTests
             .DataImmissioneGiuridicaP = Assunto.ToShortDateString
             .DataImmissioneEconomicaP = Assunto.ToShortDateString
             .CodiceMansioneImmissione = Mansione
+            .C_Carriera.DataConfermaInRuoloInserita = ""
         End With
     End Sub
 
@@ -39,6 +40,20 @@ Public Class InquadramentiTests
         Assert.Equal("9-14", Riga(Carriera, 110, DateSerial(1996, 1, 1))("NomeClasseStip"))
         Assert.Equal("15-20", Riga(Carriera, 137, DateSerial(2001, 1, 1))("NomeClasseStip"))
         Assert.Equal(9, Carriera.Rows.Count)
+    End Sub
+
+    ''' <summary>Job 34, hired 1/9/1995 and confirmed 1/11/1995: still in the first year at the end of 1995, so no 1996 placement; the career goes on in the classes.</summary>
+    <Fact>
+    Public Sub RicostruzioneCarrieraConfermaNel1995()
+        Dipendente(DateSerial(1995, 9, 1), 1)
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita = DateSerial(1995, 11, 1).ToShortDateString
+        Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.TabellaCarriera = Carriera
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.CalcolaCarriera()
+        Riga(Carriera, 104, DateSerial(1995, 11, 1))
+        Assert.Equal("0-2", Riga(Carriera, 137, DateSerial(1996, 1, 1))("NomeClasseStip"))
+        Assert.Equal("3-8", Riga(Carriera, 137, DateSerial(1999, 1, 1))("NomeClasseStip"))
+        Assert.Empty(Carriera.Select("CodiceMotivazione = 110"))
     End Sub
 
     ''' <summary>Job 35: 12 years 6 months at 31/12/1995 place an administrative assistant at the 1996 salary, next class 15 on 1/1/1998.</summary>
