@@ -160,6 +160,13 @@ Public Class FrmEmolumenti
         CaricaInListaAnno()
         AggiornalistaAnno()
 
+        ' Mono's grid commits its blank new row as soon as it is entered (NoNullAllowedException):
+        ' rows are added with the navigator's button, taking the values DefaultValuesNeeded gives.
+        GrdCompensiMensili.AllowUserToAddRows = False
+        DsArcPensDip.Tables("CompensiMensiliTotali").Columns("CodiceLavoratore").DefaultValue = CodiceDipendeEmol
+        DsArcPensDip.Tables("CompensiMensiliTotali").Columns("NumeroMese").DefaultValue = 1
+        DsArcPensDip.Tables("CompensiMensiliTotali").Columns("CodiceMotivazione").DefaultValue = 100
+
         ' No wildcard is added, so LIKE matches the whole code and only this worker's rows show.
         DvCompensiMensiliTotali.RowFilter = "Codicelavoratore like '" & CodiceDipendeEmol & "'"
 
@@ -482,6 +489,8 @@ Public Class FrmEmolumenti
             ' Commits the cell being edited into its DataRow first. Without this step the last
             ' typed value would be left out of the update.
             GrdCompensiMensili.EndEdit()
+            ' The row added with the navigator stays pending in the view until it is ended.
+            BdsCompensiMensiliTotali.EndEdit()
             CnPensDip.Open()
             DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
             DvCompensiMensiliTotali.Table.AcceptChanges()

@@ -577,7 +577,7 @@ Partial Public Class ClsStampaCorpoReporter
 
             NomeCampo(1) = "StipendioBase"
             NomeCampo(2) = "ContingenzaBase"
-            NomeCampo(3) = "RetribuzioneProfessinale"
+            NomeCampo(3) = "RetribuzioneProfessionale"
             NomeCampo(4) = "VacanzaContratto"
             NomeCampo(5) = "AumentoContratto"
             NomeCampo(6) = "OreAggiuntive"
@@ -673,7 +673,7 @@ Partial Public Class ClsStampaCorpoReporter
             NomeCampo(4) = "DetConiuge"
             NomeCampo(5) = "DetFigli"
             NomeCampo(6) = "DetAltriFamiliari"
-            NomeCampo(7) = "Irpef Regionale"
+            NomeCampo(7) = "IrpefRegionale"
 
             Dim Riga As Integer = 0
 

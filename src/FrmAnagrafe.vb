@@ -236,7 +236,7 @@ Public Class FrmAnagrafe
             Case Else
                 CmbMansione.Visible = True
                 EtiAltroSettore.Visible = False
-                CmbMansione.SelectedValue = DatiAnagrafe.CodiceMansioneImmissione(True)
+                CmbMansione.SelectedValue = CShort(DatiAnagrafe.CodiceMansioneImmissione(True))
                 If DatiAnagrafe.CodiceMansioneImmissione(True) = 14 Then 'ata
                     MdiFrmBase.CmdUtiliStipendi.Enabled = False
                 Else

@@ -122,7 +122,8 @@ Partial Public Class FrmCalcoloRiscatto8297
                     ' Single keeps about 7 significant digits, so a salary such as 12345678.9 is
                     ' not held exactly. An out-of-range value throws OverflowException, like the
                     ' Int16 cases.
-                    C_RiscattoUniversita.StipLordoDataDomanda = System.Single.Parse(sender.text)
+                    ' Mono gives the displayed text (prompts, literals) while typing: the digits come from the mask.
+                    C_RiscattoUniversita.StipLordoDataDomanda = System.Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, False))
                 Case "TxtAnniRiscattoRichiesti"
                     C_RiscattoUniversita.AnniRiscattoRichiesti = System.Int16.Parse(sender.text)
                 Case "TxtMesiRiscattoRichiesti"

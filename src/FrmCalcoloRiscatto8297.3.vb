@@ -79,6 +79,8 @@ Partial Public Class FrmCalcoloRiscatto8297
 
     Private Sub CkLire_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CkLire.CheckedChanged
 
+        ' Mono's Mask setter drops the text and the TextMaskFormat: both are put back below.
+        Dim Testo As String = Me.MTxtStipLordoDataDomanda.Text
         If Not Me.CkLire.Checked Then
             ' A 9 is an optional digit and a 0 a required one, so the euro mask always keeps two
             ' decimal places.
@@ -86,6 +88,8 @@ Partial Public Class FrmCalcoloRiscatto8297
         Else
             Me.MTxtStipLordoDataDomanda.Mask = "999 999 000"
         End If
+        Me.MTxtStipLordoDataDomanda.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals
+        Me.MTxtStipLordoDataDomanda.Text = Testo
 
     End Sub
 

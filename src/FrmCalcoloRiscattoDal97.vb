@@ -88,7 +88,8 @@ Public Class FrmCalcoloRiscattoDal97
                 Case "TxtNumeroRate"
                     C_RiscattoUniversita.NumeroRate = Short.Parse(sender.text)
                 Case "TxtStipLordoDataDomanda", "MTxtStipLordoDataDomanda"
-                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(sender.text)
+                    ' Mono gives the displayed text (prompts, literals) while typing: the digits come from the mask.
+                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, False))
                 Case "TxtAnniRiscattoRichiesti"
                     C_RiscattoUniversita.AnniRiscattoRichiesti = Short.Parse(sender.text)
                 Case "TxtMesiRiscattoRichiesti"
@@ -205,6 +206,8 @@ Public Class FrmCalcoloRiscattoDal97
     End Sub
 
     Private Sub CkLire_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkLire.CheckedChanged
+        ' Mono's Mask setter drops the text and the TextMaskFormat: both are put back below.
+        Dim Testo As String = MTxtStipLordoDataDomanda.Text
         If CkLire.Checked = False Then
             ' The euro mask takes two decimals. The lire mask takes whole amounts of up to nine
             ' digits.
@@ -212,6 +215,8 @@ Public Class FrmCalcoloRiscattoDal97
         Else
             MTxtStipLordoDataDomanda.Mask = "999 999 000"
         End If
+        MTxtStipLordoDataDomanda.TextMaskFormat = MaskFormat.ExcludePromptAndLiterals
+        MTxtStipLordoDataDomanda.Text = Testo
     End Sub
 
     Private Sub CmdDatiProva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdDatiProva.Click

@@ -182,6 +182,9 @@ Public Class FrmServiziRuolo
             FiltroPosizioni = Filtro
         End If
         DvPosizioniRetributive.Sort = "Posizione"
+        ' After the list is filtered again .NET selects the list's current position (Mono leaves
+        ' none), so the position shown is the one saved.
+        CmbAnnoClasseStipendio.SelectedIndex = Me.BindingContext(DvPosizioniRetributive).Position
         Return True
     End Function
     Private Sub MtxtDataIniziale_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MtxtDataIniziale.TextChanged

@@ -140,6 +140,8 @@ Partial Public Class MdiFrmBase
             ' Clearing the flag records that the pension was not computed.
             VbAvvioPensione.FlagCalcolaPensione = 0
         End If
+        ' Under Mono the labels bound to Pensione miss the values written into its row after Rows.Add.
+        CType(FrmResoconti.BindingContext(VbAvvioPensione.DsPensione.Tables("Pensione")), CurrencyManager).Refresh()
         VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Sort = "DataCorrente"
 
         '================================================================================================================================

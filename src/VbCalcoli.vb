@@ -2362,7 +2362,7 @@ Err_:
         Dim AnnoStipendio As Integer
         Dim AnnoBasePensione As Integer
         Dim RowPrev As DataRow
-        AppoAnno = VbAvvioPensione.DatiAnagrafe.AnnoCalcolo
+        AppoAnno = VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio
         Dim MesecalcoloStipendio As Integer
         Dim MesePensioneBase As Integer
         MesecalcoloStipendio = VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio

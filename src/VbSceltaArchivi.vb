@@ -123,8 +123,8 @@ Module VbSceltaArchivi
                 If Right(UCase(.FileName), Len(Archivio2)) = UCase(Archivio2) Then
                     Database = .FileName
                     NomeArcchivio = .SafeFileName
-                    iNizIO = InStrRev(Database, "\")
-                    ' The folder is everything before the last backslash, returned in upper case.
+                    iNizIO = InStrRev(Database, IO.Path.DirectorySeparatorChar)
+                    ' The folder is everything before the last separator, returned in upper case.
                     CartellaDatabase = Left(UCase(.FileName), iNizIO - 1)
                     ' When no name was asked for, the caller's Archivio receives the chosen file
                     ' name.

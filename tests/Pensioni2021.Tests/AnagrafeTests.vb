@@ -128,6 +128,8 @@ Public Class AnagrafeTests
         ' Sub Main names the registry section that Scegli writes the chosen code to.
         RegSezione = "ProgrammiEvdaDorNET"
         RegApplicazione = Pensioni_2021.My.MyProject.Application.Info.ProductName
+        Dim Anagrafe = Pensioni_2021.My.MyProject.Forms.FrmAnagrafe
+        Anagrafe.CmbMansione.SelectedValue = CShort(8)
         Dim Frm As New FrmScegliDipende
         Frm.Show()
         Try
@@ -144,6 +146,7 @@ Public Class AnagrafeTests
         Assert.Equal(1, DatiAnagrafe.CodiceMansioneImmissione)
         Assert.Equal(#9/1/1990#, DatiAnagrafe.DataImmissioneGiuridica)
         Assert.Equal("J9ROSSI", Base.BarraStato.Panels(2).Text)
+        Assert.Equal(1, CInt(Anagrafe.CmbMansione.SelectedValue))
     End Sub
 
     ''' <summary>Job 5: Elimina, confirmed, removes the chosen employee from the archive.</summary>
@@ -222,6 +225,24 @@ Public Class AnagrafeTests
         Assert.False(Esito)
         Assert.Contains("lunghezza errata", Testo)
         Assert.Equal(0, RigheInArchivio("Anagrafe", "J9VIO"))
+    End Sub
+
+    ''' <summary>
+    ''' Job 7: Salva quando Chiude turns the save-at-exit flag off and on and writes it to PensSET.dat,
+    ''' with the employee code the next start shows only while it is on.
+    ''' </summary>
+    <Fact>
+    Public Sub SalvaQuandoChiudeScriveFlagInPensSET()
+        Programma.Avvia()
+        Dim PensSET = IO.Path.Combine(Application.StartupPath, "PensSET.dat")
+        Base.mnuSalvaInChiusura.Checked = True
+        FlagSalvaAlluscita = "S"
+        Base.mnuSalvaInChiusura.PerformClick()
+        Assert.False(Base.mnuSalvaInChiusura.Checked)
+        Assert.Equal({"N", ""}, IO.File.ReadAllLines(PensSET).Skip(6).Take(2).ToArray())
+        Base.mnuSalvaInChiusura.PerformClick()
+        Assert.True(Base.mnuSalvaInChiusura.Checked)
+        Assert.Equal({"S", DatiAnagrafe.CodiceDipende}, IO.File.ReadAllLines(PensSET).Skip(6).Take(2).ToArray())
     End Sub
 
     ''' <summary>Job 11: Cancella Dati "Nessuno", confirmed, deletes the stored NESSUNO data.</summary>

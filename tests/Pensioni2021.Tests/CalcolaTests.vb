@@ -80,13 +80,45 @@ Public Class CalcolaTests
             VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Rows.Add(R)
         End If
         Assert.True(VBLeggeArchivi.LeggeDipende("DOC1998"))
+        VbAvvioPensione.DatiAnagrafe.CkPartTimeP = True
         Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+        ' A part-time year (9 of 18 hours) pays contributions on half the monthly pay.
+        Dim Mesi = VbAvvioPensione.DsCalcoli.Tables("ImportiStipendiMensili")
+        Dim Pieno = CDbl(Mesi.Compute("Sum(Stipendio)", "Anno = 2012")) + CDbl(Mesi.Compute("Sum(Contingenza)", "Anno = 2012"))
+        Dim M2012 = VbAvvioPensione.DsPensione.Tables("MontanteContributivo").Select("Anno = 2012")(0)
+        Assert.Equal(Pieno * 9 / 18, CDbl(M2012!ImpRetrAnnoCorrente), 2)
         Dim P = Riga(VbAvvioPensione.DsPensione, "Pensione")
         Assert.Equal(0.0, CDbl(P!PercentualeQuotaA))
         Assert.Equal(CDbl(P!ImpPensContributivo / 12), CDbl(P!ImpPensioneTotaleLorda), 2)
         ' Pre-tenure years 1996-1998 (none before 1996) each get a balance row.
         Assert.Equal(3, VbAvvioPensione.DsPensione.Tables("MontanteContributivoPreruolo").Rows.Count)
         Assert.Equal(34, CInt(Riga(VbAvvioPensione.DsResoconti, "TFS")!AnniBuonuscita))
+    End Sub
+
+    ''' <summary>Job 24: the Quadri menus turn the main window's FrmResoconti to its tabs, which show the computed figures.</summary>
+    <Fact>
+    Public Sub QuadriMostranoICalcoli()
+        Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
+        Dim F = Pensioni_2021.My.MyProject.Forms.FrmResoconti
+        ' As in the program, the main window (and FrmResoconti in it) is up before Calcola.
+        Programma.Avvia()
+        If Not Base.Visible Then Base.Show()
+        Application.DoEvents()
+        CalcolaInsegnante1985()
+        Base.MnuBuonuscita.PerformClick()
+        Assert.Equal(3, F.TabTabelle.SelectedIndex)
+        Assert.Equal("40", F.EtiBuonAnniValidi.Text)
+        Assert.Equal(CDbl(Riga(VbAvvioPensione.DsResoconti, "TFS")!BuonuscitaLorda).ToString("N2"), F.EtiBuonTFSLordo.Text)
+        Base.MnuPensione.PerformClick()
+        Assert.Equal(2, F.TabTabelle.SelectedIndex)
+        Assert.Contains("vecchiaia", F.EtiTipoPensione.Text)
+        Assert.Equal(CDbl(Riga(VbAvvioPensione.DsPensione, "Pensione")!ImpPensioneNetta).ToString("N2"), F.Etipensfinale.Text)
+        Base.MnuCarriera.PerformClick()
+        Assert.Equal(VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count, F.GrdCarriera.Rows.Count)
+        ' A second Calcola shows its own pension on the tab already seen.
+        CalcolaPreruoloPartTime()
+        Base.MnuPensione.PerformClick()
+        Assert.Equal(CDbl(Riga(VbAvvioPensione.DsPensione, "Pensione")!ImpPensioneNetta).ToString("N2"), F.Etipensfinale.Text)
     End Sub
 
     ''' <summary>Opens a result form as the menu does, without the modal loop.</summary>

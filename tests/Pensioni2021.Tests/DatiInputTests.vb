@@ -53,6 +53,55 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
+    ''' <summary>Job 14: a new period starts on the employee's role and position 0, and Salva stores both as shown.</summary>
+    <Fact>
+    Public Sub ServiziRuolo_SalvaPeriodoConLaMansione()
+        Dipendente()
+        Assert.True(SalvaDipende(DatiAnagrafe.CodiceDipende, "", 0))
+        CancellaServiziRuolo()
+        Forms.FrmServiziRuolo = Nothing
+        Dim f = Forms.FrmServiziRuolo
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal(CShort(1), f.DbcMansione.SelectedValue)
+        ' Typed in the focused box, the date filters the position list; the position is left as shown.
+        f.MtxtDataIniziale.Focus()
+        Application.DoEvents()
+        f.MtxtDataIniziale.Text = DateSerial(1990, 9, 1).ToShortDateString
+        Assert.Equal(0, f.CmbAnnoClasseStipendio.SelectedValue)
+        f.CmdSalva.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1990, 9, 1)})
+        Assert.Equal(CShort(1), Riga("CodiceMansione"))
+        Assert.Equal(CShort(0), Riga("AnnoClasseStipendio"))
+        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+        f.Close()
+        CancellaServiziRuolo()
+    End Sub
+
+    ''' <summary>Job 14: Gradoni's Calcola gives the next step from a date and position, and Inserisci stores it for the saved employee.</summary>
+    <Fact>
+    Public Sub CalcolaDateGradoni_CalcolaEInserisci()
+        Dipendente()
+        Assert.True(SalvaDipende(DatiAnagrafe.CodiceDipende, "", 0))
+        CancellaServiziRuolo()
+        Dim g = Forms.FrmCalcolaDateGradoni
+        g.CmbTipoMansione.SelectedValue = CShort(2)
+        g.MDataCorrente.Text = "01/01/2000"
+        g.EtiPosizioneStipendio.Text = "3"
+        g.Show()
+        Application.DoEvents()
+        g.CmdCalcola.PerformClick()
+        ' Assistente amministrativo in position 3 on 1/1/2000 reaches position 9 on 1/1/2006.
+        Assert.Equal(DateSerial(2006, 1, 1).ToShortDateString, g.EtiDataTrovata.Text)
+        Assert.Equal("9", g.EtiPosizioneTrovata.Text)
+        g.CmdInserisci.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("ServiziRuolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(2006, 1, 1)})
+        Assert.Equal(CShort(9), Riga("AnnoClasseStipendio"))
+        Assert.Equal(DataRowState.Unchanged, Riga.RowState)
+        g.Close()
+        CancellaServiziRuolo()
+    End Sub
+
     ''' <summary>Job 15: a period typed in a row adds to the totals (30-day months) and Salva writes it.</summary>
     <Fact>
     Public Sub ServiziUtiliPensione_SommaPeriodoESalva()
@@ -112,7 +161,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 17: a pay month added to the table is stored by Salva and Ricalcola totals its year.</summary>
+    ''' <summary>Job 17: a pay month added with the navigator takes the worker's defaults, Salva stores it and Ricalcola totals its year.</summary>
     <Fact>
     Public Sub Emolumenti_SalvaERicalcola()
         Dipendente()
@@ -121,11 +170,11 @@ Public Class DatiInputTests
         Dim f = Forms.FrmEmolumenti
         f.Show()
         Application.DoEvents()
-        Dim Nuova = DsArcPensDip.Tables("CompensiMensiliTotali").NewRow()
-        Nuova("CodiceLavoratore") = DatiAnagrafe.CodiceDipende
-        Nuova("Anno") = 2010 : Nuova("NumeroMese") = 1 : Nuova("Stipendio") = 1500D
-        Nuova("CodiceValuta") = "Eu" : Nuova("CodiceMotivazione") = 100
-        DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Add(Nuova)
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Dim Vista = CType(CType(CType(f.Controls.Find("GrdCompensiMensili", True)(0), DataGridView).DataSource, BindingSource).List, DataView)
+        Dim Nuova = Vista(Vista.Count - 1)
+        Assert.Equal(DatiAnagrafe.CodiceDipende, Nuova("CodiceLavoratore"))
+        Nuova("Anno") = 2010 : Nuova("Stipendio") = 1500D
         f.CmdSalva.PerformClick()
         Dim Riga = DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, 2010, 1})
         Assert.Equal(DataRowState.Unchanged, Riga.RowState)
@@ -133,6 +182,28 @@ Public Class DatiInputTests
         Dim Totali = CType(CType(f.Controls.Find("GrdCompensiAnnuali", True)(0), DataGridView).DataSource, DataTable).Select("Anno = 2010")
         Assert.Single(Totali)
         f.Close()
+    End Sub
+
+    ''' <summary>Job 18: Dati Prova of the pre-July-1997 buy-back reads its lire salary (the mask swap keeps it) and computes the sum.</summary>
+    <Fact>
+    Public Sub Riscatto8297_DatiProva()
+        Dipendente()
+        DatiAnagrafe.Sesso = "M"
+        Dim Cultura = Threading.Thread.CurrentThread.CurrentCulture
+        ' The sample date 14/09/1989 is day-first, as the start command's Italian culture reads it.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Try
+            Dim F = Forms.FrmCalcoloRiscatto8297
+            F.Show()
+            F.CmdDatiProva.PerformClick()
+            ' 15807192 lire + 1/12 = 17124460 at 8% (4 years) = 1369956, times 7.98 = 10932250; 48 instalments.
+            Assert.Equal("8,0000", F.EtiAliquotaPensione.Text)
+            Assert.Equal(10932250D, CDec(F.EtiTotaleContributiRiscatto.Text))
+            Assert.Equal(227755D, CDec(F.EtiImportoRata.Text))
+            F.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Cultura
+        End Try
     End Sub
 
     ''' <summary>Job 19: the survivor share comes from Irpef.MisuraPensioneSuperstiti and is stored when checked.</summary>

@@ -32,6 +32,7 @@ Public Class PrevisioniSettoreTests
         Assert.True(F.CmdStampa.Enabled)
         Assert.True(VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo)
         Assert.Equal(2025, VbAvvioPensione.DatiAnagrafe.AnnoPensione(True))
+        Assert.Equal("2025", VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio)
         VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo = False
         F.Close()
     End Sub

@@ -6,8 +6,8 @@ Imports Xunit
 ''' <summary>
 ''' The reports of the Stampa menu, drawn by the program's own PrintPage code into the print
 ''' preview's pages: the pages are counted, and a page must change with the figures it shows. The
-''' menu handlers end in a modal preview, so the tests print the document the handler prepares.
-''' The computed tables are filled here as a Calcola leaves them (every column set).
+''' menu handlers end in a modal preview, so the tests print the document the handler prepares,
+''' after a Calcola for an employee of their own (the grid's many pages with sample rows).
 ''' </summary>
 Public Class StampaTests
     Private Shared ReadOnly Finestre As Pensioni_2021.My.MyProject.MyForms = Pensioni_2021.My.MyProject.Forms
@@ -71,56 +71,62 @@ Public Class StampaTests
         End Try
     End Function
 
-    ''' <summary>The report of the career grid, with one career row or with two.</summary>
-    <Fact>
-    Public Sub Carriera_StampaLeRigheDellaGriglia()
+    ''' <summary>The teacher of CalcolaTests entered and computed as Calcola (F5) does.</summary>
+    Private Shared Sub Calcola()
         Avvia()
-        Riempi(DsCarriera.Tables("DatiCarriera"), 1, 0)
-        Dim UnaRiga = Stampa(New ClsStampa With {.GrigliaDati = Finestre.FrmResoconti.GrdCarriera}, "_StampaTabella", "StampaCarriera_StampaPagina")
-        Riempi(DsCarriera.Tables("DatiCarriera"), 2, 0)
-        Dim DueRighe = Stampa(New ClsStampa With {.GrigliaDati = Finestre.FrmResoconti.GrdCarriera}, "_StampaTabella", "StampaCarriera_StampaPagina")
-        Assert.Single(UnaRiga)
-        Assert.Single(DueRighe)
-        Assert.NotEqual(UnaRiga(0), DueRighe(0))
+        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
+                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
+        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        Finestre.MdiFrmBase.CalcolaStipPensTFR()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' The report prints one page, and that page changes when the computed figure Colonna of the
+    ''' first row of Tabella is set to zero (the figure reached the page).
+    ''' </summary>
+    Private Shared Sub UnaPaginaColDato(ByVal Report As Func(Of String()), ByVal Tabella As DataTable, ByVal Colonna As String)
+        Dim Pagine = Report()
+        Dim Dato = Tabella.Rows(0)(Colonna)
+        Assert.NotEqual(0D, CDec(Dato))
+        Tabella.Rows(0)(Colonna) = 0
+        Try
+            Dim SenzaDato = Report()
+            Assert.Single(Pagine)
+            Assert.NotEqual(Pagine(0), SenzaDato(0))
+        Finally
+            Tabella.Rows(0)(Colonna) = Dato
+        End Try
     End Sub
 
     <Fact>
-    Public Sub PensioneEBuonuscita_StampaGliImporti()
-        Avvia()
-        Dim Pagine As New List(Of String)
-        For Each Importo In {1000D, 2000D}
-            For Each Tabella In {DsPensione.Tables("Pensione"), DsResoconti.Tables("TFS"), DsResoconti.Tables("TFR"), DsResoconti.Tables("TFS_TFR")}
-                Riempi(Tabella, 1, Importo)
-            Next
-            Pagine.AddRange(Stampa(Finestre.MdiFrmBase, "StampaPensioneBuonuscita", "StampaPensioneBuonuscita_StampaPagina"))
-        Next
-        Assert.Equal(2, Pagine.Count)
-        Assert.NotEqual(Pagine(0), Pagine(1))
+    Public Sub Carriera_StampaLaCarrieraCalcolata()
+        Calcola()
+        UnaPaginaColDato(Function() Stampa(New ClsStampa With {.GrigliaDati = Finestre.FrmResoconti.GrdCarriera}, "_StampaTabella", "StampaCarriera_StampaPagina"),
+                         DsCarriera.Tables("DatiCarriera"), "OreFatte")
     End Sub
 
     <Fact>
-    Public Sub UtiliPensione_StampaIDatiUtili()
-        Avvia()
-        Dim Pagine As New List(Of String)
-        For Each Importo In {1000D, 2000D}
-            Riempi(DsCalcoli.Tables("DatiUtiliPensione"), 1, Importo)
-            Dim Report As New ClsStampa With {.RigaDatiUtiliPensione = DsCalcoli.Tables("DatiUtiliPensione").Rows(0), .TabellaDati = DsArcPensDip.Tables("DatiPeriodiPensione").Clone()}
-            Pagine.AddRange(Stampa(Report, "_StampaTabella", "StampaDatiUtiliPensione_StampaPagina"))
-        Next
-        Assert.Equal(2, Pagine.Count)
-        Assert.NotEqual(Pagine(0), Pagine(1))
+    Public Sub PensioneEBuonuscita_StampaGliImportiCalcolati()
+        Calcola()
+        UnaPaginaColDato(Function() Stampa(Finestre.MdiFrmBase, "StampaPensioneBuonuscita", "StampaPensioneBuonuscita_StampaPagina"),
+                         DsPensione.Tables("Pensione"), "ImpPensioneNetta")
     End Sub
 
     <Fact>
-    Public Sub Stipendio_StampaLeVociDelMese()
-        Avvia()
-        Dim Pagine As New List(Of String)
-        For Each Importo In {1000D, 2000D}
-            Riempi(DsCalcoli.Tables("StipendioMese"), 3, Importo)
-            Pagine.AddRange(Stampa(New ClsStampa With {.TabellaDati = DsCalcoli.Tables("StipendioMese")}, "_StampaTabella", "StampaStipendioMese_StampaPagina"))
-        Next
-        Assert.Equal(2, Pagine.Count)
-        Assert.NotEqual(Pagine(0), Pagine(1))
+    Public Sub UtiliPensione_StampaIDatiUtiliCalcolati()
+        Calcola()
+        Dim Riga = DsCalcoli.Tables("DatiUtiliPensione").Rows(0)
+        UnaPaginaColDato(Function() Stampa(New ClsStampa With {.RigaDatiUtiliPensione = Riga, .TabellaDati = DsArcPensDip.Tables("DatiPeriodiPensione").Clone()}, "_StampaTabella", "StampaDatiUtiliPensione_StampaPagina"),
+                         DsCalcoli.Tables("DatiUtiliPensione"), "PercentualeContributivo")
+    End Sub
+
+    ''' <summary>Every pay item of the month is printed, the professional pay among them.</summary>
+    <Fact>
+    Public Sub Stipendio_StampaLeVociDelMeseCalcolate()
+        Calcola()
+        UnaPaginaColDato(Function() Stampa(New ClsStampa With {.TabellaDati = DsCalcoli.Tables("StipendioMese")}, "_StampaTabella", "StampaStipendioMese_StampaPagina"),
+                         DsCalcoli.Tables("StipendioMese"), "RetribuzioneProfessionale")
     End Sub
 
     ''' <summary>
