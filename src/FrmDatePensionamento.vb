@@ -248,6 +248,8 @@ Public Class FrmDatePensionamento
         ' One calculator serves every cell. Only C_Eta.DataNascita changes per month, so Sesso is
         ' set once before the loop.
         Calcolo = New ClsDatePensionamento
+        Calcolo.C_RequisitiPensioneVecchiaia = VbAvvioPensione.DsArchivi.RequisitiPensioneVecchiaia
+        Calcolo.DataImmissioneEconomica(False) = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
 
         AnnoDa = 1950
         ' The loop is inclusive, so it covers 1950 to 1987, which is 38 rows of 12 months each.
@@ -275,6 +277,7 @@ Public Class FrmDatePensionamento
                     [cDate] = DateSerial(Anno, Mese, 1)
 
                     Calcolo.C_Eta.DataNascita = [cDate]
+                    Calcolo.RicalcolaDatePensione()
                     ' A date is stored only when it is later than DataErrata. Otherwise the cell
                     ' stays DBNull and shows empty in the grid.
                     If Calcolo.DataPensioneVecchiaia > Calcolo.DataErrata Then

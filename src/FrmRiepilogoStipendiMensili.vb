@@ -336,6 +336,8 @@ Public Class FrmRiepilogoStipendiMensili
             Else
                 BdsStipendiMensili.DataSource = DsCalcoli.ImportiStipendiMensili
             End If
+            ' Under Mono the grid keeps the previous table's column positions; binding again maps the columns by name.
+            GrdStipendiMensili.DataSource = Nothing : GrdStipendiMensili.DataSource = BdsStipendiMensili
 
         Catch ex As Exception
             BdsStipendiMensili.RemoveFilter()
