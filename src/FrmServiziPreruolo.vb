@@ -453,7 +453,7 @@ Public Class FrmServiziPreruolo
         Try
             ' EndCurrentEdit pushes the bound controls into the row. It must come before Update or
             ' the edits would not be sent.
-            Me.ValidateChildren() ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does
+            For Each Bnd As Binding In BmbServiziPreRuolo.Bindings : Try : Bnd.WriteValue() : Catch : End Try : Next ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does; a blank Anni/Mesi/Giorni label is left out
             BmbServiziPreRuolo.EndCurrentEdit()
             CnPensDip.Open()
             DaServiziPreRuolo.Update(DsArcPensDip, "ServiziPreRuolo")

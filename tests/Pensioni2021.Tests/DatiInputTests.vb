@@ -150,6 +150,7 @@ Public Class DatiInputTests
         Dim Mansione = f.DbcMansione.SelectedValue
         Assert.NotNull(Mansione)
         f.MtxtDataIniziale.Text = DateSerial(1985, 9, 1).ToShortDateString
+        f.MtxtDataFinale.Focus()
         f.MtxtDataFinale.Text = DateSerial(1987, 6, 30).ToShortDateString
         f.DbcTipoPreruolo.SelectedValue = "SERR"
         f.MOrarioSvolto.Text = "36"
@@ -157,6 +158,7 @@ Public Class DatiInputTests
         Dim Riga = DsArcPensDip.Tables("ServiziPreruolo").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1985, 9, 1)})
         Assert.Equal(Mansione, Riga("CodiceMansione"))
         Assert.Equal("SERR", Riga("CodiceTipoPreruolo"))
+        Assert.Equal("1 10 0", Riga("Anni") & " " & Riga("Mesi") & " " & Riga("Giorni"))
         Assert.Equal(DataRowState.Unchanged, Riga.RowState)
         f.Close()
     End Sub
