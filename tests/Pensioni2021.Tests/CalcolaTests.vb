@@ -30,6 +30,13 @@ Public Class CalcolaTests
         Ds.AcceptChanges()
     End Sub
 
+    ''' <summary>The primary teacher DOC1985 (born 1 May 1960, hired 1 September 1985, retiring 1 September 2025) put in and read.</summary>
+    Friend Shared Sub LeggeDocente1985()
+        Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
+                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
+        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+    End Sub
+
     Private Shared Function Riga(ByVal Ds As DataSet, ByVal Tabella As String) As DataRow
         Return Ds.Tables(Tabella).Rows(0)
     End Function
@@ -41,9 +48,7 @@ Public Class CalcolaTests
     <Fact>
     Public Sub CalcolaInsegnante1985()
         Programma.Avvia()
-        Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        LeggeDocente1985()
         Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
         Assert.True(VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count > 0)
         Dim Date_ = Riga(VbAvvioPensione.DsResoconti, "DatePensione")

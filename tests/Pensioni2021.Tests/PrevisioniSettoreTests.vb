@@ -12,9 +12,7 @@ Public Class PrevisioniSettoreTests
     <Fact>
     Public Sub PrevisioniAnnoPerAnno()
         Programma.Avvia()
-        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        CalcolaTests.LeggeDocente1985()
         Forme.MdiFrmBase.CalcolaStipPensTFR()
         Dim Netta = CDec(VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)!ImpPensioneNetta).ToString("N2")
         Dim F = Forme.FrmPrevisioni
@@ -40,9 +38,7 @@ Public Class PrevisioniSettoreTests
     <Fact>
     Public Sub RiscattoDal97DatiProva()
         Programma.Avvia()
-        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        CalcolaTests.LeggeDocente1985()
         Dim F = Forme.FrmCalcoloRiscattoDal97
         F.Show()
         Assert.Equal(#5/1/1960#.ToShortDateString, F.EtiDataNascita.Text)
@@ -57,9 +53,7 @@ Public Class PrevisioniSettoreTests
     <Fact>
     Public Sub TuttoContributivoCambiaCalcola()
         Programma.Avvia()
-        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        CalcolaTests.LeggeDocente1985()
         VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo = True
         Try
             Forme.MdiFrmBase.CalcolaStipPensTFR()

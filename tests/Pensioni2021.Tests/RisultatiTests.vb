@@ -9,9 +9,7 @@ Public Class RisultatiTests
     <Fact>
     Public Sub DatePensioneVecchiaiaPiene()
         Programma.Avvia()
-        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        CalcolaTests.LeggeDocente1985()
         Dim F As New FrmDatePensionamento
         F.Show()
         Dim Riga = F.GrdDateNascita.Rows(10)

@@ -74,9 +74,7 @@ Public Class StampaTests
     ''' <summary>The teacher of CalcolaTests entered and computed as Calcola (F5) does.</summary>
     Private Shared Sub Calcola()
         Avvia()
-        CalcolaTests.Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
-                  {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        CalcolaTests.LeggeDocente1985()
         Finestre.MdiFrmBase.CalcolaStipPensTFR()
         Application.DoEvents()
     End Sub
