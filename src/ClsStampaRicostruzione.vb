@@ -1564,7 +1564,7 @@ Public Class ClsStampaRicostruzione
                                     Dim Datax As Date = CDate(Rig.Item("DataCorrente"))
                                     DatiStampa(1, RigaCor).Testo = Datax.ToShortDateString
                                 Case 2
-                                    DatiStampa(2, RigaCor).Testo = CStr(Rig.Item("C_NomeMotivazione"))
+                                    DatiStampa(2, RigaCor).Testo = Rig.Item("C_NomeMotivazione").ToString
                                     Allinea = StringAlignment.Near
                                 Case 3
                                     DatiStampa(3, RigaCor).Testo = CStr(Rig.Item("NomeClasseStip"))

@@ -84,10 +84,15 @@ INSERT INTO TipoDatiUtiliPensione (CodiceDatiUtili, DescrizioneDatiUtili) VALUES
 (6,'Servizio non di ruolo riscattabile e/o computabile'),(7,'Periodi ricongiunti ai sensi della legge 29/79 e 45/90'),(8,'Durata legale corso studi'),
 (9,'Servizio militare'),(10,'Supervalutazioni precedenti il 31/12/1992'),(11,'Supervalutazioni tra il 01/01/1993 ed il 31/12/1995'),
 (12,'Supervalutazioni tra il 01/01/1996 ed il 31/12/1997'),(13,'Supervalutazioni tra il 01/01/1998 ed il 31/12/2011'),
-(14,'Supervalutazioni dopo il 31/12/2011'),(15,'Totale utile alla data di pensionamento: pensione'),
-(16,'Totale utile alla data di pensionamento: buonuscita'),(17,'Totalizzazione - cumulo'),(18,'Servizi con cumulo alla data termine lavoro: pensione');
+(14,'Supervalutazioni dopo il 31/12/2011'),(15,'Totalizzazione - cumulo'),
+(16,'Totale utile alla data di pensionamento: pensione'),(17,'Totale utile alla data di pensionamento: buonuscita');
 CREATE TABLE TabMotivazione (CodiceMotivazione INT NOT NULL PRIMARY KEY, NomeMotivazione VARCHAR(60),
  Tipo VARCHAR(2) COLLATE NOCASE);
+INSERT INTO TabMotivazione (CodiceMotivazione, NomeMotivazione, Tipo) VALUES
+(2,'Data calcolo stipendio','C'),(3,'Data pensionamento','C'),(27,'Data cessazione dal servizio','C'),(30,'Cambio classe','C'),
+(45,'Data inizio TFR','C'),(47,'Data pensionamento a 65 anni','C'),(49,'Data pensione di vecchiaia','C'),
+(50,'Data pensione anticipata Quota 100','C'),(114,'Fine Responsabile amministrativo 31/08/2000','C'),
+(115,'Inquadramento DSGA 01/09/2000','C');
 CREATE TABLE TipoMesi (NumeroMese SMALLINT NOT NULL PRIMARY KEY, NomeMese VARCHAR(20));
 INSERT INTO TipoMesi (NumeroMese, NomeMese) VALUES
 (1,'Gennaio'),(2,'Febbraio'),(3,'Marzo'),(4,'Aprile'),(5,'Maggio'),(6,'Giugno'),(7,'Luglio'),(8,'Agosto'),(9,'Settembre'),(10,'Ottobre'),

@@ -119,7 +119,7 @@ CREATE TABLE Riduzioni (DataInizio DATETIME NOT NULL, CodiceRiduzione VARCHAR(3)
 INSERT INTO Riduzioni (DataInizio, CodiceRiduzione, PercStipendio, PercSuStipendio, PercContingenza,
  PercSuContingenza) VALUES
 ('1980-01-01 00:00:00','TES',6.95,100,6.95,100),('1980-01-01 00:00:00','OPR',2.5,80,0,0),('1980-01-01 00:00:00','ENA',0.8,80,0,0),
-('1996-01-01 00:00:00','TES',8.8,100,8.8,100),('1996-01-01 00:00:00','OPR',2.5,80,2.5,80),('1996-01-01 00:00:00','FCR',0.35,100,0.35,100),
+('1996-01-01 00:00:00','INP',8.8,100,8.8,100),('1996-01-01 00:00:00','OPR',2.5,80,2.5,80),('1996-01-01 00:00:00','FCR',0.35,100,0.35,100),
 ('1996-01-01 00:00:00','ENA',0.8,80,0.8,80);
 -- Detrazioni (yearly): deduction = DetrazioneMinima + ImportoDetrazione * (ImportoFinale - income) / (ImportoFinale - ImportoIniziale).
 CREATE TABLE DetrazioniLavoro (DataInizio DATETIME NOT NULL, ImportoIniziale CURRENCY NOT NULL, ImportoFinale CURRENCY,

@@ -13,7 +13,7 @@ Public Class Ordine
     Implements ITestCollectionOrderer, ITestCaseOrderer
 
     Private Shared ReadOnly Classi() As String = {"MenuInterrogativoTests", "DatiInputTests", "AnagrafeTests",
-        "StampaTests", "PrevisioniSettoreTests", "InquadramentiTests", "ArchiviTests", "AvvioTests", "CalcolaTests", "EmolumentiCalcolaTests", "RisultatiTests", "SettaggioTests"}
+        "StampaTests", "PrevisioniSettoreTests", "InquadramentiTests", "ArchiviTests", "AvvioTests", "CalcolaTests", "EmolumentiCalcolaTests", "RisultatiTests", "MotivazioniTests", "SettaggioTests"}
 
     Public Function OrderTestCollections(ByVal testCollections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
         Return testCollections.OrderBy(Function(c) Array.FindIndex(Classi, Function(n) c.DisplayName.EndsWith("." & n)))
