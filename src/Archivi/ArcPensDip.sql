@@ -91,7 +91,7 @@ CREATE TABLE TabMotivazione (CodiceMotivazione INT NOT NULL PRIMARY KEY, NomeMot
 INSERT INTO TabMotivazione (CodiceMotivazione, NomeMotivazione, Tipo) VALUES
 (2,'Data calcolo stipendio','C'),(3,'Data pensionamento','C'),(27,'Data cessazione dal servizio','C'),(30,'Cambio classe','C'),
 (45,'Data inizio TFR','C'),(47,'Data pensionamento a 65 anni','C'),(49,'Data pensione di vecchiaia','C'),
-(50,'Data pensione anticipata Quota 100','C'),(114,'Fine Responsabile amministrativo 31/08/2000','C'),
+(50,'Data pensione anticipata Quota 100','C'),(114,'Fine Responsabile amministrativo','C'),
 (115,'Inquadramento DSGA 01/09/2000','C');
 CREATE TABLE TipoMesi (NumeroMese SMALLINT NOT NULL PRIMARY KEY, NomeMese VARCHAR(20));
 INSERT INTO TipoMesi (NumeroMese, NomeMese) VALUES
