@@ -241,15 +241,15 @@ Public Class Clscarriera
                 ' In the first year of service (up to 12 months at the end of 1995) Inquadramento96
                 ' leaves the row empty: no 1996 placement, the classes after 1995 follow.
                 If Not IsDBNull(RigaClasse96("Classe96")) Then
-                CodiceClasse96 = RigaClasse96("Classe96")
-                ClasseMancante96 = RigaClasse96("AnniMancanti")
-                AnniInClasse96 = RigaClasse96("Anninellaclasse")
-                ' Days are rebuilt from whole years only: class plus years already in the class,
-                ' at 360 days each. Example: class 6 with 2 years in it gives 8 × 360 = 2,880.
-                GiorniTotConfERuolo = (CodiceClasse96 + AnniInClasse96) * 30 * 12
+                    CodiceClasse96 = RigaClasse96("Classe96")
+                    ClasseMancante96 = RigaClasse96("AnniMancanti")
+                    AnniInClasse96 = RigaClasse96("Anninellaclasse")
+                    ' Days are rebuilt from whole years only: class plus years already in the class,
+                    ' at 360 days each. Example: class 6 with 2 years in it gives 8 × 360 = 2,880.
+                    GiorniTotConfERuolo = (CodiceClasse96 + AnniInClasse96) * 30 * 12
 
-                Appoggio97 = GiorniTotConfERuolo
-                GiorniEconomici = 0
+                    Appoggio97 = GiorniTotConfERuolo
+                    GiorniEconomici = 0
 
                     CodiceClasse95 = RigaClasse96("AnnoClasse96Assegnata")
 

@@ -26,7 +26,6 @@ Partial Class FrmInforma
         Me.CmdChiudi = New System.Windows.Forms.Button()
         Me.EtiTitolo = New System.Windows.Forms.Label()
         Me.EtiVersione = New System.Windows.Forms.Label()
-        Me.EtiCopyright = New System.Windows.Forms.Label()
         Me.EtiNotifica = New System.Windows.Forms.Label()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
@@ -68,28 +67,20 @@ Partial Class FrmInforma
         Me.EtiVersione.Size = New System.Drawing.Size(456, 20)
         Me.EtiVersione.TabIndex = 2
         '
-        'EtiCopyright
-        '
-        Me.EtiCopyright.Location = New System.Drawing.Point(12, 94)
-        Me.EtiCopyright.Name = "EtiCopyright"
-        Me.EtiCopyright.Size = New System.Drawing.Size(456, 20)
-        Me.EtiCopyright.TabIndex = 3
-        '
         'EtiNotifica
         '
         Me.EtiNotifica.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.EtiNotifica.Location = New System.Drawing.Point(12, 124)
+        Me.EtiNotifica.Location = New System.Drawing.Point(12, 100)
         Me.EtiNotifica.Name = "EtiNotifica"
         Me.EtiNotifica.Size = New System.Drawing.Size(456, 210)
-        Me.EtiNotifica.TabIndex = 4
+        Me.EtiNotifica.TabIndex = 3
         '
         'FrmInforma
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(480, 346)
+        Me.ClientSize = New System.Drawing.Size(480, 322)
         Me.Controls.Add(Me.EtiNotifica)
-        Me.Controls.Add(Me.EtiCopyright)
         Me.Controls.Add(Me.EtiVersione)
         Me.Controls.Add(Me.EtiTitolo)
         Me.Controls.Add(Me.Panel1)
@@ -108,6 +99,5 @@ Partial Class FrmInforma
     Friend WithEvents CmdChiudi As System.Windows.Forms.Button
     Friend WithEvents EtiTitolo As System.Windows.Forms.Label
     Friend WithEvents EtiVersione As System.Windows.Forms.Label
-    Friend WithEvents EtiCopyright As System.Windows.Forms.Label
     Friend WithEvents EtiNotifica As System.Windows.Forms.Label
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' About the program: name, version and copyright from My.Application.Info, and the notice the
+''' About the program: name and version from My.Application.Info, and the notice the
 ''' splash left in ProPro.Informa. It only reads; the registration state is not touched.
 ''' </summary>
 Public Class FrmInforma
@@ -7,7 +7,6 @@ Public Class FrmInforma
     Private Sub FrmInforma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EtiTitolo.Text = My.Application.Info.Title
         EtiVersione.Text = "Versione  n:  " & My.Application.Info.Version.ToString()
-        EtiCopyright.Text = My.Application.Info.Copyright
         EtiNotifica.Text = ProPro.Informa
     End Sub
 

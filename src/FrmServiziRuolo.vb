@@ -55,7 +55,7 @@ Public Class FrmServiziRuolo
         CmbAnnoClasseStipendio.DataSource = DvPosizioniRetributive
         ' The positions are Integer and the row column Short: the row value is shown as Integer so
         ' that Mono finds it in the list.
-        AddHandler CmbAnnoClasseStipendio.DataBindings.Add("SelectedValue", DvServiziRuolo, "AnnoClasseStipendio").Format, Sub(s As Object, ev As ConvertEventArgs) If TypeOf ev.Value Is Short Then ev.Value = CInt(ev.Value)
+        AddHandler CmbAnnoClasseStipendio.DataBindings.Add("SelectedValue", DvServiziRuolo, "AnnoClasseStipendio").Format, AddressOf CmbAnnoClasseStipendio_Format
 
         EtiNomeClasse.DataBindings.Add("Text", DvServiziRuolo, "NomeClasseStipendio")
         EtiCodiceMotivazione.DataBindings.Add("Text", DvServiziRuolo, "CodiceMotivazione")
@@ -64,7 +64,7 @@ Public Class FrmServiziRuolo
         MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio")
         TxtOre.DataBindings.Add("Text", DvServiziRuolo, "OrarioSvolto")
         ' An empty step box gives a null step, so Mono lets the focus leave it.
-        AddHandler TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio").Parse, Sub(s As Object, ev As ConvertEventArgs) If CStr(ev.Value) = "" Then ev.Value = DBNull.Value
+        AddHandler TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio").Parse, AddressOf TxtScattoStipendio_Parse
         TxtAdPersonam.DataBindings.Add("Text", DvServiziRuolo, "ImportoAdPersonam")
         TxtOreAggiuntive.DataBindings.Add("Text", DvServiziRuolo, "oreaggiuntive")
 
@@ -72,6 +72,12 @@ Public Class FrmServiziRuolo
         ' WithEvents.
         AddHandler BmbServiziRuolo.PositionChanged, AddressOf Bmb_PositionChanged  'Fa aggiornare i calcoli a scatto (rateo e minimo)
 
+    End Sub
+    Private Sub CmbAnnoClasseStipendio_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is Short Then e.Value = CInt(e.Value)
+    End Sub
+    Private Sub TxtScattoStipendio_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 
     Private Sub CmdChiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdChiudi.Click

@@ -73,8 +73,8 @@ Public Class AnagrafeTests
         Digita("NOVEVERDI", "F", #3/15/1962#, 1, #9/1/1990#)
         AggiornaCarriera()
         Base.AggiornaBarraStato()
-        Assert.True(CAV_DatePensionamento.DataPensioneVecchiaia > #1/1/2020#)
-        Assert.Equal("V - " & CAV_DatePensionamento.DataPensioneVecchiaia.ToShortDateString, Base.BarraStato.Panels.Item("BpDataPensioneVecchiaia").Text)
+        ' Born 15 March 1962: 2030 is the first year past its requirement, 815 months (67 years 11 months).
+        Assert.Equal("V - " & #2/15/2030#.ToShortDateString, Base.BarraStato.Panels.Item("BpDataPensioneVecchiaia").Text)
     End Sub
 
     ''' <summary>Job 3: FrmScegliRegione lists Irpef.Regioni; Scegli and Azzera write PensSET.dat.</summary>

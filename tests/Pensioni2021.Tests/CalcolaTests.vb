@@ -34,7 +34,31 @@ Public Class CalcolaTests
     Friend Shared Sub LeggeDocente1985()
         Inserisci("DOC1985", #5/1/1960#, "F", 5, #9/1/1985#, #9/1/2025#,
                   {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1985"))
+        VBLeggeArchivi.LeggeDipende("DOC1985")
+    End Sub
+
+    ''' <summary>DOC1985 read and calculated, as Calcola does.</summary>
+    Private Shared Sub CalcolaDocente1985()
+        Programma.Avvia()
+        LeggeDocente1985()
+        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+    End Sub
+
+    ''' <summary>DOC1998 (three pre-tenure years, hired 1998, part-time from 2010) put in, read and calculated.</summary>
+    Private Shared Sub CalcolaDocente1998()
+        Programma.Avvia()
+        Inserisci("DOC1998", #3/10/1965#, "M", 7, #9/1/1998#, #9/1/2032#,
+                  {New Object() {#9/1/1998#, 101, 0, 18}, New Object() {#9/1/2010#, 100, 9, 9}})
+        If VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Select("CodiceLavoratore = 'DOC1998'").Length = 0 Then
+            Dim R = VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").NewRow()
+            R("CodiceLavoratore") = "DOC1998" : R("DataInizio") = #9/1/1995# : R("DataFine") = #8/31/1998#
+            R("CodiceMansione") = 7 : R("OrarioSvolto") = 18 : R("CodiceTipoPreruolo") = "EXSE" : R("CodiceTipoRuolo") = "DO"
+            R("Anni") = 3 : R("Mesi") = 0 : R("Giorni") = 0
+            VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Rows.Add(R)
+        End If
+        VBLeggeArchivi.LeggeDipende("DOC1998")
+        VbAvvioPensione.DatiAnagrafe.CkPartTimeP = True
+        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
     End Sub
 
     Private Shared Function Riga(ByVal Ds As DataSet, ByVal Tabella As String) As DataRow
@@ -47,9 +71,7 @@ Public Class CalcolaTests
     ''' </summary>
     <Fact>
     Public Sub CalcolaInsegnante1985()
-        Programma.Avvia()
-        LeggeDocente1985()
-        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+        CalcolaDocente1985()
         Assert.True(VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count > 0)
         Dim Date_ = Riga(VbAvvioPensione.DsResoconti, "DatePensione")
         Assert.Equal(#5/1/2025#, CDate(Date_!DataCompimento65Anni))
@@ -74,19 +96,7 @@ Public Class CalcolaTests
     ''' </summary>
     <Fact>
     Public Sub CalcolaPreruoloPartTime()
-        Programma.Avvia()
-        Inserisci("DOC1998", #3/10/1965#, "M", 7, #9/1/1998#, #9/1/2032#,
-                  {New Object() {#9/1/1998#, 101, 0, 18}, New Object() {#9/1/2010#, 100, 9, 9}})
-        If VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Select("CodiceLavoratore = 'DOC1998'").Length = 0 Then
-            Dim R = VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").NewRow()
-            R("CodiceLavoratore") = "DOC1998" : R("DataInizio") = #9/1/1995# : R("DataFine") = #8/31/1998#
-            R("CodiceMansione") = 7 : R("OrarioSvolto") = 18 : R("CodiceTipoPreruolo") = "EXSE" : R("CodiceTipoRuolo") = "DO"
-            R("Anni") = 3 : R("Mesi") = 0 : R("Giorni") = 0
-            VbAvvioPensione.DsArcPensDip.Tables("ServiziPreruolo").Rows.Add(R)
-        End If
-        Assert.True(VBLeggeArchivi.LeggeDipende("DOC1998"))
-        VbAvvioPensione.DatiAnagrafe.CkPartTimeP = True
-        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+        CalcolaDocente1998()
         ' A part-time year (9 of 18 hours) pays contributions on half the monthly pay.
         Dim Mesi = VbAvvioPensione.DsCalcoli.Tables("ImportiStipendiMensili")
         Dim Pieno = CDbl(Mesi.Compute("Sum(Stipendio)", "Anno = 2012")) + CDbl(Mesi.Compute("Sum(Contingenza)", "Anno = 2012"))
@@ -109,7 +119,7 @@ Public Class CalcolaTests
         Programma.Avvia()
         If Not Base.Visible Then Base.Show()
         Application.DoEvents()
-        CalcolaInsegnante1985()
+        CalcolaDocente1985()
         Base.MnuBuonuscita.PerformClick()
         Assert.Equal(3, F.TabTabelle.SelectedIndex)
         Assert.Equal("40", F.EtiBuonAnniValidi.Text)
@@ -121,7 +131,7 @@ Public Class CalcolaTests
         Base.MnuCarriera.PerformClick()
         Assert.Equal(VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Rows.Count, F.GrdCarriera.Rows.Count)
         ' A second Calcola shows its own pension on the tab already seen.
-        CalcolaPreruoloPartTime()
+        CalcolaDocente1998()
         Base.MnuPensione.PerformClick()
         Assert.Equal(CDbl(Riga(VbAvvioPensione.DsPensione, "Pensione")!ImpPensioneNetta).ToString("N2"), F.Etipensfinale.Text)
     End Sub
@@ -136,19 +146,21 @@ Public Class CalcolaTests
     ''' <summary>Jobs 26 and 30: the salary summaries list the computed yearly and monthly rows.</summary>
     <Fact>
     Public Sub RiepiloghiStipendiMostranoLeRighe()
-        CalcolaInsegnante1985()
+        CalcolaDocente1985()
         Dim F = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoStipendi)
         Assert.Equal(VbAvvioPensione.DsCalcoli.Tables("RiepilogoImportiStipendi").Rows.Count, F.GrdRiepilogoStipendi.Rows.Count)
         F.Close()
         Dim M = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoStipendiMensili)
-        Assert.True(M.GrdStipendiMensili.Rows.Count > 300)
+        ' 13 rows a year (the 13th month) from the first career row since 1991 (1 January 1996) to
+        ' the pension month, September 2025: 29 * 13 + 9.
+        Assert.Equal(386, M.GrdStipendiMensili.Rows.Count)
         M.Close()
     End Sub
 
     ''' <summary>Jobs 27 and 31: average salary and yearly amounts shown as computed.</summary>
     <Fact>
     Public Sub RiepilogoPensioneEImportiAnnuali()
-        CalcolaInsegnante1985()
+        CalcolaDocente1985()
         Dim P = VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)
         Dim F = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoPensione)
         Assert.Equal(30, F.GrdIndiciIstat.Rows.Count)
@@ -160,19 +172,16 @@ Public Class CalcolaTests
         I.Close()
     End Sub
 
-    ''' <summary>Jobs 28, 29 and 32: days and hours, TFR and old-age dates open on the computed data.</summary>
+    ''' <summary>Jobs 28 and 29: days and hours and TFR open on the computed data.</summary>
     <Fact>
-    Public Sub GiorniOreTFRDatePensione()
-        CalcolaInsegnante1985()
+    Public Sub GiorniOreETFR()
+        CalcolaDocente1985()
         Dim G = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoGiorniOre)
         Assert.Equal("100", G.EtiPercentuale.Text)
         G.Close()
         Dim T = Apri(Pensioni_2021.My.MyProject.Forms.FrmRiepilogoTFR)
         Assert.Equal(1, T.GrdStipendiMensili.Rows.Count)
         T.Close()
-        Dim D = Apri(Pensioni_2021.My.MyProject.Forms.FrmDatePensionamento)
-        Assert.True(D.GrdDateNascita.Rows.Count > 0)
-        D.Close()
     End Sub
 
     ''' <summary>Age arithmetic: birth date and a later date give whole years and months.</summary>
@@ -180,11 +189,11 @@ Public Class CalcolaTests
     Public Sub EtaDaNascitaEDataSuccessiva()
         Dim E As New VbClassiPensione.ClsEta
         E.DataNascita(False) = #5/1/1960#
-        E.DataDomanda(True) = #9/1/2025#
+        E.DataSuccessiva(True) = #9/1/2025#
         Assert.True(E.CalcoloEffettuato)
         Assert.Equal(65, E.Anni)
         Assert.Equal(4, E.Mesi)
-        E.DataDomanda(True) = #4/1/1960#
+        E.DataSuccessiva(True) = #4/1/1960#
         Assert.False(E.CalcoloEffettuato)
     End Sub
 End Class

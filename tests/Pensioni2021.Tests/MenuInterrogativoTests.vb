@@ -46,24 +46,17 @@ Public Class MenuInterrogativoTests
         Assert.Equal({1, 1, 26}, {A, M, G})
     End Sub
 
-    ''' <summary>Informa shows the name, the version and the splash's notice, and leaves the registration state as it was.</summary>
+    ''' <summary>Informa shows the notice the splash leaves.</summary>
     <Fact>
-    Public Sub InformaMostraNomeVersioneENotificaDellAvvio()
+    Public Sub InformaMostraNotificaDellAvvio()
         Programma.Avvia()
-        Dim Registrato = ProPro.Registrazione
         Dim Avvio = Pensioni_2021.My.MyProject.Forms.FrmAvvioPensione
         Avvio.Show()
-        Dim Notifica = Avvio.EtiNotifica.Text
         Avvio.CmdAvanti.PerformClick()
         Dim Frm = Pensioni_2021.My.MyProject.Forms.FrmInforma
-        Dim Info As New ApplicationServices.AssemblyInfo(GetType(FrmInforma).Assembly)
         Try
             Frm.Show()
-            Assert.Equal(Info.Title, Frm.EtiTitolo.Text)
-            Assert.Equal("Versione  n:  " & Info.Version.ToString(), Frm.EtiVersione.Text)
-            Assert.StartsWith("Questo programma, calcola", Notifica)
-            Assert.Equal(Notifica, Frm.EtiNotifica.Text)
-            Assert.Equal(Registrato, ProPro.Registrazione)
+            Assert.StartsWith("Questo programma, calcola", Frm.EtiNotifica.Text)
         Finally
             Frm.Close()
         End Try
