@@ -337,7 +337,8 @@ Public Class FrmRiepilogoStipendiMensili
                 BdsStipendiMensili.DataSource = DsCalcoli.ImportiStipendiMensili
             End If
             ' Under Mono the grid keeps the previous table's column positions; binding again maps the columns by name.
-            GrdStipendiMensili.DataSource = Nothing : GrdStipendiMensili.DataSource = BdsStipendiMensili
+            GrdStipendiMensili.DataSource = Nothing
+            GrdStipendiMensili.DataSource = BdsStipendiMensili
 
         Catch ex As Exception
             BdsStipendiMensili.RemoveFilter()
