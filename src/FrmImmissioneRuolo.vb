@@ -366,8 +366,6 @@ Public Class FrmImmissioneRuolo
     ' GraphicsPageSettings nell'event handler  PrintPage.
     ' o in qualsiasi metodo chiamato dall' event handler.
     intRiga = 0
-    ' The sample document's page settings are applied again on every page.
-    StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
     e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
     ' imposta le righe da stampare
     intPagina = intPagina + 1
@@ -478,9 +476,9 @@ Public Class FrmImmissioneRuolo
 
     With StampaTabella
       .PrinterSettings = DocumentoCampione.PrinterSettings
-      .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+      .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
       ' Margins are in hundredths of an inch: 15 at the sides and 40 at top and bottom, on a
-      ' landscape page.
+      ' landscape page. They are set on a copy, so the sample page stays as it is.
       .DefaultPageSettings.Landscape = True
       .DefaultPageSettings.Margins.Left = 15
       .DefaultPageSettings.Margins.Right = 15

@@ -92,12 +92,8 @@ L0:
     mPrintBitMap = New Bitmap(Me.Width, Me.Width)
 
     'Get The Picture of The Form
-    Dim Rectangle As New Rectangle
-    Rectangle.Width = Width
-    Rectangle.Height = Width
-
     ' New BitMap The Screen
-    DrawToBitmap(mPrintBitMap, Rectangle)
+    Graphics.FromImage(mPrintBitMap).CopyFromScreen(Location, Point.Empty, Size)
 
     ' Because the field is WithEvents, the PrintPage handler follows the new instance.
     mPrintDocument = New System.Drawing.Printing.PrintDocument()

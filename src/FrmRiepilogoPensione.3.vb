@@ -168,7 +168,6 @@ Partial Public Class FrmRiepilogoPensione
 
         IndiceStampa = 0
 
-        StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
 
         NumeroPagina += 1
@@ -208,7 +207,7 @@ Partial Public Class FrmRiepilogoPensione
             ' This name also appears as the document title in the preview and the print queue.
             .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " " & "Stipendio Medio"
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
 
             .DefaultPageSettings.Landscape = True
             .DefaultPageSettings.Margins.Left = 15
@@ -240,7 +239,7 @@ Partial Public Class FrmRiepilogoPensione
         FlagStampaTabella = 2
         With StampaTabella
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
             .DefaultPageSettings.Landscape = True
             .DefaultPageSettings.Margins.Left = 15
             .DefaultPageSettings.Margins.Right = 15
@@ -279,18 +278,18 @@ Partial Public Class FrmRiepilogoPensione
 
     End Sub
 
-    Private Sub CmdStampaMontanteContributivo_tabella_Click(sender As Object, e As EventArgs)
+    Private Sub CmdStampaMontanteContributivo_tabella_Click(sender As Object, e As EventArgs) Handles CmdStampaMontanteContributivo_tabella.Click
 
         Dim Indice As Integer = 0
         Dim PageSetupDialog1 As New ClsPrintPreviewDialogSelectPrinter
 
-        FlagStampaTabella = 1
+        FlagStampaTabella = 0
         With StampaTabella
 
             .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " " & "Montante Contributivo"
 
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
 
             .DefaultPageSettings.Landscape = True
             .DefaultPageSettings.Margins.Left = 15

@@ -62,7 +62,7 @@ Public Class FrmRiepilogoStipendiMensili
         Const MaxRighe As Integer = 50
         ' Static counters keep the print position between PrintPage calls. They are reset only
         ' when the last page is reached, so the next preview or print starts again from the top.
-        Static RigaAttuale As Integer = 1
+        Static RigaAttuale As Integer
         Static PaginaAttuale As Integer
 
         Dim RigaStampata As Integer = 0, TotRighe As Integer
@@ -101,14 +101,13 @@ Public Class FrmRiepilogoStipendiMensili
         ReDim NotaB(7)
 
         'preparazione intestazioni
-        Colonne = DsCalcoli.ImportiStipendiMensili.Columns.Count
+        Colonne = 9
         ' ReDim bounds are inclusive, so this gives MaxRighe + 1 rows and Colonne + 1 columns. Row
         ' 0 holds the field headers and rows 1 to MaxRighe hold the body.
         ReDim MatriceD(MaxRighe, Colonne)
 
         RigaStampata = RigaAttuale
-        ' The loop runs to Colonne inclusive. Only indexes 0 to 8 get a name, so every other
-        ' column keeps an empty Nome and is skipped by the .Nome > "" checks below.
+        ' The loop runs to Colonne inclusive: indexes 0 to 8 get a name, index 9 stays empty.
         For xx = 0 To Colonne
             nomeCorrebe = ""
             Larg = 0
@@ -173,8 +172,8 @@ Public Class FrmRiepilogoStipendiMensili
             ' default of False, so the job stops after this page, and the static counters keep
             ' their current values.
             StampaInizioReport(Carri, "Dati carrriera", "", e)
-            ' RigaAttuale takes whatever RigaStampata holds after this call as the starting row of
-            ' the next page.
+            ' After this call RigaStampata holds the last row of this page; the next page starts
+            ' on the row after it.
             StampaCorpoDatiTabelle(MatriceD, DsCalcoli.ImportiStipendiMensili, RigaStampata, e)
             StampaNotaBene(NotaB)
         Catch ex As Exception
@@ -184,7 +183,7 @@ Public Class FrmRiepilogoStipendiMensili
         '------------------------------------------------
         'Stampa sulla carta
 
-        RigaAttuale = RigaStampata
+        RigaAttuale = RigaStampata + 1
         ' The body loop below restarts at matrix row 1, just after the header row 0.
         RigaStampata = 1
         PaginaAttuale += 1
@@ -230,9 +229,9 @@ Public Class FrmRiepilogoStipendiMensili
             End With
         Next
 
-        ' More pages are requested while RigaAttuale is below TotRighe - 1. The page number is
-        ' drawn only on those pages, so the last page has none.
-        If RigaAttuale < TotRighe - 1 Then
+        ' More pages are requested while rows are left to print. The page number is drawn only on
+        ' those pages, so the last page has none.
+        If RigaAttuale < TotRighe Then
             e.Graphics.DrawString("Pagina n." & PaginaAttuale, FontIntestazione, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else

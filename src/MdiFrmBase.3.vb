@@ -250,11 +250,9 @@ Partial Public Class MdiFrmBase
                     Dim DocStampaTabella As New ClsPrintPreviewDialogSelectPrinter
                     With StampaTabella
                         .PrinterSettings = DocumentoCampione.PrinterSettings
-                        .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
-                        ' PageSettings and Margins are reference types, so after the assignment
-                        ' above these changes also apply to DocumentoCampione.DefaultPageSettings
-                        ' and carry into later prints, until page setup sets Landscape back to
-                        ' False.
+                        .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
+                        ' The changes below apply to this copy only, not to
+                        ' DocumentoCampione.DefaultPageSettings and later prints.
                         .DefaultPageSettings.Landscape = True
                         ' Margins are in hundredths of an inch: 15 is 0.15 in at the sides, 40 is
                         ' 0.4 in at the top and bottom.
@@ -381,7 +379,6 @@ Partial Public Class MdiFrmBase
         Dim fontPagina As System.Drawing.Font
         fontPagina = FrmResoconti.GrdCarriera.DefaultCellStyle.Font
 
-        StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
         contatore_pagine = contatore_pagine + 1
         riga_iniziale = riga_init
@@ -414,14 +411,13 @@ Partial Public Class MdiFrmBase
         vbmargini = DocumentoCampione.DefaultPageSettings
         With vbmargini
             'dimensioni        
-            .PaperSize = PgImpostaPagina.Document.DefaultPageSettings.PaperSize
-            ' Orientation is always reset to portrait, whatever the dialog returned. This also
-            ' undoes the landscape set for the grid print.
+            .PaperSize = PgImpostaPagina.PageSettings.PaperSize
+            ' Orientation is always reset to portrait, whatever the dialog returned.
             .Landscape = False
-            .Margins.Top = PgImpostaPagina.Document.DefaultPageSettings.Margins.Top
-            .Margins.Bottom = PgImpostaPagina.Document.DefaultPageSettings.Margins.Bottom
-            .Margins.Left = PgImpostaPagina.Document.DefaultPageSettings.Margins.Left
-            .Margins.Right = PgImpostaPagina.Document.DefaultPageSettings.Margins.Right
+            .Margins.Top = PgImpostaPagina.PageSettings.Margins.Top
+            .Margins.Bottom = PgImpostaPagina.PageSettings.Margins.Bottom
+            .Margins.Left = PgImpostaPagina.PageSettings.Margins.Left
+            .Margins.Right = PgImpostaPagina.PageSettings.Margins.Right
 
         End With
     End Sub

@@ -42,8 +42,8 @@ Partial Module VBStampaReport
 
     ''' <summary>
     ''' Row 0 of DatiStampa is the column template: it holds the field name, format, width and
-    ''' alignment. Data go to rows 1 and up, one for each DataRow, and only columns 1 to NumColonne
-    ''' - 1 are filled.
+    ''' alignment. Data go to rows 1 and up, one for each DataRow from IndiceCor on, and only
+    ''' columns 1 to NumColonne - 1 are filled.
     ''' </summary>
     Friend Function StampaCorpoDatiTabelle(ByRef DatiStampa(,) As TipoDatiStampa, ByVal DatiTabella As Data.DataTable, ByRef IndiceCor As Integer, ByVal e As PrintPageEventArgs) As Boolean
         Dim Fontrighe As New Font("Arial", 9, FontStyle.Regular)
@@ -121,7 +121,8 @@ Partial Module VBStampaReport
         Dim FormatoStampa As String
         Try
             h = 1
-            For Each RigaGrid As DataRow In DatiTabella.Rows
+            For i = IndiceCor To LimiteInferiore
+                Dim RigaGrid As DataRow = DatiTabella.Rows(i)
                 For j = 1 To NumColonne - 1
                     NomeCampo = DatiStampa(0, j).Nome
                     Valore = ""
