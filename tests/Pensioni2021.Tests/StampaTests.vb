@@ -71,6 +71,34 @@ Public Class StampaTests
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs Azione while a timer closes every message box it opens and, once the print preview it
+    ''' opens has drawn its pages, takes those pages and closes the preview.
+    ''' </summary>
+    Private Shared Function Anteprima(ByVal Azione As Action) As Bitmap()
+        Dim Pagine() As Bitmap = Nothing
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Finestra.GetType().Name = "MessageBoxForm" Then Finestra.DialogResult = DialogResult.OK
+                    Dim Dialogo = TryCast(Finestra, ClsPrintPreviewDialogSelectPrinter)
+                    If Dialogo Is Nothing Then Continue For
+                    Dim Info = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo.PrintPreviewControl), PreviewPageInfo())
+                    If Info Is Nothing Then Continue For
+                    Pagine = Info.Select(Function(P) New Bitmap(P.Image)).ToArray()
+                    Dialogo.Close()
+                Next
+            End Sub
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+        End Try
+        Return Pagine
+    End Function
+
     ''' <summary>The teacher of CalcolaTests entered and computed as Calcola (F5) does.</summary>
     Private Shared Sub Calcola()
         Avvia()
@@ -140,6 +168,151 @@ Public Class StampaTests
         Dim Seconda = PagineStampate(Finestre.MdiFrmBase.StampaTabella)
         Assert.True(Prima.Length > 1)
         Assert.Equal(Prima, Seconda)
+    End Sub
+
+    ''' <summary>
+    ''' Stipendi Mensili: the months go on over as many pages as they need, 50 a page, and the print
+    ''' ends; a figure among the second page's months reaches that page only. Error boxes are
+    ''' closed and a page past the 20th cancels the print, so a broken print fails, not waits.
+    ''' </summary>
+    <Fact>
+    Public Sub StipendiMensili_StampaTuttiIMesiEFinisce()
+        Calcola()
+        Dim Mesi = DsCalcoli.Tables("ImportiStipendiMensili")
+        Dim F As New FrmRiepilogoStipendiMensili
+        Dim Conta = 0
+        Dim Limite As PrintPageEventHandler = Sub(s, e)
+                                                  Conta += 1
+                                                  e.Cancel = Conta > 20
+                                              End Sub
+        AddHandler CType(GetType(FrmRiepilogoStipendiMensili).GetField("StampaTabella", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F), PrintDocument).PrintPage, Limite
+        Dim Report As Func(Of String()) = Function()
+                                              Dim Pagine() As String = Nothing
+                                              Conta = 0
+                                              Anteprima(Sub() Pagine = Stampa(F, "StampaTabella", "StampaTabella_PrintPage"))
+                                              Return Pagine
+                                          End Function
+        Dim Prima = Report()
+        Assert.Equal(CInt(Math.Ceiling(Mesi.Rows.Count / 50)), Prima.Length)
+        Dim Dato = Mesi.Rows(60)("Stipendio")
+        Assert.NotEqual(0D, CDec(Dato))
+        Mesi.Rows(60)("Stipendio") = 0
+        Try
+            Dim SenzaDato = Report()
+            Assert.Equal(Prima(0), SenzaDato(0))
+            Assert.NotEqual(Prima(1), SenzaDato(1))
+        Finally
+            Mesi.Rows(60)("Stipendio") = Dato
+            F.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Pensione Importi Annuali, Stampa: the page shows the window's figures (dark text), not only
+    ''' its bare background. The button prints its page to the printer, as in the program.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportiAnnuali_LaPaginaMostraLaFinestra()
+        Calcola()
+        Dim F As New FrmPensioneIndpdap
+        F.Show()
+        Application.DoEvents()
+        Try
+            F.CmdStampa.PerformClick()
+            Dim Documento = CType(GetType(FrmPensioneIndpdap).GetProperty("mPrintDocument", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F), PrintDocument)
+            Dim Controllo As New PreviewPrintController
+            Documento.PrintController = Controllo
+            Documento.Print()
+            Dim Pagina = CType(Controllo.GetPreviewPageInfo().Single().Image, Bitmap)
+            Dim Scuri = 0
+            For Y = 0 To Pagina.Height - 1 Step 2
+                For X = 0 To Pagina.Width - 1 Step 2
+                    If Pagina.GetPixel(X, Y).A > 0 AndAlso Pagina.GetPixel(X, Y).GetBrightness() < 0.3 Then Scuri += 1
+                Next
+            Next
+            Assert.True(Scuri > 200, Scuri & " dark points")
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Riepilogo Pensione, Montante tab, Stampa Tabella: the preview shows the montante grid.</summary>
+    <Fact>
+    Public Sub RiepilogoPensione_StampaTabellaMontante()
+        Calcola()
+        Dim F As New FrmRiepilogoPensione
+        F.Show()
+        F.TabPensione.SelectedTab = F.TbMontanteContributivo
+        Application.DoEvents()
+        Try
+            Dim Pagine = Anteprima(AddressOf F.CmdStampaMontanteContributivo_tabella.PerformClick)
+            Assert.NotNull(Pagine)
+            Assert.Equal(PagineStampate(F.StampaTabella), Pagine.Select(Function(P) Pixel(P)).ToArray())
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ricostruzione Carriera, Stampa Tabella: the table prints landscape, and the sample page that
+    ''' the next reports take keeps its portrait orientation and margins.
+    ''' </summary>
+    <Fact>
+    Public Sub RicostruzioneCarriera_StampaTabellaLasciaIlFoglioCampione()
+        Calcola()
+        Dim Margini = DocumentoCampione.DefaultPageSettings.Margins.Clone()
+        Dim F As New FrmImmissioneRuolo
+        Try
+            Assert.NotNull(Anteprima(Sub()
+                                         F.Show()
+                                         F.CmdStampaTabella.PerformClick()
+                                     End Sub))
+            Assert.True(F.StampaTabella.DefaultPageSettings.Landscape)
+        Finally
+            F.Close()
+        End Try
+        Assert.False(DocumentoCampione.DefaultPageSettings.Landscape)
+        Assert.Equal(Margini, DocumentoCampione.DefaultPageSettings.Margins)
+    End Sub
+
+    ''' <summary>
+    ''' File > Imposta Pagina, Printer..., OK: the left margin typed in the dialog becomes the
+    ''' sample page's. A timer works the dialog and its printer window as a user does.
+    ''' </summary>
+    <Fact>
+    Public Sub ImpostaPagina_DopoStampanteTieneIlMargineScelto()
+        Avvia()
+        Dim Dialogo = Finestre.MdiFrmBase.PgImpostaPagina
+        Dim Copia = DocumentoCampione.DefaultPageSettings.Clone()
+        Dim Campo = Function(Nome As String) CType(GetType(PageSetupDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), Control)
+        Dim Passo = 0
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                Dim Finestra = CType(GetType(CommonDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), Form)
+                Dim Stampanti = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(S) S.GetType().Name = "PrinterForm")
+                If Stampanti IsNot Nothing Then
+                    Stampanti.DialogResult = DialogResult.OK
+                    Passo = 2
+                ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 0 Then
+                    Passo = 1
+                    Finestra.BeginInvoke(New MethodInvoker(AddressOf CType(Campo("button_printer"), Button).PerformClick))
+                ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 2 Then
+                    Passo = 3
+                    Campo("textbox_left").Text = "20"
+                    CType(Campo("button_ok"), Button).PerformClick()
+                End If
+            End Sub
+        Orologio.Start()
+        Try
+            Finestre.MdiFrmBase.MnuImpostaPagina.PerformClick()
+            Assert.Equal(3, Passo)
+            Assert.NotEqual(Copia.Margins.Left, Dialogo.PageSettings.Margins.Left)
+            Assert.Equal(Dialogo.PageSettings.Margins.Left, DocumentoCampione.DefaultPageSettings.Margins.Left)
+        Finally
+            Orologio.Dispose()
+            DocumentoCampione.DefaultPageSettings = Copia
+        End Try
     End Sub
 
     <Fact>
