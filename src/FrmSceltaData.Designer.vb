@@ -26,7 +26,7 @@ Partial Class FrmSceltaData
         Me.CmdConferma = New System.Windows.Forms.Button()
         Me.CmdAnnulla = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.DtpDataTFR = New System.Windows.Forms.DateTimePicker()
+        Me.MtxtDataTFR = New System.Windows.Forms.MaskedTextBox()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -72,20 +72,22 @@ Partial Class FrmSceltaData
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "TFR dalla data"
         '
-        'DtpDataTFR
+        'MtxtDataTFR
         '
-        Me.DtpDataTFR.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DtpDataTFR.Location = New System.Drawing.Point(150, 42)
-        Me.DtpDataTFR.Name = "DtpDataTFR"
-        Me.DtpDataTFR.Size = New System.Drawing.Size(130, 22)
-        Me.DtpDataTFR.TabIndex = 0
+        Me.MtxtDataTFR.Location = New System.Drawing.Point(150, 42)
+        Me.MtxtDataTFR.Mask = "00/00/0000"
+        Me.MtxtDataTFR.Name = "MtxtDataTFR"
+        Me.MtxtDataTFR.Size = New System.Drawing.Size(130, 22)
+        Me.MtxtDataTFR.TabIndex = 0
+        Me.MtxtDataTFR.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.MtxtDataTFR.ValidatingType = GetType(Date)
         '
         'FrmSceltaData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(300, 80)
-        Me.Controls.Add(Me.DtpDataTFR)
+        Me.Controls.Add(Me.MtxtDataTFR)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Panel1)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -103,5 +105,5 @@ Partial Class FrmSceltaData
     Friend WithEvents CmdConferma As System.Windows.Forms.Button
     Friend WithEvents CmdAnnulla As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents DtpDataTFR As System.Windows.Forms.DateTimePicker
+    Friend WithEvents MtxtDataTFR As System.Windows.Forms.MaskedTextBox
 End Class

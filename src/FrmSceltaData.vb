@@ -9,15 +9,20 @@ Public Class FrmSceltaData
         If Not Me.Visible Then Exit Sub
         With VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR
             If .DataInizioTFR_Fornita > .DataErrata Then
-                DtpDataTFR.Value = .DataInizioTFR_Fornita
+                MtxtDataTFR.Text = .DataInizioTFR_Fornita.ToShortDateString
             Else
-                DtpDataTFR.Value = DateSerial(2001, 1, 1)
+                MtxtDataTFR.Text = DateSerial(2001, 1, 1).ToShortDateString
             End If
         End With
     End Sub
 
     Private Sub CmdConferma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdConferma.Click
-        VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR_Fornita = DtpDataTFR.Value.Date
+        If Not IsDate(MtxtDataTFR.Text) Then
+            MsgBox("La data di inizio TFR non è esatta", MsgBoxStyle.Critical, "Attenzione")
+            MtxtDataTFR.Focus()
+            Exit Sub
+        End If
+        VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR_Fornita = MtxtDataTFR.Text
         Me.Close()
     End Sub
 

@@ -131,6 +131,7 @@ Public Class FrmTipoPensione
         ' Example: SelectedIndex 2 gives month 3, day 1.
         VlData = DateSerial(Val(Trim(CmbAnnoTFR.Text)), CmbMeseTFR.SelectedIndex + 1, 1)
         DatiAnagrafe.DataInizioTFR = VlData
+        DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR_Fornita = VlData
         FrmTabellaSup.EtiDataCessazioneAttività.Text = VlData.ToShortDateString
 
     End Sub
@@ -142,6 +143,7 @@ Public Class FrmTipoPensione
             CmbAnnoTFR.Enabled = False
             Me.Text = "Il calcolo è automatico"
             DatiAnagrafe.TipoCalcoloTFS_TFR = 0
+            DatiAnagrafe.C_DateTFS_TFR.TipoCalcoloTFS_TFR = "A"
             ' DataErrata marks that no TFR start date applies under the automatic choice.
             DatiAnagrafe.DataInizioTFR = DataErrata
             FlagTipoCalcoloTFR = 0
@@ -155,6 +157,8 @@ Public Class FrmTipoPensione
             VlData = DateSerial(Val(Trim(CmbAnnoTFR.Text)), CmbMeseTFR.SelectedIndex + 1, 1)
             DatiAnagrafe.TipoCalcoloTFS_TFR = 1
             DatiAnagrafe.DataInizioTFR = VlData
+            DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR_Fornita = VlData
+            DatiAnagrafe.C_DateTFS_TFR.TipoCalcoloTFS_TFR = "DataTFR"
             FrmTabellaSup.EtiDataCessazioneAttività.Text = VlData.ToShortDateString
         End If
 

@@ -140,8 +140,11 @@ Partial Public Class MdiFrmBase
             ' Clearing the flag records that the pension was not computed.
             VbAvvioPensione.FlagCalcolaPensione = 0
         End If
-        ' Under Mono the labels bound to Pensione miss the values written into its row after Rows.Add.
+        ' Under Mono the labels bound to Pensione, TFS, TFR and TFS_TFR miss the values written into their rows after Rows.Add.
         CType(FrmResoconti.BindingContext(VbAvvioPensione.DsPensione.Tables("Pensione")), CurrencyManager).Refresh()
+        CType(FrmResoconti.BindingContext(VbAvvioPensione.DsResoconti.TFS), CurrencyManager).Refresh()
+        CType(FrmResoconti.BindingContext(VbAvvioPensione.DsResoconti.TFR), CurrencyManager).Refresh()
+        CType(FrmResoconti.BindingContext(VbAvvioPensione.DsResoconti.TFS_TFR), CurrencyManager).Refresh()
         VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Sort = "DataCorrente"
 
         '================================================================================================================================
@@ -463,9 +466,15 @@ Errore:
                 End If
 
         End Select
+        ' The TFS and TFR steps read the type and start date kept by Tipo Pensione too.
+        VbAvvioPensione.DatiAnagrafe.TipoCalcoloTFS_TFR = 0
+        VbAvvioPensione.FlagTipoCalcoloTFR = 0
         If MnuDataTFS_TFR.Checked Then
             ' per data
             VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.TipoCalcoloTFS_TFR = "DataTFR"
+            VbAvvioPensione.DatiAnagrafe.TipoCalcoloTFS_TFR = 1
+            VbAvvioPensione.DatiAnagrafe.DataInizioTFR = VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.DataInizioTFR
+            VbAvvioPensione.FlagTipoCalcoloTFR = 1
         ElseIf MnuTuttoTFS.Checked Then
             VbAvvioPensione.DatiAnagrafe.C_DateTFS_TFR.TipoCalcoloTFS_TFR = "TuttoTFS"
         Else

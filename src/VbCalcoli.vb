@@ -1438,8 +1438,8 @@ Err_:
             AStip = 1
 
             ' The first span runs from January up to the month of the second record, using the
-            ' first record's amounts.
-            If RigaNextInc = 0 Then
+            ' first record's amounts. A lone record fills only its own month.
+            If RigaNextInc = 0 And RigaNextIncr > 0 Then
                 MeseLavoro = 1
                 Codicetmp = SelEmoluemnti.Item(RigaNextInc + 1).Item("NumeroMese")
                 AppoCodicelav = SelEmoluemnti.Item(RigaNextInc + 1).Item("Anno")
