@@ -194,12 +194,15 @@ Partial Public Class FrmServiziUtiliPensione
 
     Private Sub CmdAzzera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAzzera.Click
 
-        ' Order matters here. The new calculation object must get its table before Ricalcola uses
-        ' it, and the screen is reloaded only after the recalculation.
-        CAV_TabellaDatiUtili = Nothing
-        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili = Nothing
-        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili = New ClsPensione_CalcoloDatiUtili
-        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.TabellaDatiUtili = VbAvvioPensione.DsCalcoli.DatiUtiliPensione
+        ' Order matters here. The periods of the shared table are cleared and the table
+        ' recomputed before Ricalcola uses it, and the screen is reloaded only after the
+        ' recalculation.
+        For Indice As Integer = 2 To 15
+            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Anni(Indice, False) = 0
+            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Mesi(Indice, False) = 0
+            VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Giorni(Indice, False) = 0
+        Next
+        VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.C_TabellaDatiUtili.Ricalcola()
 
         Ricalcola()
         CaricaDatiUtiliPensione()
