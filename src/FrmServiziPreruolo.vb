@@ -355,7 +355,7 @@ Public Class FrmServiziPreruolo
         Dim style As Integer
         Dim Risposta As Integer
         Dim title As String
-        ' Elimina stays disabled until a row header is clicked again.
+        ' Elimina stays disabled until a row is clicked again.
         CmdElimina.Enabled = False
         Messaggio = "Elimino il record corrente. Continuo?"
         ' 1+2+1+0 is 4, a Yes/No box; 7 is the No answer.
@@ -453,7 +453,7 @@ Public Class FrmServiziPreruolo
         Try
             ' EndCurrentEdit pushes the bound controls into the row. It must come before Update or
             ' the edits would not be sent.
-            For Each Bnd As Binding In BmbServiziPreRuolo.Bindings : Try : Bnd.WriteValue() : Catch : End Try : Next ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does; a blank Anni/Mesi/Giorni label is left out
+            Me.ValidateChildren(ValidationConstraints.None) ' Mono's EndCurrentEdit does not take the bound controls' values, as .NET's does
             BmbServiziPreRuolo.EndCurrentEdit()
             CnPensDip.Open()
             DaServiziPreRuolo.Update(DsArcPensDip, "ServiziPreRuolo")
@@ -678,7 +678,7 @@ Public Class FrmServiziPreruolo
         End If
     End Sub
 
-    Private Sub GrdServiziPreruolo_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles GrdServiziPreruolo.RowHeaderMouseClick
+    Private Sub GrdServiziPreruolo_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles GrdServiziPreruolo.RowHeaderMouseClick, GrdServiziPreruolo.CellMouseClick
         ' Focus() returns whether the grid took focus, and only then is Elimina enabled.
         If sender.focus Then
             CmdElimina.Enabled = True
