@@ -379,6 +379,17 @@ Public Class FrmEmolumenti
             End Try
 
         End If
+        ' Mono's combo cell takes the month's name for the number and refuses it, so the month picked
+        ' is written as its number.
+        If GrdCompensiMensili.CurrentCell.ColumnIndex = 2 Then
+            RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf CmbMese_SelectionChangeCommitted
+            AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf CmbMese_SelectionChangeCommitted
+        End If
+    End Sub
+
+    Private Sub CmbMese_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+        GrdCompensiMensili.CurrentCell.Value = sender.SelectedValue
+        GrdCompensiMensili.CancelEdit()
     End Sub
 
     ''' <summary>
@@ -683,10 +694,6 @@ Public Class FrmEmolumenti
     End Sub
 
     Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
-        If sender.focused = False Then
-            Exit Sub
-        End If
-
         Dim DocStampa As New PrintDocument
         Dim DialogStampa As New ClsPrintPreviewDialogSelectPrinter
 

@@ -118,10 +118,7 @@ Partial Public Class FrmServiziUtiliPensione
         Dim Lrg As Integer = 37
         Dim Alt As Integer = 19
         Dim XPartenza As Integer = 357
-        Dim YPartenza As Integer = 51
-        Dim DeltaPosY As Integer = 0
         Dim DeltaPosX As Integer = 40
-        Dim DeltaPosYRiga As Integer = 19
         Dim NomeContr As String
 
         ' Rows run from 2 to 15, so slots 0 and 1 of the TxtAnni, TxtMesi and TxtGiorni arrays
@@ -136,28 +133,15 @@ Partial Public Class FrmServiziUtiliPensione
                 Else
                     NomeContr = "TxtGiorni"
                 End If
-                ' DeltaPosY adds a gap between groups of rows, and row 15 sits apart from the
-                ' rest.
-                Select Case Ir
-                    Case 2
-                        DeltaPosY = 0
-                    Case 3 To 6
-                        DeltaPosY = 3
-                    Case 7 To 9
-                        DeltaPosY = 6
-                    Case 10 To 14
-                        DeltaPosY = 9
-                    Case 15
-                        DeltaPosY = 54
-                End Select
                 Dim caska As New System.Windows.Forms.TextBox()
                 caska.Name = NomeContr & "_" & Ir.ToString
                 caska.Font = New Font("Microsoft Sans Serif", 10, FontStyle.Bold)
                 caska.Width = Lrg
                 caska.Height = Alt
-                ' For example, the days cell of row 7 lands at X = 357 + 40*2 = 437 and Y = 51 +
-                ' 19*5 + 6 = 152.
-                caska.Location = New Point(XPartenza + (DeltaPosX * (Ic - 1)), YPartenza + (DeltaPosYRiga * (Ir - 2)) + DeltaPosY)
+                ' For example, the days cell of row 7 lands at X = 357 + 40*2 = 437, level with
+                ' the row's CkPens_07 box as the form's scaling placed it (5 above it, 152 as
+                ' designed).
+                caska.Location = New Point(XPartenza + (DeltaPosX * (Ic - 1)), Quadro_Testi.Controls("CkPens_" & Ir.ToString("00")).Top - 5)
                 caska.BackColor = Color.Blue
                 caska.ForeColor = Color.White
                 caska.TextAlign = HorizontalAlignment.Right
