@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Pensioni_2021
 Imports Xunit
 
@@ -26,6 +27,28 @@ Public Class DatiInputTests
         DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
         CnPensDip.Close()
     End Sub
+
+    ''' <summary>Runs Azione, answering with Risposta every modal window it opens; returns their type names.</summary>
+    Private Shared Function Chiudi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
+        Dim Nomi As String = ""
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Finestra.Modal AndAlso Finestra.DialogResult = DialogResult.None Then
+                        Nomi &= Finestra.GetType().Name & " "
+                        Finestra.DialogResult = Risposta
+                    End If
+                Next
+            End Sub
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+        End Try
+        Return Nomi
+    End Function
 
     ''' <summary>Job 14: a stored row shows its pay position again, so a row change keeps it.</summary>
     <Fact>
@@ -139,6 +162,31 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
+    ''' <summary>Job 15: the cell level with Militare's ticked Bu box is Militare's, saved as valid for severance; Azzera clears it.</summary>
+    <Fact>
+    Public Sub ServiziUtiliPensione_MilitareEAzzera()
+        Dipendente()
+        Dim f = Forms.FrmServiziUtiliPensione
+        f.Show()
+        Application.DoEvents()
+        Dim Prima = f.EtiAnniBuon.Text
+        Dim Livello = f.CkBuo_09.Top + f.CkBuo_09.Height \ 2
+        Dim Cella = f.TxtAnni.First(Function(T) T IsNot Nothing AndAlso T.Top <= Livello AndAlso T.Bottom > Livello)
+        Assert.True(f.CkBuo_09.Checked)
+        f.CkInserisci.Checked = True
+        Cella.Text = "2"
+        f.CkInserisci.Checked = False
+        f.CmdSalva.PerformClick()
+        Dim Riga = DsArcPensDip.Tables("DatiPeriodiPensione").Rows.Find(New Object() {DatiAnagrafe.CodiceDipende, 9})
+        Assert.True(CBool(Riga("ValidoBuonuscita")))
+        f.CmDAggiorna.PerformClick()
+        Assert.Equal(CInt(Prima) + 2, CInt(f.EtiAnniBuon.Text))
+        Assert.Equal("", Chiudi(DialogResult.OK, Sub() f.CmdAzzera.PerformClick()))
+        Assert.Equal("", f.TxtAnni(9).Text)
+        Assert.Equal(Prima, f.EtiAnniBuon.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>Job 16: a new pre-role period takes the selected role and Salva stores it.</summary>
     <Fact>
     Public Sub ServiziPreruolo_SalvaEInserisci()
@@ -163,6 +211,29 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
+    ''' <summary>Job 16: a click on a period enables Elimina, which removes the period from the archive.</summary>
+    <Fact>
+    Public Sub ServiziPreruolo_EliminaRigaScelta()
+        Dipendente()
+        Dim Chiave = New Object() {DatiAnagrafe.CodiceDipende, DateSerial(1983, 9, 1)}
+        DsArcPensDip.Tables("ServiziPreruolo").Rows.Add(DatiAnagrafe.CodiceDipende, DateSerial(1983, 9, 1), DateSerial(1984, 6, 30), 1, 36, "SERR", "N", 0, 10, 0)
+        DaServiziPreRuolo.Update(DsArcPensDip, "ServiziPreruolo")
+        Dim f = Forms.FrmServiziPreruolo
+        f.Show()
+        Application.DoEvents()
+        Dim Griglia = CType(f.Controls.Find("GrdServiziPreruolo", True)(0), DataGridView)
+        Dim Indice = CType(Griglia.DataSource, DataView).Find(Chiave)
+        Griglia.CurrentCell = Griglia.Rows(Indice).Cells(1)
+        Dim Clic = New DataGridViewCellMouseEventArgs(1, Indice, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Griglia, New Object() {Clic})
+        Assert.True(f.CmdElimina.Enabled)
+        Chiudi(DialogResult.Yes, Sub() f.CmdElimina.PerformClick())
+        DsArcPensDip.Tables("ServiziPreruolo").Clear()
+        DaServiziPreRuolo.Fill(DsArcPensDip, "ServiziPreruolo")
+        Assert.Null(DsArcPensDip.Tables("ServiziPreruolo").Rows.Find(Chiave))
+        f.Close()
+    End Sub
+
     ''' <summary>Job 17: a pay month added with the navigator takes the worker's defaults, Salva stores it and Ricalcola totals its year.</summary>
     <Fact>
     Public Sub Emolumenti_SalvaERicalcola()
@@ -183,6 +254,35 @@ Public Class DatiInputTests
         f.CmdRicalcola.PerformClick()
         Dim Totali = CType(CType(f.Controls.Find("GrdCompensiAnnuali", True)(0), DataGridView).DataSource, DataTable).Select("Anno = 2010")
         Assert.Single(Totali)
+        f.Close()
+    End Sub
+
+    ''' <summary>Job 17: two months picked in the month combo of one year are stored as two rows; Stampa opens the preview with the grid focused.</summary>
+    <Fact>
+    Public Sub Emolumenti_DueMesiEStampa()
+        Dipendente()
+        Dim f = Forms.FrmEmolumenti
+        f.Show()
+        Application.DoEvents()
+        Dim Griglia = CType(f.Controls.Find("GrdCompensiMensili", True)(0), DataGridView)
+        For Mese = 2 To 3
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Dim Riga = Griglia.Rows(Griglia.Rows.Count - 1)
+            CType(Riga.DataBoundItem, DataRowView)("Anno") = 2012
+            Griglia.CurrentCell = Riga.Cells("NomeMese")
+            Griglia.BeginEdit(True)
+            Dim Combo = CType(Griglia.EditingControl, ComboBox)
+            Combo.SelectedValue = CShort(Mese)
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Combo, New Object() {EventArgs.Empty})
+            Chiudi(DialogResult.OK, Sub() f.CmdSalva.PerformClick())
+        Next
+        Assert.Equal(2, DsArcPensDip.Tables("CompensiMensiliTotali").Select("Anno = 2012 AND NumeroMese IN (2, 3)").Length)
+        Griglia.Focus()
+        Assert.Contains("ClsPrintPreviewDialogSelectPrinter", Chiudi(DialogResult.Cancel, Sub() f.CmdStampa.PerformClick()))
+        For Each R As DataRow In DsArcPensDip.Tables("CompensiMensiliTotali").Select("Anno = 2012")
+            R.Delete()
+        Next
+        DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
         f.Close()
     End Sub
 
