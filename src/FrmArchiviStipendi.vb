@@ -400,6 +400,9 @@ gestioneErrori:
     Private Sub CmdModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdModifica.Click
 
         FrmModificaStipendi.ShowDialog()
+        If IsDate(DbcDate.Text) Then
+            AggiornaImporti(Nometabella(DbcTabelle.Text), Convert.ToDateTime(DbcDate.Text))
+        End If
 
 
     End Sub

@@ -83,6 +83,7 @@ Public Class FrmDatePensionamento
             ' Set off so the grid shows only the columns added below. Each DataPropertyName must
             ' match a DataTable column name exactly, or the column stays empty.
             GrdDateNascita.AutoGenerateColumns = False
+            GrdDateNascita.Columns.Clear()
             GrdDateNascita.DataSource = TbTipoDatePensioneVecchiaia
             GrdDateNascita.DefaultCellStyle.Font = stileCella
 

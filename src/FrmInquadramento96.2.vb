@@ -120,12 +120,13 @@ errGest:
         ''''Cancella la tabella che serve da appoggio
         DsInquadramenti.Tables("Inquadro96").Clear()
 
-        ' A single row is added and handed to Inquadramento96 to fill; the bound labels show this
+        ' A single row is filled by Inquadramento96 and then added; the bound labels show this
         ' row.
-        oRow = DsInquadramenti.Tables("Inquadro96").Rows.Add()
+        oRow = DsInquadramenti.Tables("Inquadro96").NewRow
         ' CByte throws an OverflowException for a job code outside 0 to 255. The proposed access
         ' type is always the job code here.
         Inquadramento96(CByte(CodiceTipoMansione), CodTipoAccessoProposto, TotMesiInquadramento, TotMesiEcon, TotMesiEconAutomatic, oRow)
+        DsInquadramenti.Tables("Inquadro96").Rows.Add(oRow)
     End Sub
 
     Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click

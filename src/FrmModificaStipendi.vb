@@ -13,11 +13,11 @@ Public Class FrmModificaStipendi
         Dim TabellaScelta As String
 
         CreaDataset()
-        InizializzaBinding()
         DbcTabelle.SelectedIndex = 0
 
         TabellaScelta = Nometabella(DbcTabelle.Text)
         DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(TabellaScelta)
+        InizializzaBinding()
         Call AggiornaDate(TabellaScelta)
         DataCorrente = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(TabellaScelta, DataCorrente)
@@ -47,6 +47,7 @@ Public Class FrmModificaStipendi
         TabellaScelta = DbcTabelle.Text
         NomeInterno = Nometabella(TabellaScelta)
 
+        GrdVariaImporti.DataSource = Nothing
         DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(NomeInterno)
         GrdVariaImporti.DataSource = DvImportiVariaTabelle
         Call AggiornaDate(NomeInterno)
@@ -101,9 +102,17 @@ Public Class FrmModificaStipendi
 
 
     Private Sub CmdSalva_Click(sender As System.Object, e As System.EventArgs) Handles CmdSalva.Click
+        Dim NomeInterno As String = Nometabella(DbcTabelle.Text)
+        Dim CmdImporti As New OleDb.OleDbCommand("SELECT * FROM [" & NomeInterno.Replace("]", "]]") & "]", VbAvvioPensione.CnStipendi)
+        Dim DaImporti As New OleDb.OleDbDataAdapter(CmdImporti)
+        DaImporti.MissingSchemaAction = MissingSchemaAction.AddWithKey
+        CreaComandi(DaImporti)
         Try
+            GrdVariaImporti.EndEdit()
+            Me.BindingContext(DvImportiVariaTabelle).EndCurrentEdit()
             VbAvvioPensione.CnStipendi.Open()
-
+            DaImporti.Update(VbAvvioPensione.DsStipendi, NomeInterno)
+            VbAvvioPensione.DsStipendi.Tables(NomeInterno).AcceptChanges()
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Errore in salvataggio", "")
         Finally

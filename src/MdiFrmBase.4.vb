@@ -118,7 +118,7 @@ Partial Public Class MdiFrmBase
 		Dim Estens As String = "*.xls"
 		Dim appo, DirSup As String
 		Dim MaskFile As String = ""
-		Dim MaskStr As String = "(*.xls)|*.xls"
+		Dim MaskStr As String = "(*.xls)|*.xls;*.XLS"
 		Dim NomeArchivio As String
 		Dim NoStringa As String
 		Dim percorso As String

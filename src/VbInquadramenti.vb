@@ -205,7 +205,6 @@ Module VbInquadramenti
                 RigaInquadro96("AdPersonaAnnuale") = DifferenzaStInq96
 
                 ' With two or fewer whole years to the next band there is no accrual to compute.
-                ' Unlike the exit below, this exit does not call AcceptChanges on the row.
                 If AnniEconomici96 <= 2 Then
                     Exit Sub
                 End If
@@ -214,7 +213,6 @@ Module VbInquadramenti
                 ' e.g. 15*12 - 150 = 30. Six months or fewer end the calculation.
                 DiffMeseStip = MesiclasseEc96 * 12 - MesiTotali
                 If DiffMeseStip <= 6 Then
-                    RigaInquadro96.AcceptChanges()
                     Exit Sub
                 End If
 
@@ -389,7 +387,6 @@ Module VbInquadramenti
 
                 ' The flag is set only when the whole accrual path has run.
                 FlagInquadramenti = 1
-                RigaInquadro96.AcceptChanges()
         End Select
         Exit Sub
 
@@ -1050,7 +1047,7 @@ TerminaloFasce:
         ' cerca le classi del direttore che comprendono lo stipendio assegnato
         AnniClasseInf = 0
         MesiRif = 0
-        MesiEconomici = 0
+        Giornieconomici = 0
         GiorniRuolo = 0
         ' With 0 days this is the lowest band of the new role.
         ClasseAssegnata = ClasseStipendioGiorni(DataIniziale, GiorniRuolo, Giornieconomici, MansioneNuova, MesiMancanti, AnniClasse, ClasseSucc, "")
