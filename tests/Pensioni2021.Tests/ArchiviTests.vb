@@ -94,4 +94,56 @@ Public Class ArchiviTests
             Quadro.Close()
         End Try
     End Sub
+
+    ''' <summary>Modifica Stipendi: the grid shows the first table's rows; an amount changed and saved is in Stipendi.mdb and in Tabelle Stipendi.</summary>
+    <Fact>
+    Public Sub ModificaStipendiSalvaLImporto()
+        Programma.Avvia()
+        Dim Modifica As New FrmModificaStipendi
+        Modifica.Show()
+        Dim Cella = Modifica.GrdVariaImporti.Rows(0).Cells("Importo")
+        Assert.Equal(4760000D, CDec(Cella.Value))
+        Cella.Value = 4800000D
+        Modifica.CmdSalva.PerformClick()
+        Try
+            Dim Da As Object = Activator.CreateInstance(DaPercentualePensioneContributivo.GetType(), "SELECT Importo FROM Stipendi WHERE Anno = 0 AND Livello = 20 AND DataInizio = '1980-01-01 00:00:00'", CnStipendi)
+            Dim Ricarica As New DataSet
+            Da.Fill(Ricarica, "Stipendi")
+            Assert.Equal(4800000D, CDec(Ricarica.Tables(0).Rows(0)("Importo")))
+            Dim Archivi As New FrmArchiviStipendi
+            Archivi.Show()
+            Assert.Equal(4800000D, CDec(CType(Archivi.GrdImporti.DataSource, DataTable).Rows(0)("20")))
+            Archivi.Close()
+        Finally
+            Modifica.GrdVariaImporti.Rows(0).Cells("Importo").Value = 4760000D
+            Modifica.CmdSalva.PerformClick()
+            Modifica.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Ripristina Archivi: the file dialog lists a backup written with the export's ".XLS" spelling.</summary>
+    <Fact>
+    Public Sub RipristinaElencaIlFileXLS()
+        Programma.Avvia()
+        Dim Copia = IO.Path.Combine(Application.StartupPath, "RIPRISTINO.XLS")
+        IO.File.WriteAllText(Copia, "")
+        Dim Elencati As New List(Of String)
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    Dim Elenco = Finestra.Controls.OfType(Of ListView)().FirstOrDefault()
+                    If Elenco IsNot Nothing Then Elencati.AddRange(Elenco.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                    If Finestra IsNot Pensioni_2021.My.MyProject.Forms.MdiFrmBase Then Finestra.DialogResult = DialogResult.Cancel
+                Next
+            End Sub
+        Orologio.Start()
+        Try
+            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuRipristinaArchivi.PerformClick()
+        Finally
+            Orologio.Dispose()
+            IO.File.Delete(Copia)
+        End Try
+        Assert.Contains("RIPRISTINO.XLS", Elencati)
+    End Sub
 End Class

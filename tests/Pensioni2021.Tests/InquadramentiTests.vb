@@ -127,4 +127,35 @@ Public Class InquadramentiTests
         Assert.Equal(6, VBStrutture.DatiInserimento.MesiGiur)
         Assert.Equal(1, VBStrutture.DatiInserimento.AnniEcon)
     End Sub
+
+    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels.</summary>
+    <Fact>
+    Public Sub Inquadramento96EtichetteSenzaRicostruzione()
+        Dipendente(DateSerial(1986, 9, 1), 2)
+        VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Clear()
+        Using Frm As New FrmInquadramento96
+            Frm.Show()
+            Frm.TxtAnniGiuridici.Text = "9"
+            Frm.TxtMesiGiuridici.Text = "4"
+            Frm.CmdCalcola.PerformClick()
+            Assert.Equal(DateSerial(2002, 1, 1), CDate(Frm.Etiprossimocambio.Text))
+            Assert.Equal(17473000D.ToString("N0"), Frm.EtistipTot95.Text)
+        End Using
+    End Sub
+
+    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role.</summary>
+    <Fact>
+    Public Sub TemporizzazioneDSGA2000ConAnnoEconomico()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Using Frm As New FrmDSGATemporizzazione_2000
+            Frm.Show()
+            Frm.TxtAnniGiuridici.Text = "18"
+            Frm.TxtMesiGiuridici.Text = "6"
+            Frm.TxtAnniEconomici.Text = "1"
+            Frm.CmdCalcola.PerformClick()
+            Dim R = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").Rows(0)
+            Assert.Equal({15, 21}, {CInt(R("ClasseDirInf")), CInt(R("ClasseDirSup"))})
+            Assert.Equal(30253667D, Math.Round(CDec(R("StipTotAssegn"))))
+        End Using
+    End Sub
 End Class

@@ -41,4 +41,27 @@ Public Class RisultatiTests
         F.Close()
         T.Clear()
     End Sub
+
+    ''' <summary>Job 32 from the Quadri menu twice: the reused window shows its 13 columns once each time.</summary>
+    <Fact>
+    Public Sub DatePensioneVecchiaiaRiapertaUnaVolta()
+        Programma.Avvia()
+        Dim Colonne As New List(Of Integer)
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick,
+            Sub()
+                For Each F In Application.OpenForms.OfType(Of FrmDatePensionamento)().ToList()
+                    Colonne.Add(F.GrdDateNascita.Columns.Count)
+                    F.CmdChiudi.PerformClick()
+                Next
+            End Sub
+        Orologio.Start()
+        Try
+            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
+            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
+        Finally
+            Orologio.Dispose()
+        End Try
+        Assert.Equal({13, 13}, Colonne)
+    End Sub
 End Class
