@@ -152,7 +152,22 @@ Public Class InquadramentiTests
             Frm.TxtAnniGiuridici.Text = "18"
             Frm.TxtMesiGiuridici.Text = "6"
             Frm.TxtAnniEconomici.Text = "1"
-            Frm.CmdCalcola.PerformClick()
+            ' An error box ends the click with a failure: in the endless search it comes back each time.
+            Dim Orologio As New Timer With {.Interval = 50}
+            AddHandler Orologio.Tick,
+                Sub()
+                    For Each Finestra In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                        Finestra.DialogResult = DialogResult.OK
+                        Orologio.Stop()
+                        Throw New InvalidOperationException("error box")
+                    Next
+                End Sub
+            Orologio.Start()
+            Try
+                Frm.CmdCalcola.PerformClick()
+            Finally
+                Orologio.Dispose()
+            End Try
             Dim R = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").Rows(0)
             Assert.Equal({15, 21}, {CInt(R("ClasseDirInf")), CInt(R("ClasseDirSup"))})
             Assert.Equal(30253667D, Math.Round(CDec(R("StipTotAssegn"))))
