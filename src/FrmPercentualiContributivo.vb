@@ -283,7 +283,7 @@ Public Class FrmPercentualiContributivo
         Dim PreviewDoc As New ClsPrintPreviewDialogSelectPrinter
         With StampaTabella
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
             .DefaultPageSettings.Landscape = True
             .DocumentName = "Percentuali Contributivo"
         End With
@@ -308,7 +308,6 @@ Public Class FrmPercentualiContributivo
         Dim Stampa As New StampaDataGridView(GrdPercentaliContributivo)
         Static PagToPrint As Integer
         RigaCorrente = 0
-        StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
         PagToPrint += 1
         RigaCorrente = RigaToPrint

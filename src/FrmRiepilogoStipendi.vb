@@ -36,8 +36,6 @@ Public Class FrmRiepilogoStipendi
         Dim TotaleRighe As Integer = GrdRiepilogoStipendi.Rows.Count
         Dim Font As Font = GrdRiepilogoStipendi.DefaultCellStyle.Font
 
-        ' The page settings are taken from DocumentoCampione again on every page.
-        StampaTabella.DefaultPageSettings = VbStampaFunzioni.DocumentoCampione.DefaultPageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
 
 
@@ -262,7 +260,7 @@ Public Class FrmRiepilogoStipendi
         With StampaTabella
 
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
             ' Landscape fits the wide grid. Margins are in hundredths of an inch, so 15 is 0.15
             ' inch and 40 is 0.40 inch.
             .DefaultPageSettings.Landscape = True

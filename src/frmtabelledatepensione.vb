@@ -25,7 +25,7 @@ Public Class FrmTabelleDatePensione
 
         With StampaTabella
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings.Clone()
             .DefaultPageSettings.Landscape = True
             ' Margins are in hundredths of an inch: 15 gives 0.15 in at the sides, 40 gives 0.4 in
             ' top and bottom.
@@ -64,7 +64,6 @@ Public Class FrmTabelleDatePensione
         TotalRow = Griglia.Rows.Count 'quante righe ha il tuo grid
 
         Font = Griglia.DefaultCellStyle.Font
-        StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
         e.PageSettings.PrinterSettings = StampaTabella.PrinterSettings
 
         pagina_corrente = pagina_corrente + 1
