@@ -177,9 +177,9 @@ Public Class Cls_TFS_TFR
     End If
 
 
-    If VtipoRuolo = 0 Then    ' tempo indeterminaro , no in prova
+    If DatiAnagrafe.TipoCalcoloTFS_TFR = 0 Then    ' tempo indeterminaro , no in prova
       DataTFS = DatiAnagrafe.DataCessazioneLavoro
-    ElseIf VtipoRuolo = 1 Then    ' 1- tempo determminato per sostituzione.
+    ElseIf DatiAnagrafe.TipoCalcoloTFS_TFR = 1 Then    ' 1- tempo determminato per sostituzione.
       DataTFS = DatiAnagrafe.DataInizioTFR
     Else
       Exit Function

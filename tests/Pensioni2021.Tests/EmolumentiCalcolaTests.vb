@@ -146,6 +146,7 @@ Public Class EmolumentiCalcolaTests
         Assert.Equal(2012, CInt(VbAvvioPensione.DsResoconti.Tables("CalcoloTFR").Rows(0)!Anno))
         Assert.Equal(CDbl(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!ImportoTFRNetto).ToString("N2"), Forme.FrmResoconti.EtiTfrNetto.Text)
         Assert.True(CDbl(Forme.FrmResoconti.EtiTfrNetto.Text) > 0)
+        Assert.Equal(#1/1/2012#, CDate(VbAvvioPensione.DsResoconti.Tables("TFS").Rows(0)!DataTFS))
         F.OpzTFRTFS_00.Focus()
         F.OpzTFRTFS_00.PerformClick()
         F.Close()
