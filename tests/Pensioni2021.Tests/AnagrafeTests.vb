@@ -15,30 +15,6 @@ Public Class AnagrafeTests
         End Get
     End Property
 
-    ''' <summary>Runs Azione, answers every MsgBox it opens with Risposta, returns their texts.</summary>
-    Private Shared Function Rispondi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
-        Dim Testi As String = ""
-        Dim Visti As New List(Of Form)
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
-                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Finestra.GetType().Name = "MessageBoxForm" AndAlso Not Visti.Contains(Finestra) Then
-                        Visti.Add(Finestra)
-                        Testi &= CStr(Finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Finestra)) & vbLf
-                        Finestra.DialogResult = Risposta
-                    End If
-                Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
-        Return Testi
-    End Function
-
     ''' <summary>Rows of an archive table under a code, read from the archive file itself.</summary>
     Private Shared Function RigheInArchivio(ByVal Tabella As String, ByVal Codice As String) As Integer
         Dim Cmd As Common.DbCommand = CnPensDip.CreateCommand()

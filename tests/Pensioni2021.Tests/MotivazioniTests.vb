@@ -33,30 +33,6 @@ Public Class MotivazioniTests
         Return Carriera
     End Function
 
-    ''' <summary>Runs Azione and returns the texts of the message boxes it opened, each closed at once.</summary>
-    Private Shared Function Avvisi(ByVal Azione As Action) As String
-        Dim Testi As String = ""
-        Dim Visti As New List(Of Form)
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
-                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Finestra.GetType().Name = "MessageBoxForm" AndAlso Not Visti.Contains(Finestra) Then
-                        Visti.Add(Finestra)
-                        Testi &= CStr(Finestra.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Finestra)) & vbLf
-                        Finestra.DialogResult = DialogResult.OK
-                    End If
-                Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
-        Return Testi
-    End Function
-
     ''' <summary>The rows 114 (31/8/2000) and 115 (1/9/2000) read their names from the archive's TabMotivazione.</summary>
     <Fact>
     Public Sub CarrieraDSGA_LeggeIlNomeDellaMotivazione()
@@ -102,10 +78,10 @@ Public Class MotivazioniTests
         AddHandler Doc.PrintPage, Pagina
         Dim Anteprima As New PreviewPrintController
         Doc.PrintController = Anteprima
-        Assert.Equal("", Avvisi(Sub() Doc.Print()))
+        Assert.Equal("", Rispondi(DialogResult.OK, Sub() Doc.Print()))
         Assert.Equal(3, Anteprima.GetPreviewPageInfo().Length)
         Carriera.Rows(1)("CodiceMotivazione") = 999
-        Assert.Equal("", Avvisi(Sub() Doc.Print()))
+        Assert.Equal("", Rispondi(DialogResult.OK, Sub() Doc.Print()))
         RemoveHandler Doc.PrintPage, Pagina
     End Sub
 End Class
