@@ -128,20 +128,15 @@ Public Class ArchiviTests
         Dim Copia = IO.Path.Combine(Application.StartupPath, "RIPRISTINO.XLS")
         IO.File.WriteAllText(Copia, "")
         Dim Elencati As New List(Of String)
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
-                For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    Dim Elenco = Finestra.Controls.OfType(Of ListView)().FirstOrDefault()
-                    If Elenco IsNot Nothing Then Elencati.AddRange(Elenco.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-                    If Finestra IsNot Pensioni_2021.My.MyProject.Forms.MdiFrmBase Then Finestra.DialogResult = DialogResult.Cancel
-                Next
-            End Sub
-        Orologio.Start()
         Try
-            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuRipristinaArchivi.PerformClick()
+            ConOrologio(Sub()
+                    For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        Dim Elenco = Finestra.Controls.OfType(Of ListView)().FirstOrDefault()
+                        If Elenco IsNot Nothing Then Elencati.AddRange(Elenco.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                        If Finestra IsNot Pensioni_2021.My.MyProject.Forms.MdiFrmBase Then Finestra.DialogResult = DialogResult.Cancel
+                    Next
+                End Sub, AddressOf Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuRipristinaArchivi.PerformClick)
         Finally
-            Orologio.Dispose()
             IO.File.Delete(Copia)
         End Try
         Assert.Contains("RIPRISTINO.XLS", Elencati)

@@ -31,22 +31,14 @@ Public Class DatiInputTests
     ''' <summary>Runs Azione, answering with Risposta every modal window it opens; returns their type names.</summary>
     Private Shared Function Chiudi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
         Dim Nomi As String = ""
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
+        ConOrologio(Sub()
                 For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Finestra.Modal AndAlso Finestra.DialogResult = DialogResult.None Then
                         Nomi &= Finestra.GetType().Name & " "
                         Finestra.DialogResult = Risposta
                     End If
                 Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
+            End Sub, Azione)
         Return Nomi
     End Function
 

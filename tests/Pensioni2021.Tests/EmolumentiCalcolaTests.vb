@@ -50,9 +50,7 @@ Public Class EmolumentiCalcolaTests
         Dim Testi As String = ""
         Dim Visti As New List(Of Form)
         Dim Dato As Integer = 0
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
+        ConOrologio(Sub()
                 For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Finestra.GetType().Name = "MessageBoxForm" AndAlso Not Visti.Contains(Finestra) Then
                         Visti.Add(Finestra)
@@ -64,13 +62,7 @@ Public Class EmolumentiCalcolaTests
                         Forme.FrmSceltaData.BeginInvoke(New MethodInvoker(AddressOf Forme.FrmSceltaData.CmdConferma.PerformClick))
                     End If
                 Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
+            End Sub, Azione)
         Return Testi
     End Function
 

@@ -8,7 +8,7 @@ Imports Xunit
 Public Class InquadramentiTests
 
     ''' <summary>An employee as the anagrafe form leaves it: school sector, hire dates, role.</summary>
-    Private Shared Sub Dipendente(ByVal Assunto As Date, ByVal Mansione As Integer)
+    Friend Shared Sub Dipendente(ByVal Assunto As Date, ByVal Mansione As Integer)
         Programma.Avvia()
         VbAvvioPensione.FlagSettoreLavoro = "Scuola"
         With VbAvvioPensione.DatiAnagrafe

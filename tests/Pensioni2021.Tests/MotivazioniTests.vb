@@ -13,19 +13,7 @@ Public Class MotivazioniTests
 
     ''' <summary>A Responsabile amministrativo (role 3) hired 1 September 1985, career rebuilt as Ricostruzione Carriera does.</summary>
     Private Shared Function CarrieraResponsabile() As DataTable
-        Programma.Avvia()
-        VbAvvioPensione.FlagSettoreLavoro = "Scuola"
-        With VbAvvioPensione.DatiAnagrafe
-            .CodiceDipende = "RA1985"
-            .Cognome = "PROVA"
-            .Nome = "DSGA"
-            .Sesso = "F"
-            .DataNascitaP = DateSerial(1960, 3, 15).ToShortDateString
-            .DataImmissioneGiuridicaP = DateSerial(1985, 9, 1).ToShortDateString
-            .DataImmissioneEconomicaP = DateSerial(1985, 9, 1).ToShortDateString
-            .CodiceMansioneImmissione = 3
-            .C_Carriera.DataConfermaInRuoloInserita = ""
-        End With
+        InquadramentiTests.Dipendente(DateSerial(1985, 9, 1), 3)
         Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
         Carriera.Clear()
         VbAvvioPensione.DatiAnagrafe.C_Carriera.TabellaCarriera = Carriera

@@ -73,13 +73,23 @@ Friend Module Programma
         CaricaArchivi()
     End Sub
 
+    ''' <summary>Runs Azione while a timer calls Passo every 50 ms, as a user working the windows Azione opens.</summary>
+    Friend Sub ConOrologio(ByVal Passo As Action, ByVal Azione As Action)
+        Dim Orologio As New Timer With {.Interval = 50}
+        AddHandler Orologio.Tick, Sub() Passo()
+        Orologio.Start()
+        Try
+            Azione()
+        Finally
+            Orologio.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>Runs Azione, answers every MsgBox it opens with Risposta, returns their texts.</summary>
     Friend Function Rispondi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
         Dim Testi As String = ""
         Dim Visti As New List(Of Form)
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
+        ConOrologio(Sub()
                 For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Finestra.GetType().Name = "MessageBoxForm" AndAlso Not Visti.Contains(Finestra) Then
                         Visti.Add(Finestra)
@@ -87,13 +97,7 @@ Friend Module Programma
                         Finestra.DialogResult = Risposta
                     End If
                 Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
+            End Sub, Azione)
         Return Testi
     End Function
 End Module

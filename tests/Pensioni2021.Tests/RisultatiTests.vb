@@ -47,21 +47,16 @@ Public Class RisultatiTests
     Public Sub DatePensioneVecchiaiaRiapertaUnaVolta()
         Programma.Avvia()
         Dim Colonne As New List(Of Integer)
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
+        ConOrologio(Sub()
                 For Each F In Application.OpenForms.OfType(Of FrmDatePensionamento)().ToList()
                     Colonne.Add(F.GrdDateNascita.Columns.Count)
                     F.CmdChiudi.PerformClick()
                 Next
-            End Sub
-        Orologio.Start()
-        Try
-            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
-            Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
-        Finally
-            Orologio.Dispose()
-        End Try
+            End Sub,
+            Sub()
+                Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
+                Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
+            End Sub)
         Assert.Equal({13, 13}, Colonne)
     End Sub
 End Class

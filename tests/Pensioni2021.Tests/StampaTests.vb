@@ -77,9 +77,7 @@ Public Class StampaTests
     ''' </summary>
     Private Shared Function Anteprima(ByVal Azione As Action) As Bitmap()
         Dim Pagine() As Bitmap = Nothing
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
+        ConOrologio(Sub()
                 For Each Finestra As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If Finestra.GetType().Name = "MessageBoxForm" Then Finestra.DialogResult = DialogResult.OK
                     Dim Dialogo = TryCast(Finestra, ClsPrintPreviewDialogSelectPrinter)
@@ -89,13 +87,7 @@ Public Class StampaTests
                     Pagine = Info.Select(Function(P) New Bitmap(P.Image)).ToArray()
                     Dialogo.Close()
                 Next
-            End Sub
-        Orologio.Start()
-        Try
-            Azione()
-        Finally
-            Orologio.Dispose()
-        End Try
+            End Sub, Azione)
         Return Pagine
     End Function
 
@@ -286,31 +278,26 @@ Public Class StampaTests
         Dim Copia = DocumentoCampione.DefaultPageSettings.Clone()
         Dim Campo = Function(Nome As String) CType(GetType(PageSetupDialog).GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), Control)
         Dim Passo = 0
-        Dim Orologio As New Timer With {.Interval = 50}
-        AddHandler Orologio.Tick,
-            Sub()
-                Dim Finestra = CType(GetType(CommonDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), Form)
-                Dim Stampanti = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(S) S.GetType().Name = "PrinterForm")
-                If Stampanti IsNot Nothing Then
-                    Stampanti.DialogResult = DialogResult.OK
-                    Passo = 2
-                ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 0 Then
-                    Passo = 1
-                    Finestra.BeginInvoke(New MethodInvoker(AddressOf CType(Campo("button_printer"), Button).PerformClick))
-                ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 2 Then
-                    Passo = 3
-                    Campo("textbox_left").Text = "20"
-                    CType(Campo("button_ok"), Button).PerformClick()
-                End If
-            End Sub
-        Orologio.Start()
         Try
-            Finestre.MdiFrmBase.MnuImpostaPagina.PerformClick()
+            ConOrologio(Sub()
+                    Dim Finestra = CType(GetType(CommonDialog).GetField("form", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialogo), Form)
+                    Dim Stampanti = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(S) S.GetType().Name = "PrinterForm")
+                    If Stampanti IsNot Nothing Then
+                        Stampanti.DialogResult = DialogResult.OK
+                        Passo = 2
+                    ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 0 Then
+                        Passo = 1
+                        Finestra.BeginInvoke(New MethodInvoker(AddressOf CType(Campo("button_printer"), Button).PerformClick))
+                    ElseIf Finestra IsNot Nothing AndAlso Finestra.Visible AndAlso Passo = 2 Then
+                        Passo = 3
+                        Campo("textbox_left").Text = "20"
+                        CType(Campo("button_ok"), Button).PerformClick()
+                    End If
+                End Sub, AddressOf Finestre.MdiFrmBase.MnuImpostaPagina.PerformClick)
             Assert.Equal(3, Passo)
             Assert.NotEqual(Copia.Margins.Left, Dialogo.PageSettings.Margins.Left)
             Assert.Equal(Dialogo.PageSettings.Margins.Left, DocumentoCampione.DefaultPageSettings.Margins.Left)
         Finally
-            Orologio.Dispose()
             DocumentoCampione.DefaultPageSettings = Copia
         End Try
     End Sub
