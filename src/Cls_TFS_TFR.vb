@@ -142,6 +142,8 @@ Public Class Cls_TFS_TFR
       Return False
     End If
 
+    _DataCalcoloTFR_TFR = DatiAnagrafe.DataCessazioneLavoro
+
     ' For type "A", starting in the role on or after 1 January 2001 means no TFS at all. Flag 1
     ' tells AggiornaTabellaTFS to write only the employee code.
     If VtipoRuolo = "A" And DatiAnagrafe.DataImmissioneGiuridica >= DateSerial(2001, 1, 1) Then
@@ -158,8 +160,6 @@ Public Class Cls_TFS_TFR
     RigaCarriera = DsCalcoli.DatiCalcolati.Rows(0)
     Riga = DsCarriera.DatiCarriera.Rows(0)
 
-
-    _DataCalcoloTFR_TFR = DatiAnagrafe.DataCessazioneLavoro
 
     AnniBuon = DsCalcoli.DatiCalcolati.Rows(0)("AnnidiBuonuscita")
 
@@ -360,6 +360,8 @@ Errore:
     ' controllo del tipo di date x poter fare il calcolo TFS - TFR
 
 
+    ' A run that computes no TFR leaves no totals of the last run.
+    ImpQuotaAnnoTotale = 0 : ImpQuotaInteresseTotale = 0 : ImpTFRLordo = 0
     If DataInizio = DataErrata Or DataFine = DataErrata Then Return True
     If TipoCalcoloTFS_TFR = 0 And DataInizio = DataErrata Then Return True
 

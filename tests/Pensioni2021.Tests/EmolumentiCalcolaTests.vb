@@ -120,7 +120,8 @@ Public Class EmolumentiCalcolaTests
 
     ''' <summary>
     ''' Job 19: Tipo Pensione, TFR from January 2012: Calcola accrues the TFR from 2012 and the TFS TFR
-    ''' tab shows it; back to Automatico there is no TFR part again.
+    ''' tab shows it; the TFS counts the years up to then (issue 26). Back to Automatico there is no
+    ''' TFR part again and the TFS counts the whole career.
     ''' </summary>
     <Fact>
     Public Sub TipoPensioneTFRDal2012()
@@ -139,11 +140,13 @@ Public Class EmolumentiCalcolaTests
         Assert.Equal(CDbl(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!ImportoTFRNetto).ToString("N2"), Forme.FrmResoconti.EtiTfrNetto.Text)
         Assert.True(CDbl(Forme.FrmResoconti.EtiTfrNetto.Text) > 0)
         Assert.Equal(#1/1/2012#, CDate(VbAvvioPensione.DsResoconti.Tables("TFS").Rows(0)!DataTFS))
+        Assert.Equal(26, CInt(VbAvvioPensione.DsResoconti.Tables("TFS").Rows(0)!AnniBuonuscita))
         F.OpzTFRTFS_00.Focus()
         F.OpzTFRTFS_00.PerformClick()
         F.Close()
         Forme.MdiFrmBase.CalcolaStipPensTFR()
         Assert.Equal(0, VbAvvioPensione.DsResoconti.Tables("CalcoloTFR").Rows.Count)
+        Assert.Equal(40, CInt(VbAvvioPensione.DsResoconti.Tables("TFS").Rows(0)!AnniBuonuscita))
     End Sub
 
     ''' <summary>
@@ -162,5 +165,36 @@ Public Class EmolumentiCalcolaTests
         Base.MnuAutomaticoTFS_TFR.PerformClick()
         Base.CalcolaStipPensTFR()
         Assert.Equal(0, VbAvvioPensione.DsResoconti.Tables("CalcoloTFR").Rows.Count)
+    End Sub
+
+    ''' <summary>A Collaboratore scolastico (born 15/6/1975, hired 1/9/2001, retiring 1/9/2044), TFR only, put in and read.</summary>
+    Private Shared Sub LeggeAta2001()
+        CalcolaTests.Inserisci("ATA2001", #6/15/1975#, "M", 1, #9/1/2001#, #9/1/2044#, {New Object() {#9/1/2001#, 101, 0, 36}})
+        VBLeggeArchivi.LeggeDipende("ATA2001")
+    End Sub
+
+    ''' <summary>Issue 26: after the teacher, for a worker with TFR only the TFS TFR tab's Data Calcolo is his own cessation date.</summary>
+    <Fact>
+    Public Sub DataCalcoloSoloTFR()
+        Programma.Avvia()
+        CalcolaTests.LeggeDocente1985()
+        Forme.MdiFrmBase.CalcolaStipPensTFR()
+        LeggeAta2001()
+        Forme.MdiFrmBase.CalcolaStipPensTFR()
+        Assert.Equal(#8/31/2044#, CDate(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!DataTFR))
+    End Sub
+
+    ''' <summary>Issue 26: Calcola with Automatico (TFR), then Tipo Buonuscita, Tutto TFS and Calcola: no TFR is left over.</summary>
+    <Fact>
+    Public Sub TuttoTFSDopoTFR()
+        Programma.Avvia()
+        LeggeAta2001()
+        Dim Base = Forme.MdiFrmBase
+        Base.CalcolaStipPensTFR()
+        Assert.True(CDbl(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!ImportoTfrLordo) > 0)
+        Base.MnuTuttoTFS.PerformClick()
+        Base.CalcolaStipPensTFR()
+        Base.MnuAutomaticoTFS_TFR.PerformClick()
+        Assert.Equal(0.0, CDbl(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!ImportoTfrLordo))
     End Sub
 End Class
