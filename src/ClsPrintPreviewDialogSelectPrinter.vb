@@ -16,6 +16,21 @@ Public Class ClsPrintPreviewDialogSelectPrinter
         Me.PrintPreviewControl.BringToFront()
     End Sub
 
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        ' Mono lays a landscape page out on a page image of the upright paper: each landscape page
+        ' is given the paper turned, so it is laid out, previewed and printed landscape.
+        RemoveHandler Me.Document.QueryPageSettings, AddressOf PaginaOrizzontale
+        AddHandler Me.Document.QueryPageSettings, AddressOf PaginaOrizzontale
+        MyBase.OnLoad(e)
+    End Sub
+
+    Private Shared Sub PaginaOrizzontale(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs)
+        If e.PageSettings.Landscape Then
+            e.PageSettings.PaperSize = New System.Drawing.Printing.PaperSize(e.PageSettings.PaperSize.PaperName, e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
+            e.PageSettings.Landscape = False
+        End If
+    End Sub
+
     Private Sub CmdStampante_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdStampante.Click
         Dim DialogoStampante As New PrintDialog
         DialogoStampante.Document = Me.Document
@@ -29,7 +44,8 @@ Public Class ClsPrintPreviewDialogSelectPrinter
             NumeroPagina = 0
             Dim Stampa As New System.Drawing.Printing.PrintDocument
             Stampa.PrinterSettings = Me.Document.PrinterSettings
-            Stampa.DefaultPageSettings = Me.Document.DefaultPageSettings
+            Stampa.DefaultPageSettings = Me.Document.DefaultPageSettings.Clone()
+            PaginaOrizzontale(Stampa, New System.Drawing.Printing.QueryPageSettingsEventArgs(Stampa.DefaultPageSettings))
             Stampa.PrintController = New System.Drawing.Printing.StandardPrintController
             AddHandler Stampa.PrintPage, AddressOf StampaPagina
             Stampa.Print()

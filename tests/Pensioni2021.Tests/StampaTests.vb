@@ -246,6 +246,31 @@ Public Class StampaTests
     End Sub
 
     ''' <summary>
+    ''' Riepilogo Pensione, Montante tab, Stampa Tabella: the landscape page the button prints is
+    ''' wider than high and holds the grid's last column (its first figure reaches the page).
+    ''' </summary>
+    <Fact>
+    Public Sub RiepilogoPensione_StampaTabellaOrizzontaleConLUltimaColonna()
+        Calcola()
+        Dim F As New FrmRiepilogoPensione
+        F.Show()
+        F.TabPensione.SelectedTab = F.TbMontanteContributivo
+        Application.DoEvents()
+        Dim Riga = DsPensione.MontanteContributivo.Rows(0)
+        Dim Dato = Riga("MontanteCompRivalutato")
+        Try
+            Dim Pagina = Anteprima(AddressOf F.CmdStampaMontanteContributivo_tabella.PerformClick)(0)
+            Assert.True(Pagina.Width > Pagina.Height, Pagina.Size.ToString())
+            Assert.NotEqual(0D, CDec(Dato))
+            Riga("MontanteCompRivalutato") = 0
+            Assert.NotEqual(Pixel(Pagina), PagineStampate(F.StampaTabella)(0))
+        Finally
+            Riga("MontanteCompRivalutato") = Dato
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Ricostruzione Carriera, Stampa Tabella: the table prints landscape, and the sample page that
     ''' the next reports take keeps its portrait orientation and margins.
     ''' </summary>
