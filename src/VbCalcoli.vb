@@ -1521,10 +1521,6 @@ Err_:
 
             Loop While DataMese < DataInizioTFR
 
-            If DataInizioTFR >= DataInizioUsoEmolumenti Then
-                Exit Do
-            End If
-
             RigaNextInc = RigaNextInc + 1
         Loop While RigaNextInc < SelEmoluemnti.Count
 

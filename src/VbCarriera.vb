@@ -1338,7 +1338,8 @@ errore:
             ClasseRipiego = ClasseUltimaCarriera
             NomeClasseRipiego = NomeClasse
         Else
-            ' Walks back from the last row while the earlier class is not lower. With classes 3,
+            ' Walks back from the last row while the earlier class is not lower and the earlier row
+            ' is after 1995 (steps from before 1996 all land on 12/31/1995). With classes 3,
             ' 8, 8 by date, DataUlt becomes the date of the first 8. With 9, 8, the 9 row is taken
             ' and ClasseUltimaCarriera becomes 9.
             RigaAnte = DatiCarr.Count - 1
@@ -1352,7 +1353,7 @@ errore:
                 ClasseAnte = CInt(DatiCarr.Item(RigaAnte).Item("AnnoClasseStip"))
                 NomeClassest = CStr(DatiCarr.Item(RigaAnte).Item("NomeClasseStip"))
 
-                If ClasseAnte < ClasseUltimaCarriera Then
+                If ClasseAnte < ClasseUltimaCarriera Or DatiCarr.Item(RigaAnte).Item("Datacorrente") <= #12/31/1995# Then
 
                     Exit Do
                 Else
