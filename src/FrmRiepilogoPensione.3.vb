@@ -186,12 +186,10 @@ Partial Public Class FrmRiepilogoPensione
             e.HasMorePages = True
         Else
             e.HasMorePages = False
-            ' Resetting the index, page count and flag lets the next run start again from row 0
-            ' and page 1. That next run may be the real print after a preview, or another button
-            ' press.
+            ' Resetting the index and page count lets the next run start again from row 0 and
+            ' page 1. The flag stays, so the real print after a preview prints the same grid.
             IndiceTabella = 0
             NumeroPagina = 0
-            FlagStampaTabella = 0
         End If
 
     End Sub

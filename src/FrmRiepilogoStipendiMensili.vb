@@ -59,7 +59,7 @@ Public Class FrmRiepilogoStipendiMensili
 
     Private Sub StampaTabella_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
-        Const MaxRighe As Integer = 50
+        Const MaxRighe As Integer = 44
         ' Static counters keep the print position between PrintPage calls. They are reset only
         ' when the last page is reached, so the next preview or print starts again from the top.
         Static RigaAttuale As Integer
@@ -209,7 +209,7 @@ Public Class FrmRiepilogoStipendiMensili
             End With
         Next
 
-        ' This prints at most 50 body rows (1 to MaxRighe) per page.
+        ' This prints at most 44 body rows (1 to MaxRighe) per page, all above the footer.
         For RigaStampata = RigaStampata To MaxRighe
             For X2 = 1 To Colonne - 1
                 With MatriceD(RigaStampata, X2)
