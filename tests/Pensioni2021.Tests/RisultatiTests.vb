@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Pensioni_2021
 Imports Xunit
 
@@ -59,50 +58,5 @@ Public Class RisultatiTests
                 Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuDatePensioneVecchiaia.PerformClick()
             End Sub)
         Assert.Equal({13, 13}, Colonne)
-    End Sub
-
-    ''' <summary>A private helper of StampaTests (the teacher calculated, previews caught, pages printed), called by name.</summary>
-    Private Shared Function DiStampa(ByVal Nome As String, ByVal ParamArray Argomenti() As Object) As Object
-        Return GetType(StampaTests).GetMethod(Nome, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Argomenti)
-    End Function
-
-    ''' <summary>
-    ''' Riepilogo Pensione, Stipendio Medio tab, Stampa Tabella: the print button of the preview prints
-    ''' the document once more, and those pages are the average salary grid the preview showed.
-    ''' </summary>
-    <Fact>
-    Public Sub RiepilogoPensione_StampaTabellaStipendioMedioStampaLaSuaGriglia()
-        DiStampa("Calcola")
-        Dim F As New FrmRiepilogoPensione
-        F.Show()
-        Try
-            Dim Mostrate = CType(DiStampa("Anteprima", New Action(AddressOf F.CmdStampaMedia_tabella.PerformClick)), Bitmap())
-            Assert.Equal(CType(DiStampa("PagineStampate", F.StampaTabella), String()), Mostrate.Select(Function(P) CStr(DiStampa("Pixel", P))).ToArray())
-        Finally
-            F.Close()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Stipendi Mensili, Stampa: below the footer's rule (the lowest line longer than the table's, 672
-    ''' points against 585) no line of the table is drawn on any page; the 386 months take 9 pages.
-    ''' </summary>
-    <Fact>
-    Public Sub StipendiMensili_RigheSopraIlPiePagina()
-        DiStampa("Calcola")
-        Dim F As New FrmRiepilogoStipendiMensili
-        F.Show()
-        Dim Pagine = CType(DiStampa("Anteprima", New Action(AddressOf F.CmdStampa.PerformClick)), Bitmap())
-        F.Close()
-        For Each P In Pagine
-            Dim Y = P.Height
-            Do
-                Y -= 1
-                Dim Scuri = Enumerable.Range(0, P.Width).Count(Function(X) P.GetPixel(X, Y).A > 0 AndAlso P.GetPixel(X, Y).GetBrightness() < 0.5)
-                If Scuri > 640 Then Exit Do
-                Assert.True(Scuri < 580, "table line at " & Y & " under the footer")
-            Loop
-        Next
-        Assert.Equal(9, Pagine.Length)
     End Sub
 End Class

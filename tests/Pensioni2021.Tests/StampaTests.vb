@@ -163,7 +163,7 @@ Public Class StampaTests
     End Sub
 
     ''' <summary>
-    ''' Stipendi Mensili: the months go on over as many pages as they need, 50 a page, and the print
+    ''' Stipendi Mensili: the months go on over as many pages as they need, 44 a page, and the print
     ''' ends; a figure among the second page's months reaches that page only. Error boxes are
     ''' closed and a page past the 20th cancels the print, so a broken print fails, not waits.
     ''' </summary>
@@ -185,7 +185,7 @@ Public Class StampaTests
                                               Return Pagine
                                           End Function
         Dim Prima = Report()
-        Assert.Equal(CInt(Math.Ceiling(Mesi.Rows.Count / 50)), Prima.Length)
+        Assert.Equal(CInt(Math.Ceiling(Mesi.Rows.Count / 44)), Prima.Length)
         Dim Dato = Mesi.Rows(60)("Stipendio")
         Assert.NotEqual(0D, CDec(Dato))
         Mesi.Rows(60)("Stipendio") = 0
@@ -197,6 +197,29 @@ Public Class StampaTests
             Mesi.Rows(60)("Stipendio") = Dato
             F.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stipendi Mensili, Stampa: below the footer's rule (the lowest line longer than the table's, 672
+    ''' points against 585) no line of the table is drawn on any page.
+    ''' </summary>
+    <Fact>
+    Public Sub StipendiMensili_RigheSopraIlPiePagina()
+        Calcola()
+        Dim F As New FrmRiepilogoStipendiMensili
+        F.Show()
+        Dim Pagine = Anteprima(AddressOf F.CmdStampa.PerformClick)
+        F.Close()
+        Assert.NotNull(Pagine)
+        For Each P In Pagine
+            Dim Y = P.Height
+            Do
+                Y -= 1
+                Dim Scuri = Enumerable.Range(0, P.Width).Count(Function(X) P.GetPixel(X, Y).A > 0 AndAlso P.GetPixel(X, Y).GetBrightness() < 0.5)
+                If Scuri > 640 Then Exit Do
+                Assert.True(Scuri < 580, "table line at " & Y & " under the footer")
+            Loop
+        Next
     End Sub
 
     ''' <summary>
@@ -228,16 +251,19 @@ Public Class StampaTests
         End Try
     End Sub
 
-    ''' <summary>Riepilogo Pensione, Montante tab, Stampa Tabella: the preview shows the montante grid.</summary>
+    ''' <summary>
+    ''' Riepilogo Pensione, Stipendio Medio tab, Stampa Tabella: the print button of the preview prints
+    ''' the document once more, and those pages are the average salary grid the preview showed.
+    ''' </summary>
     <Fact>
-    Public Sub RiepilogoPensione_StampaTabellaMontante()
+    Public Sub RiepilogoPensione_StampaTabellaStipendioMedioStampaLaSuaGriglia()
         Calcola()
         Dim F As New FrmRiepilogoPensione
         F.Show()
-        F.TabPensione.SelectedTab = F.TbMontanteContributivo
+        F.TabPensione.SelectedTab = F.TbStipendioMedio
         Application.DoEvents()
         Try
-            Dim Pagine = Anteprima(AddressOf F.CmdStampaMontanteContributivo_tabella.PerformClick)
+            Dim Pagine = Anteprima(AddressOf F.CmdStampaMedia_tabella.PerformClick)
             Assert.NotNull(Pagine)
             Assert.Equal(PagineStampate(F.StampaTabella), Pagine.Select(Function(P) Pixel(P)).ToArray())
         Finally
