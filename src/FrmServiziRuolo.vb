@@ -61,7 +61,8 @@ Public Class FrmServiziRuolo
         EtiCodiceMotivazione.DataBindings.Add("Text", DvServiziRuolo, "CodiceMotivazione")
         EtiCodiceDipende.DataBindings.Add("Text", DvServiziRuolo, "CodiceLavoratore")
         EtiOreMansione.DataBindings.Add("Text", DvServiziRuolo, "Oremansione")
-        MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio")
+        ' An empty date box gives a null date, so Mono lets the focus leave it and Salva asks for the date.
+        AddHandler MtxtDataIniziale.DataBindings.Add("Text", DvServiziRuolo, "DataInizio").Parse, AddressOf MtxtDataIniziale_Parse
         TxtOre.DataBindings.Add("Text", DvServiziRuolo, "OrarioSvolto")
         ' An empty step box gives a null step, so Mono lets the focus leave it.
         AddHandler TxtScattoStipendio.DataBindings.Add("Text", DvServiziRuolo, "PosizioneStipendio").Parse, AddressOf TxtScattoStipendio_Parse
@@ -78,6 +79,9 @@ Public Class FrmServiziRuolo
     End Sub
     Private Sub TxtScattoStipendio_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If CStr(e.Value) = "" Then e.Value = DBNull.Value
+    End Sub
+    Private Sub MtxtDataIniziale_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "__/__/____" Then e.Value = DBNull.Value
     End Sub
 
     Private Sub CmdChiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdChiudi.Click

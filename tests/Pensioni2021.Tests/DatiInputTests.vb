@@ -93,6 +93,22 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
+    ''' <summary>Job 14: with no periods the cursor sits in the empty date box; a click on Salva (which first takes the focus) asks for the date.</summary>
+    <Fact>
+    Public Sub ServiziRuolo_DataVuotaChiedeLaData()
+        Dipendente()
+        CancellaServiziRuolo()
+        Forms.FrmServiziRuolo = Nothing
+        Dim f = Forms.FrmServiziRuolo
+        f.Show()
+        Application.DoEvents()
+        Assert.True(f.MtxtDataIniziale.Focused)
+        Assert.True(f.CmdSalva.Focus())
+        Assert.Equal("E' necessario fornire la data iniziale del periodo" & vbLf, Rispondi(DialogResult.OK, Sub() f.CmdSalva.PerformClick()))
+        f.CmdChiudi.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
     ''' <summary>Job 14: Gradoni's Calcola gives the next step from a date and position, and Inserisci stores it for the saved employee.</summary>
     <Fact>
     Public Sub CalcolaDateGradoni_CalcolaEInserisci()
