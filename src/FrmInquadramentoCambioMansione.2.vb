@@ -93,10 +93,9 @@ Partial Public Class FrmInquadramentoCambioMansione
     End Sub
 
     Private Sub Dati_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtMesiEconomici.TextChanged, TxtAnniEconomici.TextChanged, TxtMesiGiuridici.TextChanged, TxtAnniGiuridici.TextChanged, CmbMansioneSuccessiva.SelectedIndexChanged, TDataCalcolo.TextChanged, TxtGiorniEconomici.TextChanged, TxtGiorniGiuridici.TextChanged, CmbMansionePrecedente.SelectedIndexChanged
-        ' The late-bound call runs Control.Focus(), which moves focus to the sender and returns
-        ' False when the control can't take it, as while the form isn't visible yet. Values set
-        ' before the form is shown therefore trigger no recalculation.
-        If sender.focus = False Then
+        ' Only a change made in the focused control recalculates: no control has the focus while
+        ' the form loads, so values set before the form is shown trigger no recalculation.
+        If sender.focused = False Then
             Exit Sub
         End If
 

@@ -332,6 +332,18 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
+    ''' <summary>Job 36: a Docente scuola media opens Temporizzazione with no box for the values Load sets; a typed change recalculates.</summary>
+    <Fact>
+    Public Sub CambioMansione_AperturaSenzaMessaggi()
+        Dipendente()
+        DatiAnagrafe.CodiceMansioneImmissione = 7
+        Using Frm As New FrmInquadramentoCambioMansione
+            Assert.Equal("", Rispondi(DialogResult.OK, Sub() Frm.Show()))
+            Frm.TxtAnniGiuridici.Focus()
+            Assert.Equal("il cambio da media a secondaria non prevede temporizzazione" & vbLf, Rispondi(DialogResult.OK, Sub() Frm.TxtAnniGiuridici.Text = "30"))
+        End Using
+    End Sub
+
     ''' <summary>Job 20: Tipo Buonuscita items toggle each other and set the severance type.</summary>
     <Fact>
     Public Sub TipoBuonuscita_TuttoTFSEAutomatico()
