@@ -127,6 +127,9 @@ errGest:
         ' type is always the job code here.
         Inquadramento96(CByte(CodiceTipoMansione), CodTipoAccessoProposto, TotMesiInquadramento, TotMesiEcon, TotMesiEconAutomatic, oRow)
         DsInquadramenti.Tables("Inquadro96").Rows.Add(oRow)
+        ' The labels read the row as it is added, before the table works out its monthly columns
+        ' (annual / 12); accepting the row shows it to them again, complete.
+        DsInquadramenti.Tables("Inquadro96").AcceptChanges()
     End Sub
 
     Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click

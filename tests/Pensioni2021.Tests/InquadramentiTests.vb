@@ -128,18 +128,19 @@ Public Class InquadramentiTests
         Assert.Equal(1, VBStrutture.DatiInserimento.AnniEcon)
     End Sub
 
-    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels.</summary>
+    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels, the monthly ones at the annual figure / 12.</summary>
     <Fact>
     Public Sub Inquadramento96EtichetteSenzaRicostruzione()
         Dipendente(DateSerial(1986, 9, 1), 2)
         VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Clear()
         Using Frm As New FrmInquadramento96
             Frm.Show()
-            Frm.TxtAnniGiuridici.Text = "9"
+            Frm.TxtAnniGiuridici.Text = "14"
             Frm.TxtMesiGiuridici.Text = "4"
             Frm.CmdCalcola.PerformClick()
-            Assert.Equal(DateSerial(2002, 1, 1), CDate(Frm.Etiprossimocambio.Text))
-            Assert.Equal(17473000D.ToString("N0"), Frm.EtistipTot95.Text)
+            Assert.Equal(DateSerial(1997, 1, 1), CDate(Frm.Etiprossimocambio.Text))
+            Assert.Equal(19088000D.ToString("N0"), Frm.EtistipTot95.Text)
+            Assert.Equal({(331000D / 12).ToString("N0"), "0", "0"}, {Frm.EtiAdpersonaMensile.Text, Frm.EtiRateo96Mensile.Text, Frm.EtiRateo97Mensile.Text})
         End Using
     End Sub
 
