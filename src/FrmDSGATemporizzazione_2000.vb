@@ -366,6 +366,11 @@ errori:
 
         DsArcPensDip.Tables("ServiziRuolo").Rows.Add(dr3)
 
+        CnPensDip.Open()
+        DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
+        CnPensDip.Close()
+        DsArcPensDip.Tables("ServiziRuolo").AcceptChanges()
+
         Exit Sub
 errori:
 

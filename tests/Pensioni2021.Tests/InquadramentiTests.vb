@@ -144,10 +144,11 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role.</summary>
+    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role; Inserisci writes its two rows to the archive.</summary>
     <Fact>
     Public Sub TemporizzazioneDSGA2000ConAnnoEconomico()
         Dipendente(DateSerial(1985, 9, 1), 2)
+        VbAvvioPensione.DatiAnagrafe.CodiceDipende = "J12DSGA"
         Using Frm As New FrmDSGATemporizzazione_2000
             Frm.Show()
             Frm.TxtAnniGiuridici.Text = "18"
@@ -172,6 +173,21 @@ Public Class InquadramentiTests
             Dim R = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").Rows(0)
             Assert.Equal({15, 21}, {CInt(R("ClasseDirInf")), CInt(R("ClasseDirSup"))})
             Assert.Equal(30253667D, Math.Round(CDec(R("StipTotAssegn"))))
+            Programma.Rispondi(DialogResult.Yes, Sub() Frm.CmdInserisci.PerformClick())
+            Dim Cmd = VbAvvioPensione.CnPensDip.CreateCommand()
+            Cmd.CommandText = "SELECT DataInizio, AnnoClasseStipendio, ImportoAdPersonam FROM ServiziRuolo WHERE CodiceLavoratore = ? ORDER BY DataInizio"
+            Dim Codice = Cmd.CreateParameter()
+            Codice.Value = "J12DSGA"
+            Cmd.Parameters.Add(Codice)
+            Dim Righe As New List(Of String)
+            VbAvvioPensione.CnPensDip.Open()
+            Using Lettore = Cmd.ExecuteReader()
+                While Lettore.Read()
+                    Righe.Add(CDate(Lettore(0)).ToString("yyyy-MM-dd") & " " & Lettore(1) & " " & Lettore(2))
+                End While
+            End Using
+            VbAvvioPensione.CnPensDip.Close()
+            Assert.Equal({"2000-09-01 15 106555", "2003-03-01 21 0"}, Righe)
         End Using
     End Sub
 End Class
