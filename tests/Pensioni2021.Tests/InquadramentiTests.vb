@@ -128,25 +128,27 @@ Public Class InquadramentiTests
         Assert.Equal(1, VBStrutture.DatiInserimento.AnniEcon)
     End Sub
 
-    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels.</summary>
+    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels, the monthly ones at the annual figure / 12.</summary>
     <Fact>
     Public Sub Inquadramento96EtichetteSenzaRicostruzione()
         Dipendente(DateSerial(1986, 9, 1), 2)
         VbInquadramenti.DsInquadramenti.Tables("Inquadro96").Clear()
         Using Frm As New FrmInquadramento96
             Frm.Show()
-            Frm.TxtAnniGiuridici.Text = "9"
+            Frm.TxtAnniGiuridici.Text = "14"
             Frm.TxtMesiGiuridici.Text = "4"
             Frm.CmdCalcola.PerformClick()
-            Assert.Equal(DateSerial(2002, 1, 1), CDate(Frm.Etiprossimocambio.Text))
-            Assert.Equal(17473000D.ToString("N0"), Frm.EtistipTot95.Text)
+            Assert.Equal(DateSerial(1997, 1, 1), CDate(Frm.Etiprossimocambio.Text))
+            Assert.Equal(19088000D.ToString("N0"), Frm.EtistipTot95.Text)
+            Assert.Equal({(331000D / 12).ToString("N0"), "0", "0"}, {Frm.EtiAdpersonaMensile.Text, Frm.EtiRateo96Mensile.Text, Frm.EtiRateo97Mensile.Text})
         End Using
     End Sub
 
-    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role.</summary>
+    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role; Inserisci writes its two rows to the archive.</summary>
     <Fact>
     Public Sub TemporizzazioneDSGA2000ConAnnoEconomico()
         Dipendente(DateSerial(1985, 9, 1), 2)
+        VbAvvioPensione.DatiAnagrafe.CodiceDipende = "J12DSGA"
         Using Frm As New FrmDSGATemporizzazione_2000
             Frm.Show()
             Frm.TxtAnniGiuridici.Text = "18"
@@ -171,6 +173,21 @@ Public Class InquadramentiTests
             Dim R = VbInquadramenti.DsInquadramenti.Tables("InquadroDSGA").Rows(0)
             Assert.Equal({15, 21}, {CInt(R("ClasseDirInf")), CInt(R("ClasseDirSup"))})
             Assert.Equal(30253667D, Math.Round(CDec(R("StipTotAssegn"))))
+            Programma.Rispondi(DialogResult.Yes, Sub() Frm.CmdInserisci.PerformClick())
+            Dim Cmd = VbAvvioPensione.CnPensDip.CreateCommand()
+            Cmd.CommandText = "SELECT DataInizio, AnnoClasseStipendio, ImportoAdPersonam FROM ServiziRuolo WHERE CodiceLavoratore = ? ORDER BY DataInizio"
+            Dim Codice = Cmd.CreateParameter()
+            Codice.Value = "J12DSGA"
+            Cmd.Parameters.Add(Codice)
+            Dim Righe As New List(Of String)
+            VbAvvioPensione.CnPensDip.Open()
+            Using Lettore = Cmd.ExecuteReader()
+                While Lettore.Read()
+                    Righe.Add(CDate(Lettore(0)).ToString("yyyy-MM-dd") & " " & Lettore(1) & " " & Lettore(2))
+                End While
+            End Using
+            VbAvvioPensione.CnPensDip.Close()
+            Assert.Equal({"2000-09-01 15 106555", "2003-03-01 21 0"}, Righe)
         End Using
     End Sub
 End Class
