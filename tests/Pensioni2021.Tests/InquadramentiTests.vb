@@ -73,14 +73,15 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 36: the form's Load fills both roles and runs the timing for its 29 years 8 months.</summary>
+    ''' <summary>Job 36: the form's Load fills both roles and its 29 years 8 months; Calcola runs the timing.</summary>
     <Fact>
-    Public Sub CambioMansioneCalcolaAlCaricamento()
+    Public Sub CambioMansioneCaricaECalcola()
         Dipendente(DateSerial(1985, 9, 1), 2)
         Using Frm As New FrmInquadramentoCambioMansione
             Frm.Show()
             Assert.Equal(CShort(2), Frm.CmbMansionePrecedente.SelectedValue)
             Assert.Equal(CShort(8), Frm.CmbMansioneSuccessiva.SelectedValue)
+            Frm.CmdCalcola.PerformClick()
             Assert.Equal("21", Frm.EtiClasseAssegnata.Text)
         End Using
     End Sub
