@@ -640,15 +640,17 @@ Public Class CslTabellaDatiUtiliPensione
 
         UltimoIndice = 0
         Call TrovaIndiceFinale(UltimoIndice, DataFineAnnoBuo)
-        ' With TFR from a date before cessation, row 1 (the role) counts only up to the TFS date:
-        ' its days to that date, less its days to cessation that the loop below adds.
+        ' With TFR from a date before cessation, row 1 (the role) counts only up to the TFS date,
+        ' and the loop below starts after it.
+        Dim PrimaRiga As Integer = 1
         If DatiAnagrafe.TipoCalcoloTFS_TFR = 1 And DataFineAnnoBuo < Me._DataTermineRuolo And Me.C_Valori(1).GiorniTotaliBuonuscita > 0 Then
             Dim AA, MM, GG As Integer
             If DataFineAnnoBuo >= Me._DataInizioruolo Then Call CalcDiffDate(Me._DataInizioruolo, DataFineAnnoBuo, AA, MM, GG, True)
-            GGTotBuo = (AA * 360) + (MM * 30) + GG - Me.C_Valori(1).GiorniTotaliBuonuscita
+            GGTotBuo = (AA * 360) + (MM * 30) + GG
+            PrimaRiga = 2
         End If
         ' Row 0 is never included here. Rows flagged as not valid for severance add 0.
-        For i As Integer = 1 To UltimoIndice
+        For i As Integer = PrimaRiga To UltimoIndice
             GGTotBuo = GGTotBuo + Me.C_Valori(i).GiorniTotaliBuonuscita
         Next
 
