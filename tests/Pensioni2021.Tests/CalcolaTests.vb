@@ -197,29 +197,6 @@ Public Class CalcolaTests
         Assert.False(E.CalcoloEffettuato)
     End Sub
 
-    ''' <summary>Issue 26, item 4: with two pay items (March and July 2015) and Emolumenti on, Calcola writes every month, July too.</summary>
-    <Fact>
-    Public Sub EmolumentiOgniMese()
-        Programma.Avvia()
-        Inserisci("EMO2015", #5/1/1980#, "F", 5, #3/1/2015#, #9/1/2047#, {New Object() {#3/1/2015#, 101, 0, 24}})
-        Dim Tab = VbAvvioPensione.DsArcPensDip.Tables("CompensiMensiliTotali")
-        For Each Mese In {3, 7}
-            Dim R = Tab.NewRow()
-            R("CodiceLavoratore") = "EMO2015" : R("Anno") = 2015 : R("NumeroMese") = Mese
-            R("Stipendio") = 1500 + Mese * 100 : R("IIS") = 500 : R("CompensiAccessori") = 0
-            Tab.Rows.Add(R)
-        Next
-        Tab.AcceptChanges()
-        VBLeggeArchivi.LeggeDipende("EMO2015")
-        Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
-        Base.CkEmolumenti.Checked = True
-        Base.CalcolaStipPensTFR()
-        Base.CkEmolumenti.Checked = False
-        Dim Mesi = VbAvvioPensione.DsCalcoli.Tables("ImportiStipendiMensili")
-        Assert.Equal(13, Mesi.Select("Anno = 2015").Length)
-        Assert.Equal(2200.0, CDbl(Mesi.Select("Anno = 2015 And Mese = 7")(0)!Stipendio), 2)
-    End Sub
-
     ''' <summary>Issue 26, item 5: a teacher hired 1 September 1995 at position 0, again 0 from 1996: Calcola gives no box, no 31/12/1995 row, and results.</summary>
     <Fact>
     Public Sub Assunto1995()

@@ -29,9 +29,11 @@ Public Class EmolumentiCalcolaTests
         Base.CkEmolumenti.Checked = True
         Base.CalcolaStipPensTFR()
         Base.CkEmolumenti.Checked = False
-        ' The 1996 item fills the months up to the next one (lire into euro); those after 2011 repeat the latest.
+        ' The 1996 item fills the months up to the next one (lire into euro); the 2011 item fills its
+        ' own month (issue 26), and those after it repeat it.
         Dim Mesi = VbAvvioPensione.DsCalcoli.Tables("ImportiStipendiMensili")
         Assert.Equal(1500.0, CDbl(Mesi.Select("Anno = 2005 And Mese = 5")(0)!Stipendio), 2)
+        Assert.Equal(1900.0, CDbl(Mesi.Select("Anno = 2011 And Mese = 1")(0)!Stipendio), 2)
         Assert.Equal(1900.0, CDbl(Mesi.Select("Anno = 2012 And Mese = 5")(0)!Stipendio), 2)
         Dim P = VbAvvioPensione.DsPensione.Tables("Pensione").Rows(0)
         ' Each contributory year from 1996 to 2025 has its balance row.
