@@ -21,6 +21,9 @@ Public Class ClsPrintPreviewDialogSelectPrinter
         ' is given the paper turned, so it is laid out, previewed and printed landscape.
         RemoveHandler Me.Document.QueryPageSettings, AddressOf PaginaOrizzontale
         AddHandler Me.Document.QueryPageSettings, AddressOf PaginaOrizzontale
+        ' Mono's preview sends the pages to its own controller only when the Document's controller
+        ' is not the one an earlier preview left on it: each preview starts from a plain one.
+        Me.Document.PrintController = New System.Drawing.Printing.StandardPrintController
         MyBase.OnLoad(e)
     End Sub
 

@@ -297,6 +297,23 @@ Public Class StampaTests
     End Sub
 
     ''' <summary>
+    ''' Riepilogo Stipendi, Stampa Tabella twice, the preview closed in between without printing:
+    ''' the form's one document gives the second preview pages too.
+    ''' </summary>
+    <Fact>
+    Public Sub RiepilogoStipendi_StampaTabellaDueVolteHaPagine()
+        Calcola()
+        Dim F As New FrmRiepilogoStipendi
+        F.Show()
+        Try
+            Assert.NotEmpty(Anteprima(AddressOf F.CmdStampaTabella.PerformClick))
+            Assert.NotEmpty(Anteprima(AddressOf F.CmdStampaTabella.PerformClick))
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Ricostruzione Carriera, Stampa Tabella: the table prints landscape, and the sample page that
     ''' the next reports take keeps its portrait orientation and margins.
     ''' </summary>
