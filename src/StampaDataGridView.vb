@@ -154,7 +154,7 @@ Public Class StampaDataGridView
 
         For Each DG As DataGridViewColumn In Me.DataGridView.Columns
 
-            Dim R As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, DG.HeaderCell.Size.Width, DG.HeaderCell.Size.Height)
+            Dim R As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, DG.Width, DG.HeaderCell.Size.Height)
 
             gr.Graphics.FillRectangle(New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), R)
             gr.Graphics.DrawRectangle(New Pen(Me.DataGridView.GridColor), R)
@@ -163,7 +163,7 @@ Public Class StampaDataGridView
 
             gr.Graphics.DrawString(txt, F, New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor), R, sF)
 
-            CurrentOrigin = New Point(CurrentOrigin.X + DG.HeaderCell.Size.Width, CurrentOrigin.Y)
+            CurrentOrigin = New Point(CurrentOrigin.X + DG.Width, CurrentOrigin.Y)
 
         Next
 
