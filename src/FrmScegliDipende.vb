@@ -64,6 +64,9 @@ Public Class FrmScegliDipende
                 'prima dichiara quale è il dipendente corrente 
                 LeggeDipende(_Codice)
                 FrmAnagrafe.AggiornaControlli()
+                ' This form is disposed through its default instance, so the next reference
+                ' creates a fresh form for the chosen employee.
+                FrmServiziRuolo.Dispose()
                 ScrivePensSET() 'scrive il codice nella cartella di lavoro
                 SaveSetting(RegSezione, RegApplicazione, "CodiceDipende", _Codice) ' aggiorna osservatore
                 'aggiorna nomeclassestipendio se diversa

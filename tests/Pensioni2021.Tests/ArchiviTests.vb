@@ -141,4 +141,27 @@ Public Class ArchiviTests
         End Try
         Assert.Contains("RIPRISTINO.XLS", Elencati)
     End Sub
+
+    ''' <summary>Utili Stipendio, opened and closed, then File > Leggi of another employee: it opens on that employee's periods and code.</summary>
+    <Fact>
+    Public Sub UtiliStipendioDopoLeggiMostraIlDipendenteLetto()
+        Programma.Avvia()
+        CalcolaTests.Inserisci("LEGGI01", #4/20/1960#, "F", 5, #9/1/1985#, #9/1/2025#, {New Object() {#9/1/1985#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
+        CalcolaTests.Inserisci("LEGGI02", #11/11/1961#, "M", 5, #9/1/1993#, #9/1/2026#, {New Object() {#9/1/1993#, 101, 0, 24}})
+        Dim Visti As String = "", Messaggi As String = ""
+        For Each Codice In {"LEGGI01", "LEGGI02"}
+            Dim Scegli As New FrmScegliDipende
+            Scegli.Show()
+            Scegli.BdvAnagrafe.BindingSource.Position = Scegli.BdvAnagrafe.BindingSource.Find("CodiceLavoratore", Codice)
+            Messaggi &= Rispondi(DialogResult.OK, Sub() Scegli.CmdScegli.PerformClick())
+            Messaggi &= Rispondi(DialogResult.OK, Sub() ConOrologio(Sub()
+                    For Each Ruolo In Application.OpenForms.OfType(Of FrmServiziRuolo).Where(Function(f) f.Visible).ToList()
+                        Visti &= Ruolo.DvServiziRuolo.Count & " " & Ruolo.EtiCodiceDipende.Text & vbLf
+                        Ruolo.DialogResult = DialogResult.Cancel
+                    Next
+                End Sub, AddressOf Pensioni_2021.My.MyProject.Forms.MdiFrmBase.MnuUtiliStipendio.PerformClick))
+        Next
+        Assert.Equal("2 LEGGI01" & vbLf & "1 LEGGI02" & vbLf, Visti)
+        Assert.Equal("", Messaggi)
+    End Sub
 End Class
