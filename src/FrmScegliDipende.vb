@@ -64,8 +64,9 @@ Public Class FrmScegliDipende
                 'prima dichiara quale è il dipendente corrente 
                 LeggeDipende(_Codice)
                 FrmAnagrafe.AggiornaControlli()
-                ' This form is disposed through its default instance, so the next reference
-                ' creates a fresh form for the chosen employee.
+                ' These forms are disposed through their default instances, as Nuovo does, so the
+                ' next reference creates fresh forms for the chosen employee.
+                FrmServiziUtiliPensione.Dispose()
                 FrmServiziRuolo.Dispose()
                 ScrivePensSET() 'scrive il codice nella cartella di lavoro
                 SaveSetting(RegSezione, RegApplicazione, "CodiceDipende", _Codice) ' aggiorna osservatore
