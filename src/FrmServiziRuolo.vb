@@ -92,11 +92,6 @@ Public Class FrmServiziRuolo
         CmdElimina.Enabled = True
         Me.Close()
     End Sub
-    Private Sub FrmServiziRuolo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono validates every box before a dialog closes, and a new row's empty amount box fails;
-        ' .NET closes a dialog unvalidated, so the close box closes it here too.
-        e.Cancel = False
-    End Sub
     Private Sub FrmServiziRuolo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Runs on every close of the form, whatever path closed it.
         VbCarriera.AggiornaCarriera()

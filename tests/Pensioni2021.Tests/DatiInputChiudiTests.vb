@@ -2,7 +2,7 @@ Imports Pensioni_2021
 Imports Xunit
 
 Partial Public Class DatiInputTests
-    ''' <summary>Issue 32: Utili Stipendio from the Tipo menu, a period saved, Nuovo and Chiudi; opened again, Nuovo and Elimina are enabled.</summary>
+    ''' <summary>Utili Stipendio from the Tipo menu, a period saved, Nuovo and Chiudi: opened again, Nuovo and Elimina are enabled.</summary>
     <Fact>
     Public Sub ServiziRuolo_ChiudiDopoNuovoRiapreConNuovo()
         Dipendente()
@@ -34,23 +34,5 @@ Partial Public Class DatiInputTests
         Assert.Equal({False, True}, Abilitati)
         Forms.FrmServiziRuolo = Nothing
         CancellaServiziRuolo()
-    End Sub
-
-    ''' <summary>Issue 32: Utili Stipendio opens on a new row for an employee with no period, and the close box closes it.</summary>
-    <Fact>
-    Public Sub ServiziRuolo_CrocettaChiudeConRigaNuova()
-        Dipendente()
-        CancellaServiziRuolo()
-        Forms.FrmServiziRuolo = Nothing
-        Dim f = Forms.FrmServiziRuolo
-        Dim Aperta As Boolean
-        ConOrologio(Sub()
-                If Not f.Visible Then Return
-                f.Close()
-                Aperta = f.Visible
-                f.CmdChiudi.PerformClick()
-            End Sub, Sub() Forms.MdiFrmBase.MnuUtiliStipendio.PerformClick())
-        Assert.False(Aperta)
-        Forms.FrmServiziRuolo = Nothing
     End Sub
 End Class
