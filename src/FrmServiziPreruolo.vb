@@ -144,13 +144,19 @@ Public Class FrmServiziPreruolo
         EtiAnniCorrenti.DataBindings.Add("Text", DvServiziPreRuolo, "Anni")
         EtiMesiCorrenti.DataBindings.Add("Text", DvServiziPreRuolo, "Mesi")
         EtiGiorniCorrenti.DataBindings.Add("Text", DvServiziPreRuolo, "Giorni")
-        MtxtDataIniziale.DataBindings.Add("Text", DvServiziPreRuolo, "DataInizio")
-        MtxtDataFinale.DataBindings.Add("Text", DvServiziPreRuolo, "DataFine")
+        ' An empty date box (its text is the mask's literals alone) gives a null date, so Mono lets the focus
+        ' leave it and Salva's date check runs.
+        AddHandler MtxtDataIniziale.DataBindings.Add("Text", DvServiziPreRuolo, "DataInizio").Parse, AddressOf MtxtData_Parse
+        AddHandler MtxtDataFinale.DataBindings.Add("Text", DvServiziPreRuolo, "DataFine").Parse, AddressOf MtxtData_Parse
         MOrarioSvolto.DataBindings.Add("Text", DvServiziPreRuolo, "OrarioSvolto")
         DbcTipoPreruolo.DataBindings.Add("SelectedValue", DvServiziPreRuolo, "CodiceTipoPreruolo")
         DbcMansione.DataBindings.Add("SelectedValue", DvServiziPreRuolo, "CodiceMansione")
     End Sub
 
+
+    Private Sub MtxtData_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "  /  /" Then e.Value = DBNull.Value
+    End Sub
 
     Private Sub CmdChiudi_Click(sender As System.Object, e As System.EventArgs) Handles CmdChiudi.Click
         ' Unsaved changes to the current record are discarded on close.

@@ -242,6 +242,22 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
+    ''' <summary>Job 16: with the new period's dates empty, a click on Salva (which first takes the focus) says the date is wrong and Annulla works.</summary>
+    <Fact>
+    Public Sub ServiziPreruolo_DataVuotaSalvaEAnnulla()
+        Dipendente()
+        Dim f = Forms.FrmServiziPreruolo
+        f.Show()
+        Application.DoEvents()
+        If f.CmdNuovo.Enabled Then f.CmdNuovo.PerformClick()
+        Assert.True(f.CmdSalva.Focus())
+        Assert.Equal("Impossibile memorizzare la data iniziale non è esatta" & vbLf, Rispondi(DialogResult.OK, Sub() f.CmdSalva.PerformClick()))
+        Assert.True(f.CmdAnnulla.Focus())
+        f.CmdAnnulla.PerformClick()
+        Assert.True(f.CmdNuovo.Enabled)
+        f.Close()
+    End Sub
+
     ''' <summary>Job 17: a pay month added with the navigator takes the worker's defaults, Salva stores it and Ricalcola totals its year.</summary>
     <Fact>
     Public Sub Emolumenti_SalvaERicalcola()
