@@ -28,6 +28,13 @@ Public Class DatiInputTests
         CnPensDip.Close()
     End Sub
 
+    ''' <summary>The employee's periods deleted and a fresh Utili Stipendio, as the next opening builds it.</summary>
+    Private Function UtiliStipendioSenzaPeriodi() As FrmServiziRuolo
+        CancellaServiziRuolo()
+        Forms.FrmServiziRuolo = Nothing
+        Return Forms.FrmServiziRuolo
+    End Function
+
     ''' <summary>Runs Azione, answering with Risposta every modal window it opens; returns their type names.</summary>
     Private Shared Function Chiudi(ByVal Risposta As DialogResult, ByVal Azione As Action) As String
         Dim Nomi As String = ""
@@ -73,9 +80,7 @@ Public Class DatiInputTests
     Public Sub ServiziRuolo_SalvaPeriodoConLaMansione()
         Dipendente()
         Assert.True(SalvaDipende(DatiAnagrafe.CodiceDipende, "", 0))
-        CancellaServiziRuolo()
-        Forms.FrmServiziRuolo = Nothing
-        Dim f = Forms.FrmServiziRuolo
+        Dim f = UtiliStipendioSenzaPeriodi()
         f.Show()
         Application.DoEvents()
         Assert.Equal(CShort(1), f.DbcMansione.SelectedValue)
@@ -97,9 +102,7 @@ Public Class DatiInputTests
     <Fact>
     Public Sub ServiziRuolo_DataVuotaChiedeLaData()
         Dipendente()
-        CancellaServiziRuolo()
-        Forms.FrmServiziRuolo = Nothing
-        Dim f = Forms.FrmServiziRuolo
+        Dim f = UtiliStipendioSenzaPeriodi()
         f.Show()
         Application.DoEvents()
         Assert.True(f.MtxtDataIniziale.Focused)
@@ -113,9 +116,7 @@ Public Class DatiInputTests
     <Fact>
     Public Sub ServiziRuolo_ChiudiDopoNuovoRiapreConNuovo()
         Dipendente()
-        CancellaServiziRuolo()
-        Forms.FrmServiziRuolo = Nothing
-        Dim f = Forms.FrmServiziRuolo
+        Dim f = UtiliStipendioSenzaPeriodi()
         Dim Abilitati As New List(Of Boolean)
         Dim Cultura = Threading.Thread.CurrentThread.CurrentCulture
         ' In the machine's M/d/yyyy culture the saved date comes back garbled in the day-first box and holds
