@@ -355,7 +355,7 @@ Public Class FrmImmissioneRuolo
     Static intPagina As Integer
     Dim stampa As New StampaDataGridView(GrdDipende)
     Dim intRiga As Integer
-    Dim intTotPagine As Integer = 0
+    Dim intTotPagine As Integer = GrdDipende.Rows.Count
     Dim fntStampa As Font
     ' crea il font per il controllo gridview
     fntStampa = GrdDipende.DefaultCellStyle.Font
@@ -414,9 +414,9 @@ Public Class FrmImmissioneRuolo
     TxtAnniPreruolo.Text = DatiAnagrafe.C_Carriera.AnniPreruolo(True)
     TxtMesiPreruolo.Text = DatiAnagrafe.C_Carriera.MesiPreruolo(True)
     TxtGiorniPreruolo.Text = DatiAnagrafe.C_Carriera.GiorniPreruolo(True)
-    TxtAnniMilitare.Text = DatiAnagrafe.AnniMilitare
-    TxtMesiMilitare.Text = DatiAnagrafe.MesiMilitare
-    TxtGiorniMIlitare.Text = DatiAnagrafe.GiorniMilitare
+    TxtAnniMilitare.Text = DatiAnagrafe.C_Carriera.AnniMilitare(True)
+    TxtMesiMilitare.Text = DatiAnagrafe.C_Carriera.MesiMilitare(True)
+    TxtGiorniMIlitare.Text = DatiAnagrafe.C_Carriera.GiorniMilitare(True)
     'tipo mansione
     CmbMansione.SelectedValue = CShort(DatiAnagrafe.C_Carriera.CodiceMansione(True))
   End Sub
