@@ -691,7 +691,11 @@ Public Class FrmServiziPreruolo
         End If
     End Sub
 
-    Private Sub CmdAnnulla_Click(sender As System.Object, e As System.EventArgs) Handles CmdAnnulla.Click
+    ''' <summary>
+    ''' Also handles FormClosed, so closing the window any way drops an unsaved new row, as Chiudi does,
+    ''' and the next opening has Nuovo enabled.
+    ''' </summary>
+    Private Sub CmdAnnulla_Click(sender As System.Object, e As System.EventArgs) Handles CmdAnnulla.Click, Me.FormClosed
         BmbServiziPreRuolo.CancelCurrentEdit()
         CmdNuovo.Enabled = True
         CmdSalva.Enabled = True
