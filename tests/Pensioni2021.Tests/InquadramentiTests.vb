@@ -28,6 +28,19 @@ Public Class InquadramentiTests
         Return Tabella.Select("CodiceMotivazione = " & Motivazione & " AND DataCorrente = #" & Data.ToString("M/d/yyyy") & "#").Single()
     End Function
 
+    ''' <summary>Job 34: an employee read from the archive with 6 months of military service; Ricostruzione Carriera shows them in its Servizio Militare boxes.</summary>
+    <Fact>
+    Public Sub RicostruzioneCarriera_MostraIlServizioMilitareLetto()
+        Programma.Avvia()
+        CalcolaTests.Inserisci("MIL1990", #5/1/1965#, "M", 5, #9/1/1990#, #9/1/2030#, {New Object() {#9/1/1990#, 101, 0, 24}})
+        VbAvvioPensione.DsArcPensDip.Tables("Anagrafe").Rows.Find("MIL1990")("MesiMilitare") = 6
+        VBLeggeArchivi.LeggeDipende("MIL1990")
+        Using F As New FrmImmissioneRuolo
+            Programma.Rispondi(DialogResult.OK, AddressOf F.Show)
+            Assert.Equal({"0", "6", "0"}, {F.TxtAnniMilitare.Text, F.TxtMesiMilitare.Text, F.TxtGiorniMIlitare.Text})
+        End Using
+    End Sub
+
     ''' <summary>Job 34 and the class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraDateDiClasse()
@@ -189,19 +202,6 @@ Public Class InquadramentiTests
             End Using
             VbAvvioPensione.CnPensDip.Close()
             Assert.Equal({"2000-09-01 15 106555", "2003-03-01 21 0"}, Righe)
-        End Using
-    End Sub
-
-    ''' <summary>Job 34: an employee read from the archive with 6 months of military service; Ricostruzione Carriera shows them in its Servizio Militare boxes.</summary>
-    <Fact>
-    Public Sub RicostruzioneCarriera_MostraIlServizioMilitareLetto()
-        Programma.Avvia()
-        CalcolaTests.Inserisci("MIL1990", #5/1/1965#, "M", 5, #9/1/1990#, #9/1/2030#, {New Object() {#9/1/1990#, 101, 0, 24}})
-        VbAvvioPensione.DsArcPensDip.Tables("Anagrafe").Rows.Find("MIL1990")("MesiMilitare") = 6
-        VBLeggeArchivi.LeggeDipende("MIL1990")
-        Using F As New FrmImmissioneRuolo
-            Programma.Rispondi(DialogResult.OK, AddressOf F.Show)
-            Assert.Equal({"0", "6", "0"}, {F.TxtAnniMilitare.Text, F.TxtMesiMilitare.Text, F.TxtGiorniMIlitare.Text})
         End Using
     End Sub
 End Class
