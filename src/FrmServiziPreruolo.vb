@@ -235,10 +235,6 @@ Public Class FrmServiziPreruolo
     '
 
     Sub CalcolaTotali() Handles CmdCalcola.Click
-        ' With no visible rows, the total labels keep their previous values.
-        If DvServiziPreRuolo.Count = 0 Then
-            Exit Sub
-        End If
         Dim MesiConvenzionali As Integer = 0
         Dim OreMansione As Integer
         Dim OrarioSvolto As Integer
