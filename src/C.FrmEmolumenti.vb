@@ -167,8 +167,8 @@ Public Class FrmEmolumenti
         DsArcPensDip.Tables("CompensiMensiliTotali").Columns("NumeroMese").DefaultValue = 1
         DsArcPensDip.Tables("CompensiMensiliTotali").Columns("CodiceMotivazione").DefaultValue = 100
 
-        ' No wildcard is added, so LIKE matches the whole code and only this worker's rows show.
-        DvCompensiMensiliTotali.RowFilter = "Codicelavoratore like '" & CodiceDipendeEmol & "'"
+        ' The whole code is compared, so only this worker's rows show.
+        DvCompensiMensiliTotali.RowFilter = "Codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'"
 
         BdnEtiMessaggio.Text = "Pronto"
 
@@ -218,10 +218,10 @@ Public Class FrmEmolumenti
             If e.ColumnIndex = 1 And Not IsDBNull(sender.currentcell.value) Then
                 If sender.currentcell.value > 2001 Then
                     GrdCompensiMensili.CurrentRow.Cells("CodiceValuta").Value = "Eu"
-                    GrdCompensiMensili.CurrentRow.Cells(4).Style.Format = "N2"
+                    GrdCompensiMensili.CurrentRow.Cells(6).Style.Format = "N2"
                 Else
                     GrdCompensiMensili.CurrentRow.Cells("CodiceValuta").Value = "Li"
-                    GrdCompensiMensili.CurrentRow.Cells(4).Style.Format = "N0"
+                    GrdCompensiMensili.CurrentRow.Cells(6).Style.Format = "N0"
                 End If
             End If
         Catch ex As Exception
@@ -294,11 +294,11 @@ Public Class FrmEmolumenti
 
             Else
 
-                ' For columns 5 to 9, text such as "100+50" in the editing control is replaced by
+                ' For columns 6 to 10, text such as "100+50" in the editing control is replaced by
                 ' its result, "150". If no cell is being edited, editingcontrol is Nothing and the
                 ' NullReferenceException below ends the handler silently.
                 Select Case e.ColumnIndex
-                    Case 5, 6, 7, 8, 9
+                    Case 6, 7, 8, 9, 10
                         Dim Origine As String = sender.editingcontrol.text
                         Dim Risultato As String = 0
                         Dim TestOk As Boolean = ImportoCalcolato(Origine, Risultato)
@@ -370,6 +370,8 @@ Public Class FrmEmolumenti
             Try
                 Dim tb As TextBox = CType(e.Control, TextBox)
                 If (tb IsNot Nothing) Then
+                    RemoveHandler tb.KeyPress, AddressOf txtbox_KeyPress
+                    RemoveHandler tb.KeyDown, AddressOf txtbox_KeyDown
                     AddHandler tb.KeyPress, AddressOf txtbox_KeyPress
                     AddHandler tb.KeyDown, AddressOf txtbox_KeyDown
                 End If
@@ -563,6 +565,7 @@ Public Class FrmEmolumenti
             CnPensDip.Open()
         End If
         Dim Presente As DataRow
+        Dim RigheAggiornate As Integer = 0
         Try
             Comando = New OleDb.OleDbCommand
             Comando.CommandText = Sql
@@ -611,12 +614,12 @@ Public Class FrmEmolumenti
                 .Parameters("@Original_NumeroMese").Value = Riga("NumeroMese", DataRowVersion.Original)
             End With
             Comando.Connection = CnPensDip
-            Comando.ExecuteNonQuery()
+            RigheAggiornate = Comando.ExecuteNonQuery()
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Salva Riga con concorrenza", "")
         End Try
         Presente = DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Find(serchkey)
-        If Presente IsNot Nothing Then
+        If RigheAggiornate = 0 Then
             VBGenerali.MsgBar("Savataggio non effettuato", 0)
         End If
 
@@ -708,6 +711,7 @@ Public Class FrmEmolumenti
 
         DialogStampa.Document = StampaTabella
         DialogStampa.ShowDialog()
+        DialogStampa.Dispose()
 
 
         Exit Sub
@@ -917,7 +921,10 @@ Public Class FrmEmolumenti
         br4 = New System.Drawing.SolidBrush(System.Drawing.Color.Red)
         ' if the intems in the check list box is the same as in the data set then it is green
         RigaEmol = C_Emolumenti.TabAnniConEmolumentiForniti.Rows.Find(str)
-        If RigaEmol IsNot Nothing Then br4 = br2
+        If RigaEmol IsNot Nothing Then
+            br4.Dispose()
+            br4 = br2
+        End If
 
         e.Graphics.FillRectangle(br1, rect)
         e.Graphics.DrawString(LstAnniNecessari.Items.Item(e.Index).ToString(), e.Font, br4, e.Bounds, sf)
@@ -989,10 +996,10 @@ Public Class FrmEmolumenti
         End Try
         Try
             Dim stmp As String
-            stmp = "codicelavoratore like '" & CodiceDipendeEmol & "'"
+            stmp = "codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'"
             DvCompensiMensiliTotali.RowFilter = Nothing
             ' The year clause is added only with the filter on and a year after 1900. For example,
-            ' code A1 and year 2015 give "codicelavoratore like 'A1' and Anno = 2015".
+            ' code A1 and year 2015 give "codicelavoratore = 'A1' and Anno = 2015".
             If BdnCkFiltro.Checked And AnnoFiltro > 1900 Then stmp &= " and Anno = " & AnnoFiltro
 
             DvCompensiMensiliTotali.RowFilter = stmp
@@ -1039,8 +1046,8 @@ Public Class FrmEmolumenti
             sv = stMyString.Split(CChar(Segno))
 
             Try
-                ValoreA = Convert.ToSingle(sv(0))
-                ValoreB = Convert.ToSingle(sv(1))
+                ValoreA = Convert.ToSingle(stMyString.Substring(0, i))
+                ValoreB = Convert.ToSingle(stMyString.Substring(i + 1).Split(CChar(Segno))(0))
             Catch ex As Exception
                 Return False
             End Try
@@ -1077,13 +1084,14 @@ Public Class FrmEmolumenti
             sConnection = sConnection & "Persist Security Info=False;"
             sConnection = StringaConPensDip
 
-            Dim baseConnection As OleDbConnection = New OleDbConnection(sConnection)
+            Using baseConnection As OleDbConnection = New OleDbConnection(sConnection)
 
             baseConnection.Open()
 
             Dim bCommand As OleDbCommand = New OleDbCommand(sSQL, baseConnection)
             ExQuery = bCommand.ExecuteNonQuery()
             baseConnection.Close()
+            End Using
 
         Catch emerg As Exception
             MsgBox(emerg.Message, MsgBoxStyle.Critical, "General Error")
@@ -1189,14 +1197,14 @@ Public Class FrmEmolumenti
         Return True
     End Function
     Private Sub LstAnniPresenti_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If DvCompensiMensiliTotali.RowFilter = "Codicelavoratore like '" & CodiceDipendeEmol & "'" Then
+        If DvCompensiMensiliTotali.RowFilter = "Codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'" Then
             Dim TestAnno As String
             TestAnno = sender.Text.ToString
             If TestAnno.Length < 4 Or TestAnno.Length > 4 Then TestAnno = "1800"
-            DvCompensiMensiliTotali.RowFilter = "Codicelavoratore like '" & CodiceDipendeEmol & "' and Anno = '" & Val(TestAnno) & "'"
+            DvCompensiMensiliTotali.RowFilter = "Codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "' and Anno = '" & Val(TestAnno) & "'"
         Else
             DvCompensiMensiliTotali.RowFilter = Nothing
-            DvCompensiMensiliTotali.RowFilter = "Codicelavoratore like '" & CodiceDipendeEmol & "'"
+            DvCompensiMensiliTotali.RowFilter = "Codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'"
         End If
 
     End Sub
@@ -1248,7 +1256,7 @@ Public Class FrmEmolumenti
             Try
                 intAnno = RigaEmol("Anno")
                 indice = LstAnniNecessari.FindString(intAnno.ToString.Trim)
-                If indice > 0 Then
+                If indice >= 0 Then
                     LstAnniNecessari.Items.Remove(intAnno.ToString)
                     LstAnniNecessari.Items.Add(intAnno.ToString)
                 End If
