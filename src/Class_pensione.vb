@@ -137,20 +137,20 @@ Public Class ClsPensione
         Return True
     End Function
     Friend Function EtaAnniFineAnno() As Integer   '  Recupera le differenze tra le date calcolate
-        ' This treats a year as 360 days. _EtaGiorniFineAnno holds only what DiffDate left in it,
-        ' and stays -2000 until CalcolaEta has run; -2000 \ 360 gives -5.
+        ' This treats a year as 360 days. _EtaGiorniFineAnno holds the age as 360-day years, 30-day
+        ' months and days, and stays -2000 until CalcolaEta has run; -2000 \ 360 gives -5.
         Return _EtaGiorniFineAnno \ 360
     End Function
     Friend Function EtaMesiFineAnno() As Integer   '  Recupera le differenze tra le date calcolate
-        Return _EtaGiorniFineAnno \ 360
+        Return (_EtaGiorniFineAnno Mod 360) \ 30
     End Function
     Friend Function EtaAnniPensione() As Integer
         Return _EtaGiorniPensione \ 360
     End Function
     Friend Function EtaMesipensione() As Integer
-        ' Whole 360-day years are divided by 30 with /, which yields a Double that is rounded on
-        ' return. For example, 5400 days gives 15, then 0.5, returned as 0.
-        Return (_EtaGiorniPensione \ 360) / 30
+        ' The days left after whole 360-day years are divided into 30-day months. For example,
+        ' 5460 days gives 60 left over, returned as 2.
+        Return (_EtaGiorniPensione Mod 360) \ 30
     End Function
     Friend Property DataNascita() As Date
         Get
@@ -201,15 +201,18 @@ Public Class ClsPensione
             Dim DataFineAnno As Date = DateSerial(_DataCalcoloPensione.Year, 12, 31)
             ' The AddDays(-1) here offsets the AddDays(1) inside DiffDate, so the counted span
             ' ends exactly on 31 December and, in the next call, on the pension date.
-            Call DiffDate(DataNascita, DataFineAnno.AddDays(-1), EtaAnniFineAnno, EtaMesiFineAnno, _EtaGiorniFineAnno)
-            Call DiffDate(DataNascita, AnniToMonth.AddDays(-1), EtaAnniPensione, EtaMesipensione, _EtaGiorniPensione)
+            Dim AnniCalc, MesiCalc, GiorniCalc As Integer
+            Call DiffDate(DataNascita, DataFineAnno.AddDays(-1), AnniCalc, MesiCalc, GiorniCalc)
+            _EtaGiorniFineAnno = AnniCalc * 360 + MesiCalc * 30 + GiorniCalc
+            Call DiffDate(DataNascita, AnniToMonth.AddDays(-1), AnniCalc, MesiCalc, GiorniCalc)
+            _EtaGiorniPensione = AnniCalc * 360 + MesiCalc * 30 + GiorniCalc
         End If
     End Sub
     Private Function TrovaDataPensioneVecchiaia(ByVal DataNascita As Date, ByVal Sesso As String, ByVal Tipolavoro As Integer) As Boolean
         On Error GoTo L0
         ' The body reads the field _DataNascita, not the DataNascita parameter, so the property
         ' must be set before calling.
-        If _DataNascita = DataErrata Then
+        If _DataNascita = DataErrata OrElse _DataNascita = Nothing Then
             VBGenerali.MsgBar("La data di nascita sembra errata", 0)
             Return False
         End If
@@ -284,7 +287,6 @@ L0:
         Select Case Err().Number
         End Select
         VBGenerali.ShowError()
-        Resume
         Return False
     End Function
     Private Function DiffDate(ByVal DataInizio As Date, ByVal DataFine As Date,
