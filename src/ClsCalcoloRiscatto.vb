@@ -427,8 +427,9 @@ Public Class ClsCalcoloRiscatto
                 _PercentualeRiserva = CSng(RowArray(0).Item("Percentuale"))
             Catch ex As Exception
                 ' If no row is found, a message is shown and _PercentualeRiserva keeps
-                ' ValoreErrato. The method still continues and returns True.
+                ' ValoreErrato. The method then stops and returns False.
                 EtiMsg("Impossibile trovare Percneutali ricatto", 12, MdiFrmBase)
+                Return False
             End Try
 
 
