@@ -57,7 +57,7 @@ Public Class ClsDatePensionamento
 			Else
 				C_TabellaDatiUtili(True) = _DataErrata
 			End If
-			If EffettuaRicalcolo Then RicalcolaDatePensione()
+			If EffettuaRicalcolo Then CalcoloEffettuato = RicalcolaDatePensione()
 		End Set
 	End Property
 
@@ -170,7 +170,7 @@ Public Class ClsDatePensionamento
 
 			' Dufficio reads the Anticipata and Vecchiaia dates, so it must run after both. An
 			' exception stops the chain, and the later dates keep the DataErrata values set above.
-			' The function still returns True in that case.
+			' The function returns False in that case.
 			TrovaDataPensioneQuota100()
 			TrovaDataPensioneVecchiaia()
 			TrovaDataPensioneAnticipata()
@@ -178,7 +178,7 @@ Public Class ClsDatePensionamento
 			TrovaDataOpzioneDonna()
 
 		Catch ex As Exception
-
+			Return False
 		End Try
 		Return True
 	End Function
@@ -242,13 +242,13 @@ Public Class ClsDatePensionamento
 				_DataPensioneVecchiaia = DateAdd("m", 804, DataNascita_Temp)
 			ElseIf DateAdd("m", 807, DataNascita_Temp) <= DateSerial(2022, 12, 31) Then
 				_DataPensioneVecchiaia = DateAdd("m", 807, DataNascita_Temp)
-			ElseIf DateAdd("m", 809, DataNascita_Temp) <= DateSerial(2024, 12, 31) Then
+			ElseIf DateAdd("m", 810, DataNascita_Temp) <= DateSerial(2024, 12, 31) Then
 				_DataPensioneVecchiaia = DateAdd("m", 810, DataNascita_Temp)
 			ElseIf DateAdd("m", 813, DataNascita_Temp) <= DateSerial(2026, 12, 31) Then
 				_DataPensioneVecchiaia = DateAdd("m", 813, DataNascita_Temp)
 			ElseIf DateAdd("m", 816, DataNascita_Temp) <= DateSerial(2028, 12, 31) Then
 				_DataPensioneVecchiaia = DateAdd("m", 816, DataNascita_Temp)
-			ElseIf DateAdd("m", 817, DataNascita_Temp) <= DateSerial(2030, 12, 31) Then
+			ElseIf DateAdd("m", 818, DataNascita_Temp) <= DateSerial(2030, 12, 31) Then
 				_DataPensioneVecchiaia = DateAdd("m", 818, DataNascita_Temp)
 			Else
 				_DataPensioneVecchiaia = DateAdd("m", 824, DataNascita_Temp)
@@ -328,7 +328,7 @@ Public Class ClsDatePensionamento
 				ElseIf DateAdd("m", 762, DataNascita_Temp) <= DateSerial(2012, 12, 31) Then
 					_DataPensioneVecchiaia = DateAdd("m", 762, DataNascita_Temp)
 				ElseIf DateAdd("m", 765, DataNascita_Temp) <= DateSerial(2013, 12, 31) Then
-					_DataPensioneVecchiaia = DateAdd("m", 753, DataNascita_Temp)
+					_DataPensioneVecchiaia = DateAdd("m", 765, DataNascita_Temp)
 				ElseIf DateAdd("m", 777, DataNascita_Temp) <= DateSerial(2015, 12, 31) Then
 					_DataPensioneVecchiaia = DateAdd("m", 777, DataNascita_Temp)
 				ElseIf DateAdd("m", 793, DataNascita_Temp) <= DateSerial(2017, 12, 31) Then
@@ -643,8 +643,8 @@ L1:
 				ShowError()
 		End Select
 
-		' Resume runs the statement that raised the error again.
-		Resume
+		' After the error is shown the function returns False.
+		Return False
 
 	End Function
 
@@ -702,14 +702,14 @@ L1:
 				AnniGiorni = AnniTabella * 360 + MeseTabella * 30 + GiornoTabella
 
 				' After stepping back AnniDiff years, 360 minus the excess over the minimum is
-				' counted forward from the year-end one year before _EtaDonnaMin. For example,
+				' counted forward from the year-end one year before that stepped-back date. For example,
 				' 13000 accrued days against 12946 leaves 306 days, which is 10 months and 6 days.
 				AnniGiorniTemp = 360 - (AnniGiorni - _EtaMinGiorni)
 				AnniTabella = 0
 				MeseTabella = 0
 				GiornoTabella = 0
 				DividiGiorni(AnniGiorniTemp, AnniTabella, MeseTabella, GiornoTabella, 0)
-				CalcDataDaDiffGiorni(DateAdd("Yyyy", -1, _EtaDonnaMin), AnniTabella, MeseTabella, GiornoTabella, _DataTemp, False)
+				CalcDataDaDiffGiorni(DateAdd("Yyyy", -AnniDiff - 1, _EtaDonnaMin), AnniTabella, MeseTabella, GiornoTabella, _DataTemp, False)
 				Exit Do
 			End If
 		Loop
