@@ -227,6 +227,7 @@ Public Class ClsDatiFormAnagrafe
         Set(ByVal Value As String)
             _AnnoPensione = Convert.ToInt16(Value)
             _DataPensione = DateSerial(_AnnoPensione, _MesePensione, 1)
+            If _DataPensione <= _DataImmissioneEconomica Then _DataPensione = DataErrata
             If EffettuaRicalcolo = True Then
                 TrovaDataCessazioneCalcolata()
                 _DataCessazioneLavoro = TrovaDataCessazioneLavoro()
@@ -434,7 +435,7 @@ Public Class ClsDatiFormAnagrafe
             ' gives cessation 28/02/2025.
             _DataCessazioneCalcolata = _DataPensione.AddDays(-1)
         Else
-            _DataPensione = DataErrata
+            _DataCessazioneCalcolata = DataErrata
         End If
         ' The computed cessation must fall strictly after the economic hiring date, otherwise it
         ' becomes DataErrata and the error text is set.
@@ -501,16 +502,17 @@ Public Class ClsDatiFormAnagrafe
             Return False
         Else
             Dim DataLimiteAnno As Date
+            Dim AnniPensione, MesiPensione, GiorniPensione, AnniFineAnno, MesiFineAnno As Integer
             Try
                 ' This is January 1 of the year after the pension year. Minus one day it gives
                 ' December 31 of the pension year, so pension 01/03/2025 yields ages at 28/02/2025
                 ' and 31/12/2025.
                 DataLimiteAnno = DateSerial(DataPensione.Year + 1, 1, 1)
-                CalcDiffDate(DataNascita, DataPensione.AddDays(-1), EtaAnniDataPensione, EtaMesiDataPensione, EtaGiorniDataPensione, False)
-                CalcDiffDate(DataNascita, DataLimiteAnno.AddDays(-1), EtaAnnifineAnnoPensione, EtaMesifineAnnoPensione, EtaGiorniFineAnnoPensione, False)
+                CalcDiffDate(DataNascita, DataPensione.AddDays(-1), AnniPensione, MesiPensione, GiorniPensione, False)
+                CalcDiffDate(DataNascita, DataLimiteAnno.AddDays(-1), AnniFineAnno, MesiFineAnno, EtaGiorniFineAnnoPensione, False)
 
-                EtaGiorniTotaliDataPensione = EtaAnniDataPensione * 12 + EtaMesiDataPensione * 30 + EtaGiorniDataPensione
-                EtaGiorniTotaliFineAnnoPensione = EtaAnnifineAnnoPensione * 12 + EtaMesifineAnnoPensione * 30 + EtaGiorniFineAnnoPensione
+                EtaGiorniTotaliDataPensione = AnniPensione * 360 + MesiPensione * 30 + GiorniPensione
+                EtaGiorniTotaliFineAnnoPensione = AnniFineAnno * 360 + MesiFineAnno * 30 + EtaGiorniFineAnnoPensione
             Catch ex As Exception
                 _DatoErrore = ex.ToString
                 Return False
@@ -519,7 +521,7 @@ Public Class ClsDatiFormAnagrafe
             Try
                 CalcDiffDate(DataNascita, DataCessazione.AddDays(-1), EtaAnniDataCessazione, EtaMesiDataCessazione, EtaGiorniDataCessazione, False)
 
-                EtaGiorniTotaliDataCessazione = EtaAnniDataCessazione * 12 + EtaMesiDataCessazione * 30 + EtaGiorniDataCessazione
+                EtaGiorniTotaliDataCessazione = EtaAnniDataCessazione * 360 + EtaMesiDataCessazione * 30 + EtaGiorniDataCessazione
 
                 Return True
 
@@ -564,13 +566,13 @@ Public Class ClsDatiFormAnagrafe
                     DataPensione = DateAdd("m", 804, _DataNascita)
                 ElseIf DateAdd("m", 807, _DataNascita) <= #12/31/2022# Then
                     DataPensione = DateAdd("m", 807, _DataNascita)
-                ElseIf DateAdd("m", 809, _DataNascita) <= #12/31/2024# Then
+                ElseIf DateAdd("m", 810, _DataNascita) <= #12/31/2024# Then
                     DataPensione = DateAdd("m", 810, _DataNascita)
                 ElseIf DateAdd("m", 813, _DataNascita) <= #12/31/2026# Then
                     DataPensione = DateAdd("m", 813, _DataNascita)
                 ElseIf DateAdd("m", 816, _DataNascita) <= #12/31/2028# Then
                     DataPensione = DateAdd("m", 816, _DataNascita)
-                ElseIf DateAdd("m", 817, _DataNascita) <= #12/31/2030# Then
+                ElseIf DateAdd("m", 818, _DataNascita) <= #12/31/2030# Then
                     DataPensione = DateAdd("m", 818, _DataNascita)
                 Else
                     DataPensione = DateAdd("m", 824, _DataNascita)
@@ -656,7 +658,7 @@ Public Class ClsDatiFormAnagrafe
                     ElseIf DateAdd("m", 762, _DataNascita) <= #12/31/2012# Then
                         DataPensione = DateAdd("m", 762, _DataNascita)
                     ElseIf DateAdd("m", 765, _DataNascita) <= #12/31/2013# Then
-                        DataPensione = DateAdd("m", 753, _DataNascita)
+                        DataPensione = DateAdd("m", 765, _DataNascita)
                     ElseIf DateAdd("m", 777, _DataNascita) <= #12/31/2015# Then
                         DataPensione = DateAdd("m", 777, _DataNascita)
                     ElseIf DateAdd("m", 793, _DataNascita) <= #12/31/2017# Then
@@ -701,7 +703,7 @@ Public Class ClsDatiFormAnagrafe
         Dim PercentualeTotale As Single = 80
         ' A cessation date up to 31/12/2011, including DataErrata, keeps the base value of 80.
         If _DataCessazioneLavoro > #12/31/2011# Then
-            Dim MesiMaggiorati As Integer = 12 * 40 + MesiRequisito
+            Dim MesiMaggiorati As Integer = MesiRequisito - 12 * 40
             Dim ConteggioCento As Single = 2 / 12
             PercentualeTotale += Math.Round(ConteggioCento * MesiMaggiorati, 2)
         End If
