@@ -70,6 +70,7 @@ Public Class ClsFileINI
         Dim intSection As Int16
 
         sr = New StreamReader(File)
+        Try
         intSection = -1
         Do Until sr.EndOfStream
             l = sr.ReadLine
@@ -91,7 +92,9 @@ Public Class ClsFileINI
                 End If
             End If
         Loop
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
     End Sub
 
     Private Sub strOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
