@@ -242,9 +242,10 @@ Public Class ClsInquadramentoIniziale
             Return _FlagPreruoloRidotto
         End Get
         Set(ByVal value As Boolean)
-            ' The juridical/economic pre-role split is redone only by the role, pre-role and
-            ' military setters, not here.
+            ' The juridical/economic pre-role split depends on this flag, so it is redone here as
+            ' in the role, pre-role and military setters.
             _FlagPreruoloRidotto = value
+            CalcolaGiorni_Preruolo()
             If EffettuaRicalcolo = True Then CalcolaInquadramentoIniziale()
         End Set
     End Property
@@ -463,13 +464,13 @@ Public Class ClsInquadramentoIniziale
             CalcDiffDate(_DataImmissioneGiuridica, _DataConfermaInRuolo, Anni, Mesi, Giorni, False)
 
             If _DataImmissioneGiuridica.Year = 2013 Then
-                ' Months are removed when a date falls in 2013. With entry in 2013 and
-                ' confirmation in March, 12 - 2 = 10 are removed. With only the confirmation in
-                ' 2013 and entry in May, 5 - 1 = 4 are removed.
-                Mesi = Mesi - (12 - (_DataConfermaInRuolo.Month - 1))
+                ' Months are removed when a date falls in 2013. With entry in March 2013,
+                ' 12 - 2 = 10 are removed. With only the confirmation in 2013, in May,
+                ' 5 - 1 = 4 are removed.
+                Mesi = Mesi - (12 - (_DataImmissioneGiuridica.Month - 1))
             ElseIf _DataConfermaInRuolo.Year = 2013 Then
-                Mesi = Mesi - (_DataImmissioneGiuridica.Month - 1)
-            ElseIf _DataImmissioneGiuridica.Year < 2013 And _DataConfermaInRuolo.Year = 2013 Then
+                Mesi = Mesi - (_DataConfermaInRuolo.Month - 1)
+            ElseIf _DataImmissioneGiuridica.Year < 2013 And _DataConfermaInRuolo.Year > 2013 Then
                 Mesi = Mesi - 12
 
             End If
@@ -778,7 +779,7 @@ Public Class ClsInquadramentoIniziale
         Scatti = 0
         ' Dates inside a DataView filter between # signs must be in month/day/year form. The
         ' filter and sort remain on the shared DefaultView after this returns.
-        SelectView = "livello =" & Livello & " and datainizio = #" & DataTable1.ToString("M/dd/yyyy") & "#"
+        SelectView = "livello =" & Livello & " and datainizio = #" & DataTable1.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         DsStipendi.Tables("Stipendi").DefaultView.RowFilter = SelectView
         DsStipendi.Tables("Stipendi").DefaultView.Sort = "Anno"
