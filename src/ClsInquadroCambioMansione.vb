@@ -365,11 +365,11 @@ Public Class ClsInquadroCambioMansione
             Return False
         End If
 
-        ' This changes the stored month field itself, not a local copy.
-        If _GiorniGiuridici > 15 Then _MesiGiuridici = _MesiGiuridici + 1
+        ' This changes the local month count, not the stored field.
+        If _GiorniGiuridici > 15 Then MesiGiuridici = MesiGiuridici + 1
         MesiEconomici = AnniEconomici * 12 + MesiEconomici
 
-        If _GiorniEconomici > 15 Then _MesiEconomici = _MesiEconomici + 1
+        If _GiorniEconomici > 15 Then MesiEconomici = MesiEconomici + 1
 
         '**********************************************************************
 
@@ -381,7 +381,7 @@ Public Class ClsInquadroCambioMansione
         MesiTotaliFunzione = AnniFunzione * 12 + MesiFunzione
         If GiorniFunzione > 15 Then MesiTotaliFunzione = MesiTotaliFunzione + 1
 
-        DataProssimaClasse = DataProssimaClasse
+        DataProssimaClasse = _DataCalcolo
         CodMansPrecedente = CodiceMansionePrecedente
         CodMansSuccessiva = CodiceMansioneSuccessiva
         ClasseSuccessiva = 0
@@ -422,12 +422,15 @@ Public Class ClsInquadroCambioMansione
         Ordine = "DataInizio ASC"                       'Ordinamento crescente
         ' DataTable expressions need # date literals in month/day/year order, whatever the
         ' machine's regional settings.
-        FiltroDataInizio = "DataInizio <= #" & DataProssimaClasse.ToString("M/dd/yyyy") & "#" 'Filtro
+        FiltroDataInizio = "DataInizio <= #" & DataProssimaClasse.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#" 'Filtro
 
         ' Picks the latest salary table starting on or before DataProssimaClasse. If none exists
-        ' the function returns False and leaves DatoErrore unchanged.
+        ' the function returns False and DatoErrore states that no table was found.
         RisDataInizio = DsStipendi.Tables("QDateStipendi").Select(FiltroDataInizio, Ordine)
-        If RisDataInizio.Length <= 0 Then Exit Function
+        If RisDataInizio.Length <= 0 Then
+            DatoErrore = "Errore: nessuna tabella stipendi valida per la data di calcolo"
+            Exit Function
+        End If
         DataInizio = RisDataInizio.Last.Item("DataInizio")
 
         Dim LivelloMans As Integer                      'Livello
@@ -438,7 +441,7 @@ Public Class ClsInquadroCambioMansione
         fRow.RowFilter = Nothing
         ' Salary rows for the new role's level in that table, sorted by Anno. If there are none, a
         ' status message is shown and the function returns False.
-        fRow.RowFilter = "livello = " & LivelloMans & " and DataInizio = #" & DataInizio.ToString("M/dd/yyyy") & "#"
+        fRow.RowFilter = "livello = " & LivelloMans & " and DataInizio = #" & DataInizio.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         fRow.Sort = "Anno"
 
         If fRow.Count = 0 Then
@@ -477,17 +480,18 @@ Public Class ClsInquadroCambioMansione
 
         AnniRuoloMansSuccessiva = AnniMaturatiMansSuccessiva + ClasseSuccessiva
         MesiAttesaMansSuccessiva = GiorniMancantiMansSuccessiva \ 30
-        If (MesiAttesaMansSuccessiva Mod 30) > 15 Then MesiAttesaMansSuccessiva = MesiAttesaMansSuccessiva + 1
+        If (GiorniMancantiMansSuccessiva Mod 30) > 15 Then MesiAttesaMansSuccessiva = MesiAttesaMansSuccessiva + 1
         CalcolaTemporizzazione = True
         Exit Function
 
-' Any runtime error is shown and execution resumes at the next statement, so the run continues
-' with whatever values were set.
+' Any runtime error is shown and the run stops, returning False.
 ErrClcTemp:
         Select Case Err.Number
             Case Else
                 ShowError()
-                Resume Next
+                DatoErrore = Err.Description
+                CalcolaTemporizzazione = False
+                Exit Function
         End Select
 
     End Function
