@@ -105,10 +105,10 @@ Public Class ClsPensione_CalcoloDatiUtili
 
     Friend Property ValidoBuonuscita(ByVal Indice As Integer, Optional ByVal CkRicalcola As Boolean = True) As Integer
         Get
-            Return C_TabellaDatiUtili.ValidoBuonuscita(Indice, CkRicalcola)
+            Return C_TabellaDatiUtili.ValidoBuonuscita(Indice, True)
         End Get
         Set(ByVal value As Integer)
-            C_TabellaDatiUtili.ValidoBuonuscita(Indice, True) = value
+            C_TabellaDatiUtili.ValidoBuonuscita(Indice, CkRicalcola) = value
             If CkRicalcola = True Then Ricalcola_InDatiUtili()
         End Set
     End Property
@@ -362,7 +362,6 @@ Public Class ClsPensione_CalcoloDatiUtili
         Try
             Call TrovaDatiFigurativi()
             Call CalcolaPercentualiPensione()
-            Call AggiornaRigaDatiUtiliPensione()
         Catch ex As Exception
             MostraErrore(ex, "Crea Riga DatiUtili", "")
             Return False
@@ -376,6 +375,7 @@ Public Class ClsPensione_CalcoloDatiUtili
                 Me.PartTimeAnni = PartTimeAnni
                 Me.PartTimeMesi = PartTimeMesi
             End If
+            Call AggiornaRigaDatiUtiliPensione()
         Catch ex As Exception
             MostraErrore(ex, "Crea Riga DatiUtili", "")
             Return False
@@ -627,7 +627,6 @@ Public Class ClsPensione_CalcoloDatiUtili
             DataPensioneMTutali = (DataPensioneAnni * 12) + DataPensioneMesi
             DataCessazioneAnni = DataPensioneAnni
             DataCessazioneMesi = DataPensioneMesi
-            DataCessazionePerc = DataPensionePerc
             Call CalcolaPercentualeRetributivo(MesiTot95, Mesi92, Fine92Perc)
             Call CalcolaPercentualeRetributivo(MesiTot95, Anni95, Fine95Perc)
             Call CalcolaPercentualeRetributivo(MesiTot95, Mesi97, Fine97Perc)
@@ -641,16 +640,17 @@ Public Class ClsPensione_CalcoloDatiUtili
             If DataPensionePerc > PercentualeMassimaRetributivo Then
                 DataPensionePerc = PercentualeMassimaRetributivo
             End If
+            DataCessazionePerc = DataPensionePerc
             DataPensione = DatiAnagrafe.DataPensione
             AnniTemp = DatiAnagrafe.EtaAnniDataPensione
             MesiPart = DatiAnagrafe.EtaMesiDataPensione
             GiorniPart = DatiAnagrafe.EtaGiorniDataPensione
             ' Rounds the age at the pension date to months. More than 14 days add a month, and
-            ' passing 12 months carries a year. For example, 64 years 5 months 20 days becomes 64
+            ' reaching 12 months carries a year. For example, 64 years 5 months 20 days becomes 64
             ' years 6 months.
             If GiorniPart > 14 Then
                 MesiPart = MesiPart + 1
-                If MesiPart > 12 Then
+                If MesiPart >= 12 Then
                     AnniTemp = AnniTemp + 1
                     MesiPart = MesiPart - 12
                 End If
