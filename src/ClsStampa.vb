@@ -95,8 +95,7 @@ Public Class ClsStampa
     ''' <summary>
     ''' Returns True once the modal preview has been closed. Returns False for an unknown
     ''' _Nometabella, in which case DatoErrore is set and no preview opens. Also returns False on
-    ''' any exception: only a SyntaxErrorException is reported through MostraErrore, any other
-    ''' returns False with no message.
+    ''' any exception, after reporting it through MostraErrore.
     ''' </summary>
     Private Function StampaTab() As Boolean
         Try
@@ -160,6 +159,7 @@ Public Class ClsStampa
             VBGenerali.MostraErrore(ex, ex.StackTrace, "")
             Return False
         Catch ex As Exception
+            VBGenerali.MostraErrore(ex, ex.StackTrace, "")
             Return False
         End Try
 
@@ -352,6 +352,7 @@ Public Class ClsStampa
             VbStampaFunzioni.StampaLinea(Piede(1), VbStampaFunzioni.FoglioStampa.PosiYIn + 180)
             Font = New Font("Arial", 9, FontStyle.Regular)
             Dim AltezzaRiga As Integer = Font.Height
+            Font.Dispose()
             Dim RighePerPagina As Integer = (Piede(2).PosiY - Piede(1).PosiY) / AltezzaRiga
             ' The body starts at the second rule (PosiYIn + 180) and must end by PosiYFin - 10.
             PosiYInizio = VbStampaFunzioni.FoglioStampa.PosiYIn + 180
@@ -423,6 +424,7 @@ Public Class ClsStampa
             VbStampaFunzioni.StampaLinea(Piede(1), VbStampaFunzioni.FoglioStampa.PosiYIn + 180)
             Font = New Font("Arial", 9, FontStyle.Regular)
             Dim AltezzaRiga As Integer = Font.Height
+            Font.Dispose()
             Dim RighePerPagina As Integer = (Piede(2).PosiY - Piede(1).PosiY) / AltezzaRiga
             PosiYInizio = VbStampaFunzioni.FoglioStampa.PosiYIn + 180
             PosiYFin = VbStampaFunzioni.FoglioStampa.PosiYFin - 10
@@ -489,6 +491,7 @@ Public Class ClsStampa
             StampaLinea(Piede(2), VbStampaFunzioni.FoglioStampa.PosiYFin - 10)
             Font = New Font("Arial", 9, FontStyle.Regular)
             Dim AltezzaRiga As Integer = Font.Height
+            Font.Dispose()
             Dim RighePerPagina As Integer = (Piede(2).PosiY - Piede(1).PosiY) / AltezzaRiga
             Dim PosiYInizio As Integer = VbStampaFunzioni.FoglioStampa.PosiYIn + 180
             Dim PosiYFin As Integer = VbStampaFunzioni.FoglioStampa.PosiYFin - 10
@@ -553,6 +556,7 @@ Public Class ClsStampa
             StampaLinea(Dtipo(2), VbStampaFunzioni.FoglioStampa.PosiYFin - 10)
             Font = New Font("Arial", 9, FontStyle.Regular)
             Dim AltezzaRiga As Integer = Font.Height
+            Font.Dispose()
             ' The / operator yields a Double, and assigning it to an Integer rounds to nearest
             ' (half to even) rather than truncating. For example, 760 / 14 = 54.29 gives 54.
             Dim RighePerPagina As Integer = (Dtipo(2).PosiY - Dtipo(1).PosiY) / AltezzaRiga
