@@ -635,7 +635,7 @@ Partial Public Class ClsStampaCorpoReporter
             LabelTF(4) = "DetConiuge"
             LabelTF(5) = "DetFigli"
             LabelTF(6) = "DetAltriFamiliari"
-            LabelTF(7) = "Irpef Regionale"
+            LabelTF(7) = "IrpefRegionale"
 
 
             Dim constot As Integer
