@@ -303,7 +303,7 @@ Partial Public Class ClsStampaCorpoReporter
                                 .ColoreRettangolo = Brushes.Black
                                 .ColoraRettangolo = False
                                 .DisegnaRettangolo = True
-                                .RapportoAltezzaRiga = 2.5
+                                .RapportoAltezzaRiga = 1.2
                                 .Larghezza = DatiStampaRiga(ncolonna).Larghezza
                                 .LarghezzaF = DatiStampaRiga(ncolonna).Larghezza
                                 ' Alignment comes from the column entry, so it follows the grid's
@@ -457,7 +457,7 @@ Partial Public Class ClsStampaCorpoReporter
                                 .ColoreRettangolo = Brushes.Black
                                 .ColoraRettangolo = False
                                 .DisegnaRettangolo = True
-                                .RapportoAltezzaRiga = 2.5
+                                .RapportoAltezzaRiga = 1.2
                                 .Larghezza = DatiStampaRiga(ncolonna).Larghezza
                                 .LarghezzaF = DatiStampaRiga(ncolonna).Larghezza
                                 .AllineamentoF = DatiStampaRiga(ncolonna).AllineamentoF
