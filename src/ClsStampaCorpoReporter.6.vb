@@ -126,9 +126,8 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
 
         'righa SOTTO intestazione (titoli) BUONA
         For k = 1 To NColDatiStampa
-            ' Title k goes into slot (k, k), so after this loop riga is NColDatiStampa + 1, and
-            ' with the step below body rows start at slot 15. This loop has no Try, so DatiStampa
-            ' must allow index 13 in both dimensions or the exception leaves the method.
+            ' Titles fill row 1 and body rows start at row 2. This loop has no Try, so DatiStampa
+            ' must allow column index 13 or the exception leaves the method.
             With DatiStampa(k, riga)
                 .Nome = "Nome"
                 .Testo = TitoliTemp(k)
@@ -147,7 +146,6 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
                 .PosiX = posIniCor(k)
                 .PosiY = PosY
             End With
-            riga += 1
         Next k
 
         ' Title cells are two lines high (RapportoAltezzaRiga 2), so the body starts two lines
@@ -174,14 +172,15 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
                 IndiceCor += 1
 
                 For IndiceNomeCampo = 1 To NColDatiStampa
-                    ' A failing cell (missing column, DBNull, unconvertible value) is skipped
-                    ' silently. Its Testo and layout keep their previous values, and the other
-                    ' cells of the row are still written.
+                    ' A DBNull or unconvertible value prints as an empty cell. Any other failing
+                    ' cell (such as a missing column) is skipped silently and keeps its previous
+                    ' Testo and layout; the other cells of the row are still written.
+                    Try
                     Try
                         Select Case IndiceNomeCampo
                             Case 1
                                 ' Assigning the Object straight to a String throws on DBNull, so
-                                ' an empty field drops the whole cell.
+                                ' an empty field prints as an empty cell.
                                 DatiStampa(IndiceNomeCampo, riga).Testo = riga1(NomeCampo(IndiceNomeCampo))
                             Case 2
                                 DatiStampa(IndiceNomeCampo, riga).Testo = riga1(NomeCampo(IndiceNomeCampo))
@@ -196,13 +195,16 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
                                 allineamento = StringAlignment.Center
                             Case 5 To 12
                                 ' Conversion to Decimal throws on DBNull or non-numeric text,
-                                ' which the Catch below swallows.
+                                ' which the Catch below turns into an empty cell.
                                 oreF = riga1(NomeCampo(IndiceNomeCampo))
                                 ' N2 follows the current culture, e.g. 1234.5 prints as 1,234.50
                                 ' under en-US or 1.234,50 under it-IT.
                                 DatiStampa(IndiceNomeCampo, riga).Testo = oreF.ToString("N2")
                                 allineamento = StringAlignment.Far
                         End Select
+                    Catch exConv As InvalidCastException
+                        DatiStampa(IndiceNomeCampo, riga).Testo = ""
+                    End Try
 
                         With DatiStampa(IndiceNomeCampo, riga)
                             .Nome = TitoliTemp(IndiceNomeCampo)
@@ -343,8 +345,8 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
 
         'righa SOTTO intestazione (titoli) BUONA
         For k = 1 To NumCol
-            ' Title k goes into slot (k, k), so body rows start at slot 13. This loop has no Try,
-            ' so DatiStampa must allow index 11 in both dimensions.
+            ' Titles fill row 1 and body rows start at row 2. This loop has no Try, so DatiStampa
+            ' must allow column index 11.
             With DatiStampa(k, riga)
                 .Nome = "Nome"
                 .Testo = TitoliTemp(k)
@@ -363,7 +365,6 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
                 .PosiX = posIniCor(k)
                 .PosiY = PosY
             End With
-            riga += 1
         Next k
 
         PosY = PosY + y * altezziCaratt     'linea sotto titoli preso dalla prima
@@ -386,11 +387,12 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
 
                 For IndiceNomeCampo As Integer = 1 To 11
                     Try
+                    Try
                         Select Case IndiceNomeCampo
                             Case 1
                                 ' ToString turns DBNull into an empty string, so a missing nomina
                                 ' or mansione still prints. Columns 3 to 11 convert instead and
-                                ' throw on DBNull, which skips the cell.
+                                ' throw on DBNull, which leaves the cell empty.
                                 DatiStampa(1, riga).Testo = riga1("C_Nomina").ToString
                                 allineamento = StringAlignment.Near
 
@@ -446,6 +448,9 @@ ByVal e As System.Drawing.Printing.PrintPageEventArgs) As Boolean
                                 allineamento = StringAlignment.Center
 
                         End Select
+                    Catch exConv As InvalidCastException
+                        DatiStampa(IndiceNomeCampo, riga).Testo = ""
+                    End Try
 
                         With DatiStampa(IndiceNomeCampo, riga)
                             .Nome = TitoliTemp(IndiceNomeCampo)
