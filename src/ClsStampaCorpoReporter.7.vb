@@ -116,7 +116,6 @@ Partial Public Class ClsStampaCorpoReporter
 
             DatiStampa(IndCol, InizioRiga).PosiX = X(IndCol)
             DatiStampa(IndCol, InizioRiga).PosiY = PosiY
-            InizioRiga += 1
         Next
         ' Header cells are double height (RapportoAltezzaRiga = 2), so the first data row starts
         ' two line heights lower. With Altezza8 = 13 that is 26 units below the header top.
@@ -138,8 +137,7 @@ Partial Public Class ClsStampaCorpoReporter
                 IndiceCor += 1
 
                 For IndCol = 1 To NumCol
-                    ' Any exception in a cell is dropped silently, for example a DBNull date in
-                    ' case 2 or 3, or a DBNull flag in case 6 or 7. None of that cell's fields are
+                    ' Any exception in a cell is dropped silently. None of that cell's fields are
                     ' written, so it keeps whatever DatiStampa already held, and the row still
                     ' advances. Rows past the upper bound of DatiStampa are lost the same way.
                     Try
@@ -151,14 +149,22 @@ Partial Public Class ClsStampaCorpoReporter
                                 Allineamento = StringAlignment.Center
 
                             Case 2
-                                Dim Data1 As Date = myRiga(NomeDb(IndCol))
-                                DatiStampa(IndCol, InizioRiga).Testo = Data1.ToShortDateString
+                                If IsDBNull(myRiga(NomeDb(IndCol))) Then
+                                    DatiStampa(IndCol, InizioRiga).Testo = ""
+                                Else
+                                    Dim Data1 As Date = myRiga(NomeDb(IndCol))
+                                    DatiStampa(IndCol, InizioRiga).Testo = Data1.ToShortDateString
+                                End If
                                 Allineamento = StringAlignment.Center
 
                             Case 3
 
-                                Dim Data1 As Date = myRiga(NomeDb(IndCol))
-                                DatiStampa(IndCol, InizioRiga).Testo = Data1.ToShortDateString
+                                If IsDBNull(myRiga(NomeDb(IndCol))) Then
+                                    DatiStampa(IndCol, InizioRiga).Testo = ""
+                                Else
+                                    Dim Data1 As Date = myRiga(NomeDb(IndCol))
+                                    DatiStampa(IndCol, InizioRiga).Testo = Data1.ToShortDateString
+                                End If
 
                                 Allineamento = StringAlignment.Center
 
@@ -170,8 +176,8 @@ Partial Public Class ClsStampaCorpoReporter
                                 Allineamento = StringAlignment.Center
                             Case 6
                                 ' Read by literal name rather than through NomeDb. The value is
-                                ' tested as a Boolean, so DBNull throws and the cell is skipped.
-                                If myRiga("PossessoTitolo") Then
+                                ' tested as a Boolean, and DBNull prints as "N".
+                                If Not IsDBNull(myRiga("PossessoTitolo")) AndAlso myRiga("PossessoTitolo") Then
                                     DatiStampa(IndCol, InizioRiga).Testo = "SI"
                                 Else
                                     DatiStampa(IndCol, InizioRiga).Testo = "N"
@@ -183,7 +189,7 @@ Partial Public Class ClsStampaCorpoReporter
                                 ' ("Ragionistrutturali"). DataRow lookup by name ignores case when
                                 ' the table has no two columns differing only by case, so both
                                 ' spellings reach the same column.
-                                If myRiga("RagioniStrutturali") Then
+                                If Not IsDBNull(myRiga("RagioniStrutturali")) AndAlso myRiga("RagioniStrutturali") Then
                                     DatiStampa(IndCol, InizioRiga).Testo = "SI"
                                 Else
                                     DatiStampa(IndCol, InizioRiga).Testo = "N"
@@ -330,7 +336,6 @@ Partial Public Class ClsStampaCorpoReporter
 
             DatiStampa(IndCol, InizioRiga).PosiX = X(IndCol)
             DatiStampa(IndCol, InizioRiga).PosiY = PosiY
-            InizioRiga += 1
         Next
         PosiY = PosiY + Altezza * RapportoAltezzaRiga
         InizioRiga += 1
@@ -364,8 +369,8 @@ Partial Public Class ClsStampaCorpoReporter
                                 Allineamento = StringAlignment.Center
                             Case 4
                                 ' NomeDb(4) is "PossessoTitolo". The value is tested as a Boolean,
-                                ' so DBNull throws and the cell is skipped silently.
-                                If myRiga(NomeDb(IndCol)) Then
+                                ' and DBNull prints as "N".
+                                If Not IsDBNull(myRiga(NomeDb(IndCol))) AndAlso myRiga(NomeDb(IndCol)) Then
                                     DatiStampa(IndCol, InizioRiga).Testo = "SI"
                                 Else
                                     DatiStampa(IndCol, InizioRiga).Testo = "N"
@@ -373,7 +378,7 @@ Partial Public Class ClsStampaCorpoReporter
                                 Allineamento = StringAlignment.Center
 
                             Case 5
-                                If myRiga(NomeDb(IndCol)) Then
+                                If Not IsDBNull(myRiga(NomeDb(IndCol))) AndAlso myRiga(NomeDb(IndCol)) Then
                                     DatiStampa(IndCol, InizioRiga).Testo = "SI"
                                 Else
                                     DatiStampa(IndCol, InizioRiga).Testo = "N"
