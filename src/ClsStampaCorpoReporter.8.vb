@@ -195,8 +195,8 @@ Partial Public Class ClsStampaCorpoReporter
                 For IndColonna = 1 To NumColonne
 
                     ' When a cell fails it is skipped silently and keeps whatever it held, while
-                    ' the rest of the row is still filled. Failures include CBool on a DBNull
-                    ' value in columns 4 to 6, or a slot past the bounds of DatiStampa.
+                    ' the rest of the row is still filled. A DBNull value in columns 4 to 6 prints
+                    ' as an empty cell. Failures include a slot past the bounds of DatiStampa.
                     Try
                         Select Case IndColonna
 
@@ -218,7 +218,9 @@ Partial Public Class ClsStampaCorpoReporter
                             Case 4
 
                                 'la trasformo in si - no
-                                If CBool(DatiRiga(TestoColonne(IndColonna))) Then
+                                If IsDBNull(DatiRiga(TestoColonne(IndColonna))) Then
+                                    DatiStampa(IndColonna, IndStiligrafico).Testo = ""
+                                ElseIf CBool(DatiRiga(TestoColonne(IndColonna))) Then
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "SI"
                                 Else
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "N"
@@ -228,7 +230,9 @@ Partial Public Class ClsStampaCorpoReporter
                             Case 5
 
                                 'la trasformo in si - no
-                                If CBool(DatiRiga(TestoColonne(IndColonna))) Then
+                                If IsDBNull(DatiRiga(TestoColonne(IndColonna))) Then
+                                    DatiStampa(IndColonna, IndStiligrafico).Testo = ""
+                                ElseIf CBool(DatiRiga(TestoColonne(IndColonna))) Then
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "SI"
                                 Else
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "N"
@@ -238,7 +242,9 @@ Partial Public Class ClsStampaCorpoReporter
                             Case 6
 
                                 'la trasformo in si - no
-                                If CBool(DatiRiga(TestoColonne(IndColonna))) Then
+                                If IsDBNull(DatiRiga(TestoColonne(IndColonna))) Then
+                                    DatiStampa(IndColonna, IndStiligrafico).Testo = ""
+                                ElseIf CBool(DatiRiga(TestoColonne(IndColonna))) Then
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "SI"
                                 Else
                                     DatiStampa(IndColonna, IndStiligrafico).Testo = "N"
