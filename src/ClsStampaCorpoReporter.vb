@@ -5,7 +5,7 @@ Partial Public Class ClsStampaCorpoReporter
     Friend Font9I As New Font("Arial", 9, FontStyle.Italic)
     Friend Font10 As New Font("Arial", 10, FontStyle.Regular)
     Friend Font10I As New Font("Arial", 10, FontStyle.Italic)
-    Friend Font10IB As New Font("Arial", 10, FontStyle.Regular)
+    Friend Font10IB As New Font("Arial", 10, FontStyle.Bold Or FontStyle.Italic)
     Friend Font14 As Font
     Friend Font14I As Font
     Friend Font14BI As Font
@@ -110,18 +110,17 @@ Partial Public Class ClsStampaCorpoReporter
                 ' columns line up.
                 For ColonnaCorrente = 1 To NumeroColonne - 1
                     Dim cella = riga.Cells(ColonnaCorrente)
-                    ' If a cell or the DatiStampa index fails, that cell is left as it was and
-                    ' the loop moves on.
+                    ' If a cell or the DatiStampa index fails, the error is passed on to the
+                    ' outer handler.
                     Try
                         With DatiStampa(RigaCorrente, ColonnaCorrente)
                             If ColonnaCorrente = 1 Then
                                 ' Column 1 prints the grid's display format. The other columns
                                 ' print the raw value.
-                                .Testo = cella.FormattedValue.ToString
+                                .Testo = Convert.ToString(cella.FormattedValue)
                             Else
-                                ' A cell whose Value is Nothing throws here, before any field
-                                ' of that cell is set.
-                                .Testo = cella.Value.ToString
+                                ' A cell whose Value is Nothing prints as empty text.
+                                .Testo = Convert.ToString(cella.Value)
                             End If
                             .Nome = ColonnaCorrente.ToString
                             .Font = FontStampa9
@@ -146,7 +145,7 @@ Partial Public Class ClsStampaCorpoReporter
                             .PosiY = PosYMax
                         End With
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Next
                 RigaCorrente = RigaCorrente + 1
