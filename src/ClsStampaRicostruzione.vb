@@ -78,6 +78,7 @@ Public Class ClsStampaRicostruzione
             frmAnteprima.Document = StampaTabella
             frmAnteprima.ShowDialog()
         Catch ex As Exception
+            DatoErrore = _DatoErrore & ex.Message
             Return False
 
         End Try
@@ -144,7 +145,7 @@ Public Class ClsStampaRicostruzione
                         ' A date between # signs in a DataView filter is read as month/day/year
                         ' whatever the culture, hence the explicit M/dd/yyyy format. Only periods
                         ' that start before the reference date are kept.
-                        .RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & "' and   C_DataInizio < #" & DataDaConsiderare.ToString("M/dd/yyyy") & "#"
+                        .RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende.Replace("'", "''") & "' and   C_DataInizio < #" & DataDaConsiderare.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                     End With
                     ' ToTable copies the filtered rows into a new table. The C_Mesi/C_giorni
                     ' values written later by StampaCorpoRicostruzione_DatiUtiliCompleti change
@@ -180,7 +181,7 @@ Public Class ClsStampaRicostruzione
                         'Carico la tabella con i dati necessari per lo Sviluppo della carriera
                         ReDim DatiStampaSviluppoCarriera(0 To 15)
                         Dim TabellaDatiUtilixqqq As New DataTable
-                        DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & "'"
+                        DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende.Replace("'", "''") & "'"
                         TabellaDatiUtilixqqq = TabellaDati
                         StampaInizioReportPagina2(DatiStampaSviluppoCarriera, "  Ricostruzione Carriera", "", e)
 
@@ -203,7 +204,7 @@ Public Class ClsStampaRicostruzione
                         'Carico la tabella con i dati necessari per lo Sviluppo della carriera
                         ReDim DatiStampaSviluppoCarriera(0 To 15)
                         Dim TabellaDatiUtilixqqq As New DataTable
-                        DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende & "'"
+                        DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" & DatiAnagrafe.CodiceDipende.Replace("'", "''") & "'"
                         TabellaDatiUtilixqqq = DsCarriera.DatiUtiliPreruolo.DefaultView.ToTable
                         StampaInizioReportPagina2(DatiStampaSviluppoCarriera, " Ricostruzione Carriera", "", e)
 
@@ -1607,6 +1608,7 @@ Public Class ClsStampaRicostruzione
                     RigaCor = RigaCor + 1
 
                     YOltre = CType(YOltre + (B * ColonnaCor), Integer)
+                    If YOltre + (B * ColonnaCor) > YFIN Then Exit For
 
                 Catch ex As Exception
                     MostraErrore(ex, "Righe", "")
