@@ -21,8 +21,7 @@ Public Class ClsStampaRiepiloghi
     Friend ValoreErrato As Integer = -1000
     Friend DatoErrore As String = ""
     ''' <summary>
-    ''' Returns False without setting DatoErrore when an exception occurs, so an empty DatoErrore
-    ''' with a False result means the failure came from the Try block.
+    ''' Returns False for an unknown name or an exception; DatoErrore then tells which.
     ''' </summary>
     Private Function StampaTab() As Boolean
         Try
@@ -35,6 +34,7 @@ Public Class ClsStampaRiepiloghi
             Select Case _Nometabella
                 Case "StampaRicostruzioneCarriera"
                     StampaTabella.DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " Stampa Ricostruzione Carriera"
+                    RemoveHandler Me.StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                     AddHandler Me.StampaTabella.PrintPage, AddressOf StampaRicostruzioneCarriera_StampaPagina
                 Case Else
                     DatoErrore = "NomeTabella errata"
@@ -45,6 +45,7 @@ Public Class ClsStampaRiepiloghi
             frmAnteprima.Document = StampaTabella
             frmAnteprima.ShowDialog()
         Catch EX As Exception
+            DatoErrore = _DatoErrore & EX.Message
             Return False
         End Try
         Return True
@@ -57,7 +58,7 @@ Public Class ClsStampaRiepiloghi
     Private Font10 As New Font("Arial", 10, FontStyle.Regular)
     Private Font10I As New Font("Arial", 10, FontStyle.Italic)
 
-    Private Font10IB As New Font("Arial", 10, FontStyle.Regular)
+    Private Font10IB As New Font("Arial", 10, FontStyle.Bold Or FontStyle.Italic)
 
     Private Font14 As New Font("Arial", 14, FontStyle.Regular)
     Private Font14I As New Font("Arial", 14, FontStyle.Italic)
@@ -171,7 +172,6 @@ Public Class ClsStampaRiepiloghi
                 .PosiX = XCol(Ncol)
                 .PosiY = Ypos
             End With
-            IndCol = IndCol + 1
         Next
         ' The header row is RapportoAltezzaRiga (2) line heights tall. Data rows use one line
         ' height each.
@@ -308,7 +308,7 @@ Public Class ClsStampaRiepiloghi
                 ' A DataView filter needs dates as #month/day/year# literals, whatever the current
                 ' culture. The strict "<" excludes records starting on the reference date itself.
                 ' The filter stays on the shared DefaultView until another page replaces it.
-                VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende + "'" & " and   C_DataInizio < #" & dataCorrenteCarriera.ToString("M/dd/yyyy") & "#"
+                VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende.Replace("'", "''") + "'" & " and   C_DataInizio < #" & dataCorrenteCarriera.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 RigheTabella = VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.ToTable
 
                 NumColonne = 5
@@ -334,7 +334,7 @@ Public Class ClsStampaRiepiloghi
                     ReDim Dati(15)
                     Dim RigheTabella As New DataTable
 
-                    VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende + "'"
+                    VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende.Replace("'", "''") + "'"
                     ' Page 2 draws from TabellaDati, which the caller fills before setting
                     ' Nometabella. It does not read the filtered view.
                     RigheTabella = TabellaDati
@@ -353,7 +353,7 @@ Public Class ClsStampaRiepiloghi
                     ReDim Dati(15)
                     Dim RigheTabella As New DataTable
 
-                    VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende + "'"
+                    VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.RowFilter = "CodiceDipende = '" + VbAvvioPensione.DatiAnagrafe.CodiceDipende.Replace("'", "''") + "'"
                     RigheTabella = VbAvvioPensione.DsCarriera.DatiUtiliPreruolo.DefaultView.ToTable
 
                     VbStampaFunzioni.StampaLinea(Cornice(0), VbStampaFunzioni.FoglioStampa.PosiYIn() + 55)
