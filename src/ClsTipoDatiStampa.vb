@@ -1,7 +1,7 @@
 ''' <summary>
 ''' One element of a printed page, chosen by TipoDati: "L" line, "R" rectangle, anything else
-''' non-empty text with optional box and fill. Copies share the same pens, brushes, font and
-''' StringFormat objects.
+''' non-empty text with optional box and fill. Shallow copies share the same pens, brushes, font and
+''' StringFormat objects; deep copies still share the brushes.
 ''' </summary>
 Public Class ClsTipoDatiStampa
 
@@ -74,9 +74,14 @@ Public Class ClsTipoDatiStampa
 
     'http://msdn.microsoft.com/it-it/library/system.object.memberwiseclone.aspx
     Public Function DeepCopy() As ClsTipoDatiStampa
-        ' Also built with MemberwiseClone, so the copy shares the same reference fields as
-        ' ShallowCopy's does.
+        ' Also built with MemberwiseClone, then the StringFormat objects, pens and font are
+        ' cloned so the copy does not share them.
         Dim other As ClsTipoDatiStampa = CType(Me.MemberwiseClone(), ClsTipoDatiStampa)
+        other._AllineamentoTesto = CType(_AllineamentoTesto.Clone(), System.Drawing.StringFormat)
+        other._AllineamentoRett = CType(_AllineamentoRett.Clone(), System.Drawing.StringFormat)
+        If _Font IsNot Nothing Then other._Font = CType(_Font.Clone(), System.Drawing.Font)
+        If PennaTesto IsNot Nothing Then other.PennaTesto = CType(PennaTesto.Clone(), Pen)
+        If PennaRettangolo IsNot Nothing Then other.PennaRettangolo = CType(PennaRettangolo.Clone(), Pen)
         Return other
     End Function
 
@@ -100,8 +105,9 @@ Public Class ClsTipoDatiStampa
         End Get
         Set(ByVal value As Integer)
             _PosiX = value
-            ' Moves only the rectangle origin; the text origin _PuntoINTesto is left unchanged.
+            ' Moves both the rectangle origin and the text origin _PuntoINTesto.
             _PuntoINRett.X = _PosiX
+            _PuntoINTesto.X = _PosiX
         End Set
     End Property
 
@@ -112,6 +118,7 @@ Public Class ClsTipoDatiStampa
         Set(ByVal value As Integer)
             _PosiY = value
             _PuntoINRett.Y = _PosiY
+            _PuntoINTesto.Y = _PosiY
         End Set
     End Property
 
@@ -123,6 +130,7 @@ Public Class ClsTipoDatiStampa
             _Testo = value
             ' Width is estimated, not measured: with a size of 9 and 10 characters it is 90.
             _LarghezzaTesto = _LarghezzaFont * _Testo.Length
+            AggiornaDimensioniTesto()
         End Set
     End Property
 
@@ -193,13 +201,13 @@ Public Class ClsTipoDatiStampa
         ' Accepts the full word or its initial; any other value keeps the previous alignment.
         Select Case _AllineamentoVerticale
             Case "Alto", "A"
-                _AllineamentoTesto.Alignment = StringAlignment.Near
+                _AllineamentoTesto.LineAlignment = StringAlignment.Near
                 _AllineamentoRett.LineAlignment = StringAlignment.Near
             Case "Basso", "B"
-                _AllineamentoTesto.Alignment = StringAlignment.Far
+                _AllineamentoTesto.LineAlignment = StringAlignment.Far
                 _AllineamentoRett.LineAlignment = StringAlignment.Far
             Case "Centro", "C"
-                _AllineamentoTesto.Alignment = StringAlignment.Center
+                _AllineamentoTesto.LineAlignment = StringAlignment.Center
                 _AllineamentoRett.LineAlignment = StringAlignment.Center
         End Select
         ' Keeps the text from starting above the top of the rectangle.
@@ -270,8 +278,8 @@ Public Class ClsTipoDatiStampa
         ' size.
         Dim TestominF As RectangleF = New RectangleF(CType(_PuntoINTesto, PointF), CType(DimensioniTesto, SizeF))
         RettaglominS = New Rectangle(_PuntoINRett, DimetsioniRettangolo)
-        Dim _FormatoStampa As System.Drawing.StringFormat
-        _FormatoStampa = New StringFormat(_AllineamentoTesto)
+        Dim FormatoTesto As System.Drawing.StringFormat
+        FormatoTesto = If(_FormatoStampa, New StringFormat(_AllineamentoTesto))
         Dim FormatoRett As System.Drawing.StringFormat
         FormatoRett = New StringFormat(CType(_Allineamento, StringFormatFlags))
 
@@ -291,10 +299,10 @@ Public Class ClsTipoDatiStampa
 
             Else
 
-                If DisegnaRettangolo Then e.Graphics.DrawRectangle(PennaRettangolo, RettaglominS) 'Disegna il contorno
                 If ColoraRettangolo Then e.Graphics.FillRectangle(ColoreRettangolo, RettaglominS) 'Riempie il rettangolo
+                If DisegnaRettangolo Then e.Graphics.DrawRectangle(PennaRettangolo, RettaglominS) 'Disegna il contorno
                 ' Text is drawn last so it sits on top of any fill.
-                If Testo <> "" Then e.Graphics.DrawString(Testo, Font, Coloretesto, TestominF, _FormatoStampa) 'Stampa il testo
+                If Testo <> "" Then e.Graphics.DrawString(Testo, Font, Coloretesto, TestominF, FormatoTesto) 'Stampa il testo
 
             End If
 
@@ -302,6 +310,9 @@ Public Class ClsTipoDatiStampa
             ' The error is reported here and not rethrown, so the caller only sees False.
             MostraErrore(ex, "Stampa Testo", "")
             Return False
+        Finally
+            If FormatoTesto IsNot _FormatoStampa Then FormatoTesto.Dispose()
+            FormatoRett.Dispose()
         End Try
 
         Return True
