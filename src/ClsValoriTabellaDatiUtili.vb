@@ -101,6 +101,7 @@ Partial Module VbClassiPensione
             AnniTotaliBuonuscita = ValoreErrato
             MesiTotaliBuonuscita = ValoreErrato
             GiorniTotaliBuonuscita = ValoreErrato
+            AnniUtiliBuonuscita = ValoreErrato
 
             EtaAnniFineAnno = ValoreErrato
             EtaMesiFineAnno = ValoreErrato
