@@ -122,8 +122,7 @@ Public Class Cls_TFS_TFR
 
     Dim V_DatiR() As DataRow
 
-    ' The handler at Errore resumes at the line after the one that failed. A failing step is
-    ' skipped, the calculation goes on, and the function can still return True.
+    ' The handler at Errore keeps the error text in Messaggio and returns False.
     On Error GoTo Errore
 
     Dim VtipoRuolo As String = DatiAnagrafe.C_DateTFS_TFR.TipoCalcoloTFS_TFR
@@ -187,7 +186,7 @@ Public Class Cls_TFS_TFR
 
     ' DataTable.Select reads a date literal between # signs in month/day/year order, whatever the
     ' culture.
-    RicercaData = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy") & "#"
+    RicercaData = "DataCorrente = #" & DataTFS.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
     ' solo qeullo che ha lo stipendio intero
     V_DatiR = DsCalcoli.RiepilogoImportiStipendi.Select(RicercaData)
@@ -197,7 +196,7 @@ Public Class Cls_TFS_TFR
     VDatiM = DsCalcoli.ImportiStipendiMensili.Select(RicercaDataConta)
 
     ' la data non la trova
-    If V_DatiR.Length = 0 And VDatiM.Length = 0 Then Exit Function
+    If VDatiM.Length = 0 Or (V_DatiR.Length = 0 And DataTFS <= #12/31/1995#) Then Exit Function
 
 
     '     prende quella del calcolo però se dice lo trova lo stipendio intero
@@ -272,7 +271,8 @@ Errore:
     Select Case Err.Number
       Case Else
         TipoCalcolo = "Errore # " & Str(Err.Number) & " generato da " & Err.Source & Chr(13) & Err.Description
-        Resume Next
+        Messaggio = TipoCalcolo
+        Return False
     End Select
 
   End Function
@@ -460,6 +460,10 @@ Errore:
         ' primo anno
         DataInizioAnno = DataInizio
         RiferimentoApp = "Anno = " & annodifine & " and mese >= " & DataInizioAnno.Month & ""
+        If annodifine = DataFine.Year Then
+          DataFineAnno = DataFine
+          RiferimentoApp = RiferimentoApp & " and Mese <= " & DataFineAnno.Month & ""
+        End If
       ElseIf annodifine = DataFine.Year Then
         ' ultimo anno
         DataFineAnno = DataFine
@@ -472,10 +476,12 @@ Errore:
       TassoInteresseTFR = VBLeggeArchivi.TassoInteresse(DataInizioAnno, DataFineAnno)
 
       ' compensi totali per l'anno indicato
-      CompenssiTotaliAnno = DsCalcoli.StipendiMensiliTFR.Compute("Sum(StipendioNetto)", RiferimentoApp)
+      Dim SommaAnno As Object = DsCalcoli.StipendiMensiliTFR.Compute("Sum(StipendioNetto)", RiferimentoApp)
+      CompenssiTotaliAnno = If(IsDBNull(SommaAnno), 0D, CDec(SommaAnno))
 
       ' Tfr Lordo per l'anno li indicato
-      ImpQuotaAnno = DsCalcoli.StipendiMensiliTFR.Compute("Sum(TFRNetto)", RiferimentoApp)
+      SommaAnno = DsCalcoli.StipendiMensiliTFR.Compute("Sum(TFRNetto)", RiferimentoApp)
+      ImpQuotaAnno = If(IsDBNull(SommaAnno), 0D, CDec(SommaAnno))
       ' The interest is earned on the balance carried in from last year. With a balance of 10000
       ' at 2.5%: 250 of interest, and TfrSomma = quota 1500 + 250 + 10000 = 11750.
       QuotaInteresse = CSng(ImpPrecedente) * TassoInteresseTFR / 100
@@ -758,9 +764,9 @@ Errore:
     Riga = DsResoconti.TFS.NewRow
 
 
-    ' The values go into Rows(0), which is the new row only when the table was empty before the
+    ' The values go into Rows(0). The new row is added only when the table was empty before the
     ' call.
-    DsResoconti.TFS.Rows.Add(Riga)
+    If DsResoconti.TFS.Rows.Count = 0 Then DsResoconti.TFS.Rows.Add(Riga)
 
     With DsResoconti.TFS.Rows(0)
       .Item("CodiceDipende") = DatiAnagrafe.CodiceDipende
