@@ -342,7 +342,7 @@ Partial Public Class DtsArchivi
             Me.columnPercentualeSuBase.DefaultValue = CType(2.0!, Single)
             Me.columnPercentualeSu33.DefaultValue = CType(1.5!, Single)
             Me.columnPercentualeSu66.DefaultValue = CType(1.25!, Single)
-            Me.columnPercentualeSuMassimo.Caption = "PercentualeSu66"
+            Me.columnPercentualeSuMassimo.Caption = "PercentualeSuMassimo"
             Me.columnPercentualeSuMassimo.DefaultValue = CType(1.0!, Single)
             Me.columnTipoValuta.DefaultValue = "Eu"
             Me.columnTipoValuta.MaxLength = 2
