@@ -197,11 +197,16 @@ Public Class FrmAnagrafe
             DatiAnagrafe.MesePensione(True) = MesePensione
             DatiAnagrafe.AnnoPensione(True) = AnnoPensione
         End If
-        ' A salary year of 1970 or earlier is treated as unset. It takes the pension year and the
-        ' month before the pension month (9 gives 8).
+        ' A salary year of 1970 or earlier is treated as unset. It takes the month before the
+        ' pension month (9 gives 8) in the pension year, or December of the year before for January.
         If DatiAnagrafe.AnnoCalcoloStipendio <= 1970 Then
-            DatiAnagrafe.AnnoCalcoloStipendio = DatiAnagrafe.AnnoPensione(True)
-            DatiAnagrafe.MeseCalcoloStipendio = DatiAnagrafe.MesePensione(True) - 1
+            If DatiAnagrafe.MesePensione(True) > 1 Then
+                DatiAnagrafe.AnnoCalcoloStipendio = DatiAnagrafe.AnnoPensione(True)
+                DatiAnagrafe.MeseCalcoloStipendio = DatiAnagrafe.MesePensione(True) - 1
+            Else
+                DatiAnagrafe.AnnoCalcoloStipendio = DatiAnagrafe.AnnoPensione(True) - 1
+                DatiAnagrafe.MeseCalcoloStipendio = 12
+            End If
         End If
 
 
@@ -602,6 +607,7 @@ Public Class FrmAnagrafe
             Ricalcola()
 
         Catch ex As Exception
+            MostraErrore(ex, "Scelta mansione", "")
         End Try
 
 
