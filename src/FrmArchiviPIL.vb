@@ -33,6 +33,7 @@ Public Class FrmArchiviPIL
         Try
             ' Commits the cell still being edited, otherwise its last value is not saved.
             GrdIndiciPIL.EndEdit()
+            GrdIndiciPIL.BindingContext(DvIndice).EndCurrentEdit()
             VbAvvioPensione.CnStipendi.Open()
             DaIndice.Update(VbAvvioPensione.DsStipendi, "IndicePIL")
             ' Skipped if Update throws, so rows that failed stay pending for the next save.
