@@ -44,6 +44,7 @@ Public Class FrmArchiviSalva
                 DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
             Catch ex As Exception
                 MostraErrore(ex, "Errore in salvataggio Servizi", "")
+                Exit Sub
             End Try
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio Anagrafe", "")
@@ -73,7 +74,7 @@ Public Class FrmArchiviSalva
         Dim Filtro As String = ""
         If sender.name = "CmdScegli" Then
             VbAvvioPensione.CodiceDipende = AnagrafeBindingSource.Current("CodiceLavoratore")
-            Filtro = "Codicelavoratore like '" & VbAvvioPensione.CodiceDipende & "'"
+            Filtro = "Codicelavoratore = '" & VbAvvioPensione.CodiceDipende.Replace("'", "''") & "'"
             CmdRipristina.Enabled = False
         Else
             CmdScegli.Enabled = False
@@ -112,7 +113,7 @@ Public Class FrmArchiviSalva
                                         ' Tables without a CodiceLavoratore column are not
                                         ' restored.
                                         If VbSceltaArchivi.VericaPresenzaColonna("CodiceLavoratore", DvRipristina.Table) Then
-                                            DvRipristina.RowFilter = "CodiceLavoratore like '" + CodDip + "'" ' Prende tutte le righe del codice corrente
+                                            DvRipristina.RowFilter = "CodiceLavoratore = '" + CodDip.Replace("'", "''") + "'" ' Prende tutte le righe del codice corrente
                                             MsgBar(" Ripristino " + UCase(TestoE2) + "     " + CodDip, 0)
                                             ' A failed table only shows a message; the other
                                             ' tables and employees still run.
@@ -166,7 +167,7 @@ Public Class FrmArchiviSalva
                                 RowAnagrafe("AnnoCalcoloStipendio") = DataCalcolo.Year.ToString
                                 RowAnagrafe("MeseCalcoloStipendio") = DataCalcolo.Month.ToString
                             Else
-                                RowAnagrafe("AnnoCalcoloStipendio") = DataPensione.Year.ToString
+                                RowAnagrafe("AnnoCalcoloStipendio") = DataPensione.AddMonths(-1).Year.ToString
                                 RowAnagrafe("MeseCalcoloStipendio") = DataPensione.AddMonths(-1).Month.ToString
                             End If
                         End If
@@ -187,7 +188,7 @@ Public Class FrmArchiviSalva
                 Try
                     Dim AnnoStipendio As String = RowServiziRuolo("AnnoClasseStipendio")
                     Dim DataServizio As Date = CDate(RowServiziRuolo("DataInizio"))
-                    Dim CodiceMansione As Integer = RowServiziRuolo("CodiceMansione")
+                    Dim CodiceMansione As Object = RowServiziRuolo("CodiceMansione")
                     If DataServizio > #12/31/1995# Then
                         RowServiziRuolo("NOmeClasseStipendio") = Nomeclasse95(DataServizio, AnnoStipendio)
                     Else
@@ -290,6 +291,7 @@ Public Class FrmArchiviSalva
                 DaCompensiMensiliTotali.Update(DsArcPensDip, "CompensiMensiliTotali")
             Catch ex As Exception
                 MostraErrore(ex, "Errore in salvataggio Servizi", "")
+                Exit Sub
             End Try
             CmdScegli.Enabled = True
             CmdRipristina.Enabled = True
