@@ -80,6 +80,10 @@ Public Class FrmCalcolaDateGradoni
 
         If IsDate(MDataCorrente.Text) Then
             ldData = MDataCorrente.Text
+        Else
+            MsgBox("La data indicata sembra errata ",
+                   MsgBoxStyle.Critical, "Attenzione")
+            Exit Sub
         End If
 
         lcmansione = CmbTipoMansione.SelectedValue
@@ -91,9 +95,12 @@ Public Class FrmCalcolaDateGradoni
             Exit Sub
         End If
 
-        ' This relies on implicit string-to-Integer conversion, so the combo text must be a whole
-        ' number.
-        lcPosizione = CmbPosizioneStipendio.Text
+        ' The combo text must be a whole number, otherwise the calculation is refused.
+        If Not Integer.TryParse(CmbPosizioneStipendio.Text, lcPosizione) Then
+            MsgBox("La classe stipendio indicata sembra errata ",
+                   MsgBoxStyle.Critical, "Attenzione")
+            Exit Sub
+        End If
 
         ' 2 searches backwards and 1 forwards. OpzSuccessiva starts checked, so 1 is the usual
         ' value.
@@ -104,8 +111,7 @@ Public Class FrmCalcolaDateGradoni
         End If
 
         ' 12/31/1995 plus one day is 1/1/1996, and no calculation is allowed from exactly that
-        ' date. If the mask text is not a valid date, ldData keeps the default Date value and the
-        ' calculation still runs.
+        ' date. A mask text that is not a valid date has already been refused above.
         If ldData = #12/31/1995#.AddDays(1) Then
 
             MsgBox("Per questa  data" & Chr(13) & ldData.ToShortDateString() &
@@ -179,8 +185,9 @@ Public Class FrmCalcolaDateGradoni
         If ldDataInizio = #12/31/1995#.AddDays(1) Then
             lcTipoMotivazione = 110
         End If
+        Dim nRiga As DataRow = Nothing
         Try
-            Dim nRiga As DataRow = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").NewRow()
+            nRiga = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").NewRow()
             nRiga.Item("CodiceLavoratore") = lcCodDipen
             nRiga.Item("codicemansione") = lcmansione
             nRiga.Item("DataInizio") = ldDataInizio
@@ -209,6 +216,9 @@ Public Class FrmCalcolaDateGradoni
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "", "")
         Finally
+            If nRiga IsNot Nothing AndAlso nRiga.RowState = DataRowState.Added Then
+                VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Rows.Remove(nRiga)
+            End If
             ' The connection is closed here whether Update succeeded or threw.
             VbAvvioPensione.CnPensDip.Close()
         End Try
