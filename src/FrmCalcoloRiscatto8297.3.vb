@@ -57,7 +57,7 @@ Partial Public Class FrmCalcoloRiscatto8297
             VBGenerali.AggiornaEtichetta(C_RiscattoUniversita.QuotaPensioneCorrispondente, EtiQuotaPensioneCorrispondente, Decimali)
 
             VBGenerali.AggiornaEtichetta(C_RiscattoUniversita.TotaleContributiRiscatto, EtiTotaleContributiRiscatto, Decimali)
-            VBGenerali.AggiornaEtichetta(CSng(C_RiscattoUniversita.TotaleContributiRiscattoArrotondato), EtiTotaleContributiRiscattoArrotondato, Decimali)
+            VBGenerali.AggiornaEtichetta(C_RiscattoUniversita.TotaleContributiRiscattoArrotondato, EtiTotaleContributiRiscattoArrotondato, Decimali)
 
             ' These copies read the label text formatted just above, so they must stay after the
             ' AggiornaEtichetta calls.
@@ -84,7 +84,7 @@ Partial Public Class FrmCalcoloRiscatto8297
         If Not Me.CkLire.Checked Then
             ' A 9 is an optional digit and a 0 a required one, so the euro mask always keeps two
             ' decimal places.
-            Me.MTxtStipLordoDataDomanda.Mask = "999 000,00"
+            Me.MTxtStipLordoDataDomanda.Mask = "999 000.00"
         Else
             Me.MTxtStipLordoDataDomanda.Mask = "999 999 000"
         End If
@@ -97,8 +97,8 @@ Partial Public Class FrmCalcoloRiscatto8297
 
 
         Me.MtxtDataPresentazioneDomanda.Text = "14/09/1989"
-        ' CkLire is set only further down, so this text is fitted to whichever mask is active at
-        ' this point.
+        ' CkLire is set here, before the text, so this text is fitted to the lire mask.
+        Me.CkLire.Checked = True
         Me.MTxtStipLordoDataDomanda.Text = " 15807192"
         Me.TxtAnniRiscattoRichiesti.Text = "4"
         Me.TxtAnniTotaliPosseduti.Text = "12"
@@ -107,9 +107,9 @@ Partial Public Class FrmCalcoloRiscatto8297
         Me.TxtNumeroRate.Text = "48"
 
 
-        ' Date.Parse follows the current culture, so this string reads as 14 September only under
-        ' a day-first culture.
-        Me.C_RiscattoUniversita.DataPresentazioneDomanda = Date.Parse(Me.MtxtDataPresentazioneDomanda.Text)
+        ' Date.Parse is given a day-first culture, so this string reads as 14 September whatever
+        ' the current culture.
+        Me.C_RiscattoUniversita.DataPresentazioneDomanda = Date.Parse(Me.MtxtDataPresentazioneDomanda.Text, New System.Globalization.CultureInfo("it-IT"))
 
         Me.CkLire.Checked = True
 
