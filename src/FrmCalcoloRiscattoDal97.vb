@@ -74,10 +74,10 @@ Public Class FrmCalcoloRiscattoDal97
             Select Case sender.name
                 Case "MtxtDataPresentazioneDomanda"
                     C_RiscattoUniversita.DataPresentazioneDomanda = Date.Parse(sender.text)
-                    ' After 31/12/2000 the salary is entered with the euro mask. From 1970 to 2000
+                    ' From 1/1/2002 the salary is entered with the euro mask. From 1970 to 2001
                     ' the lire mask is used. Setting CkLire.Checked swaps the mask through
                     ' CkLire_CheckedChanged.
-                    If C_RiscattoUniversita.DataPresentazioneDomanda > #12/31/2000# Then
+                    If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
                         CkLire.Checked = False
                     ElseIf C_RiscattoUniversita.DataPresentazioneDomanda > #1/1/1970# Then
                         CkLire.Checked = True
@@ -88,8 +88,9 @@ Public Class FrmCalcoloRiscattoDal97
                 Case "TxtNumeroRate"
                     C_RiscattoUniversita.NumeroRate = Short.Parse(sender.text)
                 Case "TxtStipLordoDataDomanda", "MTxtStipLordoDataDomanda"
-                    ' Mono gives the displayed text (prompts, literals) while typing: the digits come from the mask.
-                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, False))
+                    ' Mono gives the displayed text (prompts, literals) while typing: the figure comes from the mask,
+                    ' with its decimal separator and without the spaces.
+                    C_RiscattoUniversita.StipLordoDataDomanda = Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, True).Replace(" ", ""))
                 Case "TxtAnniRiscattoRichiesti"
                     C_RiscattoUniversita.AnniRiscattoRichiesti = Short.Parse(sender.text)
                 Case "TxtMesiRiscattoRichiesti"
@@ -211,7 +212,7 @@ Public Class FrmCalcoloRiscattoDal97
         If CkLire.Checked = False Then
             ' The euro mask takes two decimals. The lire mask takes whole amounts of up to nine
             ' digits.
-            MTxtStipLordoDataDomanda.Mask = "999 000,00"
+            MTxtStipLordoDataDomanda.Mask = "999 000.00"
         Else
             MTxtStipLordoDataDomanda.Mask = "999 999 000"
         End If
