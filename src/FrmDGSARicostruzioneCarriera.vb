@@ -146,10 +146,11 @@ Public Class FrmDGSARicostruzioneCarriera
     Dim mPrintBitMap As Bitmap
 
     Private Sub CmdStampaQuadro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampaQuadro.Click
-        mPrintBitMap = New Bitmap(Me.Width, Me.Width)
+        If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
+        mPrintBitMap = New Bitmap(Me.Width, Me.Height)
         Dim vv1 As Rectangle
         vv1.Width = Me.Width
-        vv1.Height = Me.Width
+        vv1.Height = Me.Height
         Me.DrawToBitmap(mPrintBitMap, vv1)
         ' Assigning a new document to the WithEvents field moves the PrintPage handler onto it.
         mPrintDocument = New PrintDocument
