@@ -287,7 +287,7 @@ errori:
         ' date. Single quotes in the code are doubled so the filter expression stays valid, and
         ' the date is written as #M/dd/yyyy#, the format DataTable expressions read regardless of
         ' the machine's culture.
-        Criterio = "CodiceLavoratore like '" & Replace(CodiceLavoratore, "'", "''") & "' and datainizio >=#" & DataInserimento.ToString("M/dd/yyyy") & "#"
+        Criterio = "CodiceLavoratore = '" & Replace(CodiceLavoratore, "'", "''") & "' and datainizio >=#" & DataInserimento.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' evitare di aggiornare i dati successivi se esiste una nuova classe di stipendio
 
         Dim OldDs() As DataRow
@@ -382,10 +382,11 @@ errori:
                 Exit Sub
 
         End Select
-        ' Any error other than the duplicate-date codes is shown and then Resume Next continues
-        ' with the following statement, so the rest of the save still runs after a failed step.
+        ' Any error other than the duplicate-date codes is shown and then the save stops, so no
+        ' further records are written after a failed step.
         ShowError()
-        Resume Next
+        If CnPensDip.State = ConnectionState.Open Then CnPensDip.Close()
+        Exit Sub
     End Sub
 
 #End Region
