@@ -25,8 +25,8 @@ Partial Public Class FrmInquadramento96
         Dim DataProssimoCambio As Date
         Dim CodV As String
 
-        ' Any runtime error is shown and execution resumes at the statement after the one that
-        ' failed, so the remaining rows and the database update still run.
+        ' Any runtime error is shown and the save stops there, so AcceptChanges does not run and
+        ' the rows are not marked as committed.
         On Error GoTo ErrPers
 
         If DsInquadramenti.Tables("Inquadro96").Rows.Count = 0 Then
@@ -71,7 +71,7 @@ Partial Public Class FrmInquadramento96
 
 
 
-        BsServrA = "CodiceLavoratore like '" & CodLavoratore & "'"
+        BsServrA = "CodiceLavoratore = '" & CodLavoratore.Replace("'", "''") & "'"
 
         DtServizi = DsArcPensDip.Tables!ServiziRuolo.Select(BsServrA)
 
@@ -214,7 +214,8 @@ ErrPers:
         Select Case Err.Number
             Case Else
                 ShowError()
-                Resume Next
+                If CnPensDip.State = ConnectionState.Open Then CnPensDip.Close()
+                Exit Sub
         End Select
     End Sub
 
