@@ -74,17 +74,17 @@ Partial Public Class FrmInquadramentoCambioMansione
     End Sub
 
     Private Sub Tasto_KeyDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtAnniEconomici.KeyDown, CmbMansioneSuccessiva.KeyDown, CmbMansionePrecedente.KeyDown
-        Dim Tasto As Keys = Keys.Down
+        Dim Tasto As Keys = CType(e, KeyEventArgs).KeyCode
 
         Select Case Tasto
             Case Keys.Return
-                Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
+                Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
         End Select
 
     End Sub
 
     Private Sub Tgiorni_KeyDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtGiorniEconomici.KeyDown
-        Dim Tasto As Keys = Keys.Down
+        Dim Tasto As Keys = CType(e, KeyEventArgs).KeyCode
 
         Select Case Tasto
             Case Keys.Return
@@ -413,7 +413,7 @@ Partial Public Class FrmInquadramentoCambioMansione
         Ordinamento = "DataInizio ASC"
         ' DataView filter expressions read #...# dates as month/day/year whatever the current
         ' culture, hence the fixed format.
-        DataRiferimentoStr = "DataInizio <= #" & DataCalcoloAttuale.ToString("M/dd/yyyy") & "#"
+        DataRiferimentoStr = "DataInizio <= #" & DataCalcoloAttuale.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         Dim Stipendio() As DataRow
 
@@ -436,7 +436,7 @@ Partial Public Class FrmInquadramentoCambioMansione
         ' Only rows of the new grade's level from the exact table start found above. Anno is the
         ' class column.
         DVLivelloStipendio.RowFilter = "livello = " & LivelloStipendio & " and DataInizio = #" & _
-          DataRiferimento.ToString("M/dd/yyyy") & "#"
+          DataRiferimento.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         'ecco che fa' la data uguale e visto tutto? OCCHIO
         DVLivelloStipendio.Sort = "Anno"
         If DVLivelloStipendio.Count = 0 Then
@@ -495,7 +495,7 @@ Partial Public Class FrmInquadramentoCambioMansione
         ClasseCorrente = AnniDelta + AnniDeltaAssegnazione
 
         MesiRuoloAssegnazione = GiorniDelta \ 30
-        If MesiRuoloAssegnazione Mod 30 > 15 Then
+        If GiorniDelta Mod 30 > 15 Then
             MesiRuoloAssegnazione = MesiRuoloAssegnazione + 1
         End If
 
@@ -590,6 +590,7 @@ ChkErr:
 
             PrinterDialog.Document = StampaCambioMansione
             PrinterDialog.ShowDialog()
+            PrinterDialog.Dispose()
 
         Catch ex As Exception
             MostraErrore(ex, "Stampa Form", "")
