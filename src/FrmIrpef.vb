@@ -162,7 +162,7 @@ Public Class FrmIrpef
 
         ' One open connection serves every fill, and Finally closes it even on failure. The fills
         ' run in order, so an exception leaves the failing table and all later ones out of
-        ' Ds_Archivi. The function returns True either way.
+        ' Ds_Archivi. The error is then reported and the function returns False.
         Try
             CnIrpef.Open()
             DaAliquoteIrpef.Fill(Ds_Archivi, "AliquoteIrpef")
@@ -191,7 +191,8 @@ Public Class FrmIrpef
             DaDateDetrazioniAltriFam.Fill(Ds_Archivi, "DateDetrazioniAltriF")
 
         Catch ex As Exception
-
+            MostraErrore(ex, "Archivi", "")
+            Return False
         Finally
             CnIrpef.Close()
         End Try
@@ -327,7 +328,7 @@ Public Class FrmIrpef
             Me.GrdAliquoteIrpef.Columns(0).Visible = False '****  Data
             ' A DataView filter reads a date literal between # signs as month/day/year. For
             ' example, 1 March 2021 becomes DataInizio = #03/01/2021#.
-            Filtro = "DataInizio = #" & _DataCorrente.ToString("MM/dd/yyyy") & "#"
+            Filtro = "DataInizio = #" & _DataCorrente.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Select Case Sscelta.SelectedIndex
                 Case 0
                     ' Periods up to 31/12/2001 show amounts without decimals (N0), later ones with
