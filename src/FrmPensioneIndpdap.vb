@@ -16,7 +16,7 @@ Public Class FrmPensioneIndpdap
     AggiornaFormatoStampa(DatiAnagrafe.DataPensione)
     Dim rowA As DataRow
     Dim rowC As DataRow
-    Dim RetribMesCess As Single
+    Dim RetribMesCess As Decimal
     '
     rowC = DsPensione.Tables("Pensione").Rows(0)
     ' rowC holds the Pensione row and rowA the Daticalcolati row.
@@ -49,7 +49,7 @@ Public Class FrmPensioneIndpdap
     EtiDiffPercPensTotRetFin_2011.Text = Format(rowA("DiffPercPensTotRetFin_2011"), "N3")
     '
     EtiMontanteContributivoFigurativoInabilita.Text = Format(rowC("ImpMOntanteContributivoInabilita"), DatoFormat)
-    ' Single keeps about seven significant digits before formatting.
+    ' Decimal keeps all significant digits before formatting.
     RetribMesCess = rowC("StipendioFinaleQuotaA")
     EtiRetribuzionePensionabileCessazione.Text = Format(RetribMesCess, DatoFormat)
     EtiRetribuzioneMedia.Text = Format(rowC("StipendioMedioQuotaB"), DatoFormat)
@@ -89,11 +89,14 @@ L0:
   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
     ' The bitmap is square (Width by Width) so the form's full height, which is smaller than its
     ' width, fits inside it.
+    If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
     mPrintBitMap = New Bitmap(Me.Width, Me.Width)
 
     'Get The Picture of The Form
     ' New BitMap The Screen
-    Graphics.FromImage(mPrintBitMap).CopyFromScreen(Location, Point.Empty, Size)
+    Using Grafica As Graphics = Graphics.FromImage(mPrintBitMap)
+      Grafica.CopyFromScreen(Location, Point.Empty, Size)
+    End Using
 
     ' Because the field is WithEvents, the PrintPage handler follows the new instance.
     mPrintDocument = New System.Drawing.Printing.PrintDocument()
