@@ -47,7 +47,7 @@ Public Class FrmPercentualiContributivo
             Dim Data As Date = sender.text
             ' DataView filter date literals are read month first, e.g. 1 March 2016 gives
             ' "DataInizio =#3/01/2016#".
-            Dim FiltroData As String = "DataInizio =#" & Data.ToString("M/dd/yyyy") & "#"
+            Dim FiltroData As String = "DataInizio =#" & Data.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             BdsPercentualePensioneContributivo.Filter = FiltroData
         Catch ex As Exception
             BdsPercentualePensioneContributivo.RemoveFilter()
@@ -97,7 +97,8 @@ Public Class FrmPercentualiContributivo
 
         'Cancellazijone
         Try
-            Dim RigheDeleted() As DataRow = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Select("", "", DataViewRowState.Deleted)
+            Dim TabellaCancellate As DataTable = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").GetChanges(DataRowState.Deleted)
+            Dim RigheDeleted() As DataRow = If(TabellaCancellate Is Nothing, New DataRow() {}, TabellaCancellate.Select("", "", DataViewRowState.Deleted))
             For Each Riga As DataRow In RigheDeleted
                 EffettuaDelete(Riga)
             Next Riga
@@ -137,16 +138,17 @@ Public Class FrmPercentualiContributivo
     ''' Deletes one row by DataInizio and Eta, then reloads the table.
     ''' </summary>
     Private Sub EffettuaDelete(ByVal Riga As DataRow)
+        Dim Versione As DataRowVersion = If(Riga.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Default)
         Dim Riferimento(1) As Object
-        Riferimento(0) = Riga("DataInizio")
-        Riferimento(1) = Riga("Eta")
-        Dim DataInizio As Date = Riga("DataInizio")
-        Dim Eta As Integer = Riga("Eta")
+        Riferimento(0) = Riga("DataInizio", Versione)
+        Riferimento(1) = Riga("Eta", Versione)
+        Dim DataInizio As Date = Riga("DataInizio", Versione)
+        Dim Eta As Integer = Riga("Eta", Versione)
 
         If VbAvvioPensione.CnStipendi.State = ConnectionState.Closed Then VbAvvioPensione.CnStipendi.Open()
         Try
 
-            Dim CmdCancaPercentuali As New OleDbCommand
+            Using CmdCancaPercentuali As New OleDbCommand
 
             Dim sb2 As String = "DELETE FROM PercentualePensioneContributivo "
             sb2 = sb2 & "WHERE ((DataInizio = ? ) AND (Eta = ?))"
@@ -158,21 +160,22 @@ Public Class FrmPercentualiContributivo
                     .Add("@eta", OleDbType.Integer)
                 End With
                 With CmdCancaPercentuali
-                    ' The date goes in as a month-first string, e.g. 1 March 2016 becomes
-                    ' "3/01/2016".
-                    .Parameters("@DataInizio").Value = DataInizio.ToString("M/dd/yyyy")
+                    ' The date goes in as a Date value.
+                    .Parameters("@DataInizio").Value = DataInizio
                     .Parameters("@eta").Value = Eta
                 End With
                 .Connection = VbAvvioPensione.CnStipendi
 
                 .ExecuteNonQuery()
             End With
+            End Using
             ' Clearing and refilling the table discards any unsaved added or modified rows in it.
             VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Clear()
             VbAvvioPensione.DaPercentualePensioneContributivo.Fill(VbAvvioPensione.DsStipendi, "PercentualePensioneContributivo")
-            VbAvvioPensione.CnStipendi.Close()
         Catch ex As Exception
             MostraErrore(ex, "Elimina Dato", "")
+        Finally
+            VbAvvioPensione.CnStipendi.Close()
         End Try
         ' After the refill, a missing key means the DELETE took effect.
         Dim RigaCancellata As DataRow = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Rows.Find(Riferimento)
@@ -191,6 +194,7 @@ Public Class FrmPercentualiContributivo
         Dim DataInizio As Date = Riga("DataInizio")
         Dim Eta As Integer = Riga("Eta")
 
+        Dim RigheAggiornate As Integer = 0
         If VbAvvioPensione.CnStipendi.State = ConnectionState.Closed Then VbAvvioPensione.CnStipendi.Open()
         Try
 
@@ -259,15 +263,16 @@ Public Class FrmPercentualiContributivo
                     .Parameters("@Original_Eta").Value = Riga(1, DataRowVersion.Original)
                 End With
                 .Connection = VbAvvioPensione.CnStipendi
-                .ExecuteNonQuery()
+                RigheAggiornate = .ExecuteNonQuery()
 
             End With
+            If RigheAggiornate > 0 Then Riga.AcceptChanges()
             VbAvvioPensione.CnStipendi.Close()
         Catch ex As Exception
             MostraErrore(ex, "Elimina Dato", "")
         End Try
         Dim Riga1 As DataRow = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Rows.Find(Riferimento)
-        If Not (Riga1 Is Nothing) Then
+        If RigheAggiornate = 0 AndAlso Not (Riga1 Is Nothing) Then
 
             MsgBar("Savataggio non effettuato", 0)
             DvPercentualePensioneContributivo.Sort = "DataInizio ASc, Eta ASC"
@@ -314,10 +319,10 @@ Public Class FrmPercentualiContributivo
         Stampa.RigaIniziale = RigaCorrente
         Stampa.Draw(e)
         RigaToPrint = Stampa.RigaFinale
+        e.Graphics.DrawString("Pagina n." & PagToPrint, FontPiccola, Brushes.Black, 100, 20)
         ' For example, with 100 rows and a page ending at row 45, 45 < 99, so another page
         ' follows.
         If RigaToPrint < (NumRighe - 1) Then
-            e.Graphics.DrawString("Pagina n." & PagToPrint, FontPiccola, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
