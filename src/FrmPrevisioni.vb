@@ -179,8 +179,8 @@ Public Class FrmPrevisioni
         Dim DialogoStampa As New ClsPrintPreviewDialogSelectPrinter
         With StampaPrevisione
             .PrinterSettings = DocumentoCampione.PrinterSettings
+            .DefaultPageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone(), Drawing.Printing.PageSettings)
             .DefaultPageSettings.Landscape = False
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
             .DocumentName = DatiAnagrafe.Cognome & " " & DatiAnagrafe.Nome & "     - Previsione Pensione"
         End With
         ' Attivo serve inserisce dei dati supplementari al print 
@@ -188,6 +188,7 @@ Public Class FrmPrevisioni
         AddHandler StampaPrevisione.PrintPage, AddressOf StampaPrevisione_StampaPagina
         DialogoStampa.Document = StampaPrevisione
         DialogoStampa.ShowDialog()
+        DialogoStampa.Dispose()
     End Sub
 
     Private Sub StampaPrevisione_StampaPagina(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
@@ -205,8 +206,6 @@ Public Class FrmPrevisioni
         Dim DatiNotaBene() As TipoDatiStampa
 
         'DefaultPageSettings
-        StampaPrevisione.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
-        ' Page settings are taken again from DocumentoCampione on every page.
         e.PageSettings.PrinterSettings = StampaPrevisione.PrinterSettings
 
         Dim NumeroColonneTabella As Integer
@@ -371,7 +370,7 @@ Public Class FrmPrevisioni
         Dim DialogoStampa As New ClsPrintPreviewDialogSelectPrinter
         With StampaTabella
             .PrinterSettings = DocumentoCampione.PrinterSettings
-            .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            .DefaultPageSettings = CType(DocumentoCampione.DefaultPageSettings.Clone(), Drawing.Printing.PageSettings)
             .DefaultPageSettings.Landscape = True
             ' Margins are in hundredths of an inch.
             .DefaultPageSettings.Margins.Left = 15
@@ -381,6 +380,7 @@ Public Class FrmPrevisioni
         End With
         DialogoStampa.Document = StampaTabella
         DialogoStampa.ShowDialog()
+        DialogoStampa.Dispose()
     End Sub
 
     Private Sub StampaTabella_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles StampaTabella.PrintPage
