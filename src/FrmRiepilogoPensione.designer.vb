@@ -1157,13 +1157,13 @@ Partial Class FrmRiepilogoPensione
         '
         Me.DataGridViewTextBoxColumn4.DataPropertyName = "PIL"
         DataGridViewCellStyle42.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        DataGridViewCellStyle42.Format = "N2"
+        DataGridViewCellStyle42.Format = "N6"
         DataGridViewCellStyle42.Padding = New System.Windows.Forms.Padding(0, 0, 2, 0)
         Me.DataGridViewTextBoxColumn4.DefaultCellStyle = DataGridViewCellStyle42
         Me.DataGridViewTextBoxColumn4.HeaderText = "PIL"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         Me.DataGridViewTextBoxColumn4.ReadOnly = True
-        Me.DataGridViewTextBoxColumn4.Width = 50
+        Me.DataGridViewTextBoxColumn4.Width = 65
         '
         'MontanteContrRivalutato
         '
