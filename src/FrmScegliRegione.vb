@@ -59,6 +59,8 @@ Public Class FrmScegliRegione
 
         Catch exc As Exception
 
+            MsgBox(exc.Message, MsgBoxStyle.Exclamation)
+
         Finally
 
             ' Closed in Finally because the connection is shared with the rest of the program.
