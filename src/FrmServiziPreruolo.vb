@@ -78,9 +78,7 @@ Public Class FrmServiziPreruolo
 
         Try
 
-            ' Without wildcards, like works as equality. The code goes into the expression
-            ' unquoted, so it must not contain a single quote.
-            Dim riga As String = "codicelavoratore like '" & CodiceDipende & "'"
+            Dim riga As String = "codicelavoratore = '" & CodiceDipende.Replace("'", "''") & "'"
             DvServiziPreRuolo.RowFilter = Nothing
             DvServiziPreRuolo.RowFilter = riga
 
@@ -419,7 +417,7 @@ Public Class FrmServiziPreruolo
             Exit Sub
         End If
 
-        If DbcMansione.ValueMember = "" Then
+        If IsNothing(DbcMansione.SelectedValue) OrElse DbcMansione.SelectedValue.ToString = "" Then
             MsgBox("Impossibile non è stato indicato il tipo di mansione", MsgBoxStyle.Critical, "Attenzione")
             DbcMansione.Focus()
             Exit Sub
@@ -710,10 +708,10 @@ Public Class FrmServiziPreruolo
         Dim Riga As String = ""
         DvServiziPreRuolo.RowFilter = Nothing
         If OpzFiltroPreruoloTutti.Checked Then
-            Riga = "codicelavoratore like '" & codicelavoratore & "'"
+            Riga = "codicelavoratore = '" & codicelavoratore.Replace("'", "''") & "'"
         Else
             CodiceTipoPreruolo = DbcTipoFiltro.SelectedValue
-            Riga = "codicelavoratore like '" & codicelavoratore & "' and Codicetipopreruolo like '" & CodiceTipoPreruolo & "'"
+            Riga = "codicelavoratore = '" & codicelavoratore.Replace("'", "''") & "' and Codicetipopreruolo like '" & CodiceTipoPreruolo & "'"
         End If
         DvServiziPreRuolo.RowFilter = Riga
         AggiungiNuovo()
