@@ -221,7 +221,8 @@ MtxtAnni_In.KeyDown, MtxtMesi_In.KeyDown, MtxtGiorni_In.KeyDown
         Dim parola0 As String = parole(0).ToString
         ' The row number comes from the text after "_" in the control name, as set in
         ' CreaCaselleTesto.
-        Dim parola1 As Int16 = Convert.ToInt16(parole(1))
+        Dim parola1 As Int16 = 0
+        Int16.TryParse(parole(1), parola1)
         Select Case e.KeyValue
             Case Keys.Enter
                 If e.Control = False Then
