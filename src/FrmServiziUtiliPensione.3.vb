@@ -233,6 +233,7 @@ Partial Public Class FrmServiziUtiliPensione
                 .DefaultPageSettings = DocumentoCampione.DefaultPageSettings
                 .DocumentName = VbAvvioPensione.DatiAnagrafe.Cognome & " " & VbAvvioPensione.DatiAnagrafe.Nome & " Dati Utili Pensione "
 
+                RemoveHandler .PrintPage, AddressOf StampaDatiUtiliPensione_StampaPagina
                 AddHandler .PrintPage, AddressOf StampaDatiUtiliPensione_StampaPagina
 
             End With
