@@ -152,6 +152,8 @@ Partial Public Class FrmServiziUtiliPensione
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles CmdStampaQuadro.Click
         'Calcolo le dimensioni del form
+        If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
+        If mPrintDocument IsNot Nothing Then mPrintDocument.Dispose()
         mPrintBitMap = New Bitmap(Me.Width, Me.Height)
         ' disegno il form dentro mybitmap
         Me.DrawToBitmap(mPrintBitMap, New Rectangle(0, 0, Me.Width, Me.Height))
