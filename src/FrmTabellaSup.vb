@@ -54,7 +54,7 @@ Public Class FrmTabellaSup
         TTTabellaSup.SetToolTip(EtiAnniPensione92, "Anni utili alla pensione posseduti nel 1992")
         TTTabellaSup.SetToolTip(EtiMesiPensione92, "Mesi utili alla pensione posseduti nel 1992")
         TTTabellaSup.SetToolTip(EtiAnniPensione95, "Anni utili alla pensione posseduti alla fine del 1995")
-        TTTabellaSup.SetToolTip(EtiMesiPensione95, "Anni utili alla pensione posseduti alla fine del 1995")
+        TTTabellaSup.SetToolTip(EtiMesiPensione95, "Mesi utili alla pensione posseduti alla fine del 1995")
 
         TTTabellaSup.SetToolTip(EtiAnniPensione, "Anni utili alla pensione, (Calcolati con riferimento  a fine anno)")
         TTTabellaSup.SetToolTip(EtiEtaMesiPensione, "")
