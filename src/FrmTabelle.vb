@@ -66,6 +66,7 @@ Public Class FrmTabelle
     ''' </summary>
     Private Sub LstTabelleDataset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstTabelleDataset.Click, LstTabelleDataset.SelectedIndexChanged
         Dim NomeTabella As String
+        If LstTabelleDataset.SelectedItem Is Nothing Then Exit Sub
         NomeTabella = LstTabelleDataset.SelectedItem.ToString
         GrdTabelle.DataSource = VbAvvioPensione.DsArcPensDip.Tables(NomeTabella)
     End Sub
@@ -122,6 +123,7 @@ Public Class FrmTabelle
         End If
         ' This always saves the table chosen on the first tab, whichever tab is showing, and it
         ' needs a selection there.
+        If LstTabelleDataset.SelectedItem Is Nothing Then Exit Sub
         NomeTabella = LstTabelleDataset.SelectedItem.ToString
         maxrighe = ""
         Dim TableAdapter As New System.Data.OleDb.OleDbDataAdapter()
@@ -137,6 +139,7 @@ Public Class FrmTabelle
             ' The connection is opened here first, so Update leaves it open; the Finally block
             ' closes it.
             TableAdapter.Update(VbAvvioPensione.DsArcPensDip, NomeTabella)
+            VbAvvioPensione.DsArcPensDip.Tables(NomeTabella).AcceptChanges()
 
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Errore in salvataggio", "")
@@ -144,9 +147,6 @@ Public Class FrmTabelle
 
         Finally
             VbAvvioPensione.CnPensDip.Close()
-            ' This runs even when Update failed, so rows not written are marked unchanged and are
-            ' not sent on a later save.
-            VbAvvioPensione.DsArcPensDip.Tables(NomeTabella).AcceptChanges()
         End Try
 
     End Sub
@@ -174,22 +174,21 @@ Public Class FrmTabelle
         d1 = CDate(Today.ToShortDateString)
         Percorso = VbAvvioPensione.CartellaArchivi
         If TrovaCartellaPerArchivio(Percorso, "") = False Then
-            MsgBox("Salvataggio NON effettuato")
             Exit Sub
         End If
         Try
             ' Only tabs 0 to 4 export; on the other tabs nothing is written and no message is
             ' shown.
             If TabCcontrol1.SelectedIndex = 0 Then
-                ' DataTable.ToString returns the table name, which is then looked up by name in
-                ' the DataSet used below.
+                ' DataTable.ToString returns the table name, used for the file name; the table
+                ' bound to the grid is written directly.
                 NomeTabella = GrdTabelle.DataSource.ToString
                 ' The file has no extension and its name is only the table and the day, e.g.
                 ' "Tabella 45000", so a second export of the same table on the same day overwrites
                 ' the first.
                 NomeFileXml = Percorso & "\" & NomeTabella & " " & d1.ToOADate.ToString
                 ' The second argument writes the related child tables too.
-                VbAvvioPensione.DsStipendi.Tables(NomeTabella).WriteXml(NomeFileXml, True)
+                CType(GrdTabelle.DataSource, DataTable).WriteXml(NomeFileXml, True)
 
             ElseIf TabCcontrol1.SelectedIndex = 1 Then
                 NomeTabella = GrdCalcoli.DataSource.ToString
@@ -267,6 +266,7 @@ Public Class FrmTabelle
             VBGenerali.MostraErrore(eccPath, "Trova archivi", "")
             Exit Sub
         End Try
+        Dim Riuscito As Boolean = True
         Dim Cn1 As New OleDbConnection
         Cn1.ConnectionString = VbAvvioPensione.StringaConPensDip
         ' This is outside the Try, so an open failure goes to the caller's handler and no file is
@@ -296,20 +296,21 @@ Public Class FrmTabelle
                     cmd.ExecuteNonQuery()
 
                 Catch ecc As Exception
+                    Riuscito = False
                     MsgBox(ecc.Message, MsgBoxStyle.Critical, "Salva Anagrafe ")
                 End Try
 
             Next
             Cn1.Close()
         Catch ecco As Exception
+            Riuscito = False
             MsgBox(ecco.Message, MsgBoxStyle.Critical, "Errore Generale ")
         Finally
             If Cn1.State = ConnectionState.Open Then Cn1.Close()
 
         End Try
-        ' This message is shown whenever the method gets past the overwrite prompt, even if single
-        ' tables or the whole loop failed.
-        MsgBox("Salvataggio effettuato")
+        ' This message is shown only if every table was copied.
+        If Riuscito Then MsgBox("Salvataggio effettuato")
     End Sub
 
     Private Sub LstRiepilogoStipendi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstRiepilogoStipendi.SelectedIndexChanged
