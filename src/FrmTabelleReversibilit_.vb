@@ -49,6 +49,7 @@ Public Class FrmTabelleReversibilità
             adapter1.Fill(DS, "MisuraPensioneSuperstiti")
             adapterPM.Fill(DS, "PensioneMinima")
         Catch Ex As Exception
+            MostraErrore(Ex, "Errore in caricamento", "")
         Finally
             CnIrpef.Close()
         End Try
@@ -112,12 +113,12 @@ Public Class FrmTabelleReversibilità
             CnIrpef.Open()
 
             adapterRPNS.Update(DS, dati)
+            DS.Tables(dati).AcceptChanges()
 
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio", "")
         Finally
             CnIrpef.Close()
-            DS.Tables(dati).AcceptChanges()
         End Try
     End Sub
 End Class
