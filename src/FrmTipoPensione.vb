@@ -63,12 +63,13 @@ Public Class FrmTipoPensione
 
         CmMisuraReversibilita = New OleDb.OleDbCommand(VbSql, CnIrpef)
         DaMisuraReversibilita = New OleDb.OleDbDataAdapter(CmMisuraReversibilita)
-        ' If the query fails, the error is swallowed and the beneficiaries combo has no rows to
+        ' If the query fails, the error is reported and the beneficiaries combo has no rows to
         ' show.
         Try
             CnIrpef.Open()
             DaMisuraReversibilita.Fill(dsMisuraReversibilita, "MisuraPensioneSuperstiti")
         Catch ex As Exception
+            Call MostraErrore(ex, "Tipo Pensione", "")
         Finally
             CnIrpef.Close()
         End Try
