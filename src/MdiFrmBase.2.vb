@@ -36,7 +36,7 @@ Partial Public Class MdiFrmBase
             TlpScuola.Visible = False
         End If
         ' Exactly one of the two panels is shown, depending on whether the sector is Scuola.
-        TlpAltraAmministrazione.Visible = Not (TlpScuola.Visible)
+        TlpAltraAmministrazione.Visible = Not (VbAvvioPensione.FlagSettoreLavoro = "Scuola")
 
         Me.Text = VbAvvioPensione.RegApplicazione & "  - Versione  n:  " & My.Application.Info.Version.ToString
 
