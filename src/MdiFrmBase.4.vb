@@ -134,8 +134,7 @@ Partial Public Class MdiFrmBase
 				.Multiselect = False
 				.ShowReadOnly = True
 				.DefaultExt = MaskStr
-				.ShowDialog()
-				If .FileName = "" Then
+				If .ShowDialog() <> Windows.Forms.DialogResult.OK OrElse .FileName = "" Then
 					Exit Sub
 				End If
 			End With
@@ -198,7 +197,7 @@ Partial Public Class MdiFrmBase
 			Next
 		Catch ex As Exception
 			MsgBox(ex.Message, MsgBoxStyle.Critical, "Errore Generale ")
-
+			Exit Sub
 		Finally
 			MyConXls.Close()
 		End Try
