@@ -213,6 +213,7 @@ Errore:
         End With
         frm.Document = StampaTabella
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub DrawCustomStatusBarPanel(ByVal sender As Object, ByVal e As System.Windows.Forms.StatusBarDrawItemEventArgs)
         'background color
@@ -226,6 +227,7 @@ Errore:
 
         'draw the string.
         e.Graphics.DrawString(e.Panel.Text, BarraStato.Font, Brushes.DarkBlue, New RectangleF(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height), sf)
+        sf.Dispose()
     End Sub
 
     Private Sub CmdAltroSettore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdAltroSettore.Click, _
@@ -415,7 +417,7 @@ Errore:
         Dim MyDv1 As New DataView(VbAvvioPensione.DsArcPensDip.Tables("DatiMesi"))
         ' Single quotes are doubled so the code can sit inside the filter literal. LIKE with no
         ' wildcard matches the whole code.
-        MyDv.RowFilter = "Codicelavoratore like '" & Replace(VbAvvioPensione.DatiAnagrafe.CodiceDipende, "'", "''") & "'"
+        MyDv.RowFilter = "Codicelavoratore = '" & Replace(VbAvvioPensione.DatiAnagrafe.CodiceDipende, "'", "''") & "'"
         MyDv.Sort = "Codicelavoratore, Anno, numeroMese ASC"
 
         ' True when at least one monthly pay row exists for this worker.
