@@ -156,16 +156,21 @@ Public Class StampaDataGridView
 
             Dim R As Rectangle = New Rectangle(CurrentOrigin.X, CurrentOrigin.Y, DG.Width, DG.HeaderCell.Size.Height)
 
-            gr.Graphics.FillRectangle(New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), R)
-            gr.Graphics.DrawRectangle(New Pen(Me.DataGridView.GridColor), R)
+            Using bgBrush As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.BackColor), gridPen As New Pen(Me.DataGridView.GridColor)
+                gr.Graphics.FillRectangle(bgBrush, R)
+                gr.Graphics.DrawRectangle(gridPen, R)
+            End Using
 
             Dim txt As String = DG.HeaderText
 
-            gr.Graphics.DrawString(txt, F, New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor), R, sF)
+            Using fgBrush As New SolidBrush(DataGridView.ColumnHeadersDefaultCellStyle.ForeColor)
+                gr.Graphics.DrawString(txt, F, fgBrush, R, sF)
+            End Using
 
             CurrentOrigin = New Point(CurrentOrigin.X + DG.Width, CurrentOrigin.Y)
 
         Next
+        sF.Dispose()
 
         ' X goes back to the left margin so that rows line up under the first header.
         CurrentOrigin = New Point(Origin.X, CurrentOrigin.Y + DataGridView.ColumnHeadersHeight)
@@ -300,7 +305,7 @@ Public Class StampaDataGridView
 
     ''' <summary>
     ''' Sets Numerorighe to the index of the last row that fits, minus RigaIniziale. For example,
-    ''' with a top margin of 100, page height 1100, RowHeadersWidth 41 and rows 22 high, the limit
+    ''' with a top margin of 100, page height 1100, ColumnHeadersHeight 41 and rows 22 high, the limit
     ''' is 1000. The count starts at 141, and adding the 40th row reaches 1021, so 39 rows fit and
     ''' Numerorighe is 38.
     ''' </summary>
@@ -320,11 +325,11 @@ Public Class StampaDataGridView
 
         Dim r As Int32 = RigaIniziale
 
-        OrigineY += DataGridView.RowHeadersWidth
+        OrigineY += DataGridView.ColumnHeadersHeight
 
-        ' The scan never goes past index Rows.Count - 2, so when it runs out without overflowing,
-        ' r ends on Rows.Count - 1.
-        While r < DataGridView.Rows.Count - 1
+        ' The scan tests every row through the last one; when it runs out without overflowing,
+        ' r is brought back to Rows.Count - 1.
+        While r < DataGridView.Rows.Count
 
             Dim DGR As DataGridViewRow = DataGridView.Rows(r)
 
@@ -342,6 +347,7 @@ Public Class StampaDataGridView
             r = r + 1
 
         End While
+        r = Math.Min(r, DataGridView.Rows.Count - 1)
 
         ' If the first row alone overflows, this becomes -1 and StampaPagina draws no rows.
         Numerorighe = r - RigaIniziale
@@ -385,8 +391,10 @@ Public Class StampaDataGridView
                 If Cella.Style.BackColor.ToArgb() <> 0 Then
                     bgColor = Cella.Style.BackColor
                 End If
-                gr.Graphics.FillRectangle(New SolidBrush(bgColor), R1)
-                gr.Graphics.DrawRectangle(New Pen(Me.DataGridView.GridColor), R1)
+                Using bgBrush As New SolidBrush(bgColor), gridPen As New Pen(Me.DataGridView.GridColor)
+                    gr.Graphics.FillRectangle(bgBrush, R1)
+                    gr.Graphics.DrawRectangle(gridPen, R1)
+                End Using
 
                 Dim CellFont As Font = DataGridView.DefaultCellStyle.Font
 
@@ -412,10 +420,12 @@ Public Class StampaDataGridView
                 Dim sF As StringFormat = CreateStringFormat(DataGridView.DefaultCellStyle.Alignment)
 
                 If DGC.DefaultCellStyle.Alignment <> DataGridViewContentAlignment.NotSet Then
+                    sF.Dispose()
                     sF = CreateStringFormat(DGC.DefaultCellStyle.Alignment)
                 End If
 
                 If Cella.Style.Alignment <> DataGridViewContentAlignment.NotSet Then
+                    sF.Dispose()
                     sF = CreateStringFormat(Cella.Style.Alignment)
                 End If
 
@@ -423,7 +433,10 @@ Public Class StampaDataGridView
                 sF.FormatFlags = StringFormatFlags.NoWrap
                 Dim txt As String = Cella.FormattedValue.ToString()
 
-                gr.Graphics.DrawString(txt, CellFont, New SolidBrush(ForeColor), R1, sF)
+                Using fgBrush As New SolidBrush(ForeColor)
+                    gr.Graphics.DrawString(txt, CellFont, fgBrush, R1, sF)
+                End Using
+                sF.Dispose()
                 CurrentOrigin = New Point(CurrentOrigin.X + Cella.Size.Width, CurrentOrigin.Y)
             Next
 
