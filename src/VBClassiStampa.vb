@@ -70,11 +70,13 @@ Module VBClassiStampa
                 Case "L", "Linea"
                     _TipoDati = "L"
 
-                Case "R", "Rettangolo "
+                Case "R", "Rettangolo", "Rettangolo "
                     _TipoDati = "R"
             End Select
             _AllineamentoVerticale = "Alto"
             _AllineamentoOrizzontale = "Vicino"
+            _StAllineamentoVertTesto = StringAlignment.Near
+            _StAllineamentoOrizTesto = StringAlignment.Near
 
 
             _Font = New Font("Arial", 8, FontStyle.Regular)
@@ -107,13 +109,12 @@ Module VBClassiStampa
                         _TipoDati = "T"
                     Case "L", "Linea"
                         _TipoDati = "L"
-                    Case "R", "Rettangolo "
+                    Case "R", "Rettangolo", "Rettangolo "
                         _TipoDati = "R"
                     Case Else
                         Throw New Exception("Valori Errati.")
                 End Select
-                _Testo = Value
-                _LarghezzaTesto = _LarghezzaFont * _Testo.Length
+                _LarghezzaTesto = _LarghezzaFont * Len(_Testo)
 
                 AggiornaDimensioniTesto()
             End Set
@@ -307,7 +308,7 @@ Module VBClassiStampa
         ''' and True otherwise.
         ''' </summary>
         Friend Function StampaTestoCor(ByRef e As Printing.PrintPageEventArgs) As Boolean
-            Dim MyFormatosTRINGALLINEA As StringFormat
+            Dim MyFormatosTRINGALLINEA As StringFormat = Nothing
             Dim FontTesto As Font
             Dim PennaLinea As Pen
 
@@ -348,10 +349,10 @@ Module VBClassiStampa
                 Else
                     'altrimenti stampo il testo
                     'coloro prima il rettangolo
-                    If DisegnaRettangolo Then e.Graphics.DrawRectangle(Me.PennaRettangolo, Rettangolotesto)
-                    ' The fill is painted after the outline and before the string, so the text
-                    ' always ends up on top.
                     If ColoraRettangolo Then e.Graphics.FillRectangle(ColoreRettangolo, Rettangolotesto)
+                    ' The fill is painted first, then the outline, then the string, so the text
+                    ' always ends up on top.
+                    If DisegnaRettangolo Then e.Graphics.DrawRectangle(Me.PennaRettangolo, Rettangolotesto)
                     'stampo il testo
                     If Not Testo = "" Then e.Graphics.DrawString(Me.Testo, Me.Font, Coloretesto, Rettangolotesto2, MyFormatosTRINGALLINEA)
 
@@ -362,6 +363,8 @@ Module VBClassiStampa
                 ' rethrown.
                 MostraErrore(ex, "Stampa Testo", "")
                 Return False
+            Finally
+                If MyFormatosTRINGALLINEA IsNot Nothing Then MyFormatosTRINGALLINEA.Dispose()
             End Try
             Return True
         End Function
