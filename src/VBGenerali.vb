@@ -154,7 +154,7 @@ Module VBGenerali
         If numErr > 0 Then
             Dim Messaggio As String
             Messaggio = "Errore verificatosi in: " & NomeFunzione & vbCr
-            Messaggio = Messaggio & "Tipo Errore: " & Err.Number.ToString & vbCr
+            Messaggio = Messaggio & "Tipo Errore: " & numErr.ToString & vbCr
             Messaggio += " L'Applicazione può comportarsi non adeguatamente."
             MsgBox(Messaggio, MsgBoxStyle.OkOnly, "Errore in esecuzione")
         End If
@@ -166,7 +166,7 @@ Module VBGenerali
         Else
             Messaggio = Posizione
         End If
-        System.Windows.Forms.MessageBox.Show(Posizione & vbCrLf & " ERRORE: " & ex.Message & "  " & vbCrLf & NomeFunzione, RegApplicazione, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+        System.Windows.Forms.MessageBox.Show(Messaggio & vbCrLf & " ERRORE: " & ex.Message & "  " & vbCrLf & NomeFunzione, RegApplicazione, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
     End Sub
     Friend Function CalcDiffDate(ByVal Data1 As Date, ByVal Data2 As Date, ByRef Anni As Integer, ByRef Mesi As Integer, ByRef Giorni As Integer, Optional ByVal CompresoGiorni As Boolean = False) As Boolean
         Anni = 0
@@ -312,7 +312,7 @@ Module VBGenerali
             Anno = AC \ 12
             Mese = AC Mod 12
             Anno = Anno * Seg
-            AC = AC * Seg
+            Mese = Mese * Seg
             Giorno = 0
             Stato = 0
         Else
@@ -485,10 +485,13 @@ ErrorHandler:
         If (args.StatementType = StatementType.Delete) Then
             ' Open a log file and append a record for the deletion.
             Dim sw As System.IO.TextWriter = System.IO.File.AppendText("Deletes.log")
-            ' A deleted row can only be read through its Original version; the log is appended in
-            ' the current directory.
-            sw.WriteLine("{0}: Customer {1} Deleted.", Date.Now, args.Row("CustomerID", DataRowVersion.Original))
-            sw.Close()
+            Try
+                ' A deleted row can only be read through its Original version; the log is appended in
+                ' the current directory.
+                sw.WriteLine("{0}: Customer {1} Deleted.", Date.Now, args.Row("CustomerID", DataRowVersion.Original))
+            Finally
+                sw.Close()
+            End Try
         End If
     End Sub
 
@@ -575,7 +578,7 @@ ErrorHandler:
         Dim matchedRows() As DataRow
         Try
             ' DataTable expressions read #...# dates month first.
-            selectionCriteria = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy") & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy") & "#"
+            selectionCriteria = " DataInizio <= #" & DataCor.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and DataFine >= #" & DataCor.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             matchedRows = DsStipendi.Tables("AnniScolastici").Select(selectionCriteria)
             If matchedRows.Length > 0 Then
@@ -643,7 +646,7 @@ ErrorHandler:
         Try
             If Valore <= -200 Then
                 Nome.Text = ""
-            ElseIf NumeroDecimali > 0 And NumeroDecimali < 10 Then
+            ElseIf NumeroDecimali >= 0 And NumeroDecimali < 10 Then
                 Dim Formato As String
                 Formato = "N" & NumeroDecimali.ToString.Trim
                 Nome.Text = Valore.ToString(Formato)
