@@ -219,7 +219,7 @@ Module VBLeggeImporti
         ' The month comes first because DataTable expression date literals between # are read
         ' month first. Rows are sorted by start date, so Last gives the most recent start on or
         ' before DataCalcolo among classes up to Classe.
-        Filtro = "anno <= " & Classe & " and livello =" & livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno <= " & Classe & " and livello =" & livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Ordine = "DataInizio ASC"
 
         rows = (DsStipendi.Tables("CompensoAggiuntivo").Select(Filtro, Ordine))
@@ -273,7 +273,7 @@ L2:
         Dim Ordine As String
         Dim rows() As DataRow
 
-        Filtro = "anno <= " & Classe & " and livello =" & livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno <= " & Classe & " and livello =" & livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Ordine = "DataInizio ASC"
 
         rows = (DsStipendi.Tables("ElementoPerequativo").Select(Filtro, Ordine))
@@ -314,7 +314,7 @@ L0:
 
         ' A row applies from datainizio up to, but not including, datatermine. Select is called
         ' without a sort, so Last takes the last matching row in table order.
-        Filtro = "anno <= " & Classe & " and livello = " & Livello & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and datatermine >#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno <= " & Classe & " and livello = " & Livello & " and datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and datatermine >#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         rows = (DsStipendi.Tables("VacaAumenti").Select(Filtro))
         ' With no matching row the result is 0 and TipoAumento becomes empty.
@@ -377,7 +377,7 @@ L0:
 
         ' Only rows with anno = 0 are read, whatever the role's class. The latest start date on or
         ' before DataCalcolo wins.
-        Filtro = "anno = " & contMem & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno = " & contMem & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         dds.RowFilter = Filtro
         If dds.Count > 0 Then
             Dim i As Integer
@@ -412,7 +412,7 @@ L0:
         Livello = LivelloStipendio(CodiceMansione)
 
 
-        Filtro = "anno = " & Anno & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno = " & Anno & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Ordine = "DataInizio ASC"
 
         rows = (DsStipendi.Tables("Stipendi").Select(Filtro, Ordine))
@@ -427,7 +427,7 @@ L0:
         Resume Next
 
     End Function
-    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByVal DetMoglie As Single, ByVal DetFigli As Single, ByVal DetFam As Single, ByVal DetLav As Single) As Boolean
+    Friend Function ImpDetrazioni(ByVal DataCalcolo As Date, ByVal ImportoCor As Long, ByRef DetMoglie As Single, ByRef DetFigli As Single, ByRef DetFam As Single, ByRef DetLav As Single) As Boolean
         ' *  Funzione che calcola le detrazioni a cui il dipendente
         ' *  ha diritto in funzione della data e dell'importo riferiti al
         ' *  conguaglio. Esamina le varie tabelle e assegna i dati opportuni
@@ -543,7 +543,7 @@ L0:
         Dim rowdettAltriFami() As DataRow
 
         Dim DeterminazioneWhere As String
-        DeterminazioneWhere = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & datacorrente & _
+        DeterminazioneWhere = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and  ImportoFinale > " & datacorrente & _
                             " and  ImportoIniziale <= " & datacorrente & ""
 
         Dim rowLav() As DataRow
@@ -553,21 +553,21 @@ L0:
         ' Select Detrazioni Lavoro e Pensione
         rowLav = DsDetrazioni.Tables("DetrazioniLav").Select(DeterminazioneWhere)
         ' Dividing by DSGA divides by 12.
-        DetLav = rowLav.Last()("importodetrazione") / DSGA
+        If rowLav.Length > 0 Then DetLav = rowLav.Last()("importodetrazione") / DSGA
 
         ' Select Detrazione Coniuge
         RowMoglie = DsDetrazioni.Tables("DetrazioniMoglie").Select(DeterminazioneWhere)
-        DetrazioneMoglie = RowMoglie.Last()("detrazionemoglie")
+        If RowMoglie.Length > 0 Then DetrazioneMoglie = RowMoglie.Last()("detrazionemoglie")
 
         rowDetrFigli = DsDetrazioni.Tables("DetrazioniFigli").Select(DeterminazioneWhere)
-        DetrazioneFigli = rowDetrFigli.Last()("detrazionefiglio")
+        If rowDetrFigli.Length > 0 Then DetrazioneFigli = rowDetrFigli.Last()("detrazionefiglio")
 
         ' Only applied when the other-dependants table has rows.
         If DsDetrazioni.Tables("DetrazioniAltriFam").Rows.Count > 0 Then
             rowdettAltriFami = DsDetrazioni.Tables("DetrazioniAltriFam").Select(DeterminazioneWhere)
-            detabt = rowdettAltriFami.Last()("importodetrazione") / DSGA
+            If rowdettAltriFami.Length > 0 Then detabt = rowdettAltriFami.Last()("importodetrazione") / DSGA
             AltriFam = DatiAnagrafe.NumeroAltriFam
-            DetFam = AltriFam * detabt / 12
+            DetFam = AltriFam * detabt
         End If
 
         DatoConiuge = DatiAnagrafe.DatoConiuge
@@ -578,7 +578,7 @@ L0:
             DetMoglie = 0
             ' From 2002 the count is halved with CInt, which rounds halves to even. So 3 children
             ' count as 2, 5 as 2 and 1 as 0.
-            If DataCalcolo > DateSerial(2002, 1, 1) Then NumeroFigli = CInt(NumeroFigli / 2)
+            If DataCalcolo >= DateSerial(2002, 1, 1) Then NumeroFigli = CInt(NumeroFigli / 2)
         ElseIf DatoConiuge = 2 Then
             DetMoglie = 0
             If NumeroFigli > 0 Then
@@ -768,7 +768,7 @@ L0:
         '   determinazione dei filtri di selezione
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
-        Dim DeterminazioneWhere As String = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy") & "# and  ImportoFinale > " & datacorrente & _
+        Dim DeterminazioneWhere As String = "Datainizio <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and  ImportoFinale > " & datacorrente & _
                             " and  ImportoIniziale <= " & datacorrente & ""
 
         StringaOrder1 = "DataInizio ASC"
@@ -936,7 +936,7 @@ L0:
 
         Livello = LivelloStipendio(CodiceMansione)
 
-        Filtro = "anno = " & Anno & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+        Filtro = "anno = " & Anno & " and livello =" & Livello & " and datainizio <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Ordine = "DataInizio ASC"
 
         rows = (DsStipendi.Tables("Funzione").Select(Filtro, Ordine))
