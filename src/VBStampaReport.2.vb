@@ -43,6 +43,7 @@ Partial Module VBStampaReport
         ' The line height comes from the 9 point title font and drives every vertical step, so
         ' changing the font size also moves every row.
         Altezzariga = TypeFontStampa.Height
+        TypeFontStampaC.Dispose()
 
         Dim BaseAreaStampa As Integer
         BaseAreaStampa = VbStampaFunzioni.FoglioStampa.BaseAreaStampa
@@ -172,28 +173,26 @@ Partial Module VBStampaReport
                     Try
                         Select Case a
                             Case 1 'CodiceMotivazione
-                                ' Fields read with ToString turn DBNull into empty text. The other
-                                ' fields are assigned directly, so a DBNull value throws there and
-                                ' is caught by the cell handler.
+                                ' Fields read with ToString turn DBNull into empty text.
                                 DatiStampa(1, ii).Testo = r1("CodiceMotivazione").ToString
                             Case 2 'Data inizio
                                 DatiStampa(2, ii).Testo = r1("DataInizio").ToString
                             Case 3 'Mansione
-                                DatiStampa(3, ii).Testo = r1("NomeMansione")
+                                DatiStampa(3, ii).Testo = r1("NomeMansione").ToString
                             Case 4 'Anno
-                                DatiStampa(4, ii).Testo = r1("AnnoClasseStipendio")
+                                DatiStampa(4, ii).Testo = r1("AnnoClasseStipendio").ToString
                             Case 5 'Nome
-                                DatiStampa(5, ii).Testo = r1("NomeClasseStipendio")
+                                DatiStampa(5, ii).Testo = r1("NomeClasseStipendio").ToString
                             Case 6 'Posizione
-                                DatiStampa(6, ii).Testo = r1("PosizioneStipendio")
+                                DatiStampa(6, ii).Testo = r1("PosizioneStipendio").ToString
                             Case 7 'Ore fatte
-                                DatiStampa(7, ii).Testo = r1("OrarioSvolto")
+                                DatiStampa(7, ii).Testo = r1("OrarioSvolto").ToString
                             Case 8 'Ore aggiuntive
-                                DatiStampa(8, ii).Testo = r1("OreAggiuntive")
+                                DatiStampa(8, ii).Testo = r1("OreAggiuntive").ToString
                             Case 9 'Ore mansione
-                                DatiStampa(9, ii).Testo = r1("OreMansione")
+                                DatiStampa(9, ii).Testo = r1("OreMansione").ToString
                             Case 10 'Importo ad personam
-                                DatiStampa(10, ii).Testo = r1("ImportoAdpersonam")
+                                DatiStampa(10, ii).Testo = r1("ImportoAdpersonam").ToString
                         End Select
                         '******************************************************
                         'Stampa
@@ -281,6 +280,7 @@ Partial Module VBStampaReport
         Dim ImportoDescrizioni As Double
 
         Altezzariga = TypeFontStampa.Height
+        TypeFontStampaC.Dispose()
 
         Dim BaseAreaStampa As Integer
         BaseAreaStampa = VbStampaFunzioni.FoglioStampa.BaseAreaStampa
@@ -359,7 +359,7 @@ Partial Module VBStampaReport
         'Crea riga dei titoli
         '************************************************************
         Dim Interlinea As Integer = 2
-        For Posizione = 1 To 10
+        For Posizione = 1 To 9
             DatiStampa(Posizione, ii).Testo = VettoreTitoli(5)
             'con oggetto
             With DatiStampa(Posizione, ii)
@@ -397,7 +397,7 @@ Partial Module VBStampaReport
                 'Stampa riga corpo
                 '******************************
                 Dim a As Integer
-                For a = 1 To 10
+                For a = 1 To 9
                     Try
                         Select Case a
                             Case 1 'Mansione
@@ -409,25 +409,25 @@ Partial Module VBStampaReport
                                 DatiStampa(2, ii).Testo = r1("DataInizio").ToString
                                 Allineamento = StringAlignment.Center
                             Case 3 'DataFin 
-                                DatiStampa(3, ii).Testo = r1("DataFine")
+                                DatiStampa(3, ii).Testo = If(IsDBNull(r1("DataFine")), "", r1("DataFine"))
                                 Allineamento = StringAlignment.Center
                             Case 4 'Ore Fatte
-                                DatiStampa(4, ii).Testo = r1("OrarioSvolto")
+                                DatiStampa(4, ii).Testo = If(IsDBNull(r1("OrarioSvolto")), "", r1("OrarioSvolto"))
                                 Allineamento = StringAlignment.Center
                             Case 5 'Ore Mansione
-                                DatiStampa(5, ii).Testo = r1("Oremansione")
+                                DatiStampa(5, ii).Testo = If(IsDBNull(r1("Oremansione")), "", r1("Oremansione"))
                                 Allineamento = StringAlignment.Center
                             Case 6 'Tipo Preruolo
-                                DatiStampa(6, ii).Testo = r1("Tipopreruolo")
+                                DatiStampa(6, ii).Testo = r1("Tipopreruolo").ToString
                                 Allineamento = StringAlignment.Near
                             Case 7 'Anni
-                                DatiStampa(7, ii).Testo = r1("Anni")
+                                DatiStampa(7, ii).Testo = r1("Anni").ToString
                                 Allineamento = StringAlignment.Center
                             Case 8 'Mesi
-                                DatiStampa(8, ii).Testo = r1("Mesi")
+                                DatiStampa(8, ii).Testo = r1("Mesi").ToString
                                 Allineamento = StringAlignment.Center
                             Case 9 'Giorni
-                                DatiStampa(9, ii).Testo = r1("Giorni")
+                                DatiStampa(9, ii).Testo = r1("Giorni").ToString
                                 Allineamento = StringAlignment.Center
                         End Select
                         '******************************************************
