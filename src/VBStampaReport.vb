@@ -934,6 +934,8 @@ Partial Module VBStampaReport
             .Nome = "PensioneAnticipata"
             If Not IsDBNull(RigaDatiUtiliPensione("DataPensioneAnticipata_Q100")) Then
                 .Testo = RigaDatiUtiliPensione("DataPensioneAnticipata_Q100").ToString
+            Else
+                .Testo = ""
             End If
 
             .PosiX = PosiColX1 + TrasformainCentPollici(40)
