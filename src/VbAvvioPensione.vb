@@ -330,12 +330,16 @@ TrovaArcpens:
         Dim CodiceDipendeInUscita As String
         Try
             ' This first delete ignores any error, including a missing file. The second delete
-            ' runs only if the file still exists, and its failure is not caught here.
+            ' runs only if the file still exists, and its failure ends the save with False.
             My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
         Catch ex As Exception
         End Try
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PensSET.dat") Then
-            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+            Try
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+            Catch ex As Exception
+                Return False
+            End Try
         End If
         CodiceDipendeInUscita = DatiAnagrafe.CodiceDipende
         ' With save-at-exit off, a blank code is written, and the next start turns it into
@@ -360,7 +364,7 @@ TrovaArcpens:
                 writer.Close()
             End Using
         Catch ex As Exception
-            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\PensSET.dat") Then My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\PensSET.dat")
             ' Users outside the Administrators role are told the write needs administrator rights.
             ' The file is removed so that no partial copy is left.
             If Not My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) Then
@@ -616,7 +620,7 @@ TrovaArcpens:
             CnIrpef.Close()
         End Try
         Dim Motivazione As String
-        Dim Anno As Integer
+        Dim Anno As Object
         Dim DataInizio As Date
         Dim drs() As DataRow
         Dim dr As DataRow
@@ -1270,7 +1274,7 @@ TrovaArcpens:
 
                     mediaRivalutata = coeffraccordo * mediaistat
 
-                    Drw("Anno") = AnnoBase
+                    Drw("Anno") = drr("Anno")
                     Drw("MediaIstat") = mediaistat
                     Drw("MediaRivalutata") = mediaRivalutata
 
@@ -1368,7 +1372,7 @@ TrovaArcpens:
             Catch ex As Exception
             End Try
 
-            If System.IO.File.Exists("PensSET.dat") Then System.IO.File.Delete("PensSET.dat")
+            If System.IO.File.Exists(Application.StartupPath & "\PensSET.dat") Then System.IO.File.Delete(Application.StartupPath & "\PensSET.dat")
 
             DsInquadramenti.Clear()
             DsPensione.Clear()
@@ -1384,6 +1388,8 @@ TrovaArcpens:
                 End If
             End If
             Try
+                ChiudeTutteLeConnessioni()
+                CnIrpef.ConnectionString = ""
                 If CnIrpef.ConnectionString = "" Or CnStipendi.ConnectionString = "" Or CnPensDip.ConnectionString = "" Then
                     Do While Not AggiornaStringaConnessioneDatabase()
                         If Not SettaggioInizialePosizioneArchivi() Then
@@ -1515,6 +1521,7 @@ TrovaArcpens:
 
         Try
             file = System.IO.File.OpenText("Pensione.ini")
+            file.Close()
         Catch ex As Exception
             MostraErrore(ex, "Apre file INI")
             Return True
