@@ -92,7 +92,7 @@ Module VBCalcoli
             ' The career window ends one month before emoluments take over when they start before
             ' the pension date. Otherwise it ends at the pension date.
             If DataInizioUsoEmolumenti < AuxData Then AuxData = DataInizioUsoEmolumenti.AddMonths(-1)
-            SelStr = "DataCorrente >= #" & DataInizio91.ToString("MM/dd/yyyy") & "# AND DataCorrente <= #" & AuxData.ToString("MM/dd/yyyy") & "#"
+            SelStr = "DataCorrente >= #" & DataInizio91.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND DataCorrente <= #" & AuxData.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Motivazione = 0
 
             For Each Row As DataRow In VbAvvioPensione.DsCarriera.DatiCarriera.Select(SelStr)
@@ -203,7 +203,7 @@ Module VBCalcoli
                 Dim Selstring As String
                 DataInizioTFR = VbAvvioPensione.DatiAnagrafe.DataInizioTFR
 
-                Selstring = "Datacorrente = #" & DataInizioTFR.ToString("MM/dd/yyyy") & "#"
+                Selstring = "Datacorrente = #" & DataInizioTFR.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 RowAggiuntoSel = DsCalcoli.RiepilogoImportiStipendi.DefaultView.Find(DataInizioTFR)
                 If RowAggiuntoSel >= 0 Then
                     Motivazione = 45
@@ -236,7 +236,7 @@ Module VBCalcoli
             PrimaDataRiepilogo = DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(0)("Datacorrente")
 
             ' Inserisce eventuali date dei cambiamenti di stipendio
-            SelStr = "DataInizio >= #" & DataInizio91.ToString("MM/dd/yyyy") & "# AND DataInizio < #" & AuxData.ToString("MM/dd/yyyy") & "#"
+            SelStr = "DataInizio >= #" & DataInizio91.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND DataInizio < #" & AuxData.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             ' Change dates are taken from each table within the career window, end date excluded.
             ' They are inserted only when later than the first summary row, so nothing lands
@@ -503,7 +503,7 @@ Module VBCalcoli
         If VbAvvioPensione.DatiAnagrafe.DataInizioUsoEmolumenti < VbAvvioPensione.DatiAnagrafe.DataPensione Then
 
 
-            SelStr = "DataCorrente >= #" & DataInizioUsoEmolumenti.ToString("MM/dd/yyyy") & "#  AND DataCorrente <= #" & _DataFineantePensione.ToString("MM/dd/yyyy") & "#"
+            SelStr = "DataCorrente >= #" & DataInizioUsoEmolumenti.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#  AND DataCorrente <= #" & _DataFineantePensione.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             For Each Row As DataRow In VbAvvioPensione.DsCarriera.DatiCarriera.Select(SelStr)
                 RigaRiepilogoEmol = DsCalcoli.RiepilogoImportiStipendi.NewRow()
@@ -544,12 +544,11 @@ Module VBCalcoli
                         AnnoCorrente = DataCorrente.Year
                         MeseCorrente = DataCorrente.Month
 
-                        ' Anno and NumeroMese are compared separately, so the last of the sorted
-                        ' matches is the latest record whose month number is not above the current
-                        ' one. Example: for March 2015 with records only up to December 2014, it
-                        ' picks March 2014 when present. With no match the index is -1, which
-                        ' raises into the handler.
-                        SelDaEmol = "Codicelavoratore like '" & CodDipende & "'" & "   and Anno <= '" & AnnoCorrente & "' and NumeroMese <= '" & MeseCorrente & "'"
+                        ' The last of the sorted matches is the latest record not after the current
+                        ' month. Example: for March 2015 with records only up to December 2014, it
+                        ' picks December 2014. With no match the index is -1, which raises into
+                        ' the handler.
+                        SelDaEmol = "Codicelavoratore = '" & CodDipende.Replace("'", "''") & "'" & "   and (Anno < '" & AnnoCorrente & "' or (Anno = '" & AnnoCorrente & "' and NumeroMese <= '" & MeseCorrente & "'))"
                         OrderBy = "Anno ASC, NumeroMese ASC"
 
                         RowEmolumento = VbAvvioPensione.DsArcPensDip.Tables("CompensiMensiliTotali").Select(SelDaEmol, OrderBy)
@@ -569,7 +568,7 @@ Module VBCalcoli
             Mese = VbAvvioPensione.DatiAnagrafe.DataInizioUsoEmolumenti.Month
             Anno = VbAvvioPensione.DatiAnagrafe.DataInizioUsoEmolumenti.Year
 
-            SelDaEmol = "Codicelavoratore like '" & CodDipende & "'"
+            SelDaEmol = "Codicelavoratore = '" & CodDipende.Replace("'", "''") & "'"
             OrderBy = "Anno ASC, NumeroMese ASC"
 
             RowEmolumento = VbAvvioPensione.DsArcPensDip.Tables("CompensiMensiliTotali").Select(SelDaEmol, OrderBy)
@@ -780,7 +779,7 @@ Err_:
         Dim ContLavTFR As Integer
         Dim AppoCoeff As Integer
 
-        Dim ImpOrarioMensile As Integer
+        Dim ImpOrarioMensile As Single
 
         Dim DiffTfrbase As Decimal
         Dim DiffTfrLordo As Decimal
@@ -880,8 +879,8 @@ Err_:
         End If
         Do
 
-            ' Rows are read in table insertion order, not in the date-sorted view.
-            RigaMeseCorr = DsCalcoli.RiepilogoImportiStipendi.Rows(AppoCoeff)
+            ' Rows are read in the date-sorted view, starting from the TFR start row.
+            RigaMeseCorr = DsCalcoli.RiepilogoImportiStipendi.DefaultView(IndiceTFR + AppoCoeff).Row
             ImpOrarioMensile = RigaMeseCorr.Item("OreFatte") / RigaMeseCorr.Item("Orecontratto")
             StipendioMensile = RigaMeseCorr.Item("stipendio") * ImpOrarioMensile
             StipendioMensile = StipendioMensile + (RigaMeseCorr.Item("ImportoFisso") * ImpOrarioMensile)
@@ -895,6 +894,8 @@ Err_:
             ContingenzaMese = (RigaMeseCorr.Item("Contingenza") * ImpOrarioMensile) / 12
 
             TotaleMese = (StipendioMensile + ContingenzaMese) / DaStip
+            RivalsaI = (StipendioMensile / DaStip) * AliquotaStipendioTFR * 7.41 / 10000
+            RivalsaS = (ContingenzaMese / DaStip) * AliquotaIISTFR * 7.41 / 10000
 
             Do
                 RigaInserita = DsCalcoli.StipendiMensiliTFR.NewRow
@@ -906,8 +907,6 @@ Err_:
                 ' With both rates at 100 the factor is 7.41%, and the deduction is 0.5% of the
                 ' month's total. Example: 1600 salary plus 400 contingenza gives 148.20 gross, a
                 ' 10.00 deduction and 138.20 net.
-                RivalsaI = StipendioMensile * AliquotaStipendioTFR * 7.41 / 10000
-                RivalsaS = ContingenzaMese * AliquotaIISTFR * 7.41 / 10000
                 DiffTfrbase = RivalsaI + RivalsaS
                 ImportoPerRivalsa = TotaleMese
                 DiffTfrLordo = (RivalsaI + RivalsaS)
@@ -939,7 +938,7 @@ Err_:
                     DaStip = 1
                 End If
 
-                NextStipRow = DsCalcoli.RiepilogoImportiStipendi.Rows(AppoCoeff + 1)
+                NextStipRow = DsCalcoli.RiepilogoImportiStipendi.DefaultView(IndiceTFR + AppoCoeff + 1).Row
                 DataNext = NextStipRow.Item("Datacorrente")
 
             Loop While DataInizioTFR < DataNext
@@ -951,8 +950,7 @@ Err_:
         Loop While DataInizioTFR < DataCessazione
 
         Return True
-' Error 1 resumes silently. Any other error shows a message and resumes at the next statement, so
-' the loops keep going and the function can still return True.
+' Error 1 resumes silently. Any other error shows a message and the function returns False.
 Err_:
         Select Case Err.Number
             Case 1
@@ -961,7 +959,7 @@ Err_:
 
         MsgBox("Errore # " & Str(Err.Number) & " generato da " & Err.Source _
               & Chr(13) & Err.Description, vbOKOnly, "Errore")
-        Resume Next
+        Return False
     End Function
     ''' <summary>
     ''' Expands the summary into ImportiStipendiMensili. Each summary row fills the months from its
@@ -1156,7 +1154,7 @@ Err_:
             Dim DsServiziPreruolo As New DataView(VbAvvioPensione.DsArcPensDip.Tables("ServiziPreRuolo"))
             Dim Stringa As String
             ' LE29 services are left out.
-            Stringa = "codicelavoratore like '" & NumDipe & "' and CodiceTipopreruolo not like 'LE29'"
+            Stringa = "codicelavoratore = '" & NumDipe.Replace("'", "''") & "' and CodiceTipopreruolo not like 'LE29'"
             DsServiziPreruolo.RowFilter = Stringa
 
             DataInizioTFR = DateSerial(1992, 1, 1)
@@ -1302,7 +1300,7 @@ Err_:
 
                 Contingenza = ImpContingenza(CodiceMansione, AppoMese, ContingenzaMaternita)
 
-                CompensoAggiuntivi = ImpCompAggiuntivo(AppoMese, AnnoClasse, CodiceMansione, PosizioneClasse) * 12 + 9999
+                CompensoAggiuntivi = ImpCompAggiuntivo(AppoMese, AnnoClasse, CodiceMansione, PosizioneClasse) * 12
 
                 ImportoFisso = ImportiFissi(CodiceMansione, AppoMese)
                 Vacanza = VacanzAumento(AppoMese, AnnoClasse, CodiceMansione, RowLavoro)
@@ -1318,9 +1316,8 @@ Err_:
                 SqlLavoro = "Anno = " & AnnoLavoro & " and mese >= " & MeseLavoro & ""
                 Dim CollIns() As DataRow
                 ' The first row of this year at or after this month is taken. Rows were created in
-                ' month order, so this is the current month's row when it exists. A missing row
-                ' makes CollIns(0) raise IndexOutOfRangeException, which is caught silently and
-                ' ends the work with True.
+                ' month order, so this is the current month's row when it exists. When no row
+                ' matches, the month is skipped and the next one is evaluated.
                 CollIns = VbAvvioPensione.DsRiepilogoStipendi.ImpStipMensPreruolo.Select(SqlLavoro)
 
                 ' Days use a 30-day month. The first month counts 30 − start day + 1, the last
@@ -1329,16 +1326,17 @@ Err_:
                 ' of one month gives 16.
                 NumGiorniLavorativi = 30
 
-                If MeseLavoro = DataInizio.Month And MeseLavoro = DataFine.Month Then
+                If MeseLavoro = DataInizio.Month And AnnoLavoro = DataInizio.Year And MeseLavoro = DataFine.Month And AnnoLavoro = DataFine.Year Then
                     NumGiorniLavorativi = DateDiff(DateInterval.Day, DataInizio, DataFine)
                     NumGiorniLavorativi = NumGiorniLavorativi + 1
-                ElseIf MeseLavoro = DataInizio.Month Then
+                ElseIf MeseLavoro = DataInizio.Month And AnnoLavoro = DataInizio.Year Then
                     NumGiorniLavorativi = 30 - DataInizio.Day + 1
-                ElseIf MeseLavoro = DataFine.Month Then
+                ElseIf MeseLavoro = DataFine.Month And AnnoLavoro = DataFine.Year Then
                     NumGiorniLavorativi = DataFine.Day
                 End If
                 If NumGiorniLavorativi > 30 Then NumGiorniLavorativi = 30
 
+                If CollIns.Length > 0 Then
                 With CollIns(0)
                     ' stipendio and Contingenza are overwritten, while the other columns
                     ' accumulate, so overlapping services add up there.
@@ -1358,6 +1356,7 @@ Err_:
                     .Item("CompensiAggiuntiviEffettivi") += Math.Round((Convert.ToSingle(ImportoOreAggiuntive + CompensoAggiuntivi) * Coeff * NumGiorniLavorativi) / 360, 2)
 
                 End With
+                End If
                 AppoMese = AppoMese.AddMonths(1)
                 ' Stops after the end month.
                 If (AppoMese.Month > DataFine.Month And AppoMese.Year = DataFine.Year) Or AppoMese.Year > DataFine.Year Then
@@ -1409,7 +1408,7 @@ Err_:
 
         Dim SelEmoluemnti As New DataView(VbAvvioPensione.DsArcPensDip.Tables("CompensiMensiliTotali"))
         Dim DatiMesi As New DataView(VbAvvioPensione.DsArcPensDip.Tables("DatiMesi"))
-        SelEmoluemnti.RowFilter = "Codicelavoratore like '" & VbAvvioPensione.DatiAnagrafe.CodiceDipende & "'"
+        SelEmoluemnti.RowFilter = "Codicelavoratore = '" & VbAvvioPensione.DatiAnagrafe.CodiceDipende.Replace("'", "''") & "'"
         ' Sorted by year and month, so the last record is the most recent one and sets
         ' DataInizioUsoEmolumenti.
         SelEmoluemnti.Sort = "Codicelavoratore, Anno, numeroMese ASC"
@@ -1748,11 +1747,15 @@ Err_:
             DataFinale = DateSerial(Anno, 12, 31)
             Stringa = "Anno = " & Anno & ""
 
-            ' When the start and the cessation fall in the same year, only the first branch
-            ' applies, so that year's filter has no upper month.
+            ' When the start and the cessation fall in the same year, the first branch also sets
+            ' the upper month.
             If Anno = DataTFRinizio.Year Then
                 DataTFRFine = DataTFRinizio
                 Stringa = "Anno = " & Anno & " and mese >= " & DataTFRFine.Month & ""
+                If Anno = DataCessazione.Year Then
+                    DataFinale = DataCessazione
+                    Stringa = Stringa & "  and Mese <= " & DataFinale.Month & ""
+                End If
             ElseIf Anno = DataCessazione.Year Then
                 DataFinale = DataCessazione
                 Stringa = "Anno = " & Anno & "  and Mese <= " & DataFinale.Month & ""
@@ -2025,7 +2028,7 @@ Err_:
         Dim ColDati() As DataRow
         ColDati = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Select(SelStr)
         If ColDati.Length <= 0 Then
-            SelStr = "DataCorrente >= #" & VbAvvioPensione.DatiAnagrafe.DataCalcoloStipendio.ToString("MM/dd/yyyy") & "#"
+            SelStr = "DataCorrente >= #" & VbAvvioPensione.DatiAnagrafe.DataCalcoloStipendio.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             ColDati = VbAvvioPensione.DsCalcoli.RiepilogoImportiStipendi.Select(SelStr)
         End If
 
@@ -2264,16 +2267,17 @@ Err_:
         Select Case DataRiferimentoStipendio
             Case Is <= DateSerial(2003, 12, 31)
                 Irpef = CalcoloIrpef(CSng(ImportoRetribuzione) - RiduzioneIrpef * 12, PercIrpef, DataRiferimentoStipendio)
+                ImporTDRatteid3 = CSng(ImportoRetribuzione) - RiduzioneIrpef * 12
 
             Case DateSerial(2003, 12, 31) To DateSerial(2004, 12, 31)
                 ImporTDRatteid3 = ImportoT - NoTaxAResult - Riddu
                 Irpef = CalcoloIrpef(ImporTDRatteid3, Percaltre, DataRiferimentoStipendio)
-                PercIrpef = CSng((IrpefNetta * 100) / ImporTDRatteid3)
+                PercIrpef = CSng((Irpef * 100) / ImporTDRatteid3)
 
             Case DateSerial(2005, 1, 1) To DateSerial(2006, 12, 31)
                 ImporTDRatteid3 = ImportoT - NoTaxAResult - DEtrazione - Riddu
                 Irpef = CalcoloIrpef(ImporTDRatteid3, Percaltre, DataRiferimentoStipendio)
-                PercIrpef = CSng((IrpefNetta * 100) / ImporTDRatteid3)
+                PercIrpef = CSng((Irpef * 100) / ImporTDRatteid3)
             Case Is >= DateSerial(2007, 1, 1)
                 ImporTDRatteid3 = ImportoT - Riddu
                 Irpef = CalcoloIrpef(ImporTDRatteid3, PercIrpef, DataRiferimentoStipendio)
@@ -2310,6 +2314,8 @@ Err_:
         ' reduced the taxable base.
         If DataRiferimentoStipendio < DateSerial(2005, 1, 1) Or DataRiferimentoStipendio > DateSerial(2006, 12, 31) Then
             IrpefNetta = Irpef - ((ConiugeTOT + FigliTOT + LavDippreTOT + AltriFamiliariTOT) * 12)
+        Else
+            IrpefNetta = Irpef
         End If
 
         IrpefNetta = IrpefNetta + (AltriIrpef * 12)
@@ -2461,12 +2467,16 @@ Err_:
                     ShowError()
                     Resume Next
                 End If
-                If AnnoBasePensione >= 3 Then Exit Sub
+                If AnnoBasePensione >= 3 Then Exit Select
 
             Case Else
 
                 ShowError()
         End Select
+        VbAvvioPensione.DatiAnagrafe.AnnoCalcoloStipendio = AppoAnno
+        VbAvvioPensione.DatiAnagrafe.MeseCalcoloStipendio = MesecalcoloStipendio
+        VbAvvioPensione.DatiAnagrafe.AnnoPensione(True) = AppoAnnoP
+        VbAvvioPensione.DatiAnagrafe.MesePensione(True) = MesePensioneBase
 
     End Sub
 
