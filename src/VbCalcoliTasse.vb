@@ -70,17 +70,17 @@ Module VbCalcoliTasse
         If DataCalcolo > DateSerial(2010, 1, 1) Then
             ' Cases are tried in order and the ranges overlap, so 29000 to 29200 gets 10 and
             ' only 29201 to 34700 gets 20. ImpCor is Decimal, so a fractional amount between
-            ' two ranges, such as 34700.5 or 35000.5, falls to Case Else and gets 0.
+            ' two whole limits, such as 34700.5 or 35000.5, falls in the higher range.
             Select Case ImpCor
                 Case 29000 To 29200
                     Asilo = 10
                 Case 29001 To 34700
                     Asilo = 20
-                Case 34701 To 35000
+                Case 34700 To 35000
                     Asilo = 30
-                Case 35001 To 35100
+                Case 35000 To 35100
                     Asilo = 20
-                Case 35101 To 35200
+                Case 35100 To 35200
                     Asilo = 10
                 Case Else
                     Asilo = 0
@@ -163,6 +163,7 @@ Module VbCalcoliTasse
                     CnIrpef.Open()
                     DaNoTaxFamiglia.Fill(RsNoTaxFamiglia, "NoTaxFamiglia")
                 Catch Err As Exception
+                    Return 0
                 Finally
                     CnIrpef.Close()
                 End Try
@@ -172,7 +173,7 @@ Module VbCalcoliTasse
                 End If
                 Dim DCalcolo As Date = DataCalcolo
                 ' devo trova la hprima data dopo calcolo
-                Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+                Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 DataTrovata = RsNoTaxFamiglia.Tables("NoTaxFamiglia").Select(Query)
                 If DataTrovata.Length = 0 Then
                     MsgBar("ERRORE: Non trovato data in NO tax Family", 0)
@@ -315,18 +316,18 @@ Module VbCalcoliTasse
         '--------------------------------------------------------------
         ' Asilo Denari 6.1.2 Revision 10/12/2013 -----------------------------------------------------------
         If DataCalcolo > DateSerial(2010, 1, 1) Then
-            ' Same bands as in DetrazioniConiuge: the first matching range wins, and
-            ' fractional amounts between ranges get 0.
+            ' Same bands as in DetrazioniConiuge: the first matching range wins, and a
+            ' fractional amount between two whole limits falls in the higher range.
             Select Case ImpCor
                 Case 29000 To 29200
                     Asilo = 10
                 Case 29001 To 34700
                     Asilo = 20
-                Case 34701 To 35000
+                Case 34700 To 35000
                     Asilo = 30
-                Case 35001 To 35100
+                Case 35000 To 35100
                     Asilo = 20
-                Case 35101 To 35200
+                Case 35100 To 35200
                     Asilo = 10
                 Case Else
                     Asilo = 0
@@ -345,13 +346,13 @@ Module VbCalcoliTasse
         PerDet = CSng(DetMin) + (CSng(DetLav) * Asil) + CSng(Asilo)
         ' With DetLav, the share and Asilo not negative, PerDet exceeds DetMin whenever the
         ' share or Asilo adds something. Otherwise PerDet equals DetMin: a positive DetMin
-        ' then returns DetLav, and a DetMin of 0 returns 0.
+        ' then returns DetMin, and a DetMin of 0 returns 0.
         If PerDet > DetMin Then
             Det = PerDet
             Return Det
         Else
             If PerDet > 0 And PerDet <= (DetLav + DetMin) Then
-                Det = DetLav
+                Det = DetMin
                 Return Det
             Else
                 If PerDet < 0 Then
@@ -409,6 +410,7 @@ Module VbCalcoliTasse
                 DaIrpefRegione.Fill(RsIrpefRegione, "IrpefRegione")
                 DaDateIrpefRegione.Fill(RsIrpefRegione, "DateIrpefRegione")
             Catch Err As Exception
+                Return 0
             Finally
                 CnIrpef.Close()
             End Try
@@ -421,12 +423,12 @@ Module VbCalcoliTasse
             ImpCorr = Replace(ImpCorr, ",", ".")
             Qriday = DataCalcolo.Day
             ' devo trova la hprima data dopo calcolo
-            Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+            Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             DateIrpefRegione = RsIrpefRegione.Tables("DateIrpefRegione").Select(Query)
             ' Last throws when no start date is on or before DataCalcolo, so the table must
             ' cover every date passed in.
             DataImportoRif = DateIrpefRegione.Last.Item("DataInizio")
-            Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & ImpCorr & ""
+            Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & ImpCorr & ""
             ' The last match is taken as the bracket. This relies on the rows keeping the
             ' ImportoFinale order of the query. An amount below the lowest ImportoIniziale
             ' leaves no match, and Last throws.
@@ -495,6 +497,7 @@ Module VbCalcoliTasse
                 DaAliquoteIrpef.Fill(RsAliquoteIrpef, "AliquoteIrpef")
                 DaDateIrpef.Fill(RsAliquoteIrpef, "DateIrpef")
             Catch Err As Exception
+                Return 0
             Finally
                 CnIrpef.Close()
             End Try
@@ -506,10 +509,10 @@ Module VbCalcoliTasse
             ImpCorr = Replace(ImpCorr, ",", ".")
             Qriday = DataCalcolo.Day
             ' devo trova la hprima data dopo calcolo
-            Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+            Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             DateIrpef = RsAliquoteIrpef.Tables("DateIrpef").Select(Query)
             DataImportoRif = DateIrpef.Last.Item("DataInizio")
-            Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & ImpCorr & ""
+            Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & ImpCorr & ""
             aliqueteIrpef = RsAliquoteIrpef.Tables("AliquoteIrpef").Select(Query)
             ImpFinerif = aliqueteIrpef.Last.Item("ImportoFinale")
             ImpIniziorif = aliqueteIrpef.Last.Item("importoiniziale")
@@ -568,6 +571,7 @@ Module VbCalcoliTasse
             DaDateRiduz.Fill(RsRiduz, "DateRiduzioni")
             DaQRiduz.Fill(RsRiduz, "Qriduzioni")
         Catch Err As Exception
+            Return False
         Finally
             CnIrpef.Close()
         End Try
@@ -582,11 +586,11 @@ Module VbCalcoliTasse
             CalcoloRiduzioni = False
             Exit Function
         End If
-        Query = "datainizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Query = "datainizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DataTrovata = RsRiduz.Tables("DateRiduzioni").Select(Query)
         ' Last throws when no start date is on or before DataCalcolo.
         DataCedola = DataTrovata.Last.Item("DataInizio")
-        Query = "DataInizio = #" & DataCedola.ToString("MM/dd/yyyy") & "#"
+        Query = "DataInizio = #" & DataCedola.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' Only reduction rows with exactly the start date found above are used. The join
         ' leaves out reductions whose code has no TipoRiduzioni row.
         For Each Riga As DataRow In RsRiduz.Tables("QRiduzioni").Select(Query)
@@ -699,6 +703,7 @@ Module VbCalcoliTasse
             DaAliquoteIrpef.Fill(RsAliquoteIrpef, "AliquoteIrpef")
             DaDateIrpef.Fill(RsAliquoteIrpef, "DateIrpef")
         Catch Err As Exception
+            Return 0
         Finally
             CnIrpef.Close()
         End Try
@@ -709,10 +714,10 @@ Module VbCalcoliTasse
         ImpCorr = Replace(ImpCorr, ",", ".")
         Qriday = DataCalcolo.Day
         ' devo trova la hprima data dopo calcolo
-        Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy") & "#"
+        Query = "DataInizio <= #" & DataCalcolo.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DateIrpef = RsAliquoteIrpef.Tables("DateIrpef").Select(Query)
         DataImportoRif = DateIrpef.Last.Item("DataInizio")
-        Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy") & "# and ImportoIniziale <= " & ImpCorr & ""
+        Query = "datainizio = #" & DataImportoRif.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and ImportoIniziale <= " & ImpCorr & ""
         aliqueteIrpef = RsAliquoteIrpef.Tables("AliquoteIrpef").Select(Query)
         ImpFinerif = aliqueteIrpef.Last.Item("ImportoFinale")
         ImpIniziorif = aliqueteIrpef.Last.Item("importoiniziale")
