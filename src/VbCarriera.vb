@@ -175,7 +175,7 @@ Module VbCarriera
             Case 13, 14
                 VbAvvioPensione.DatiAnagrafe.DataInizioUsoEmolumenti = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
             Case Else
-                Dim Condizione As String = "codicelavoratore like '" + VbAvvioPensione.CodiceDipende + "' and (codicemansione = 13 or codicemansione = 14)"
+                Dim Condizione As String = "codicelavoratore = '" + VbAvvioPensione.CodiceDipende.Replace("'", "''") + "' and (codicemansione = 13 or codicemansione = 14)"
                 Dim ArrayOrdineore As String = " datainizio  ASC"
                 Dim RipEmolumenti() As DataRow = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select(Condizione, ArrayOrdineore)
                 If RipEmolumenti.Length > 0 Then
@@ -292,8 +292,7 @@ Module VbCarriera
     End Function
 
     Public Function AggiornaCarriera() As Boolean
-        ' Runtime errors go to ShowError and then resume at the next statement. The function
-        ' therefore does not return False for them and can still reach Return True.
+        ' Runtime errors go to ShowError and then the function returns False.
         On Error GoTo Errore
         Dim C_DatePensionamento As ClsDatePensionamento
         Dim Codice_Motivazione As String
@@ -434,7 +433,7 @@ Module VbCarriera
 
         '____________________________________________________________________
         DatiServiz = New DataView(VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo"))
-        DatiServiz.RowFilter = "codicelavoratore like '" + CodiceDipende + "'"
+        DatiServiz.RowFilter = "codicelavoratore = '" + CodiceDipende.Replace("'", "''") + "'"
         DatiServiz.Sort = " datainizio  ASC"
 
         If DatiServiz.Count = 0 Then
@@ -494,7 +493,7 @@ Module VbCarriera
         DatiCarr.Sort = "DataCorrente Asc"
 
         Dim RipServiziRuolo() As DataRow
-        RipServiziRuolo = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select("codiceLavoratore like '" & CodiceDipende & "'", " datainizio  ASC")
+        RipServiziRuolo = VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select("codiceLavoratore = '" & CodiceDipende.Replace("'", "''") & "'", " datainizio  ASC")
 
         If RipServiziRuolo.Length > 0 Then
             For Each RigaServiziRuolo As DataRow In RipServiziRuolo
@@ -659,7 +658,7 @@ Module VbCarriera
         Return True
 Errore:
         ShowError()
-        Resume Next
+        Return False
     End Function
 
     ''' <summary>
@@ -779,7 +778,7 @@ Errore:
         Dim CondizioneRicerca As String = ""
         Dim DataInizialeTabella As Date = DataVuota
         Dim DataFinaleTabella As Date = DataVuota
-        CondizioneRicerca = "Datainizio < = #" & DataIniziale & "#"
+        CondizioneRicerca = "Datainizio < = #" & FormatoDataFiltro(DataIniziale) & "#"
 
         Dim RipDate() As DataRow = VbAvvioPensione.DsArcPensDip.Tables("QueCompensiMensiliTotali").Select(CondizioneRicerca)
 
@@ -791,7 +790,7 @@ Errore:
             Return False
         End If
 
-        CondizioneRicerca = "Datainizio > #" & DataFinale & "#"
+        CondizioneRicerca = "Datainizio > #" & FormatoDataFiltro(DataFinale) & "#"
         Dim RipDateFinali() As DataRow = VbAvvioPensione.DsArcPensDip.Tables("QueCompensiMensiliTotali").Select(CondizioneRicerca)
         ' With no row after DataFinale, DataFinaleTabella stays at 1/1/0001 and the filter is
         ' open-ended.
@@ -799,10 +798,10 @@ Errore:
             DataFinaleTabella = CDate(RipDateFinali(0).Item("DataInizio"))
 
         If DataInizialeTabella <= DataIniziale And DataFinaleTabella >= DataFinale Then
-            CondizioneRicerca = "Datainizio > = #" & DataInizialeTabella & "# and Datainizio < #" & DataFinaleTabella & "#"
+            CondizioneRicerca = "Datainizio > = #" & FormatoDataFiltro(DataInizialeTabella) & "# and Datainizio < #" & FormatoDataFiltro(DataFinaleTabella) & "#"
 
         ElseIf DataInizialeTabella <= DataIniziale And DataFinaleTabella = DataVuota Then
-            CondizioneRicerca = "Datainizio > = #" & DataInizialeTabella & "#"
+            CondizioneRicerca = "Datainizio > = #" & FormatoDataFiltro(DataInizialeTabella) & "#"
         End If
 
 
@@ -811,6 +810,9 @@ Errore:
         If RigaCorrente.Length >= 0 Then Return True
         Return False
 
+    End Function
+    Private Function FormatoDataFiltro(ByVal Data As Date) As String
+        Return Data.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
     End Function
     Public Sub AggiornaDateInCarriera(ByVal DataCor As Date, ByVal IndiceMotivo As Integer, Optional ByVal Stato As Integer = 0)
         Dim Codicemotivazione As Integer
@@ -887,7 +889,7 @@ Errore:
         End If
 
         If DataPreruoloEffettiva > #1/1/1960# And DataCor > DataPreruoloEffettiva Then
-            If IndiceMotivo < 49 And IndiceMotivo > 50 Then
+            If IndiceMotivo < 49 Or IndiceMotivo > 50 Then
                 MsgBar("Attenzione: La data corrente è successiva alla data di pensionamento", 0)
                 Exit Sub
             End If
@@ -904,7 +906,7 @@ Errore:
             ' When a row already exists on the same date, a repeated code changes nothing, and 41
             ' or 45 landing on a 46 row are ignored. A 50 landing on a 3 row keeps the 3; on any
             ' other row, 50 replaces the code.
-            indice1 = DatiCarr.Find("#" & DataCor.ToShortDateString & "#")   ' Ruolo effettivo
+            indice1 = DatiCarr.Find(DataCor)   ' Ruolo effettivo
             If indice1 >= 0 Then
                 If IndiceMotivo = DatiCarr.Item(indice1).Item("Codicemotivazione") Then Exit Sub
                 If IndiceMotivo = 41 And DatiCarr.Item(indice1).Item("Codicemotivazione") = 46 Then Exit Sub
@@ -1024,7 +1026,7 @@ errore:
         DataInizioRipLocal = VbAvvioPensione.DatiAnagrafe.DataInizioContributivo.AddDays(-1)
         DataIniz_Prec = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
         DatiServiz = New DataView(VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo"))
-        DatiServiz.RowFilter = "codicelavoratore like '" & VbAvvioPensione.DatiAnagrafe.CodiceDipende & "'"
+        DatiServiz.RowFilter = "codicelavoratore = '" & VbAvvioPensione.DatiAnagrafe.CodiceDipende.Replace("'", "''") & "'"
         DatiServiz.Sort = "DataInizio  ASC"
         ' ToTable copies the filtered rows. The synthetic 101 and 27 rows added below live only in
         ' this copy and never reach DsArcPensDip.
@@ -1463,7 +1465,7 @@ errore:
             DataTrovata = DataIniziale
             FasciaTrovata = FasciaIniziale
             Return True
-        ElseIf Anni < 1995 And FasciaIniziale = 40 And TipoRicerca = 1 Then
+        ElseIf Anni <= 1995 And FasciaIniziale = 40 And TipoRicerca = 1 Then
             MsgBar("TrovaFasciaStip: Si è già alla fascia più alta", 0)
             DataTrovata = DataIniziale
             FasciaTrovata = FasciaIniziale
@@ -1597,7 +1599,7 @@ errore:
         DvDatiCarriera.Sort = "datacorrente asc"
 
         DataAssolDebiti = #12/31/1995#.AddDays(1)
-        CondizioneRicerca = "datacorrente = #" & DataAssolDebiti.ToString("MM/dd/yyyy") & "#"
+        CondizioneRicerca = "datacorrente = #" & DataAssolDebiti.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DvDatiCarriera.RowFilter = CondizioneRicerca
 
         If DvDatiCarriera.Count = 1 Then
@@ -1611,8 +1613,10 @@ errore:
         If DvDatiCarriera.Count > 0 Then
             DataRiferimentoEco = CDate(DvDatiCarriera.Item(0).Item("DataCorrente"))
         Else
+            DvDatiCarriera.RowFilter = Nothing
             DataRiferimentoEco = CDate(DvDatiCarriera.Item(0).Item("DataCorrente"))
         End If
+        DvDatiCarriera.RowFilter = Nothing
 
         indice = 0
         DvDatiCarriera.Sort = "datacorrente asc"
@@ -1855,7 +1859,7 @@ errore:
         Indice = 0
 
         For Each RigaCorrente In DvDatiCarriera
-            CodiceMotivazione = DvDatiCarriera.Item(Indice).Item("codicemotivazione")
+            CodiceMotivazione = RigaCorrente("codicemotivazione")
 
             If RigaCorrente("oremansione").ToString <> "" Then
                 OreRifMans = CInt(RigaCorrente("oremansione"))
@@ -1985,7 +1989,7 @@ errore:
 
         ' Side effect: this copies the employee code into VbAvvioPensione.CodiceDipende.
         VbAvvioPensione.CodiceDipende = VbAvvioPensione.DatiAnagrafe.CodiceDipende
-        ArrayServizi = "codicelavoratore like '" & VbAvvioPensione.CodiceDipende & "' and validopensione = true "
+        ArrayServizi = "codicelavoratore = '" & VbAvvioPensione.CodiceDipende.Replace("'", "''") & "' and validopensione = true "
         Dim Servizi() As DataRow = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(ArrayServizi)
 
         If Servizi.Length = 0 Then
@@ -2326,10 +2330,12 @@ errore:
             VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows(IndiceRiga).Item("TotaleAccessorio") = AccessoriTotale
 
             IndiceRiga = IndiceRiga + 1
-            Anno = VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows(IndiceRiga).Item("Anno")
-            NumeroMesi = VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows(IndiceRiga).Item("NumeroMesi")
+            If IndiceRiga <= VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows.Count - 1 Then
+                Anno = VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows(IndiceRiga).Item("Anno")
+                NumeroMesi = VbAvvioPensione.DsCalcoli.Tables("StipendioTotaleAnno").Rows(IndiceRiga).Item("NumeroMesi")
 
-            DataInizioCalcoli = DateSerial(Anno, 12 - (NumeroMesi - 1), 1)
+                DataInizioCalcoli = DateSerial(Anno, 12 - (NumeroMesi - 1), 1)
+            End If
 
         End While
 
