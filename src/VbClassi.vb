@@ -169,7 +169,7 @@ Module VbClassi
                 TotAnzianita = TotAnzianita + 1
             End If
             DataAppoggio = _DataCalcolo
-            If DataAppoggio < DateSerial(1, 1, 1993) Then
+            If DataAppoggio < DateSerial(1993, 1, 1) Then
                 _Percentuale = PercentualeRetributivo(DataAppoggio, 0, TotAnzianita, PercTot)
             End If
 
@@ -221,7 +221,8 @@ Module VbClassi
                         Return Round(Percent1 * MesiTotali, 4)
                     Else
                         Dim NNN As Single
-                        NNN = Round(Percent2 * MesiTotali, 4)
+                        NNN = Round(Percent2 * MesiTotali + QuotaA, 4)
+                        Return NNN
                     End If
             End Select
 
