@@ -36,23 +36,28 @@ Module VBLeggeArchivi
         Dim ee As Exception
         Dim IndiceChr As Short
 
-        ' EliminaApostrofoDaNome takes its argument ByRef, so these two calls also write the
-        ' cleaned text (no spaces, apostrophes or dots) back into DatiAnagrafe.Cognome and Nome.
-        ConCognome = EliminaApostrofoDaNome(VbAvvioPensione.DatiAnagrafe.Cognome)
-        ConNome = EliminaApostrofoDaNome(VbAvvioPensione.DatiAnagrafe.Nome)
+        ' EliminaApostrofoDaNome takes its argument ByRef. The extra parentheses pass copies, so
+        ' DatiAnagrafe.Cognome and Nome keep their text, and the cleaned text (no spaces,
+        ' apostrophes or dots) is used below.
+        ConCognome = EliminaApostrofoDaNome((VbAvvioPensione.DatiAnagrafe.Cognome))
+        ConNome = EliminaApostrofoDaNome((VbAvvioPensione.DatiAnagrafe.Nome))
 
         If (ConCognome & ConNome).Length <= 0 Then
             _CodiceTrovato = ""
             Return False
         End If
 
-        ' Cognome must hold at least one character here. First throws on an empty string, and this
-        ' call is outside the Try.
-        PrimeDueLettere = VbAvvioPensione.DatiAnagrafe.Cognome.First
+        ' An empty surname cannot give a code, so the function returns False before First is
+        ' called outside the Try.
+        If ConCognome.Length = 0 Then
+            _CodiceTrovato = ""
+            Return False
+        End If
+        PrimeDueLettere = ConCognome.First
         Try
             ' With an empty Nome, First throws and the exception is swallowed. That leaves a
             ' single letter, which the loop below pads from the surname.
-            PrimeDueLettere = PrimeDueLettere & VbAvvioPensione.DatiAnagrafe.Nome.First
+            PrimeDueLettere = PrimeDueLettere & ConNome.First
 
         Catch ee
         End Try
@@ -65,9 +70,9 @@ Module VBLeggeArchivi
             If PrimeDueLettere.Length > 2 Then
                 PrimeDueLettere = PrimeDueLettere.Substring(1)
             ElseIf PrimeDueLettere.Length < 2 Then
-                If VbAvvioPensione.DatiAnagrafe.Cognome.Length > 2 Then
+                If ConCognome.Length > 2 Then
                     elta = elta + 1
-                    PrimeDueLettere = PrimeDueLettere & VbAvvioPensione.DatiAnagrafe.Cognome.Substring(elta, 1)
+                    PrimeDueLettere = PrimeDueLettere & ConCognome.Substring(elta, 1)
                 Else
                     _CodiceTrovato = ""
                     Return False
@@ -98,8 +103,8 @@ Module VBLeggeArchivi
 
         ' 65 and 90 are the character codes of "A" and "Z". The first pass rechecks the code
         ' already found to be taken. Each later pass replaces the second letter with the character
-        ' after IndiceChr. Once IndiceChr reaches 90 the search stops and returns False.
-        IndiceChr = 65
+        ' of IndiceChr, from "A" to "Z". After "Z" has been tried the search stops and returns False.
+        IndiceChr = 64
         Do
             If ControllaMemorizzazioneCodice(CodiceApplicazione) = False Then
                 _CodiceTrovato = CodiceApplicazione
@@ -111,7 +116,7 @@ Module VBLeggeArchivi
             ElseIf IndiceChr >= 90 Then
                 Exit Do
             End If
-            LettFinale = Chr(IndiceChr + 1)
+            LettFinale = Chr(IndiceChr)
             CodiceApplicazione = UCase(LettIniziale & LettFinale & DataCorrente.ToOADate.ToString).Substring(0, 7)
         Loop
         Return False
@@ -395,22 +400,23 @@ Module VBLeggeArchivi
 
 
         ' Month and year of the stored cessation date are passed in as the supplied cessation. If
-        ' the resulting pension date is the day after cessation, or the cessation year is not
-        ' later than the pension year, the date is not treated as supplied.
+        ' the resulting pension date is the day after cessation, or the supplied date is refused
+        ' (DataErrata), the date is not treated as supplied.
         If RigaAnagrafe.IsNull("DataCessazione") = False And IsDate(RigaAnagrafe.Item("DataCessazione")) Then
 
             VbAvvioPensione.DatiAnagrafe.MeseCessazioneFornito() = RigaAnagrafe.Item("DataCessazione").month.ToString
             VbAvvioPensione.DatiAnagrafe.AnnoCessazioneFornito() = RigaAnagrafe.Item("DataCessazione").year.ToString
+            VbAvvioPensione.DatiAnagrafe.FlagDataCessazioneFornita() = True
 
-            If VbAvvioPensione.DatiAnagrafe.DataPensione = VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro.AddDays(1) Or VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro.Year <= VbAvvioPensione.DatiAnagrafe.DataPensione.Year() Then
+            If VbAvvioPensione.DatiAnagrafe.DataPensione = VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro.AddDays(1) Or VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro <= VbAvvioPensione.DatiAnagrafe.DataErrata Then
                 VbAvvioPensione.DatiAnagrafe.FlagDataCessazioneFornita() = False
             End If
         End If
         VbAvvioPensione.DatiAnagrafe.C_Carriera.CalcolaInquadramentoIniziale()
 
-        ' LIKE without wildcards matches the whole code. DataTable comparisons ignore case unless
+        ' The whole code is compared, quotes doubled. DataTable comparisons ignore case unless
         ' the table's CaseSensitive is set.
-        QueryServiziRuolo = "Codicelavoratore like '" & CodiceDipende & "'"
+        QueryServiziRuolo = "Codicelavoratore = '" & CodiceDipende.Replace("'", "''") & "'"
         RigheServizi = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(QueryServiziRuolo)
 
 
@@ -516,7 +522,9 @@ L0:
                 RigaCorrente("CodiceLavoratore") = UCase(CodiceSostituto)
                 ' If the key set above is "NESSUNO", CaricaDati replaces it with CodiceDaSalvare.
                 ' Any other key is kept as written.
-                CaricaDati(RigaCorrente, CodiceDaSalvare)
+                If CaricaDati(RigaCorrente, CodiceDaSalvare) = False Then
+                    Return False
+                End If
                 VbAvvioPensione.DsArcPensDip.Tables("Anagrafe").Rows.Add(RigaCorrente)
 
             End If
@@ -557,7 +565,7 @@ L0:
         CodiceSostituto = CodiceDaSovrascrivere
 
 
-        RichiestaQuery = "CodiceLavoratore like '" & CodiceSostituto & "'"
+        RichiestaQuery = "CodiceLavoratore = '" & CodiceSostituto.Replace("'", "''") & "'"
         ' The placeholder's Anagrafe row was already renamed above. CancellaDipende therefore
         ' finds no Anagrafe row and only marks the "NESSUNO" rows of DatiPeriodiPensione and
         ' ServiziRuolo as deleted; AcceptChanges then settles that in memory.
@@ -914,7 +922,7 @@ L0:
         Dim IndiceServizi As Integer
 
 
-        QueryServiziRuolo = "Codicelavoratore like '" & CodiceDipende & "'"
+        QueryServiziRuolo = "Codicelavoratore = '" & CodiceDipende.Replace("'", "''") & "'"
         RigheServizi = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(QueryServiziRuolo)
 
 
@@ -976,7 +984,7 @@ L0:
         End If
 
 
-        QueryServiziRuolo = "Codicelavoratore like '" & CodiceDipende & "'"
+        QueryServiziRuolo = "Codicelavoratore = '" & CodiceDipende.Replace("'", "''") & "'"
         RigheServizi = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(QueryServiziRuolo)
         If RigheServizi.Length > 0 Then
             For Each RigaCorrente In RigheServizi
@@ -989,14 +997,14 @@ L0:
         Try
             VbAvvioPensione.CnPensDip.Open()
             VbAvvioPensione.DaDatiPeriodiPensione.Update(VbAvvioPensione.DsArcPensDip, "DatiPeriodiPensione")
+            ' AcceptChanges runs only after a successful Update, so rows that were not stored
+            ' stay pending and a later save resends them.
+            VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").AcceptChanges()
 
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio", "")
         Finally
             VbAvvioPensione.CnPensDip.Close()
-            ' AcceptChanges is in Finally, so even after a failed Update the rows no longer count
-            ' as pending and a later save will not resend them.
-            VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").AcceptChanges()
         End Try
 
         ' Only indices 2 to 15 are saved, and a period whose years, months and days are all zero
@@ -1030,13 +1038,13 @@ L0:
         Try
             VbAvvioPensione.CnPensDip.Open()
             VbAvvioPensione.DaDatiPeriodiPensione.Update(VbAvvioPensione.DsArcPensDip, "DatiPeriodiPensione")
+            VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").AcceptChanges()
 
         Catch ex As Exception
             MostraErrore(ex, "Errore in salvataggio", "")
 
         Finally
             VbAvvioPensione.CnPensDip.Close()
-            VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").AcceptChanges()
         End Try
 
     End Sub
@@ -1075,7 +1083,7 @@ L0:
     ''' </summary>
     Friend Function CancellaDipende(ByVal Codice As String) As Boolean
 
-        Dim TestoConfronto As String = "CodiceLavoratore like '" & Codice.ToUpper & "'"
+        Dim TestoConfronto As String = "CodiceLavoratore = '" & Codice.ToUpper.Replace("'", "''") & "'"
         Dim RigheTrovate() As DataRow
         Dim RigaTrovata As DataRow
 
