@@ -110,7 +110,7 @@ Module VbSceltaArchivi
                 .FileName = Archivio2
                 .Multiselect = False
                 .ShowReadOnly = True
-                .DefaultExt = TipoArchivio
+                .DefaultExt = Mid(TipoArchivio, InStrRev(TipoArchivio, ".") + 1)
 
                 If .ShowDialog() <> DialogResult.OK Then Return False
 
