@@ -1199,9 +1199,8 @@ Module VbStampaFunzioni
         e.Graphics.DrawRectangle(Pens.Black, RettangoloLstrino)
 
         For cc As Integer = 0 To NumColonne - 1
-            ' Tab(cc).pp = CInt(cc * 10 * 2.539); for cc = 3 that is 76, so the line falls 76
-            ' right of the margin.
-            CorX = Tab(cc).pp + MargineSinistro
+            ' Lines are spaced Pol apart, so the last one stays inside the print width.
+            CorX = CInt(cc * Pol) + MargineSinistro
             CorY = PrimaR
             PuntoINizio = New Point(CorX, CorY)
             punto2 = New Point(CorX, CorY + HAreaStampa)
@@ -1320,13 +1319,13 @@ Module VbStampaFunzioni
                 e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
                 Return True
             End If
-            If TeSt.DisegnaRettangolo = True Then
-                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
-            End If
-            ' The fill comes after the outline and the text comes last, so the text sits on top of
-            ' the colour.
+            ' The fill comes before the outline and the text comes last, so the border stays
+            ' visible and the text sits on top of the colour.
             If TeSt.ColoraRettangolo = True Then
                 e.Graphics.FillRectangle(TeSt.ColoreRettangolo, Rt)
+            End If
+            If TeSt.DisegnaRettangolo = True Then
+                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
             End If
             ' In Visual Basic, Nothing compares equal to "", so a cell whose Testo is Nothing is
             ' skipped here too.
@@ -1339,6 +1338,9 @@ Module VbStampaFunzioni
         Catch ex As Exception
             MostraErrore(ex, "Stampa", "")
             Return False
+        Finally
+            stringFormat.Dispose()
+            CoFo.Dispose()
         End Try
 
     End Function
@@ -1371,11 +1373,11 @@ Module VbStampaFunzioni
                 e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
                 Return True
             End If
-            If TeSt.DisegnaRettangolo = True Then
-                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
-            End If
             If TeSt.ColoraRettangolo = True Then
                 e.Graphics.FillRectangle(TeSt.ColoreRettangolo, Rt)
+            End If
+            If TeSt.DisegnaRettangolo = True Then
+                e.Graphics.DrawRectangle(TeSt.PennaRettangolo, Rt)
             End If
             If TeSt.Testo <> "" Then
                 e.Graphics.DrawString(TeSt.Testo, TeSt.Font, TeSt.Coloretesto, p, stringFormat)
@@ -1384,6 +1386,9 @@ Module VbStampaFunzioni
         Catch ex As Exception
             MostraErrore(ex, "Stampa", "")
             Return False
+        Finally
+            stringFormat.Dispose()
+            CoFo.Dispose()
         End Try
 
     End Function
@@ -1500,12 +1505,13 @@ Module VbStampaFunzioni
             Else
 
                 ' **************** PRINT PREVIEW *********************************
-                Dim dd2 As New PrintPreviewDialog()
+                Using dd2 As New PrintPreviewDialog()
                 dd2.Document = DocumentoStampa
                 ' Shows two pages side by side.
                 dd2.PrintPreviewControl.Columns = 2
 
                 dd2.ShowDialog()
+                End Using
                 ' **************** PRINT PREVIEW *********************************
             End If
         Catch exc As Exception
@@ -1555,14 +1561,14 @@ Module VbStampaFunzioni
         FormatoStampa.Alignment = StringAlignment.Near
         Pstamp.Y = CInt(Pstamp.Y + TrasformainCentPollici(1))
         Caption = System.DateTime.Today.ToShortDateString
-        StampaTestoCor(DatiStampa, e)
+        e.Graphics.DrawString(Caption, AF, Brushes.Black, Pstamp, FormatoStampa)
 
         Pstamp.X = CInt(TrasformainCentPollici(140))
         Caption = "pag. " & PaginaCorrente.ToString
-        StampaTestoCor(DatiStampa, e)
+        e.Graphics.DrawString(Caption, AF, Brushes.Black, Pstamp, FormatoStampa)
         Pstamp.X = CInt(TrasformainCentPollici(155))
         Caption = "di  " & PagineTotali.ToString
-        StampaTestoCor(DatiStampa, e)
+        e.Graphics.DrawString(Caption, AF, Brushes.Black, Pstamp, FormatoStampa)
         Return True
 
     End Function
