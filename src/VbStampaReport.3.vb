@@ -24,6 +24,11 @@ Partial Module VBStampaReport
         Dim FontRegular14 As New Font("Arial", 14, FontStyle.Regular)
         Dim FontItalic14 As New Font("Arial", 14, FontStyle.Italic)
         Dim FontBoldItalic14 As New Font("Arial", 14, FontStyle.Bold Or FontStyle.Italic)
+        FontRegular12.Dispose()
+        FontBold12.Dispose()
+        FontBoldItalic12.Dispose()
+        FontRegular14.Dispose()
+        FontItalic14.Dispose()
 
 
         Dim Indice As Integer, AltezzaTesto As Integer
