@@ -76,8 +76,8 @@ Public Class FrmTabelleDatePensione
 
         ' Another page is requested while the last row drawn comes before the grid's final row
         ' index.
+        e.Graphics.DrawString("Pagina n." & pagina_corrente, Font, Brushes.Black, 100, 20)
         If y < TotalRow - 1 Then
-            e.Graphics.DrawString("Pagina n." & pagina_corrente, Font, Brushes.Black, 100, 20)
             e.HasMorePages = True  'Se la pagina precedente è ancora più piccola delle righe del grid la stampa continua
         Else
             e.HasMorePages = False
