@@ -26,4 +26,14 @@ Partial Public Class AnagrafeTests
         Assert.True(LeggeDipende("J9CESSA"))
         Assert.Equal(DateSerial(Prima.Year, Prima.Month + 1, 1).AddDays(-1), DatiAnagrafe.DataCessazioneLavoro)
     End Sub
+
+    ''' <summary>Job 5: Elimina removes an employee whose code holds a quote.</summary>
+    <Fact>
+    Public Sub CancellaCodiceConApostrofo()
+        Programma.Avvia()
+        Digita("NOVEAPICE", "M", #4/4/1960#, 1, #9/1/1988#)
+        Assert.True(SalvaDipende("J9D'API", "NESSUNO", 0))
+        Assert.True(CancellaDipende("J9D'API"))
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "J9D'API"))
+    End Sub
 End Class
