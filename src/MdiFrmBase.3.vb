@@ -167,7 +167,7 @@ Partial Public Class MdiFrmBase
 
                 Case "MnuStampaUtiliPensione"
                     'selezione periodi servizio usati per la pensione e per le utili
-                    Dim appoggio As String = "codicelavoratore like '" & Replace(VbAvvioPensione.DatiAnagrafe.CodiceDipende, "'", "''") & "' and validopensione = true "
+                    Dim appoggio As String = "codicelavoratore = '" & Replace(VbAvvioPensione.DatiAnagrafe.CodiceDipende, "'", "''") & "' and validopensione = true "
                     ' Single quotes in the worker code are doubled so the code cannot close the
                     ' string literal inside the Select filter.
                     Dim righe As DataRow() = VbAvvioPensione.DsArcPensDip.Tables("DatiPeriodiPensione").Select(appoggio)
@@ -385,10 +385,9 @@ Partial Public Class MdiFrmBase
         ob1.RigaIniziale = riga_iniziale
         ob1.Draw(e)
         riga_init = ob1.RigaFinale
-        ' With riga_finale = 100, pages keep coming while RigaFinale is below 99. The page number
-        ' is drawn only on pages that have a following page.
+        ' With riga_finale = 100, pages keep coming while RigaFinale is below 99.
+        e.Graphics.DrawString("Pagina n." & contatore_pagine, fontPagina, Brushes.Black, 100, 20)
         If riga_init < riga_finale - 1 Then
-            e.Graphics.DrawString("Pagina n." & contatore_pagine, fontPagina, Brushes.Black, 100, 20)
             e.HasMorePages = True
 
         Else
