@@ -229,10 +229,9 @@ Public Class FrmRiepilogoStipendiMensili
             End With
         Next
 
-        ' More pages are requested while rows are left to print. The page number is drawn only on
-        ' those pages, so the last page has none.
+        ' More pages are requested while rows are left to print.
+        e.Graphics.DrawString("Pagina n." & PaginaAttuale, FontIntestazione, Brushes.Black, 100, 20)
         If RigaAttuale < TotRighe Then
-            e.Graphics.DrawString("Pagina n." & PaginaAttuale, FontIntestazione, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -290,8 +289,8 @@ Public Class FrmRiepilogoStipendiMensili
         StampaDG.RigaIniziale = RigaPartenzaStampa
         StampaDG.Draw(e)
         RigaFineStampa = StampaDG.RigaFinale
+        e.Graphics.DrawString("Pagina n." & PaginaAttuale, FontIntestazione, Brushes.Black, 100, 20)
         If RigaFineStampa < TotaleRighe - 1 Then 'diminuisci di 1 le righe se non hai usato la riga delle intestazioni nel DataGridView
-            e.Graphics.DrawString("Pagina n." & PaginaAttuale, FontIntestazione, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
