@@ -215,7 +215,7 @@ Public Class FrmImmissioneRuolo
       SalvaDipende(strCodiceLavoratore, "", 0)
     End If
     ' Single quotes are doubled so the code can sit inside the filter string.
-    Dim strCountServizi As String = "CodiceLavoratore like '" & strCodiceLavoratore.Replace("'", "''") & "'"
+    Dim strCountServizi As String = "CodiceLavoratore = '" & strCodiceLavoratore.Replace("'", "''") & "'"
     Dim DrServizio() As DataRow
     DrServizio = DsArcPensDip.Tables("ServiziRuolo").Select(strCountServizi)
     If DrServizio.Length > 0 Then
@@ -381,11 +381,10 @@ Public Class FrmImmissioneRuolo
     'se sono meno delle righe disponibili per datagridview
     'Ho finito di stampare quindi esco
     'altriemnti ricalcolo per una pagina successiva
+    ' stampa il numero di pagina ad una determinata posizione.
+    e.Graphics.DrawString("Pagina n." & intPagina, fntStampa,
+        Brushes.Black, 100, 20)
     If intRigaStart < (intTotPagine - 1) Then
-      ' stampa il numero di pagina nella seconda pagina, 
-      ' ad una determinata posizione.
-      e.Graphics.DrawString("Pagina n." & intPagina, fntStampa,
-          Brushes.Black, 100, 20)
       ' se ho ancora dati da stampare genero una altra pagina
       e.HasMorePages = True
     Else
