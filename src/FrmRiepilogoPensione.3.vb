@@ -180,9 +180,8 @@ Partial Public Class FrmRiepilogoPensione
         StampaTabellaDati.Draw(e)
         ' Salvo l'ultimo indice stampato
         IndiceTabella = StampaTabellaDati.RigaFinale
+        e.Graphics.DrawString("Pagina n." & NumeroPagina, Tf, Brushes.Black, 100, 20)
         If IndiceTabella < TotaleRighe - 1 Then
-            ' The page number is drawn only when more pages follow, so the last page carries none.
-            e.Graphics.DrawString("Pagina n." & NumeroPagina, Tf, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
