@@ -57,11 +57,10 @@ Public Class FrmRiepilogoStipendi
 
         ' More pages follow while the reached row is below the last index. For example, with 120
         ' rows, a page that ends at row 119 is the last one.
+        ' The page number is drawn after the table, at 100,20 in page units, on every page.
+        e.Graphics.DrawString("Pagina n." & Pagina, Font, Brushes.Black, 100, 20)
         If INizio < TotaleRighe - 1 Then
 
-            ' The page number is drawn after the table, at 100,20 in page units, and only on pages
-            ' that have another page after them.
-            e.Graphics.DrawString("Pagina n." & Pagina, Font, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -241,8 +240,8 @@ Public Class FrmRiepilogoStipendi
 
         Next
 
+        e.Graphics.DrawString("Pagina n." & Pagina, Font, Brushes.Black, 100, 20)
         If NrigaCorrente < TotaleRighe - 1 Then
-            e.Graphics.DrawString("Pagina n." & Pagina, Font, Brushes.Black, 100, 20)
             e.HasMorePages = True
         Else
             e.HasMorePages = False
