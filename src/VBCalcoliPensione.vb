@@ -2363,7 +2363,7 @@ errore:
 
             ' Dates inside # in a DataTable filter are read month first, hence the month-first
             ' format.
-            SQL1 = "datainizio" & " <=#" & DataCalcolo.ToString("M/dd/yyyy") & "# "
+            SQL1 = "datainizio" & " <=#" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
 
             SQL0 = "DataInizio" & " ASC"
 
@@ -2373,7 +2373,7 @@ errore:
             ' error, and 0 is returned.
             DataInizio = System.Linq.Enumerable.Last(rsMesiEta)(0)
 
-            SQL0 = "DataInizio = #" & DataInizio.ToString("MM/dd/yyyy") & "# and eta = " & AnniIni & ""
+            SQL0 = "DataInizio = #" & DataInizio.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and eta = " & AnniIni & ""
 
             rsMinimo = VbAvvioPensione.DsStipendi.Tables("PercentualePensioneContributivo").Select(SQL0)
 
