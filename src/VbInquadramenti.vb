@@ -532,7 +532,7 @@ ErrInq96:
                 End If
 
                 Scatti = 0
-                condizione = "livello =" & CodiceMansione & " and datainizio = " & "#" & DataContratto.ToString("M/dd/yyyy") & "#"
+                condizione = "livello =" & CodiceMansione & " and datainizio = " & "#" & DataContratto.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
                 ' This sets RowFilter and Sort on the table's shared DefaultView, so they stay in
                 ' force for any other code that reads that view. The date goes into the filter as
@@ -712,7 +712,7 @@ ErrInq96:
         If DataCalcolo <= #12/31/1995# Then
             ' cerca la data di contratto più vicina alla data di calcolo
             Ordine = "DataInizio ASC"
-            ConfrontoSide = "DataInizio" & " <= #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            ConfrontoSide = "DataInizio" & " <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             RigheRapporti = DsStipendi.Tables("QDateStipendi").Select(ConfrontoSide, Ordine)
 
             If RigheRapporti.Length <= 0 Then
@@ -730,7 +730,7 @@ ErrInq96:
         '*****************************************************************
         DView = New DataView(DsStipendi.Tables("Stipendi"))
         DView.RowFilter = Nothing
-        DView.RowFilter = "livello = " & CodiceMansione & " and DataInizio = " & "#" & DataContratto.ToString("M/dd/yyyy") & "#"
+        DView.RowFilter = "livello = " & CodiceMansione & " and DataInizio = " & "#" & DataContratto.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DView.Sort = "Anno"
         ' The view is sorted by year, and the loop scans from the highest band down to the first
         ' band whose year does not exceed the years of seniority. If no band qualifies, Contatore
@@ -779,7 +779,7 @@ TerminaloFasce:
         DView = New DataView(DsStipendi.Tables("Stipendi"))
         Try
             DView.RowFilter = Nothing
-            DView.RowFilter = "livello = " & LivelloMansione & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy") & "#"
+            DView.RowFilter = "livello = " & LivelloMansione & " and anno = " & AnnoFascia & " and datainizio <=  #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             DView.Sort = "datainizio DESC"
 
         Catch ex As Exception
