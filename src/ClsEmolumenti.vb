@@ -73,7 +73,7 @@ Public Class ClsEmolumenti
                 Return False
             End If
             Dim FiltroCodice As String
-            FiltroCodice = "CodiceLavoratore = '" & CodiceDipendeEmol & "'"
+            FiltroCodice = "CodiceLavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'"
             Dim R As DataRow
             For Each R1 As DataRow In TabCompensiMensiliTotali.Select(FiltroCodice)
                 R = R1
@@ -106,7 +106,7 @@ Public Class ClsEmolumenti
         TabEmolumentiMensili.Rows.Clear()
         If CodiceDipendeEmol = "" Then Return False
         Dim TabEmolumentiView As New DataView(TabCompensiMensiliTotali)
-        TabEmolumentiView.RowFilter = "CodiceLavoratore = '" & CodiceDipendeEmol & "'"
+        TabEmolumentiView.RowFilter = "CodiceLavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "'"
         TabEmolumentiView.Sort = "Anno ASC, NumeroMese ASC"
 
         If TabEmolumentiView.Count = 0 Then
@@ -224,7 +224,7 @@ Public Class ClsEmolumenti
                 ' The monthly table holds only this employee's rows, so filtering by year is
                 ' enough. The sums include the month 13 rows.
                 Dim Filtro As String = "anno = " & Anno & ""
-                Dim FiltroSelect As String = "Codicelavoratore = '" & CodiceDipendeEmol & "' and anno = " & Anno & ""
+                Dim FiltroSelect As String = "Codicelavoratore = '" & CodiceDipendeEmol.Replace("'", "''") & "' and anno = " & Anno & ""
                 Dim ImpStipendio As Decimal = 0
                 Dim ImpIIS As Decimal = 0
                 Dim ImpCompensi01 As Decimal = 0
@@ -425,7 +425,7 @@ Public Class ClsEmolumenti
         On Error GoTo errore
         Dim DvEmolumentiMensiliTotali As New DataView(VbAvvioPensione.DsArcPensDip.Tables("CompensiMensiliTotali"))
         Dim DvMesi As New DataView(VbAvvioPensione.DsArcPensDip.Tables("DatiMesi"))
-        DvEmolumentiMensiliTotali.RowFilter = "Codicelavoratore like '" & VbAvvioPensione.CodiceDipende & "'"
+        DvEmolumentiMensiliTotali.RowFilter = "Codicelavoratore = '" & VbAvvioPensione.CodiceDipende.Replace("'", "''") & "'"
         DvEmolumentiMensiliTotali.Sort = "Codicelavoratore, Anno, numeroMese ASC"
         If DvEmolumentiMensiliTotali.Count = 0 Then
             VBGenerali.MsgBar("Stipendi Mensili da emolumenti non Fatto per mancanza dati tabella importi", 0)
