@@ -198,9 +198,8 @@ Public Class FrmScegliDipende
     Private Sub AggiornaNomeClasseServiziRuolo(ByRef _Codice As String)
         Try
             Dim DvServiziRuolo As New DataView(DsArcPensDip.ServiziRuolo)
-            ' The code is inserted unescaped and without a wildcard, so only rows whose code
-            ' matches it exactly are kept.
-            DvServiziRuolo.RowFilter = "codicelavoratore like '" & _Codice & "'"
+            ' Only rows whose code matches it exactly are kept.
+            DvServiziRuolo.RowFilter = "codicelavoratore = '" & _Codice.Replace("'", "''") & "'"
             For Each rigav As DataRowView In DvServiziRuolo
                 Try
                     Dim _DataInizio As Date
