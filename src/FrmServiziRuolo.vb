@@ -126,7 +126,7 @@ Public Class FrmServiziRuolo
         End If
         Try
             DvServiziRuolo.RowFilter = Nothing
-            DvServiziRuolo.RowFilter = "codicelavoratore like '" & _CodiceDipende & "'"
+            DvServiziRuolo.RowFilter = "codicelavoratore = '" & _CodiceDipende.Replace("'", "''") & "'"
             ' Periods are in ascending date order, so the last position is the most recent period,
             ' which Load selects.
             DvServiziRuolo.Sort = "Codicelavoratore, DataInizio ASC"
