@@ -101,11 +101,11 @@ Partial Public Class FrmCalcoloRiscatto8297
 
                 Case "MtxtDataPresentazioneDomanda"
                     C_RiscattoUniversita.DataPresentazioneDomanda = System.DateTime.Parse(sender.text)
-                    ' Application dates after 31/12/2000 uncheck Lire, and dates from 2/1/1970 to
-                    ' 31/12/2000 check it. Dates up to and including 1/1/1970 leave CkLire
+                    ' Application dates from 1/1/2002 uncheck Lire, and dates from 2/1/1970 to
+                    ' 31/12/2001 check it. Dates up to and including 1/1/1970 leave CkLire
                     ' unchanged and clear the salary mask instead. If that alters the salary text,
                     ' the focus check above stops the handler.
-                    If C_RiscattoUniversita.DataPresentazioneDomanda > #12/31/2000# Then
+                    If C_RiscattoUniversita.DataPresentazioneDomanda >= DataInizio2002 Then
                         CkLire.Checked = False
                     ElseIf C_RiscattoUniversita.DataPresentazioneDomanda > #1/1/1970# Then
                         CkLire.Checked = True
@@ -122,8 +122,9 @@ Partial Public Class FrmCalcoloRiscatto8297
                     ' Single keeps about 7 significant digits, so a salary such as 12345678.9 is
                     ' not held exactly. An out-of-range value throws OverflowException, like the
                     ' Int16 cases.
-                    ' Mono gives the displayed text (prompts, literals) while typing: the digits come from the mask.
-                    C_RiscattoUniversita.StipLordoDataDomanda = System.Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, False))
+                    ' Mono gives the displayed text (prompts, literals) while typing: the figure comes from the mask,
+                    ' with its decimal separator and without the spaces.
+                    C_RiscattoUniversita.StipLordoDataDomanda = System.Single.Parse(CType(sender, MaskedTextBox).MaskedTextProvider.ToString(False, True).Replace(" ", ""))
                 Case "TxtAnniRiscattoRichiesti"
                     C_RiscattoUniversita.AnniRiscattoRichiesti = System.Int16.Parse(sender.text)
                 Case "TxtMesiRiscattoRichiesti"
@@ -278,8 +279,7 @@ Partial Public Class FrmCalcoloRiscatto8297
 
 
             NumeroDecimali = 0
-            ' This cut-off is 1/1/2002, not the 31/12/2000 used for CkLire. Dates during 2001
-            ' therefore uncheck Lire but still show amounts with 0 decimals.
+            ' Amounts show 2 decimals from 1/1/2002, the same cut-off as CkLire.
             If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
                 NumeroDecimali = 2
             Else
