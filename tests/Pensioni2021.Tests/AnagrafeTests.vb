@@ -42,6 +42,65 @@ Public Class AnagrafeTests
         DatiAnagrafe.DataImmissioneEconomicaP = Immissione.ToShortDateString
     End Sub
 
+    ''' <summary>Job 17: Emolumenti opens without an error for an employee whose code holds a quote.</summary>
+    <Fact>
+    Public Sub EmolumentiCodiceConApostrofo()
+        Programma.Avvia()
+        Digita("NOVEAPEMO", "M", #4/4/1960#, 1, #9/1/1988#)
+        Assert.True(SalvaDipende("J9E'API", "NESSUNO", 0))
+        Dim f = Pensioni_2021.My.MyProject.Forms.FrmEmolumenti
+        Assert.Equal("", Rispondi(DialogResult.OK, Sub() f.Show()))
+        f.Close()
+        CancellaDipende("J9E'API")
+    End Sub
+
+    ''' <summary>Job 2: with no salary date, a January pension takes December of the year before.</summary>
+    <Fact>
+    Public Sub PensioneGennaioDaStipendioDicembrePrima()
+        Programma.Avvia()
+        Digita("NOVEBLU", "F", #3/15/1962#, 1, #9/1/1990#)
+        DatiAnagrafe.AnnoPensione(True) = "2027"
+        DatiAnagrafe.MesePensione(True) = "1"
+        DatiAnagrafe.AnnoCalcoloStipendio = "1900"
+        Pensioni_2021.My.MyProject.Forms.FrmAnagrafe.AggiornaControlli()
+        Assert.Equal("12", DatiAnagrafe.MeseCalcoloStipendio)
+        Assert.Equal("2026", DatiAnagrafe.AnnoCalcoloStipendio)
+    End Sub
+
+    ''' <summary>Job 6: finding the save code leaves the typed surname and name as they are.</summary>
+    <Fact>
+    Public Sub CodiceDiSalvataggioLasciaIlCognome()
+        Programma.Avvia()
+        Digita("D'AMICO NOVE", "M", #4/4/1960#, 1, #9/1/1988#)
+        Dim Codice As String = ""
+        Assert.True(DefinisciCodiceSalvataggio(Codice, ""))
+        Assert.Equal("D'AMICO NOVE", DatiAnagrafe.Cognome)
+    End Sub
+
+    ''' <summary>Jobs 5 and 6: a supplied cessation date, saved, is supplied again when the employee is read back.</summary>
+    <Fact>
+    Public Sub CessazioneFornitaTornaConLeggi()
+        Programma.Avvia()
+        Digita("NOVECESSA", "M", #4/4/1960#, 1, #9/1/1988#)
+        Dim Prima As Date = DatiAnagrafe.DataPensione.AddYears(-1)
+        DatiAnagrafe.AnnoCessazioneFornito(True) = CStr(Prima.Year)
+        DatiAnagrafe.MeseCessazioneFornito(True) = CStr(Prima.Month)
+        DatiAnagrafe.FlagDataCessazioneFornita(True) = True
+        Assert.True(SalvaDipende("J9CESSA", "NESSUNO", 0))
+        Assert.True(LeggeDipende("J9CESSA"))
+        Assert.Equal(DateSerial(Prima.Year, Prima.Month + 1, 1).AddDays(-1), DatiAnagrafe.DataCessazioneLavoro)
+    End Sub
+
+    ''' <summary>Job 5: Elimina removes an employee whose code holds a quote.</summary>
+    <Fact>
+    Public Sub CancellaCodiceConApostrofo()
+        Programma.Avvia()
+        Digita("NOVEAPICE", "M", #4/4/1960#, 1, #9/1/1988#)
+        Assert.True(SalvaDipende("J9D'API", "NESSUNO", 0))
+        Assert.True(CancellaDipende("J9D'API"))
+        Assert.Equal(0, RigheInArchivio("Anagrafe", "J9D'API"))
+    End Sub
+
     ''' <summary>Job 2: typed personal data bring the pension dates into the status bar.</summary>
     <Fact>
     Public Sub DatiDigitatiMostranoDatePensioneInBarra()

@@ -1,8 +1,60 @@
 Imports Pensioni_2021
+Imports Pensioni_2021.VbAvvioPensione
 Imports Xunit
 
 ''' <summary>Jobs 47-59: the Archivi menu's tables, through the program's own forms.</summary>
 Public Class ArchiviTests
+
+    ''' <summary>Percentuali Contributivo: a row deleted in the table and saved is gone from the archive, with no error.</summary>
+    <Fact>
+    Public Sub PercentualiContributivoSalvaCancellaLaRiga()
+        Programma.Avvia()
+        Dim Quadro As New FrmPercentualiContributivo
+        Quadro.Show()
+        Dim Tabella = DsStipendi.Tables("PercentualePensioneContributivo")
+        Dim Riga = Tabella.Rows(Tabella.Rows.Count - 1)
+        Dim Valori = Riga.ItemArray
+        Riga.Delete()
+        Try
+            Assert.Equal("", Programma.Rispondi(DialogResult.OK, AddressOf Quadro.CmdSalva.PerformClick))
+            Dim Ricarica As New DataSet
+            DaPercentualePensioneContributivo.Fill(Ricarica, "PercentualePensioneContributivo")
+            Assert.Null(Ricarica.Tables(0).Rows.Find(New Object() {Valori(0), Valori(1)}))
+        Finally
+            If Tabella.Rows.Find(New Object() {Valori(0), Valori(1)}) Is Nothing Then Tabella.Rows.Add(Valori)
+            Programma.Rispondi(DialogResult.OK, AddressOf Quadro.CmdSalva.PerformClick)
+            Quadro.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ripristina Archivi: a restored employee retiring in January gets December of the year before
+    ''' as salary date, and a service with no role gets its class name.
+    ''' </summary>
+    <Fact>
+    Public Sub RipristinaCompletaDataStipendioENomeClasse()
+        Programma.Avvia()
+        Dim Copia As New DataSet
+        Dim Anagrafe = Copia.Tables.Add("Anagrafe")
+        Anagrafe.Columns.Add("CodiceLavoratore") : Anagrafe.Columns.Add("DataPensione", GetType(Date))
+        Anagrafe.Rows.Add("RIPR001", #1/1/2027#)
+        Dim Servizi = Copia.Tables.Add("ServiziRuolo")
+        Servizi.Columns.Add("CodiceLavoratore") : Servizi.Columns.Add("DataInizio", GetType(Date))
+        Servizi.Columns.Add("AnnoClasseStipendio", GetType(Short)) : Servizi.Columns.Add("CodiceMansione", GetType(Short))
+        Servizi.Columns.Add("NomeClasseStipendio")
+        Servizi.Rows.Add("RIPR001", #1/1/1996#, 9, DBNull.Value, DBNull.Value)
+        Dim Quadro As New FrmArchiviSalva With {.DsRipristina = Copia}
+        Quadro.Show()
+        Try
+            Rispondi(DialogResult.OK, Sub() Quadro.CmdRipristina.PerformClick())
+            Dim Riga = DsArcPensDip.Tables("Anagrafe").Rows.Find("RIPR001")
+            Assert.Equal({"2026", "12"}, {Riga("AnnoCalcoloStipendio"), Riga("MeseCalcoloStipendio")})
+            Assert.False(DsArcPensDip.Tables("ServiziRuolo").Select("CodiceLavoratore = 'RIPR001'")(0).IsNull("NomeClasseStipendio"))
+        Finally
+            DsArcPensDip.RejectChanges()
+            Quadro.Close()
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Tabelle Stipendi opens on the first table (Stipendi) and shows its amounts for the first

@@ -65,6 +65,63 @@ Public Class CalcolaTests
         Return Ds.Tables(Tabella).Rows(0)
     End Function
 
+    ''' <summary>Job 23: before 2004 the deductions that ImpDetrazioni finds reach its caller (2003, income 20000: 537 a year for work).</summary>
+    <Fact>
+    Public Sub DetrazioniPrima2004()
+        Programma.Avvia()
+        Dim Moglie, Figli, Fam, Lav As Single
+        Assert.True(VBLeggeImporti.ImpDetrazioni(#1/1/2003#, 20000, Moglie, Figli, Fam, Lav))
+        Assert.Equal(537 / 12, Lav, 2)
+    End Sub
+
+    ''' <summary>Job 23: a teacher on 12 of 24 hours keeps 12 hours on the salary date and the end of work, which carry no hours of their own.</summary>
+    <Fact>
+    Public Sub AggiornaCarriera_PartTimeSulleDateSenzaOre()
+        Programma.Avvia()
+        Inserisci("PT1990", #5/1/1962#, "F", 5, #9/1/1990#, #9/1/2025#,
+                  {New Object() {#9/1/1990#, 101, 0, 12}, New Object() {#1/1/1996#, 110, 9, 12}})
+        VBLeggeArchivi.LeggeDipende("PT1990")
+        Assert.True(VbCarriera.AggiornaCarriera())
+        Dim Righe = VbAvvioPensione.DsCarriera.Tables("DatiCarriera").Select("CodiceMotivazione IN (2, 27)")
+        Assert.Equal({12, 12}, Righe.Select(Function(R) CInt(R("OreFatte"))).ToArray())
+    End Sub
+
+    ''' <summary>DOC1960 (born 10 September 1960, hired 1990, retiring 1 September 2027) put in, read and calculated.</summary>
+    Private Shared Sub CalcolaDocente1960()
+        Programma.Avvia()
+        Inserisci("DOC1960", #9/10/1960#, "M", 5, #9/1/1990#, #9/1/2027#,
+                  {New Object() {#9/1/1990#, 101, 0, 24}, New Object() {#1/1/1996#, 110, 9, 24}})
+        VBLeggeArchivi.LeggeDipende("DOC1960")
+        Pensioni_2021.My.MyProject.Forms.MdiFrmBase.CalcolaStipPensTFR()
+    End Sub
+
+    ''' <summary>
+    ''' Job 23: 66 years 11 months and 21 days at the pension date round to 67 years 0 months, so the
+    ''' contributory coefficient is the 2023 table's one for 67 years, not 66 years 11 months.
+    ''' </summary>
+    <Fact>
+    Public Sub CalcolaCoefficienteEtaArrotondataAdAnnoPieno()
+        CalcolaDocente1960()
+        Assert.Equal(5.723, CDbl(VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.PercentualeContributivo), 3)
+    End Sub
+
+    ''' <summary>
+    ''' Job 23: retiring in 2027 a man needs 531 months; the top retributive percentage is 80 plus 2
+    ''' a year for the 51 months over 40 years.
+    ''' </summary>
+    <Fact>
+    Public Sub CalcolaPercentualeMassimaRetributivo()
+        CalcolaDocente1960()
+        Assert.Equal(88.5, CDbl(VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.PercentualeMassimaRetributivo), 2)
+    End Sub
+
+    ''' <summary>Job 23: pre-tenure months of 1995-1998, before any additional pay existed, carry no additional pay.</summary>
+    <Fact>
+    Public Sub PreruoloSenzaCompensiAggiuntivi()
+        CalcolaDocente1998()
+        Assert.Equal(0.0, CDbl(VbAvvioPensione.DsRiepilogoStipendi.Tables("ImpStipMensPreruolo").Compute("Sum(Aggiuntivi)", "")))
+    End Sub
+
     ''' <summary>
     ''' Job 23: a primary teacher born 1 May 1960, hired 1 September 1985, retiring 1 September 2025.
     ''' Calcola fills career, salary, TFS and pension, and the figures follow the rules.

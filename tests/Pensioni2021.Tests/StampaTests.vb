@@ -117,6 +117,63 @@ Public Class StampaTests
         End Try
     End Sub
 
+    ''' <summary>Stampa Tabella of a career with no rows prints the headers' page and ends.</summary>
+    <Fact>
+    Public Sub Griglia_VuotaStampaUnaPagina()
+        Avvia()
+        Riempi(DsCarriera.Tables("DatiCarriera"), 0, 0)
+        Finestre.MdiFrmBase.StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+        Assert.Single(PagineStampate(Finestre.MdiFrmBase.StampaTabella))
+    End Sub
+
+    ''' <summary>Tabelle Date Pensione, Stampa: the last page, here the only one, shows its page number.</summary>
+    <Fact>
+    Public Sub TabelleDatePensione_LUltimaPaginaHaIlNumero()
+        Avvia()
+        Dim F As New FrmTabelleDatePensione
+        F.Show()
+        Try
+            Dim Anteprima As New PreviewPrintController
+            F.StampaTabella.DefaultPageSettings = DocumentoCampione.DefaultPageSettings
+            F.StampaTabella.PrintController = Anteprima
+            F.StampaTabella.Print()
+            Dim Pagina = CType(Anteprima.GetPreviewPageInfo().Last().Image, Bitmap)
+            Assert.Contains(True, From X In Enumerable.Range(100, 60), Y In Enumerable.Range(20, 12) Select Pagina.GetPixel(X, Y).A > 0 AndAlso Pagina.GetPixel(X, Y).GetBrightness() < 0.5)
+        Finally
+            F.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ricostruzione Carriera, Stampa, with a career of 40 rows: on the third page no line of the
+    ''' career table is drawn below the footer's rule (the lowest line as wide as the page's rules).
+    ''' </summary>
+    <Fact>
+    Public Sub RicostruzioneCarriera_SviluppoSopraIlPiePagina()
+        Calcola()
+        Dim F As New FrmImmissioneRuolo
+        Dim Carriera = DsCarriera.Tables("CarrieraRuolo")
+        Dim Pagine() As Bitmap
+        Try
+            Pagine = Anteprima(Sub()
+                                   F.Show()
+                                   Riempi(Carriera, 40, 0)
+                                   F.CmdStampa.PerformClick()
+                               End Sub)
+        Finally
+            F.Close()
+            Carriera.Clear()
+        End Try
+        Dim P = Pagine(2)
+        Dim Y = P.Height
+        Do
+            Y -= 1
+            Dim Scuri = Enumerable.Range(0, P.Width).Count(Function(X) P.GetPixel(X, Y).A > 0 AndAlso P.GetPixel(X, Y).GetBrightness() < 0.5)
+            If Scuri > 640 Then Exit Do
+            Assert.True(Scuri < 300, "table line at " & Y & " under the footer")
+        Loop
+    End Sub
+
     <Fact>
     Public Sub Carriera_StampaLaCarrieraCalcolata()
         Calcola()
