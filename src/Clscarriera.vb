@@ -325,7 +325,7 @@ Public Class Clscarriera
                     ' Inside # signs, RowFilter reads dates month first, which is why this pattern
                     ' is used. Sorting descending makes row 0 the latest step on or before the
                     ' reconstruction date.
-                    Dim filtro As String = String.Concat(" dataCorrente <= #", _DataCalcoloRicostruzione.ToString("M/dd/yyyy"), "#")
+                    Dim filtro As String = String.Concat(" dataCorrente <= #", _DataCalcoloRicostruzione.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture), "#")
                     TabellaCarriera.DefaultView.Sort = "DataCorrente DESC"
                     TabellaCarriera.DefaultView.RowFilter = filtro
 
@@ -493,6 +493,7 @@ Public Class Clscarriera
         Dim DurataScatto As Integer
         Dim CodiceMotivazione As Integer
         Dim ContaLibera As Boolean
+        Dim MesiBlocco As Integer
         Dim contaUscita As Integer
         Dim RecuperoEffettuato As Boolean
         Dim GiorniGiuridPrer As Integer
@@ -503,7 +504,11 @@ Public Class Clscarriera
         Dim NomeClasseStip As String
         Dim AvanzoMeso As Integer = 0
         contaUscita = 0
-        ContaLibera = True
+        ' The 2013 months that the initial placement left in: all of them for a confirmation
+        ' before 2013, those from the confirmation on for one in 2013, none for an entry in 2013
+        ' or a confirmation after it.
+        MesiBlocco = DateDiff(DateInterval.Month, If(DataConfermainruolo > DateSerial(2013, 1, 1), DataConfermainruolo, DateSerial(2013, 1, 1)), DateSerial(2014, 1, 1))
+        ContaLibera = MesiBlocco > 0 And D_DataImmissioneGiuridica.Year <> 2013
         CodiceMotivazione = 137
         MesiDifferenza = 0
         Anni95 = CodiceMansione
@@ -516,6 +521,12 @@ Public Class Clscarriera
                 CodiceMotivazione = 115
             End If
             RecuperoEffettuato = False
+            ' The first step after the confirmation is moved as below when it is already on or
+            ' after 1 Jan 2013.
+            If DataCalcolo >= DateSerial(2013, 1, 1) And DataCalcolo > DataConfermainruolo And ContaLibera Then
+                DataCalcolo = DataCalcolo.AddMonths(MesiBlocco)
+                ContaLibera = False
+            End If
             AnnoClasse95 = CalcolaClasseDopo95(DataCalcolo, GiorniTotali, Giornieconomici, Anni95, MesiDifferenza, AnniNellaClasse, _DataProssimoCambioClasse, DurataScatto, NomeClasseStip)
 
             Do
@@ -626,10 +637,10 @@ Public Class Clscarriera
                     DataProssima = DateAdd("m", MesiDifferenza, DataCalcolo)
                     CodiceMotivazione = 137
 
-                    ' The first step on or after 1 Jan 2013 is moved one year later. ContaLibera
-                    ' makes this happen only once.
+                    ' The first step on or after 1 Jan 2013 is moved later by the MesiBlocco months,
+                    ' as 2013 does not count. ContaLibera makes this happen only once.
                     If DataProssima >= DateSerial(2013, 1, 1) And ContaLibera Then
-                        DataProssima = DataProssima.AddYears(1)
+                        DataProssima = DataProssima.AddMonths(MesiBlocco)
 
                         ContaLibera = False
                     End If
