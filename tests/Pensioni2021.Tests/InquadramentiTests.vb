@@ -28,6 +28,23 @@ Public Class InquadramentiTests
         Return Tabella.Select("CodiceMotivazione = " & Motivazione & " AND DataCorrente = #" & Data.ToString("M/d/yyyy") & "#").Single()
     End Function
 
+    ''' <summary>2013 left out once: confirmed before, in and after 2013, or hired in 2013; class 9-14 on the given date and 15-20 six years later.</summary>
+    <Theory>
+    <InlineData(2010, 9, 2011, 9, 2020, 9)>
+    <InlineData(2010, 9, 2013, 5, 2020, 9)>
+    <InlineData(2012, 9, 2014, 9, 2022, 9)>
+    <InlineData(2013, 9, 2014, 1, 2023, 1)>
+    Public Sub RicostruzioneCarrieraSenzaIl2013(ByVal AnnoAssunto As Integer, ByVal MeseAssunto As Integer, ByVal AnnoConferma As Integer, ByVal MeseConferma As Integer, ByVal AnnoClasse9 As Integer, ByVal MeseClasse9 As Integer)
+        Dipendente(DateSerial(AnnoAssunto, MeseAssunto, 1), 2)
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.DataConfermaInRuoloInserita = DateSerial(AnnoConferma, MeseConferma, 1).ToShortDateString
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.MesiMilitare = 0
+        Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.TabellaCarriera = Carriera
+        VbAvvioPensione.DatiAnagrafe.C_Carriera.CalcolaCarriera()
+        Assert.Equal("9-14", Riga(Carriera, 137, DateSerial(AnnoClasse9, MeseClasse9, 1))("NomeClasseStip"))
+        Assert.Equal("15-20", Riga(Carriera, 137, DateSerial(AnnoClasse9 + 6, MeseClasse9, 1))("NomeClasseStip"))
+    End Sub
+
     ''' <summary>Job 34: an employee read from the archive with 6 months of military service; Ricostruzione Carriera shows them in its Servizio Militare boxes.</summary>
     <Fact>
     Public Sub RicostruzioneCarriera_MostraIlServizioMilitareLetto()
