@@ -366,7 +366,7 @@ Public Class FrmServiziRuolo
         End If
         Try
             If IsDate(MtxtDataIniziale.Text) Then
-                Dim Datacorrente As Date = CDate(DateValue(MtxtDataIniziale.Text))
+                Dim Datacorrente As Date = DateValue(MtxtDataIniziale.Text)
                 Dim Mansione As Integer
                 Dim Retvalue As Boolean = True
 

@@ -78,7 +78,7 @@ Partial Public Class FrmServiziUtiliPensione
 
             ' This is the last day of the month after the given month number. For year 2024 and
             ' month 2 it is DateSerial(2024, 3, 1) minus one day, giving 29/02/2024.
-            EtiDataCessazioneFornita.Text = CDate(DateSerial(CType(DatiAnagrafe.AnnoCessazioneFornito(True), Int16), CType(DatiAnagrafe.MeseCessazioneFornito(True), Int16) + 1, 1).AddDays(-1))
+            EtiDataCessazioneFornita.Text = DateSerial(CType(DatiAnagrafe.AnnoCessazioneFornito(True), Int16), CType(DatiAnagrafe.MeseCessazioneFornito(True), Int16) + 1, 1).AddDays(-1)
             ' A stored cessation date at or before DataErrata is recalculated before age and
             ' totals use it.
             If DatiAnagrafe.DataCessazioneLavoro <= DataErrata Then

@@ -171,7 +171,7 @@ Public Class FrmTabelle
         Dim NomeTabella As String
         Dim NomeFileXml As String
         '-------------------------------
-        d1 = CDate(Today.ToShortDateString)
+        d1 = Today
         Percorso = VbAvvioPensione.CartellaArchivi
         If TrovaCartellaPerArchivio(Percorso, "") = False Then
             Exit Sub
@@ -224,7 +224,7 @@ Public Class FrmTabelle
         Dim Cartella As String
         Dim NomeArc As String
         NomeArc = Ds.DataSetName
-        Dim OggiOra As Date = CDate(Today.ToShortDateString)
+        Dim OggiOra As Date = Today
         ' The name is the DataSet name plus today's OLE date in whole days, e.g.
         ' "DsCalcoli_45000"; an empty DataSetName gives "_45000".
         DestExls = NomeArc & "_" & OggiOra.ToOADate.ToString

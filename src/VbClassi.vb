@@ -220,9 +220,7 @@ Module VbClassi
                         ' PercTot unchanged.
                         Return Round(Percent1 * MesiTotali, 4)
                     Else
-                        Dim NNN As Single
-                        NNN = Round(Percent2 * MesiTotali + QuotaA, 4)
-                        Return NNN
+                        Return Round(Percent2 * MesiTotali + QuotaA, 4)
                     End If
             End Select
 
