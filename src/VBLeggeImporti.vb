@@ -161,9 +161,8 @@ Module VBLeggeImporti
 
     End Function
     Public Function ImportiFissi(ByVal Mansione As Integer, ByVal DataCalcolo As Date) As Decimal
-        ' DateSerial(2002, DSGA, SetPri) is 31/12/2002, because DSGA is 12 and SetPri is 31. From
-        ' that date this role gets the fixed amount, and the checks below are skipped.
-        If Mansione = DSGA And DataCalcolo >= CDate(DateSerial(2002, DSGA, SetPri)) Then
+        ' From 31/12/2002 this role gets the fixed amount, and the checks below are skipped.
+        If Mansione = DSGA And DataCalcolo >= DateSerial(2002, 12, 31) Then
             Return 647.79
         End If
 
