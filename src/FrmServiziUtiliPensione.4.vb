@@ -150,7 +150,7 @@ Partial Public Class FrmServiziUtiliPensione
     ''' Captures the whole window at its outer size and sends it to the default printer in
     ''' landscape, with no print dialog.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles CmdStampaQuadro.Click
+    Private Sub CmdStampaQuadro_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles CmdStampaQuadro.Click
         'Calcolo le dimensioni del form
         If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
         If mPrintDocument IsNot Nothing Then mPrintDocument.Dispose()
