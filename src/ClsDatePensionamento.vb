@@ -988,7 +988,7 @@ L1:
 		Dim _AnniUtili As Integer = 0
 		Dim _DataCalcolo As Date
 
-		_DataCalcolo = #12/31/1995#
+		_DataCalcolo = DataFine95
 		Dim _Eldaza_Misto_Pens_anni As Integer = 0
 		Dim _Eldaza_Misto_Pens_Mesi As Integer = 0
 		Dim _Eldaza_Misto_Pens_Giorni As Integer = 0
@@ -998,7 +998,7 @@ L1:
 		Dim TotalemesiUtili_sarà As Integer = 12 * 10
 		Dim _MesiDaSommare As Integer
 		Dim DataUtililimiteTemp As Date = Me.DataImmissioneEconomica
-		If DataUtililimiteTemp <= #12/31/1995# Then
+		If DataUtililimiteTemp <= DataFine95 Then
 		End If
 
 		_MesiDaSommare = _Eldaza_Misto_Pens_anni * 12 + _Eldaza_Misto_Pens_Mesi
@@ -1016,7 +1016,7 @@ L1:
 		ElseIf _MesiDaSommare >= 1 And _MesiDaSommare <= (18 * 12) Then
 
 			Sist_sar = "Misto"
-			TotalemesiUtili_sarà = DateDiff("m", #12/31/1995#,
+			TotalemesiUtili_sarà = DateDiff("m", DataFine95,
 											VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro)
 
 		ElseIf _MesiDaSommare <= 0 Then
@@ -1037,7 +1037,7 @@ L1:
 			TotGiorni_Immissione_Fine_1995 = TotGiorni_Immissione_Fine_1995 + C_TabellaDatiUtili.GiorniTotaliPensione(vi)
 		Next
 
-		CalcDiffDate(Me.DataImmissioneEconomica, #12/31/1995#,
+		CalcDiffDate(Me.DataImmissioneEconomica, DataFine95,
 								 _AnniTemp, _MesiTemp, _GiorniTemp, False)
 
 		' The gap from immission to the end of 1995 is added on the same 360/30 convention as the
@@ -1055,7 +1055,7 @@ L1:
 		Dim FineIntervallo95 As Integer
 		Dim TotGiorni_Immissione_Prima_1995 As Integer
 
-		CalcDiffDate(#12/31/1995#, Me.DataImmissioneEconomica, AnniTemp, MesiTemp, GiorniTemp, False)
+		CalcDiffDate(DataFine95, Me.DataImmissioneEconomica, AnniTemp, MesiTemp, GiorniTemp, False)
 		FineIntervallo95 = (AnniTemp * 360) + (MesiTemp * 30) + GiorniTemp
 
 		For i As Integer = 2 To 11

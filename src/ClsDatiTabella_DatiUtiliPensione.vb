@@ -674,11 +674,11 @@ Public Class CslTabellaDatiUtiliPensione
         ' A start on or after 31 Dec 1995 gives "C". Otherwise months up to 31 Dec 1995 decide the
         ' code: over 216 gives "R" with MesiDa92 = 120, 1 to 216 gives "M", and 0 gives "C". For
         ' example, 19 years 2 months is 230 months, which gives "R".
-        If Me._DataFigurativaInizioPreruolo >= #12/31/1995# Then
+        If Me._DataFigurativaInizioPreruolo >= DataFine95 Then
             MesiDa92 = 0
             CodiceTipoCalcoloPensione = "C"
         Else
-            Call CalcDiffDate(Me._DataFigurativaInizioPreruolo, #12/31/1995#, Anni, Mesi, Giorni, True)
+            Call CalcDiffDate(Me._DataFigurativaInizioPreruolo, DataFine95, Anni, Mesi, Giorni, True)
             MesiTOT = (Anni * 12) + Mesi
             If MesiTOT < 0 Then MesiTOT = 0
 
@@ -688,7 +688,7 @@ Public Class CslTabellaDatiUtiliPensione
                     MesiDa92 = 120
                 Case 1 To 216
                     CodiceTipoCalcoloPensione = "M"
-                    MesiDa92 = DateDiff("m", #12/31/1995#, DatiAnagrafe.DataCessazioneLavoro)
+                    MesiDa92 = DateDiff("m", DataFine95, DatiAnagrafe.DataCessazioneLavoro)
                 Case Is <= 0
                     MesiDa92 = 0
                     CodiceTipoCalcoloPensione = "C"
@@ -707,10 +707,10 @@ Public Class CslTabellaDatiUtiliPensione
                 DatiAnagrafe.DataInizioContributivo = DatiAnagrafe.DataCessazioneLavoro
                 DatiAnagrafe.DataInizioContributivo.AddYears(10)
             ElseIf DatiAnagrafe.OpzioneTuttoContributivo Then
-                DatiAnagrafe.DataInizioContributivo = #12/31/1995#.AddDays(1)
+                DatiAnagrafe.DataInizioContributivo = DataFine95.AddDays(1)
             End If
         ElseIf DatiAnagrafe.TipoCalcoloPensione = "M" Then
-            DatiAnagrafe.DataInizioContributivo = #12/31/1995#.AddDays(1)
+            DatiAnagrafe.DataInizioContributivo = DataFine95.AddDays(1)
         ElseIf DatiAnagrafe.TipoCalcoloPensione = "C" Then
             ' For "C": the date of economic entry moved back by InizioRuoloMesi months. For
             ' example, 1 Mar 2000 with 5 months gives 1 Oct 1999.

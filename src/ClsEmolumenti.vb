@@ -514,7 +514,7 @@ Public Class ClsEmolumenti
                 End If
 
                 ' A thirteenth-month row gets no Aggiuntivi when its period starts after 1995.
-                If MeseCalcolo = 13 And D4 > #12/31/1995# Then
+                If MeseCalcolo = 13 And D4 > DataFine95 Then
                     R("Aggiuntivi") = 0
                 Else
                     R("Aggiuntivi") = CSng(Agg) * E

@@ -521,7 +521,7 @@ Public Class ClsInquadramentoIniziale
             If NuovaScadenza < DateSerial(1981, 1, 1) Then
                 NomeClasseAssegnataRicostruzione = "Anteriore 1981"
                 ClasseAssegnataRicostruzione = -1
-            ElseIf NuovaScadenza <= #12/31/1995# Then
+            ElseIf NuovaScadenza <= DataFine95 Then
                 CalcolaPosizStipGiorni(NuovaScadenza, _GiorniTotConfermaRuolo, _GiorniTotEconomiciConfermaRuolo, CodiceMansione,
                                         ClasseAssegnataRicostruzione, NomeClasseAssegnataRicostruzione, Scatti, MesiMancTot, MesiMancEcon,
                                         _DataCambioClasseDopoConferma, DatoErrore, 0)
@@ -679,7 +679,7 @@ Public Class ClsInquadramentoIniziale
 
         Scatti = 0
 
-        If DataCalcolo > #12/31/1995# Then
+        If DataCalcolo > DataFine95 Then
             Dim msg As String
             msg = "Attenzione la posizione stipendiale presenta degli errori DataCalcolo > Fine 95"
             MsgBar(msg, 0)
@@ -813,8 +813,8 @@ Public Class ClsInquadramentoIniziale
         Dim AnniStipendio As Integer
 
         ' Returns 0 for dates before 31/12/1995.
-        If DataCalcolo < #12/31/1995# Then Return 0
-        If DataCalcolo <> #12/31/1995# Then GiorniCalcoloInizioAnno = DataCalcolo.Month - 1
+        If DataCalcolo < DataFine95 Then Return 0
+        If DataCalcolo <> DataFine95 Then GiorniCalcoloInizioAnno = DataCalcolo.Month - 1
 
         ' Here the check is made at DataCalcolo, while elsewhere it is made at 1/1/1900.
         If ControllaAnzianita(CodiceMansione, GiorniTotali - GiorniEconomici, DataCalcolo) Then GiorniEconomici = 0
@@ -843,7 +843,7 @@ Public Class ClsInquadramentoIniziale
 
         ' Only for 1/1/1996: six or more leftover months add a year. The leftover months are
         ' always cleared at this date.
-        If DataCalcolo = #12/31/1995#.AddDays(+1) Then
+        If DataCalcolo = DataFine95.AddDays(+1) Then
 
 
             If AnniStipendio >= 6 Then

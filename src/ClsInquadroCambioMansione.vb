@@ -388,7 +388,7 @@ Public Class ClsInquadroCambioMansione
 
         ' Dates before 31 Dec 1995 use CalcolaPosizStipGiorni. Later dates use
         ' ClasseStipendioGiorni.
-        If DataProssimaClasse < #12/31/1995# Then
+        If DataProssimaClasse < DataFine95 Then
             Call CalcolaPosizStipGiorni(_DataCalcolo, _GiorniTotaliGiur_Econ, _GiorniTotaliEconomici, _MansioneVecchia, ClasseMaturata, ClasseSuccessiva, CodicePrecedente, CodiceSuccessivo, ClasseVecchia, DataCambioClasse, ClasseDaAssegnare)
         Else
             ClasseMaturata = ClasseStipendioGiorni(_DataCalcolo, _GiorniTotaliGiur_Econ, _GiorniTotaliEconomici, _MansioneVecchia, MesiAttesaMansSuccessiva, AnniAttesaMansSuccessiva, GiorniAttesaMansSuccessiva, "")

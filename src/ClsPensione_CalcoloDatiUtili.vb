@@ -606,7 +606,7 @@ Public Class ClsPensione_CalcoloDatiUtili
             Data177 = DatiAnagrafe.DataImmissioneEconomica
             ' Counted without the part-time deduction; the other cut-offs pass _CKPartTime. The
             ' day, month and year outputs here are scratch values that the next call overwrites.
-            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, #12/31/1995#, Pensionegg2011, PensionelMesi2011, PensionelAnni2011, Fine95Mesi, Fine95Anni, 0, False)
+            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DataFine95, Pensionegg2011, PensionelMesi2011, PensionelAnni2011, Fine95Mesi, Fine95Anni, 0, False)
             Anni95 = (Fine95Anni * 12) + Fine95Mesi
             If Anni95 < 0 Then Anni95 = 0
             ' MesiTot95 is filled from the count to 31/12/1994 and passed as the first argument to

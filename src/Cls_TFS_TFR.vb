@@ -196,7 +196,7 @@ Public Class Cls_TFS_TFR
     VDatiM = DsCalcoli.ImportiStipendiMensili.Select(RicercaDataConta)
 
     ' la data non la trova
-    If VDatiM.Length = 0 Or (V_DatiR.Length = 0 And DataTFS <= #12/31/1995#) Then Exit Function
+    If VDatiM.Length = 0 Or (V_DatiR.Length = 0 And DataTFS <= DataFine95) Then Exit Function
 
 
     '     prende quella del calcolo però se dice lo trova lo stipendio intero
@@ -212,7 +212,7 @@ Public Class Cls_TFS_TFR
 
     ImpStipendialeAnnoInteroMeno = 0
     ' After 1995 the monthly table is the source. Up to 1995 the summary row is used.
-    If DataTFS > #12/31/1995# Then 'faccio cosi perche anche se l'ho cancellata ci sara sempre
+    If DataTFS > DataFine95 Then 'faccio cosi perche anche se l'ho cancellata ci sara sempre
       ImpStipendialeAnnoInteroMeno = VDatiM(0)("Totale") - ImpIISAnnoIntero
     Else
       ImpStipendialeAnnoInteroMeno = V_DatiR(0)("Totale") - ImpIISAnnoIntero

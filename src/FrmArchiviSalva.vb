@@ -189,7 +189,7 @@ Public Class FrmArchiviSalva
                     Dim AnnoStipendio As String = RowServiziRuolo("AnnoClasseStipendio")
                     Dim DataServizio As Date = CDate(RowServiziRuolo("DataInizio"))
                     Dim CodiceMansione As Object = RowServiziRuolo("CodiceMansione")
-                    If DataServizio > #12/31/1995# Then
+                    If DataServizio > DataFine95 Then
                         RowServiziRuolo("NOmeClasseStipendio") = Nomeclasse95(DataServizio, AnnoStipendio)
                     Else
                         RowServiziRuolo("NOmeClasseStipendio") = "ND"

@@ -112,7 +112,7 @@ Public Class FrmCalcolaDateGradoni
 
         ' 12/31/1995 plus one day is 1/1/1996, and no calculation is allowed from exactly that
         ' date. A mask text that is not a valid date has already been refused above.
-        If ldData = #12/31/1995#.AddDays(1) Then
+        If ldData = DataFine95.AddDays(1) Then
 
             MsgBox("Per questa  data" & Chr(13) & ldData.ToShortDateString() &
                    Chr(13) & "impossibile effettuare calcoli",
@@ -182,7 +182,7 @@ Public Class FrmCalcolaDateGradoni
         lcTipoMotivazione = 137
         ' The same 1/1/1996 date switches the motivation code from 137 to 110. Keep both date
         ' tests in step.
-        If ldDataInizio = #12/31/1995#.AddDays(1) Then
+        If ldDataInizio = DataFine95.AddDays(1) Then
             lcTipoMotivazione = 110
         End If
         Dim nRiga As DataRow = Nothing
@@ -266,7 +266,7 @@ Public Class FrmCalcolaDateGradoni
 
         ' Example: 15/06/1990 at level 5 gives "Anno = 1988 and Livello = 5". Any date after 1995
         ' shows every Anno 1995 row, whatever the level.
-        If ldData <= #12/31/1995# Then
+        If ldData <= DataFine95 Then
             FiltroRowSelect = "Anno = " _
                 & "1988 and " _
                 & "Livello = " & PosGradone & ""

@@ -73,7 +73,7 @@ errGest:
 
         FrmDatiInizialiInput.EtiChiamante.Text = "1"
         ' The reference date is set before the dialog opens, so the dialog works from it.
-        DatiInserimento.DataRiferimento = #12/31/1995#
+        DatiInserimento.DataRiferimento = DataFine95
         FrmDatiInizialiInput.ShowDialog()
         TxtAnniEconomici.Text = DatiInserimento.AnniEcon.ToString
         TxtAnniGiuridici.Text = DatiInserimento.AnniGiur.ToString

@@ -356,7 +356,7 @@ Partial Public Class FrmInquadramentoCambioMansione
         AnniDeltaAssegnazione = 0
         ' Calculation dates before this one use the day-based position routine, and later dates
         ' use ClasseStipendioGiorni.
-        If DataCalcoloAttuale < #12/31/1995# Then
+        If DataCalcoloAttuale < DataFine95 Then
             CalcolaPosizStipGiorni(DataCalcoloAttuale, GiorniTotali, GiorniTotaliIniziali, ClasseVecchiaMansione,
                                    ClasseRiconosciutaStipInizialeMansionePrecedente, AnniDeltaAssegnazione,
                                    AnniRuoloAssegnazione, MesiDeltaAssegnazione, AnniRuoloIniziali,

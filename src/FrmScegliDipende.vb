@@ -211,7 +211,7 @@ Public Class FrmScegliDipende
                     _Annoclasse = rigav.Item("AnnoClasseStipendio")
                     _NomeClasse = rigav.Item("NomeClasseStipendio")
                     ' The stored value must include the quotes, so "'NN'" matches but NN does not.
-                    If _DataInizio >= #12/31/1995# And _NomeClasse = "'NN'" Then
+                    If _DataInizio >= DataFine95 And _NomeClasse = "'NN'" Then
                         rigav.Item("NomeClasseStipendio") = Nomeclasse95(_DataInizio, _Annoclasse)
                     End If
                 Catch ex As Exception

@@ -178,7 +178,7 @@ Public Class FrmServiziRuolo
         ' later date gives "Anno = 1995" whatever the level.
         Filtro = "Anno = 1995"
 
-        If Datacorrente <= #12/31/1995# Then
+        If Datacorrente <= DataFine95 Then
             Filtro = "Anno = 1988 and Livello = " & NumeroLivello & ""
         End If
         ' The filter is reapplied only when its text changes, so the step field's Enabled state
@@ -186,7 +186,7 @@ Public Class FrmServiziRuolo
         If DvPosizioniRetributive.RowFilter <> Filtro Then
             DvPosizioniRetributive.RowFilter = Nothing
             DvPosizioniRetributive.RowFilter = Filtro
-            If Datacorrente <= #12/31/1995# Then
+            If Datacorrente <= DataFine95 Then
                 TxtScattoStipendio.Enabled = True
             Else
                 TxtScattoStipendio.Enabled = False
@@ -276,7 +276,7 @@ Public Class FrmServiziRuolo
         ' 100 is the default. A start on 01/01/1996 gives 110, and that check comes first if it is
         ' also the hiring date.
         CodiceMotivazione = 100
-        If CDate(MtxtDataIniziale.Text) = #12/31/1995#.AddDays(1) Then
+        If CDate(MtxtDataIniziale.Text) = DataFine95.AddDays(1) Then
             CodiceMotivazione = 110
         ElseIf CDate(MtxtDataIniziale.Text) = DatiAnagrafe.DataImmissioneGiuridica Then
             CodiceMotivazione = 1 'Codice mot./avv. = prima assunzione
@@ -562,7 +562,7 @@ Public Class FrmServiziRuolo
     End Sub
     Private Function Nomeclasse(ByVal datacorrente, _
     ByVal AnnoClasse) As String
-        If datacorrente > #12/31/1995# Then
+        If datacorrente > DataFine95 Then
             Dim AnnoClasseStipendio = AnnoClasse
             If Not (AnnoClasseStipendio >= 0 AndAlso AnnoClasseStipendio <= 2) Then
             Else

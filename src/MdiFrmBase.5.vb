@@ -385,7 +385,7 @@ Errore:
             ' This branch only turns CmdInquadro96 on, and only when the legal start date is set
             ' and falls before the end of 1995. It is turned off only when the label leaves the
             ' school text.
-            If VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica > DataErrata And VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica < #12/31/1995# Then
+            If VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica > DataErrata And VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica < DataFine95 Then
                 CmdInquadro96.Enabled = True
             End If
             CmdTemporizzazione.Enabled = True

@@ -504,7 +504,7 @@ Module VBCalcoliPensione
                         ContingenzaFinale = ContingenzaFinale / 1936.27
                     End If
 
-                    If DataPensione < #12/31/1995# Then
+                    If DataPensione < DataFine95 Then
                         RetribuzioneFinaleNoIIS = RetribuzioneFinale - ContingenzaFinale
                     Else
                         RetribuzioneFinaleNoIIS = RetribuzioneFinale - ContingenzaFinale
@@ -521,7 +521,7 @@ Module VBCalcoliPensione
                     ' These extra B amounts are computed only when the retributivo period ends
                     ' after 1995; otherwise they stay 0. An ImpPensQuotaB1 of 0 later means
                     ' the contributory share is used as it is.
-                    If DataFineR > #12/31/1995# Then
+                    If DataFineR > DataFine95 Then
                         ImpPensQuotaB92 = Math.Round(StipendioMedio * 1.0 * DiffPercPensFinRet_92 / 100, 2)
                         ImpPensQuotaBTot = Math.Round(StipendioMedio * 1.0 * PercTotcalc / 100, 2)
                         ImpPensQuotaB1 = Math.Round(StipendioMedio * 1.0 * DiffPercPensTotRetFin_2011 / 100, 2)
@@ -953,7 +953,7 @@ Errore:
 
             ' A percentage is stored only for dates from end of 1995, and only with at least
             ' 240 months by the MesiTot98 measure; other rows get 0.
-            If DataTfsTre >= #12/31/1995# And MesiTot98 >= 20 * 12 Then
+            If DataTfsTre >= DataFine95 And MesiTot98 >= 20 * 12 Then
                 CalcolaPercentualeRetributivo(MesiTot95, MesiTot, PercTot)
                 RecC("Percentuale") = PercTot
             Else
@@ -980,7 +980,7 @@ Errore:
         If MesiTotFine94 < 0 Then MesiTotFine94 = 0
         MesiValidiPensione.MesiTotFine94 = MesiTotFine94
 
-        MesiUtiliPensione(TabellaDatiPensione, DataImmis, #12/31/1995#, Indice, BuoMesi, AnniBuon, MesiArrot2, AnniArrot2, 0)
+        MesiUtiliPensione(TabellaDatiPensione, DataImmis, DataFine95, Indice, BuoMesi, AnniBuon, MesiArrot2, AnniArrot2, 0)
 
         MesiTotFine95 = AnniArrot2 * 12 + MesiArrot2
         If MesiTotFine95 < 0 Then MesiTotFine95 = 0
@@ -2262,9 +2262,9 @@ errore:
 
         ' For 31/12/2005, 120 * 0.6666 + 18 = 97.992, stored as 98 in the Integer. For
         ' 31/12/1994 the result is 24.
-        Mesida92 = DateDiff(DateInterval.Month, #12/31/1995#, DataCalcolo) * 0.6666 + 18
+        Mesida92 = DateDiff(DateInterval.Month, DataFine95, DataCalcolo) * 0.6666 + 18
 
-        If DataCalcolo <= #12/31/1995# Then Mesida92 = DateDiff(DateInterval.Month, #12/31/1992#, DataCalcolo)
+        If DataCalcolo <= DataFine95 Then Mesida92 = DateDiff(DateInterval.Month, #12/31/1992#, DataCalcolo)
 
         intMM = Mesida92
 
@@ -3046,7 +3046,7 @@ errore:
         GiorniTotali = MesiMancantiIniziali * 30
 
         ' The window starts on 1/1/1993 for 36 months, 1/7/1994 for 18, and 1/1/1986 for 120.
-        DataInizioCalcoloMontanteCont = DateAdd("m", -MesiMancantiIniziali, (#12/31/1995#).AddDays(1))
+        DataInizioCalcoloMontanteCont = DateAdd("m", -MesiMancantiIniziali, (DataFine95).AddDays(1))
 
         ' The first stored salary month must be strictly earlier than the window start.
         If DataInizioCalcoloMontanteCont <= DateSerial(VbAvvioPensione.DsCalcoli.ImportiStipendiMensili.Rows(0)("Anno"), VbAvvioPensione.DsCalcoli.ImportiStipendiMensili.Rows(0)("Mese"), 1) Then
@@ -3081,7 +3081,7 @@ errore:
         Dim RecC9 As DataRow
         Dim PercAliqFinale, PercAliq92 As Single
 
-        Do While AnniContrib <= (#12/31/1995#).Year
+        Do While AnniContrib <= (DataFine95).Year
 
             DataInizioAnno = DateSerial(AnniContrib, 1, 1)
             DataFineC = DateSerial(AnniContrib, 12, 31)
@@ -3092,11 +3092,11 @@ errore:
                 DataInizioAnno = DataInizioCalcoloMontanteCont
                 StrWhere = "Anno = " & AnniContrib & " and mese >= " & DataInizioAnno.Month & ""
 
-            ElseIf AnniContrib = (#12/31/1995#).Year Then
-                DataFineC = #12/31/1995#
+            ElseIf AnniContrib = (DataFine95).Year Then
+                DataFineC = DataFine95
                 StrWhere = "Anno = " & AnniContrib & "  and Mese <= " & DataFineC.Month & ""
 
-            ElseIf AnniContrib > (#12/31/1995#).Year Then
+            ElseIf AnniContrib > (DataFine95).Year Then
 
                 Exit Do
 
@@ -3727,7 +3727,7 @@ Errore:
 
         RetribuzioneFinaleNoA = RetribuzioneFinaleA - ContingenzaUltimoStipendio
 
-        If DataCessazione < #12/31/1995# Then
+        If DataCessazione < DataFine95 Then
             RetribuzioneFinaleNoA = RetribuzioneFinaleA - ContingenzaUltimoStipendio
         End If
 

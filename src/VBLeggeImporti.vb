@@ -50,7 +50,7 @@ Module VBLeggeImporti
         Dim Aumento As Long
         ' One-off allowances exist only up to 31/12/1995. After that, with Conta = 0, or for roles
         ' not listed, the result is 0.
-        If DataCalcolo > #12/31/1995# Then
+        If DataCalcolo > DataFine95 Then
             ImpAumentiFunz = 0
             Exit Function
         End If
@@ -92,7 +92,7 @@ Module VBLeggeImporti
 
 
         ' Returns 0 after 1995. A role not listed leaves ss at 0, so the result is 0.
-        If DataCalcolo > #12/31/1995# Then
+        If DataCalcolo > DataFine95 Then
             ImpAumentiStip = 0
             Exit Function
         End If
@@ -177,7 +177,7 @@ Module VBLeggeImporti
                 Select Case DataCalcolo
                     ' A To range includes both ends. #12/31/1995# is midnight, so a later time on
                     ' that day falls outside.
-                    Case DateSerial(1992, 9, 19) To #12/31/1995#
+                    Case DateSerial(1992, 9, 19) To DataFine95
                         Return 240000
                 End Select
 
@@ -930,7 +930,7 @@ L0:
             Exit Function
         End If
 
-        If DataCalcolo > #12/31/1995# Then Exit Function
+        If DataCalcolo > DataFine95 Then Exit Function
         If DataCalcolo < DateSerial(1989, 1, 1) Then Exit Function
 
         Livello = LivelloStipendio(CodiceMansione)

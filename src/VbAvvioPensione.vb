@@ -633,7 +633,7 @@ TrovaArcpens:
                 Motivazione = dr("AnnoClasseStipendio")
                 DataInizio = dr("DataInizio")
                 Anno = dr("CodiceMansione")
-                If DataInizio > #12/31/1995# Then
+                If DataInizio > DataFine95 Then
                     dr("NOmeClasseStipendio") = Nomeclasse95(DataInizio, Motivazione)
                 Else
                     dr("NOmeClasseStipendio") = "ND"

@@ -433,7 +433,7 @@ Module VBCalcoli
                 ' the function allowance. Rows from 3 January 1996 to the end of 1998 get zero.
                 ' From 1999 the value is the additional compensation plus the equalisation
                 ' element, each times 12.
-                If DataStipendio <= #12/31/1995#.AddDays(2) Then
+                If DataStipendio <= DataFine95.AddDays(2) Then
                     RigaTotaleView.Item("Funzione") = ImpFunzione(ClasseFunzione, Mansione, DataStipendio) + ImpAumentiFunz(DataStipendio, Mansione, PosizioneStip)
                 ElseIf DataStipendio >= DateSerial(1999, 1, 1) Then
                     RigaTotaleView.Item("Funzione") = (ImpCompAggiuntivo(DataStipendio, ClasseStip, Mansione, ClasseCompenso) * 12) + (ImpElementoPerequativo(DataStipendio, ClasseStip, Mansione, ClasseCompenso) * 12)
@@ -1020,7 +1020,7 @@ Err_:
             AStip = 1
             ' A summary row dated exactly 31 December 1995 is stepped over, and its span is filled
             ' from the following row.
-            If dv.Item(RigaNextInc).Item("DataCorrente") = #12/31/1995# Then
+            If dv.Item(RigaNextInc).Item("DataCorrente") = DataFine95 Then
                 RigaNextInc = RigaNextInc + 1
             End If
 
@@ -1062,7 +1062,7 @@ Err_:
                 If Not IsDBNull(RigaMeseCorr.Item("Vacanza")) Then ImporToStip = ImporToStip + RigaMeseCorr.Item("Vacanza")
 
                 ' Up to 1995 Funzione counts as salary; later it goes into Aggiuntivi.
-                If DataMese < #12/31/1995# Then
+                If DataMese < DataFine95 Then
                     ImporToStip = ImporToStip + RigaMeseCorr.Item("Funzione")
                 Else : ImportoAggiuntivi = ImportoAggiuntivi + RigaMeseCorr.Item("Funzione")
                 End If
@@ -1091,7 +1091,7 @@ Err_:
                 End If
                 ' On month-13 rows after 1995, Funzione is taken back out, so those rows carry
                 ' only the overtime compensation.
-                If MeseLavoro = 13 And DataMese > #12/31/1995# Then
+                If MeseLavoro = 13 And DataMese > DataFine95 Then
                     RigaInserita.Item("Aggiuntivi") = (ImportoAggiuntivi - RigaMeseCorr.Item("Funzione")) * ContingenzaEffettiva
                 Else : RigaInserita.Item("Aggiuntivi") = ImportoAggiuntivi * ContingenzaEffettiva
                 End If
@@ -1501,7 +1501,7 @@ Err_:
                 End If
 
                 ' Month-13 rows after 1995 carry no additional amounts.
-                If MeseLavoro = 13 And DataMese > #12/31/1995# Then
+                If MeseLavoro = 13 And DataMese > DataFine95 Then
                     RigaInserita.Item("Aggiuntivi") = 0
                 Else : RigaInserita.Item("Aggiuntivi") = Convert.ToSingle(ImportoAggiuntivi) * ContingenzaEffettiva
                 End If
@@ -2071,7 +2071,7 @@ Err_:
         ' Up to 1995 the Funzione column is shown as Funzione, and from July 1999 as professional
         ' pay. In between it is left out.
         Select Case DataRiferimentoStipendio
-            Case Is <= #12/31/1995#
+            Case Is <= DataFine95
                 Funzione = (ColDati(0).Item("Funzione") * RapportoOre) / 12
                 RigaUltimoStipendio.Item("etiimp07") = "Funzione"
                 RigaUltimoStipendio.Item("imp07") = Funzione

@@ -143,7 +143,7 @@ Module VbCarriera
 
             DataFineRetributivo = DataInizContrib.AddDays(-1)
         Else
-            DataFineRetributivo = #12/31/1995#
+            DataFineRetributivo = DataFine95
         End If
 
         ' If work ceased before the contributory start, the retributive period ends at cessation.
@@ -161,7 +161,7 @@ Module VbCarriera
                 MesiBuonuscita = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine2011Mesi
                 AnniBuonFine2011 = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine2011Anni
                 PercContributivo = PercPensRetFin2011
-            Case #12/31/1995#
+            Case DataFine95
                 MesiBuonuscita = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine95Mesi
                 AnniBuonFine2011 = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine95Anni
                 PercContributivo = PercPensRet95
@@ -428,8 +428,8 @@ Module VbCarriera
                 Return AggiornaCarriera_Dirigenti_AltraAmm()
         End Select
 
-        DataServizio = #12/31/1995#.AddDays(1)
-        If DataCorrente > #12/31/1995# Then DataServizio = DataCorrente
+        DataServizio = DataFine95.AddDays(1)
+        If DataCorrente > DataFine95 Then DataServizio = DataCorrente
 
         '____________________________________________________________________
         DatiServiz = New DataView(VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo"))
@@ -444,8 +444,8 @@ Module VbCarriera
 
         ' Careers that start before 1996 need a service row dated exactly 1/1/1996. Find works
         ' here only because the view is sorted on datainizio.
-        If DataCorrente < #12/31/1995# Then
-            Indice1 = DatiServiz.Find(#12/31/1995#.AddDays(1))
+        If DataCorrente < DataFine95 Then
+            Indice1 = DatiServiz.Find(DataFine95.AddDays(1))
             If Indice1 < 0 Then
                 DatiServiz.Sort = " CodiceMotivazione  ASC"
                 Dim IndCedutoCarriera As Integer = DatiServiz.Find(101)
@@ -458,11 +458,11 @@ Module VbCarriera
                 If (IndCedutoCarriera >= 0 And IndContinuazione > IndCedutoCarriera And IndPreruolo < 0) Then
                     Dim DataImmEcon As Date = DatiServiz.Item(IndCedutoCarriera).Item("DataInizio")
                     Dim DataInizioCedeCarr As Date = DatiServiz.Item(IndContinuazione).Item("DataInizio")
-                    If DataImmEcon < #12/31/1995# And DataInizioCedeCarr > #12/31/1995# Then
+                    If DataImmEcon < DataFine95 And DataInizioCedeCarr > DataFine95 Then
                         Dim RwPreruolo As DataRow = VbAvvioPensione.DsArcPensDip.ServiziRuolo.NewRow()
                         RwPreruolo("CodiceLavoratore") = DatiServiz.Item(IndCedutoCarriera).Item("CodiceLavoratore")
                         RwPreruolo("CodiceMotivazione") = 110
-                        RwPreruolo("DataInizio") = #12/31/1995#.AddDays(1)
+                        RwPreruolo("DataInizio") = DataFine95.AddDays(1)
                         RwPreruolo("NomeClasseStipendio") = DatiServiz.Item(IndCedutoCarriera).Item("NomeClasseStipendio")
                         RwPreruolo("AnnoClasseStipendio") = DatiServiz.Item(IndCedutoCarriera).Item("AnnoClasseStipendio")
                         RwPreruolo("PosizioneStipendio") = DatiServiz.Item(IndCedutoCarriera).Item("PosizioneStipendio")
@@ -481,7 +481,7 @@ Module VbCarriera
 
                 DatiServiz.Sort = " datainizio  ASC"
                 Indice1 = 0
-                Indice1 = DatiServiz.Find(#12/31/1995#.AddDays(1))
+                Indice1 = DatiServiz.Find(DataFine95.AddDays(1))
                 If Indice1 < 0 Then
                     MsgBar("ERRORE: E' necessario inserire la data di inizio 1996", 0)
                     Return False
@@ -1298,7 +1298,7 @@ errore:
         Dim DataPreruoloEffettiva As Date = VbAvvioPensione.DatiAnagrafe.DataImmissioneGiuridica
         Dim DataRuoloEffettiva As Date = VbAvvioPensione.DatiAnagrafe.DataImmissioneEconomica
         Dim CodMansioneAttuale As Integer = VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione(True)
-        Dim DataFascia95 As Date = #12/31/1995#.AddDays(1)
+        Dim DataFascia95 As Date = DataFine95.AddDays(1)
         Dim Fascia95 As Integer = 0
         Dim ScatoFinale As Integer = 0
 
@@ -1315,7 +1315,7 @@ errore:
 
         ' A career whose last row is on or before the end of 1995, or whose last role code is 13
         ' or 14, gets no class progression.
-        If UltimaData <= #12/31/1995# Then Return True
+        If UltimaData <= DataFine95 Then Return True
         Select Case ClasseUltimo
             Case 13, 14
                 Return True
@@ -1355,7 +1355,7 @@ errore:
                 ClasseAnte = CInt(DatiCarr.Item(RigaAnte).Item("AnnoClasseStip"))
                 NomeClassest = CStr(DatiCarr.Item(RigaAnte).Item("NomeClasseStip"))
 
-                If ClasseAnte < ClasseUltimaCarriera Or DatiCarr.Item(RigaAnte).Item("Datacorrente") <= #12/31/1995# Then
+                If ClasseAnte < ClasseUltimaCarriera Or DatiCarr.Item(RigaAnte).Item("Datacorrente") <= DataFine95 Then
 
                     Exit Do
                 Else
@@ -1379,7 +1379,7 @@ errore:
                 NomeClasseTrovata = CStr(DatiCarr.Item(RigaAnte).Item("NomeClasseStip"))
 
                 '08/05/2010
-                If ClasseTrovataInCarriera < ClasseRipiego And DatiCarr.Item(RigaAnte).Item("Datacorrente") > #12/31/1995#.AddDays(1) Then
+                If ClasseTrovataInCarriera < ClasseRipiego And DatiCarr.Item(RigaAnte).Item("Datacorrente") > DataFine95.AddDays(1) Then
                     Exit Do
                 End If
                 ClasseRipiego = ClasseTrovataInCarriera
@@ -1446,7 +1446,7 @@ errore:
         If Not IsDate(DataIniziale) Then MsgBar("TrovaFasciaStip: Data errata ", 0) : Return False
         If Year(DataIniziale) < 1950 Then MsgBar("TrovaFasciaStip: Anno non valido ", 0) : Return False
 
-        If DataIniziale = #12/31/1995#.AddDays(1) Then MsgBar("TrovaFasciaStip: Per questa data impossibile il calcolo", 0) : Return False
+        If DataIniziale = DataFine95.AddDays(1) Then MsgBar("TrovaFasciaStip: Per questa data impossibile il calcolo", 0) : Return False
         If CodiceMansione <= 0 Or CodiceMansione > 100 Then MsgBar("TrovaFasciaStip: Mansione non valida", 0) : Return False
 
         Anni = DataIniziale.Year
@@ -1487,7 +1487,7 @@ errore:
 
         ' Dates up to 1995 use the 1988 positions for the salary level. Later dates use the 1995
         ' positions for all levels. Level 31 is read as 30.
-        If Anni <= #12/31/1995#.Year Then
+        If Anni <= DataFine95.Year Then
             '30/11/2011 - 1 livello
             CdfClasse = "Anno = 1988 and Livello = " & OreLevel & ""
         Else
@@ -1516,10 +1516,10 @@ errore:
         ' Results never cross the 1995 boundary. A start after 1995 is raised to 1/1/1996 at the
         ' earliest; a start on or before 12/31/1995 is capped at 12/31/1995. From 1/6/1993,
         ' position 3 to 9 gives 12/31/1995.
-        If DataIniziale > #12/31/1995# Then
-            If DataTrovata <= #12/31/1995# Then DataTrovata = #12/31/1995#.AddDays(1)
+        If DataIniziale > DataFine95 Then
+            If DataTrovata <= DataFine95 Then DataTrovata = DataFine95.AddDays(1)
         Else
-            If DataIniziale <= #12/31/1995# AndAlso DataTrovata > #12/31/1995# Then DataTrovata = #12/31/1995#
+            If DataIniziale <= DataFine95 AndAlso DataTrovata > DataFine95 Then DataTrovata = DataFine95
         End If
         Return True
     End Function
@@ -1598,7 +1598,7 @@ errore:
 
         DvDatiCarriera.Sort = "datacorrente asc"
 
-        DataAssolDebiti = #12/31/1995#.AddDays(1)
+        DataAssolDebiti = DataFine95.AddDays(1)
         CondizioneRicerca = "datacorrente = #" & DataAssolDebiti.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         DvDatiCarriera.RowFilter = CondizioneRicerca
 
@@ -1697,7 +1697,7 @@ errore:
             indice = indice + 1
 
             Select Case DataServizio
-                Case #12/31/1995#
+                Case DataFine95
                     UltimaPosScatto = ClasseFine95
             End Select
 
@@ -2032,7 +2032,7 @@ errore:
         ' merge into 0-8. Class 5 gives "3-8" in 2005 and "0-8" in 2015. Earlier dates give "--",
         ' and an unmatched class gives "NN".
         Select Case DataCorrente
-            Case #12/31/1995# To #8/31/2011#
+            Case DataFine95 To #8/31/2011#
 
                 Select Case AnnoClasse
                     Case 0 To 2
@@ -2106,11 +2106,11 @@ errore:
             MsgAnomalia = "ERRORE: La data di calcolo sembra errata -CAR"
             TipoMsg = 0 : MsgBar(MsgAnomalia, TipoMsg)
 
-        ElseIf VbAvvioPensione.DatiAnagrafe.DataPensione < #12/31/1995# And Not VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
+        ElseIf VbAvvioPensione.DatiAnagrafe.DataPensione < DataFine95 And Not VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
             MsgAnomalia = "ERRORE: La data di pensionamento sembra errata -CAR"
             TipoMsg = 0 : MsgBar(MsgAnomalia, TipoMsg)
 
-        ElseIf VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < #12/31/1995# And Not VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
+        ElseIf VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < DataFine95 And Not VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo Then
             MsgAnomalia = "ERRORE: La data di cessazione dal servizio sembra errata -CAR"
             TipoMsg = 0 : MsgBar(MsgAnomalia, TipoMsg)
 
@@ -2391,7 +2391,7 @@ errore:
             Return False
         End Try
 
-        DataFine_95 = #12/31/1995#
+        DataFine_95 = DataFine95
         ' Service bonus years are taken off the legal entry date before the 1995 seniority is
         ' computed.
         If Maggiorazione <> 0 Then DataImmGiur = DateAdd("yyyy", -Maggiorazione, DataImmGiur)

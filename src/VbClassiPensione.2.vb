@@ -31,9 +31,9 @@ Partial Module VbClassiPensione
         Select Case _DataCor
             Case Is <= #12/31/1992#
                 _IndiceFine = EnumTipoReddito.Aggancio_No_Buonuscita
-            Case #12/31/1992#.AddDays(1) To #12/31/1995#
+            Case #12/31/1992#.AddDays(1) To DataFine95
                 _IndiceFine = EnumTipoReddito.Da_92_95_Coeff_Inf_9
-            Case #12/31/1995#.AddDays(1) To DateSerial(1997, 12, 31), DateSerial(1996, 1, 1)
+            Case DataFine95.AddDays(1) To DateSerial(1997, 12, 31), DateSerial(1996, 1, 1)
                 _IndiceFine = EnumTipoReddito.Da_92_95_Coeff_superiore_9
             Case DateSerial(1998, 1, 1) To DateSerial(2011, 12, 31)
                 _IndiceFine = EnumTipoReddito.Da_97_2011

@@ -76,7 +76,7 @@ Module VbInquadramenti
                 RigaInquadro96("CodiceMansione") = MansioneStipendio95.ToString
 
 
-                RigaInquadro96("DataCorrente") = #12/31/1995#.AddDays(1)
+                RigaInquadro96("DataCorrente") = DataFine95.AddDays(1)
                 RigaInquadro96("AnniGiuridEcon") = MesiDiff \ 12
                 RigaInquadro96("MesiGiuridEcon") = MesiDiff Mod 12
                 RigaInquadro96("AnniSoloEcon") = MesiEconomici95 \ 12
@@ -91,12 +91,12 @@ Module VbInquadramenti
                 GiorniEconFunz95 = MesiEconomici95 * 30
 
                 ' cerca anno e classe funzione 95
-                CalcolaPosizStipGiorni(#12/31/1995#, GiorniFunz95, GiorniEconFunz95, MansioneFunzione95, ClasseFunz95, strClasse95, AnniFunzRif95, DiffMeseFunz, DiffAnniFunz, DataProssimoCambio, StatoCalcolo)
+                CalcolaPosizStipGiorni(DataFine95, GiorniFunz95, GiorniEconFunz95, MansioneFunzione95, ClasseFunz95, strClasse95, AnniFunzRif95, DiffMeseFunz, DiffAnniFunz, DataProssimoCambio, StatoCalcolo)
 
                 '********************************************
                 ' cerca anno e classe stipendio 95 
                 '********************************************
-                CalcolaPosizStipGiorni(#12/31/1995#, PosStip95, PosFunz95, MansioneStipendio95, ClasseStip95, strClasse95, Scatti95, MesiMancTot95, MesiMancGiur95, DataProssimoCambio, StatoCalcolo)
+                CalcolaPosizStipGiorni(DataFine95, PosStip95, PosFunz95, MansioneStipendio95, ClasseStip95, strClasse95, Scatti95, MesiMancTot95, MesiMancGiur95, DataProssimoCambio, StatoCalcolo)
 
                 RigaInquadro96("Anni95") = ClasseStip95
                 RigaInquadro96("Scatti95") = Scatti95
@@ -113,7 +113,7 @@ Module VbInquadramenti
                 ' been set to 0 by the CalcolaPosizStipGiorni call above, because it is passed
                 ' there ByRef. AnniEconomici receives the months still missing to the next band,
                 ' and MesiclasseEc96 receives the first year of the next band.
-                ClasseEcRif96 = ClasseStipendioGiorni(#12/31/1995#.AddDays(1), PosStip95 + 1, PosFunz95 + 1, CodiceClasse96, AnniEconomici, AnniNellaClasse96, MesiclasseEc96, strNomeClasse)
+                ClasseEcRif96 = ClasseStipendioGiorni(DataFine95.AddDays(1), PosStip95 + 1, PosFunz95 + 1, CodiceClasse96, AnniEconomici, AnniNellaClasse96, MesiclasseEc96, strNomeClasse)
 
                 ' This is the band width in years, e.g. 9 - 3 = 6 for band 3-8. It is 6 or 7 for
                 ' every band below 35, so it is never zero where it is used as a divisor.
@@ -170,13 +170,13 @@ Module VbInquadramenti
                 CodicePers = ""
 
                 ' CALCOLO 95
-                AdPers = VBLeggeImporti.ImpAdPersona(#12/31/1995#, Stato)
+                AdPers = VBLeggeImporti.ImpAdPersona(DataFine95, Stato)
                 ' CType to Byte raises an overflow for a step count outside 0-255, and the handler
                 ' then reports it and ends the routine.
-                Stip95 = VBLeggeImporti.ImpStipendi(ClasseStip95, MansioneStipendio95, #12/31/1995#) + VBLeggeImporti.ImpAumentiStip(#12/31/1995#, MansioneStipendio95, CType(Scatti95, Byte), 1)
-                Funz95 = VBLeggeImporti.ImpFunzione(ClasseFunz95, MansioneFunzione95, #12/31/1995#) + VBLeggeImporti.ImpAumentiFunz(#12/31/1995#, MansioneFunzione95, CType(AnniFunzRif95, Byte))
+                Stip95 = VBLeggeImporti.ImpStipendi(ClasseStip95, MansioneStipendio95, DataFine95) + VBLeggeImporti.ImpAumentiStip(DataFine95, MansioneStipendio95, CType(Scatti95, Byte), 1)
+                Funz95 = VBLeggeImporti.ImpFunzione(ClasseFunz95, MansioneFunzione95, DataFine95) + VBLeggeImporti.ImpAumentiFunz(DataFine95, MansioneFunzione95, CType(AnniFunzRif95, Byte))
 
-                AdpersonaMensile95 = VBLeggeImporti.VacanzAumento(#12/31/1995#, ClasseStip95, MansioneStipendio95, CodicePers)
+                AdpersonaMensile95 = VBLeggeImporti.VacanzAumento(DataFine95, ClasseStip95, MansioneStipendio95, CodicePers)
 
 
                 ' The fixed 240000 is also included in the Stip95 column, so StipTot95 = Stip95
@@ -190,7 +190,7 @@ Module VbInquadramenti
 
 
                 ' CALCOLO 96 
-                Stip96 = VBLeggeImporti.ImpStipendi(ClasseEcRif96, CodiceClasse96, #12/31/1995#.AddDays(1))
+                Stip96 = VBLeggeImporti.ImpStipendi(ClasseEcRif96, CodiceClasse96, DataFine95.AddDays(1))
 
                 RigaInquadro96("Stip96") = Stip96
                 RigaInquadro96("StipTot96") = Stip96
@@ -251,19 +251,19 @@ Module VbInquadramenti
                         AnnoFunz2000 = 1200
                 End Select
 
-                StipBase95 = VBLeggeImporti.ImpStipendi(ClasseStip95, CodiceClasse96, #12/31/1995#)
+                StipBase95 = VBLeggeImporti.ImpStipendi(ClasseStip95, CodiceClasse96, DataFine95)
 
                 ' prossimo passaggio giuridico
                 MesiEcRif96 = MesiEconomici95
                 GiorniEc96 = MesiEconomici95 * 30
                 MesiRif96 = Mesitotali95 + MesiMancGiur95
                 GiorniRif96 = (Mesitotali95 + MesiMancGiur95) * 30
-                CalcolaPosizStipGiorni(#12/31/1995#, GiorniRif96, GiorniEc96, MansioneStipendio95, ClasseStip96, strClasse95, Scatti96, MesiMancTot96, MesiMancGiur96, DataProssimoCambio, StatoCalcolo)
+                CalcolaPosizStipGiorni(DataFine95, GiorniRif96, GiorniEc96, MansioneStipendio95, ClasseStip96, strClasse95, Scatti96, MesiMancTot96, MesiMancGiur96, DataProssimoCambio, StatoCalcolo)
 
                 ' The steps lost in moving class are taken off at the fixed amount per step. For
                 ' example, going from 2 steps to 0 with mansione 3 subtracts 2*360000.
-                DiffStip96 = VBLeggeImporti.ImpStipendi(ClasseStip96, CodiceClasse96, #12/31/1995#) - StipBase95 - (Scatti95 - Scatti96) * DiffStipEc96
-                DiffFunz96 = VBLeggeImporti.ImpFunzione(ClasseStip96, MansioneFunzione95, #12/31/1995#) - VBLeggeImporti.ImpFunzione(ClasseStip95, MansioneFunzione95, #12/31/1995#)
+                DiffStip96 = VBLeggeImporti.ImpStipendi(ClasseStip96, CodiceClasse96, DataFine95) - StipBase95 - (Scatti95 - Scatti96) * DiffStipEc96
+                DiffFunz96 = VBLeggeImporti.ImpFunzione(ClasseStip96, MansioneFunzione95, DataFine95) - VBLeggeImporti.ImpFunzione(ClasseStip95, MansioneFunzione95, DataFine95)
                 DiffStipTot96 = DiffStip96 + DiffFunz96
 
                 ' ClasseStip96 is overwritten here with the years at the next legal change,
@@ -282,18 +282,18 @@ Module VbInquadramenti
                 Rateo96 = 18 * CDbl(DiffStipTot96) * CDbl(EtaEconMesi) / CDbl(TotEtaMesi * 18)
                 ' DateAdd moves by calendar months from 31 Dec 1995. For example, 13 months left
                 ' gives 31 Dec 1996.
-                DataClasse96 = DateAdd("m", MesiMancGiur95 - 1, #12/31/1995#)
+                DataClasse96 = DateAdd("m", MesiMancGiur95 - 1, DataFine95)
 
                 ' prossimo passaggio economico
                 MesiEcRif97 = MesiEconomici95
                 GiorniEc97 = MesiEcRif97 * 30
                 MesiRif97 = Mesitotali95 + MesiMancTot95
                 GiorniRif97 = MesiRif97 * 30
-                CalcolaPosizStipGiorni(#12/31/1995#, GiorniRif97, GiorniEc97, MansioneStipendio95, ClasseStip97, strClasse95, Scatti97, MesiMancTot97, MesiMancGiur97, DataProssimoCambio, StatoCalcolo)
+                CalcolaPosizStipGiorni(DataFine95, GiorniRif97, GiorniEc97, MansioneStipendio95, ClasseStip97, strClasse95, Scatti97, MesiMancTot97, MesiMancGiur97, DataProssimoCambio, StatoCalcolo)
 
                 MesiMatur97 = Mesitotali95 - ClasseStip95 * 12
-                DiffStip96 = VBLeggeImporti.ImpStipendi(ClasseStip97, CodiceClasse96, #12/31/1995#) - VBLeggeImporti.ImpStipendi(ClasseStip95, CodiceClasse96, #12/31/1995#) - (Scatti95 - Scatti97) * DiffStipEc96
-                DiffFunz96 = VBLeggeImporti.ImpFunzione(ClasseStip97, MansioneFunzione95, #12/31/1995#) - VBLeggeImporti.ImpFunzione(ClasseStip95, MansioneFunzione95, #12/31/1995#)
+                DiffStip96 = VBLeggeImporti.ImpStipendi(ClasseStip97, CodiceClasse96, DataFine95) - VBLeggeImporti.ImpStipendi(ClasseStip95, CodiceClasse96, DataFine95) - (Scatti95 - Scatti97) * DiffStipEc96
+                DiffFunz96 = VBLeggeImporti.ImpFunzione(ClasseStip97, MansioneFunzione95, DataFine95) - VBLeggeImporti.ImpFunzione(ClasseStip95, MansioneFunzione95, DataFine95)
                 DiffStipTot97 = DiffStip96 + DiffFunz96
                 MesiClasse97 = (ClasseStip97 - ClasseStip95) * 12
                 Rateo97 = 0
@@ -303,7 +303,7 @@ Module VbInquadramenti
                     ' same inputs at the 1996 formula.
                     Rateo97 = 18 * CDbl(DiffStipTot97) * MesiMatur97 / (MesiClasse97 * 12)
                 End If
-                DataClasse97 = DateAdd("m", MesiMancTot95 - 1, #12/31/1995#)
+                DataClasse97 = DateAdd("m", MesiMancTot95 - 1, DataFine95)
 
                 ' attribuzione dei ratei al 1996 e al 1997
                 If DataClasse96 = DataClasse97 Then
@@ -460,7 +460,7 @@ ErrInq96:
 
         ' The checks form one chain. After any of these messages no position is computed, and the
         ' outputs keep their previous values apart from Scatti, which is 0.
-        If DataCalcolo > #12/31/1995# Then
+        If DataCalcolo > DataFine95 Then
 
             TestoErrore = "Attenzione la posizione stipendiale presenta degli errori DataCalcolo > Fine 95"
             MsgBar(TestoErrore, 0)
@@ -571,10 +571,10 @@ ErrInq96:
         Dim Mese13Febbraio As Integer = 0
         Dim MesiTot As Integer, MesiEcAnno As Integer, MesiEcTot As Integer, ClasseEcOri As Integer
 
-        If DataCalcolo < #12/31/1995# Then
+        If DataCalcolo < DataFine95 Then
             Return 0
         Else
-            If DataCalcolo = #12/31/1995# Then
+            If DataCalcolo = DataFine95 Then
                 Mese13Febbraio = 0
             Else
                 Mese13Febbraio = DataCalcolo.Month - 1
@@ -599,7 +599,7 @@ ErrInq96:
             ' Only at 1 Jan 1996 do six or more leftover months count as a full year, and the
             ' leftover months are always dropped. For example, 8 years 7 months become 9 years,
             ' and 8 years 5 months stay 8.
-            If DataCalcolo = #12/31/1995#.AddDays(1) Then
+            If DataCalcolo = DataFine95.AddDays(1) Then
                 If MesiEcTot >= 6 Then
                     AnniMinEc = AnniMinEc + 1
                     MesiEcTot = 0
@@ -709,7 +709,7 @@ ErrInq96:
 
         ' Up to 1995, the contract used is the one with the latest start on or before the date.
         ' Any later date uses the contract starting 1 Jan 1996.
-        If DataCalcolo <= #12/31/1995# Then
+        If DataCalcolo <= DataFine95 Then
             ' cerca la data di contratto più vicina alla data di calcolo
             Ordine = "DataInizio ASC"
             ConfrontoSide = "DataInizio" & " <= #" & DataCalcolo.ToString("M/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
