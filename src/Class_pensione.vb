@@ -126,7 +126,7 @@ Public Class ClsPensione
 
                 Importo = VBCalcoliPensione.ImpStipendioMedio(VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro,
                                                               "I", 60, DataRiferimento, ImportoFinale, 0)
-                If VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < #12/31/2001# Then Importo = CType(Importo * 1936.27, Decimal)
+                If VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < DataCambioLireEuro Then Importo = CType(Importo * 1936.27, Decimal)
                 ImportoFinale = 0
                 Dim PensioneMax As Decimal = CType(Importo * 0.33 * (MesiPensione \ 12), Decimal)
         End Select

@@ -162,7 +162,7 @@ Public Class ClsEmolumenti
             Dim DataRid As Date = D0
             MeseCalcolo = DataRid.Month
             AnnoCalcolo = DataRid.Year
-            If DataRid < #12/31/2001# Then I2 = 1936
+            If DataRid < DataCambioLireEuro Then I2 = 1936
 
             Do Until DataRid >= D3
                 Try
@@ -483,7 +483,7 @@ Public Class ClsEmolumenti
                 Dim ACAltroImpiego As Decimal = 0
                 Dim ACPrivato As Decimal = 0
                 Dim ACPubblico As Decimal = 0
-                If D3 < #12/31/2001# Then
+                If D3 < DataCambioLireEuro Then
                     I2 = 1936
                 End If
                 Dim R As DataRow = VbAvvioPensione.DsCalcoli.ImportiStipendiMensili.NewRow

@@ -413,7 +413,7 @@ gestioneErrori:
             ' The date is read from the current row, not from the row being formatted. Before
             ' 31/12/2001 amounts show no decimals, so 1500000 stays "1500000". Later amounts show
             ' two decimals, so 774.7 becomes "774.70".
-            If GrdImporti.CurrentRow.Cells("DataInizio").Value < #12/31/2001# Then
+            If GrdImporti.CurrentRow.Cells("DataInizio").Value < DataCambioLireEuro Then
                 e.Value = String.Format("{0:F0}", e.Value)
             Else
                 e.Value = String.Format("{0:F2}", e.Value)

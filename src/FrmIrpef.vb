@@ -334,7 +334,7 @@ Public Class FrmIrpef
                     ' Periods up to 31/12/2001 show amounts without decimals (N0), later ones with
                     ' two (N2). The format stays on the column after the filter changes, including
                     ' in "Tutti" mode.
-                    If _DataCorrente <= #12/31/2001# Then
+                    If _DataCorrente <= DataCambioLireEuro Then
                         Me.GrdAliquoteIrpef.Columns("ImportoIniziale").DefaultCellStyle.Format = "N0"
                         Me.GrdAliquoteIrpef.Columns("ImportoFinale").DefaultCellStyle.Format = "N0"
                         Me.GrdAliquoteIrpef.Columns("ImpostaMassima").DefaultCellStyle.Format = "N0"

@@ -304,7 +304,7 @@ Module VBCalcoliPensione
                 ' Every amount taken from the salary tables is multiplied by 1936.27 when the
                 ' cessation date is before 31/12/2001, so that results from both sides of that
                 ' date are on one scale. The same rule is repeated after each such call below.
-                If DataCessaz < #12/31/2001# Then
+                If DataCessaz < DataCambioLireEuro Then
                     ImpIndennitaInabPrec = ImpIndennitaInabPrec * 1936.27
                 End If
 
@@ -427,12 +427,12 @@ Module VBCalcoliPensione
 
             ImpLordoPensQuotaA = ImpPensQuotaA(DataCessaz, PercQuotaPens, StipendioPensione)
 
-            If DataCessaz < #12/31/2001# Then
+            If DataCessaz < DataCambioLireEuro Then
                 ImpLordoPensQuotaA = ImpLordoPensQuotaA * 1936.27
                 StipendioPensione = StipendioPensione * 1936.27
             End If
 
-            If DataCessaz < #12/31/2001# Then
+            If DataCessaz < DataCambioLireEuro Then
                 StipendioMedio = StipendioMedio * 1936.27
             End If
 
@@ -478,7 +478,7 @@ Module VBCalcoliPensione
                     ' M it starts on 1/1/1993. MesiD92 is ByRef and comes back capped.
                     StipendioMedio = ImpStipendioMedio(DataCessaz, TipoCalcoloPensionef, MesiD92, DataInizioRetributivo, ContingenzaFinale, Stato)
 
-                    If DataCessaz < #12/31/2001# Then
+                    If DataCessaz < DataCambioLireEuro Then
                         StipendioMedio = StipendioMedio * 1936.27
                     End If
 
@@ -500,7 +500,7 @@ Module VBCalcoliPensione
 
                     ' After 2001, a contingency above 1,000,000 is divided by the same 1936.27
                     ' factor, which brings it onto the scale of the other amounts.
-                    If DataFineR > #12/31/2001# And ContingenzaFinale > 1000000 Then
+                    If DataFineR > DataCambioLireEuro And ContingenzaFinale > 1000000 Then
                         ContingenzaFinale = ContingenzaFinale / 1936.27
                     End If
 
@@ -574,7 +574,7 @@ Module VBCalcoliPensione
 
         MontanteContributivoR = ImpMontanteContributivoRuolo(DataInizioContributivo, DataCessaz, MontanteTotaleFinale, Stato)
 
-        If DataCessaz < #12/31/2001# Then
+        If DataCessaz < DataCambioLireEuro Then
             MontanteContributivoR = MontanteContributivoR * 1936.27
             MontanteContrRivalutato = MontanteContrRivalutato * 1936.27
         End If
@@ -2905,7 +2905,7 @@ errore:
                 ' StipendioMedio.
                 ImpIndennitaInab = ImpStipendioMedio(DataCessaz, "I", 60, DataInizialeInab, ContingenzaInab, 0)
 
-                If VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < #12/31/2001# Then
+                If VbAvvioPensione.DatiAnagrafe.DataCessazioneLavoro < DataCambioLireEuro Then
                     ImpIndennitaInab = ImpIndennitaInab * 1936.27
                 End If
 
@@ -3751,7 +3751,7 @@ Errore:
 
         MedioRetributivo = ImpStipendioMedio(DataCessazione, "M", MesiMedio, DataInizialeMedio, ContingenzaUltimoStipendio, 0)
 
-        If DataCessazione < #12/31/2001# Then
+        If DataCessazione < DataCambioLireEuro Then
             MedioRetributivo = MedioRetributivo * 1936.27
         End If
 
@@ -3941,7 +3941,7 @@ Errore:
         MontanteCont = 0
         MontanteIniz = 0
 
-        If DataCessazione < #12/31/2001# Then
+        If DataCessazione < DataCambioLireEuro Then
             MontanteCont = MontanteCont * 1936.27
         End If
 

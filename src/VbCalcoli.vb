@@ -874,7 +874,7 @@ Err_:
         AppoCoeff = 0
         DaStip = 1
         ' Monthly totals before the end of 2001 are divided by 1936.
-        If DataInizioTFR < #12/31/2001# Then
+        If DataInizioTFR < DataCambioLireEuro Then
             DaStip = 1936
         End If
         Do
@@ -932,7 +932,7 @@ Err_:
                     DataInizioTFR = DateSerial(AnnoLavoroTFR, MeseLavoroTFR, 1)
                 End If
 
-                If DataInizioTFR < #12/31/2001# Then
+                If DataInizioTFR < DataCambioLireEuro Then
                     DaStip = 1936
                 Else
                     DaStip = 1
@@ -1041,7 +1041,7 @@ Err_:
                 ImportoAggiuntivi = 0
 
                 ' Calcola gli stipendi
-                If DataMese < #12/31/2001# Then
+                If DataMese < DataCambioLireEuro Then
                     ' Amounts for months before the end of 2001 are also divided by 1936.
                     AStip = 1936
                 End If
@@ -1291,7 +1291,7 @@ Err_:
                 AnnoLavoro = AppoMese.Year
                 RowLavoro = ""
                 ' Months before the end of 2001 are scaled by 0.0005164569, about 1/1936.27.
-                If AppoMese < #12/31/2001# Then
+                If AppoMese < DataCambioLireEuro Then
                     Coeff = 0.0005164569
                 End If
 
@@ -1462,7 +1462,7 @@ Err_:
                 ImportoAggiuntivi = 0
 
                 ' Calcola gli stipendi
-                If DataMese < #12/31/2001# Then
+                If DataMese < DataCambioLireEuro Then
                     AStip = 1936
                 End If
 
