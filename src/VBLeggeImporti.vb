@@ -403,7 +403,7 @@ L0:
         End If
 
         ' From 2002 no salary is looked up for DirigSco.
-        If CodiceMansione = DirigSco And DataCalcolo > #12/31/2001# Then
+        If CodiceMansione = DirigSco And DataCalcolo > DataFine2001 Then
             MsgBar("Stipendi dirigenti non presenti", 0)
             Return 0
         End If
