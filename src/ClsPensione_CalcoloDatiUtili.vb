@@ -615,7 +615,7 @@ Public Class ClsPensione_CalcoloDatiUtili
             MesiTot95 = Fine94Anni * 12 + Fine94Mesi
             Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DataInizioruolo, PensioneggPreruolo, PensionelMesiPreruolo, PensionelAnniPreruolo, InizioRuoloMesi, InizioRuoloAnni, 0, _CKPartTime)
 
-            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, #12/31/1992#, PensioneggPreruolo, PensionelMesiPreruolo, PensionelAnniPreruolo, Fine92Mesi, Fine92Anni, 0, _CKPartTime)
+            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DataFine92, PensioneggPreruolo, PensionelMesiPreruolo, PensionelAnniPreruolo, Fine92Mesi, Fine92Anni, 0, _CKPartTime)
             Mesi92 = (Fine92Anni * 12) + Fine92Mesi
             Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DateSerial(1997, 12, 31), PensioneggPreruolo, PensionelMesiPreruolo, PensionelAnniPreruolo, Fine97Mesi, Fine97Anni, 0, _CKPartTime)
             Mesi97 = (Fine97Anni * 12) + Fine97Mesi

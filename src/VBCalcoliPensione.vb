@@ -153,7 +153,7 @@ Module VBCalcoliPensione
         Dim PercAssOrfani As Single
 
         ' Pension dates before 31/12/1992 are rejected.
-        If DataPensione < #12/31/1992# Then
+        If DataPensione < DataFine92 Then
             MsgBar("ERRORE: La data di pensionamento sembra errata", 0)
             VbAvvioPensione.DsCarriera.DatiCarriera.DefaultView.Sort = "DataCorrente"
             CalcolaPensione = False
@@ -191,7 +191,7 @@ Module VBCalcoliPensione
         DataInizioContributivo = RecordCalcoli("DataInizioContributivo")
         DataFineR = RecordCalcoli("DataFineRetributivo")
 
-        If Not IsNothing(DataImmissione) And DataImmissione < #12/31/1992# Then
+        If Not IsNothing(DataImmissione) And DataImmissione < DataFine92 Then
             Minimo = 15
         Else
             Minimo = AnzianitaMInimaPensione(DataPensione)
@@ -968,7 +968,7 @@ Errore:
         If MesiTotInizioRuolo < 0 Then MesiTotInizioRuolo = 0
         MesiValidiPensione.MesiTotInizioRuolo = MesiTotInizioRuolo
 
-        MesiUtiliPensione(TabellaDatiPensione, DataImmis, #12/31/1992#, Indice, BuoMesi, AnniBuon, MesiArrot2, AnniArrot2, 0)
+        MesiUtiliPensione(TabellaDatiPensione, DataImmis, DataFine92, Indice, BuoMesi, AnniBuon, MesiArrot2, AnniArrot2, 0)
 
         MesiTotFine92 = AnniArrot2 * 12 + MesiArrot2
         If MesiTotFine92 < 0 Then MesiTotFine92 = 0
@@ -2264,7 +2264,7 @@ errore:
         ' 31/12/1994 the result is 24.
         Mesida92 = DateDiff(DateInterval.Month, DataFine95, DataCalcolo) * 0.6666 + 18
 
-        If DataCalcolo <= DataFine95 Then Mesida92 = DateDiff(DateInterval.Month, #12/31/1992#, DataCalcolo)
+        If DataCalcolo <= DataFine95 Then Mesida92 = DateDiff(DateInterval.Month, DataFine92, DataCalcolo)
 
         intMM = Mesida92
 

@@ -613,7 +613,7 @@ Module VBCalcoli
             DsCalcoli.RiepilogoImportiStipendi.DefaultView.Sort = "DataCorrente ASC"
             Dim DataAmministrativa As Date
             DataAmministrativa = DsCalcoli.RiepilogoImportiStipendi.DefaultView.Item(0).Item("DataCorrente")
-            If DataAmministrativa > #12/31/1992# Then
+            If DataAmministrativa > DataFine92 Then
                 Dim IndS As Integer
                 Dim Mans As Integer
                 Dim OrePensionato As Integer

@@ -1952,7 +1952,7 @@ errore:
                 Return False
         End Select
 
-        If Datacorrente <= #12/31/1992# Then
+        If Datacorrente <= DataFine92 Then
 
             Return False
         End If

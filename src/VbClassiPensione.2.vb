@@ -29,9 +29,9 @@ Partial Module VbClassiPensione
     Friend Sub TrovaIndiceFinale(ByRef _IndiceFine As Integer, _DataCor As Date)
         _IndiceFine = EnumTipoReddito.Aggancio_No_Buonuscita
         Select Case _DataCor
-            Case Is <= #12/31/1992#
+            Case Is <= DataFine92
                 _IndiceFine = EnumTipoReddito.Aggancio_No_Buonuscita
-            Case #12/31/1992#.AddDays(1) To DataFine95
+            Case DataFine92.AddDays(1) To DataFine95
                 _IndiceFine = EnumTipoReddito.Da_92_95_Coeff_Inf_9
             Case DataFine95.AddDays(1) To DateSerial(1997, 12, 31), DateSerial(1996, 1, 1)
                 _IndiceFine = EnumTipoReddito.Da_92_95_Coeff_superiore_9
