@@ -214,7 +214,7 @@ Module VbClassi
             P3 = Round(Percent2 * MesiTotali + QuotaA, 4)
             P4 = Round(Percent * MesiTotali + QuotaB, 4)
             Select Case DataCorrente
-                Case Is < #1/1/1995#
+                Case Is < DataInizio95
                     If MesiTotali < 180 Then
                         ' This early return skips the Mesi95 rules below and leaves the caller's
                         ' PercTot unchanged.
