@@ -40,7 +40,7 @@ Partial Public Class FrmInquadramento96
         End If
 
         ' Role entry must fall before 1 January 1996, the start date given to the first row.
-        If DateValue(DatiAnagrafe.DataImmissioneGiuridica) >= #1/1/1996# Then
+        If DateValue(DatiAnagrafe.DataImmissioneGiuridica) >= DataInizio96 Then
             MsgBox("Impossibile memorizzare la data  di immissione in ruolo deve essere precedente alla fine del 1995", MsgBoxStyle.Critical, "Attenzione")
             Exit Sub
         End If
@@ -55,7 +55,7 @@ Partial Public Class FrmInquadramento96
             SalvaDipende(CodLavoratore, "", 0)
         End If
 
-        DataInizio = #1/1/1996#
+        DataInizio = DataInizio96
 
         NomeClasse = ""
         CodV = ""

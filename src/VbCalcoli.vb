@@ -371,7 +371,7 @@ Module VBCalcoli
             ' A code 150 row dated 1 January 1996 is added only when service from role start is
             ' counted and the career starts after that day. Its mansione and hours come from the
             ' code 101 career row; a missing 101 row makes Item(-1) raise.
-            If (AnniPensioneInizioRuolo * 12 + MesiPensioneInizioRuolo) > 0 And AltraData > #1/1/1996# Then
+            If (AnniPensioneInizioRuolo * 12 + MesiPensioneInizioRuolo) > 0 And AltraData > DataInizio96 Then
                 Dim IndS As Integer
                 Dim Mans As Integer
                 Dim OrePensionato As Integer
@@ -389,7 +389,7 @@ Module VBCalcoli
                 RigaAggiunto.Item("CodiceDipende") = CodDipende
                 RigaAggiunto.Item("CodiceMotivazione") = 150
                 RigaAggiunto.Item("TipoMotivazione") = TxtImpStip
-                RigaAggiunto.Item("DataCorrente") = #1/1/1996#
+                RigaAggiunto.Item("DataCorrente") = DataInizio96
                 RigaAggiunto.Item("annoclassestipendio") = 0
                 RigaAggiunto.Item("posizionestipendio") = 0
                 RigaAggiunto.Item("classefunzione") = 0
