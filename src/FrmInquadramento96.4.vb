@@ -134,7 +134,7 @@ Partial Public Class FrmInquadramento96
 
             RwServRPensione1996 = DsArcPensDip.Tables!ServiziRuolo.NewRow
 
-            DataInizio = #7/1/1996#
+            DataInizio = DataLuglio96
 
             ' The amount carries forward. Ad personam 100, Rateo96Mensile 20 and Rateo97Mensile 30
             ' give rows of 100, 120 and 150. If Rateo96Annuale is 0, the 1997 row holds 130.
