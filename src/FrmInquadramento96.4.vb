@@ -157,7 +157,7 @@ Partial Public Class FrmInquadramento96
 
             RwServRPensione1997 = DsArcPensDip.Tables!ServiziRuolo.NewRow
 
-            DataInizio = #1/1/1997#
+            DataInizio = DataGennaio97
 
             ImportoAdPersonam = ImportoAdPersonam + DsInquadramenti.Tables("Inquadro96").Rows(0)("Rateo97Mensile")
 
