@@ -562,7 +562,7 @@ Errore:
       RigaTFR("CodiceDipende") = DatiAnagrafe.CodiceDipende
       AppoData = DateValue(DatiAnagrafe.DataImmissioneGiuridica)
       '- dopo ha dati inferiori al 2000
-      If AppoData < #12/31/2000# And FlagTipoCalcoloTFR = 0 Then
+      If AppoData < DataFine2000 And FlagTipoCalcoloTFR = 0 Then
         MsgBar("La data di immissione in ruolo è precedente il 2000, calcolo solo TFS", 0)
         RigaTFR("DataTFR") = _DataCalcoloTFR_TFR
         TabellaDatiTFR.Rows.Add(RigaTFR)

@@ -811,10 +811,10 @@ Err_:
             ContLavTFR = 2
         ElseIf TipoCalcolo = 0 Then     'Misto
             ' resoconto TFS resoconto TFR
-            If DataCessazione > #12/31/2000# Then
+            If DataCessazione > DataFine2000 Then
                 DataInizioTFR = DataCessazione
                 ContLavTFR = 3
-            ElseIf DataCessazione <= #12/31/2000# Then
+            ElseIf DataCessazione <= DataFine2000 Then
                 ' Alternati baso la condizione sulla data
                 If DataFinale >= #12/31/2010# Then
                     MsgBar("Si Calcola Il TFS e il TFR", 0)

@@ -1673,7 +1673,7 @@ errore:
 
             End Select
 
-            If DataServizio >= #12/31/2000# And CodMans = 13 Then AnniGiur_Grad = 0
+            If DataServizio >= DataFine2000 And CodMans = 13 Then AnniGiur_Grad = 0
 
             If CodiceMotivazione = 2 Then
                 VerificaPosizione = CInt(Trim(CStr(ScattoStip)))
