@@ -280,7 +280,7 @@ Partial Public Class FrmCalcoloRiscatto8297
 
             NumeroDecimali = 0
             ' Amounts show 2 decimals from 1/1/2002, the same cut-off as CkLire.
-            If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
+            If C_RiscattoUniversita.DataPresentazioneDomanda >= DataInizio2002 Then
                 NumeroDecimali = 2
             Else
                 NumeroDecimali = 0

@@ -45,7 +45,7 @@ Partial Public Class FrmCalcoloRiscatto8297
             ' Requests dated on or after 1 January 2002 show amounts with two decimals and earlier
             ' ones with none. This choice is made only from the date, separately from the currency
             ' mask picked by CkLire.
-            If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
+            If C_RiscattoUniversita.DataPresentazioneDomanda >= DataInizio2002 Then
                 Decimali = 2
             Else
                 Decimali = 0

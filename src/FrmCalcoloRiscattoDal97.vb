@@ -77,7 +77,7 @@ Public Class FrmCalcoloRiscattoDal97
                     ' From 1/1/2002 the salary is entered with the euro mask. From 1970 to 2001
                     ' the lire mask is used. Setting CkLire.Checked swaps the mask through
                     ' CkLire_CheckedChanged.
-                    If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
+                    If C_RiscattoUniversita.DataPresentazioneDomanda >= DataInizio2002 Then
                         CkLire.Checked = False
                     ElseIf C_RiscattoUniversita.DataPresentazioneDomanda > #1/1/1970# Then
                         CkLire.Checked = True
@@ -184,7 +184,7 @@ Public Class FrmCalcoloRiscattoDal97
             indEtaRiscFondoMontani = 0
             ' Money labels get 2 in the third argument for applications from 1/1/2002, and 0 for
             ' earlier ones. Age and period labels always get 0.
-            If C_RiscattoUniversita.DataPresentazioneDomanda >= #1/1/2002# Then
+            If C_RiscattoUniversita.DataPresentazioneDomanda >= DataInizio2002 Then
                 indEtaRiscFondoMontani = 2
             Else
                 indEtaRiscFondoMontani = 0

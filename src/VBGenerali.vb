@@ -10,7 +10,7 @@ Module VBGenerali
     End Function
 
     Friend Function Flag_Euro(ByVal DataCor As Date, Optional ByVal TipoValita As String = "L", Optional ByVal Valido As Boolean = True) As Single
-        If DataCor < #1/1/2002# And Valido Then
+        If DataCor < DataInizio2002 And Valido Then
             ' This factor is 1/1936.27, the lire-per-euro rate used in CambiaLireEuro; dates from
             ' 1/1/2002 onward give 1.
             Flag_Euro = 0.0005164569
@@ -24,7 +24,7 @@ Module VBGenerali
                 ' The boundary is inclusive, so a calculation date of exactly 1/1/2002 still gets
                 ' the whole-number format, while Flag_Euro already gives 1 for that date. Values
                 ' other than 0 to 3 leave DatoFormat unchanged.
-                If #1/1/2002# >= DataCalcoli Then
+                If DataInizio2002 >= DataCalcoli Then
                     DatoFormat = "###,###,###,###"
                 Else
                     DatoFormat = "###,###,###.#0"
