@@ -72,7 +72,7 @@ Module VbAvvioPensione
     ''' </summary>
     Friend Const AnnoIniziale As Integer = 2008
     Friend Const AltriAnniDopoIndice As Integer = 25
-    Friend DataCambioDirettoreAmmin As Date = #1/1/2001#
+    Friend DataCambioDirettoreAmmin As Date = DataInizio2001
     Friend Const DataCambioLireEuro As Date = #12/31/2001#
     Friend Const DataFine92 As Date = #12/31/1992#
     Friend Const DataFine95 As Date = #12/31/1995#
@@ -283,7 +283,7 @@ TrovaArcpens:
 
         ' A value below the lower bound, including an unset Date, falls back to the declared
         ' default.
-        If DataCambioDirettoreAmmin < #12/31/1900# Then DataCambioDirettoreAmmin = #1/1/2001#
+        If DataCambioDirettoreAmmin < #12/31/1900# Then DataCambioDirettoreAmmin = DataInizio2001
         ScrivePensSET()
         Return True
     End Function
@@ -1469,7 +1469,7 @@ TrovaArcpens:
 
         If AliquotaStipendioTFR = 0 Then AliquotaStipendioTFR = 100
         If AliquotaIISTFR = 0 Then AliquotaIISTFR = 100
-        If DataCambioDirettoreAmmin < #12/31/1900# Then DataCambioDirettoreAmmin = #1/1/2001#
+        If DataCambioDirettoreAmmin < #12/31/1900# Then DataCambioDirettoreAmmin = DataInizio2001
         If CartellaArchivi = "" Then
             NomeArchivio = ""
             StringaCor = "CartellaArchivi"
