@@ -255,7 +255,7 @@ Public Class ClsPensione
             End If
         ElseIf UCase(Sesso) = "F" Then
             ' 720 months is 60 years. From 792 months on, the bands match the male ones.
-            If DateAdd("m", 720, _DataNascita) <= #12/31/2010# Then
+            If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                 _DataPensioneVecchiaia = DateAdd("m", 720, _DataNascita)
             ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
                 _DataPensioneVecchiaia = DateAdd("m", 732, _DataNascita)

@@ -581,7 +581,7 @@ Public Class ClsDatiFormAnagrafe
                 ' TipoLavoro is 1, 2 or 3 as noted on its field. Any other value for a woman
                 ' leaves DataPensione at DataErrata.
                 If TipoLavoro = 1 Then
-                    If DateAdd("m", 720, _DataNascita) <= #12/31/2010# Then
+                    If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
                     ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
                         DataPensione = DateAdd("m", 732, _DataNascita)
@@ -608,7 +608,7 @@ Public Class ClsDatiFormAnagrafe
                     End If
 
                 ElseIf TipoLavoro = 2 Then
-                    If DateAdd("m", 720, _DataNascita) <= #12/31/2010# Then
+                    If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
 
                     ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
@@ -651,7 +651,7 @@ Public Class ClsDatiFormAnagrafe
                     End If
 
                 ElseIf TipoLavoro = 3 Then
-                    If DateAdd("m", 720, _DataNascita) <= #12/31/2010# Then
+                    If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
                     ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
                         DataPensione = DateAdd("m", 732, _DataNascita)

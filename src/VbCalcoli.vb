@@ -816,9 +816,9 @@ Err_:
                 ContLavTFR = 3
             ElseIf DataCessazione <= DataFine2000 Then
                 ' Alternati baso la condizione sulla data
-                If DataFinale >= #12/31/2010# Then
+                If DataFinale >= DataFine2010 Then
                     MsgBar("Si Calcola Il TFS e il TFR", 0)
-                    DataInizioTFR = #12/31/2010#.AddDays(1)
+                    DataInizioTFR = DataFine2010.AddDays(1)
                     ContLavTFR = 2
                 Else
                     MsgBar("Si Calcola Il TFS e non il TFR", 0)
