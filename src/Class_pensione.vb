@@ -229,7 +229,7 @@ Public Class ClsPensione
             ' Bands are tried in ascending order, and the first whose date falls by its year end
             ' wins; 780 months is 65 years. For someone born 15/3/1950, the first band that fits
             ' is 799 months, giving 15/10/2016.
-            If DateAdd("m", 780, _DataNascita) <= #12/31/2011# Then
+            If DateAdd("m", 780, _DataNascita) <= DataFine2011 Then
                 _DataPensioneVecchiaia = DateAdd("m", 780, _DataNascita)
             ElseIf DateAdd("m", 792, _DataNascita) <= #12/31/2012# Then
                 _DataPensioneVecchiaia = DateAdd("m", 792, _DataNascita)
@@ -257,7 +257,7 @@ Public Class ClsPensione
             ' 720 months is 60 years. From 792 months on, the bands match the male ones.
             If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                 _DataPensioneVecchiaia = DateAdd("m", 720, _DataNascita)
-            ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
+            ElseIf DateAdd("m", 732, _DataNascita) <= DataFine2011 Then
                 _DataPensioneVecchiaia = DateAdd("m", 732, _DataNascita)
             ElseIf DateAdd("m", 792, _DataNascita) <= #12/31/2012# Then
                 _DataPensioneVecchiaia = DateAdd("m", 792, _DataNascita)

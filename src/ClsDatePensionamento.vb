@@ -751,7 +751,7 @@ L1:
 
 		' Only when the calculation date is before 31/12/2011 does a remainder of more than 15
 		' days round up to a whole month.
-		If _DataCalcolo < #12/31/2011# Then
+		If _DataCalcolo < DataFine2011 Then
 			If _Giorni > 15 Then
 				_MesiArrot = _MesiArrot + 1
 			End If

@@ -554,7 +554,7 @@ Public Class ClsDatiFormAnagrafe
             ' that branch's year-end cutoff wins. For example, born 15/06/1946 plus 780 months
             ' gives 15/06/2011, which is on or before 31/12/2011, so the first branch applies.
             If UCase(Sesso) = "M" Then
-                If DateAdd("m", 780, _DataNascita) <= #12/31/2011# Then
+                If DateAdd("m", 780, _DataNascita) <= DataFine2011 Then
                     DataPensione = DateAdd("m", 780, _DataNascita)
                 ElseIf DateAdd("m", 792, _DataNascita) <= #12/31/2012# Then
                     DataPensione = DateAdd("m", 792, _DataNascita)
@@ -583,7 +583,7 @@ Public Class ClsDatiFormAnagrafe
                 If TipoLavoro = 1 Then
                     If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
-                    ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
+                    ElseIf DateAdd("m", 732, _DataNascita) <= DataFine2011 Then
                         DataPensione = DateAdd("m", 732, _DataNascita)
                     ElseIf DateAdd("m", 792, _DataNascita) <= #12/31/2012# Then
                         DataPensione = DateAdd("m", 792, _DataNascita)
@@ -611,7 +611,7 @@ Public Class ClsDatiFormAnagrafe
                     If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
 
-                    ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
+                    ElseIf DateAdd("m", 732, _DataNascita) <= DataFine2011 Then
                         DataPensione = DateAdd("m", 732, _DataNascita)
 
                     ElseIf DateAdd("m", 744, _DataNascita) <= #12/31/2012# Then
@@ -653,7 +653,7 @@ Public Class ClsDatiFormAnagrafe
                 ElseIf TipoLavoro = 3 Then
                     If DateAdd("m", 720, _DataNascita) <= DataFine2010 Then
                         DataPensione = DateAdd("m", 720, _DataNascita)
-                    ElseIf DateAdd("m", 732, _DataNascita) <= #12/31/2011# Then
+                    ElseIf DateAdd("m", 732, _DataNascita) <= DataFine2011 Then
                         DataPensione = DateAdd("m", 732, _DataNascita)
                     ElseIf DateAdd("m", 762, _DataNascita) <= #12/31/2012# Then
                         DataPensione = DateAdd("m", 762, _DataNascita)
@@ -702,7 +702,7 @@ Public Class ClsDatiFormAnagrafe
         Dim MesiRequisito As Integer = TrovaMesiRichiestiPensione(_DataCessazioneLavoro, _Sesso)
         Dim PercentualeTotale As Single = 80
         ' A cessation date up to 31/12/2011, including DataErrata, keeps the base value of 80.
-        If _DataCessazioneLavoro > #12/31/2011# Then
+        If _DataCessazioneLavoro > DataFine2011 Then
             Dim MesiMaggiorati As Integer = MesiRequisito - 12 * 40
             Dim ConteggioCento As Single = 2 / 12
             PercentualeTotale += Math.Round(ConteggioCento * MesiMaggiorati, 2)

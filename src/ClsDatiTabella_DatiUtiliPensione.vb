@@ -701,9 +701,9 @@ Public Class CslTabellaDatiUtiliPensione
             ' For "R": cessation on or after 31 Dec 2011 without the full-contributive option
             ' gives 1 Jan 2012. An earlier cessation gives the cessation date. With the option,
             ' the start is 1 Jan 1996.
-            If DatiAnagrafe.DataCessazioneLavoro >= #12/31/2011# And Not DatiAnagrafe.OpzioneTuttoContributivo Then
-                DatiAnagrafe.DataInizioContributivo = #12/31/2011#.AddDays(1)
-            ElseIf DatiAnagrafe.DataCessazioneLavoro < #12/31/2011# And Not DatiAnagrafe.OpzioneTuttoContributivo Then
+            If DatiAnagrafe.DataCessazioneLavoro >= DataFine2011 And Not DatiAnagrafe.OpzioneTuttoContributivo Then
+                DatiAnagrafe.DataInizioContributivo = DataFine2011.AddDays(1)
+            ElseIf DatiAnagrafe.DataCessazioneLavoro < DataFine2011 And Not DatiAnagrafe.OpzioneTuttoContributivo Then
                 DatiAnagrafe.DataInizioContributivo = DatiAnagrafe.DataCessazioneLavoro
                 DatiAnagrafe.DataInizioContributivo.AddYears(10)
             ElseIf DatiAnagrafe.OpzioneTuttoContributivo Then

@@ -619,7 +619,7 @@ Public Class ClsPensione_CalcoloDatiUtili
             Mesi92 = (Fine92Anni * 12) + Fine92Mesi
             Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DateSerial(1997, 12, 31), PensioneggPreruolo, PensionelMesiPreruolo, PensionelAnniPreruolo, Fine97Mesi, Fine97Anni, 0, _CKPartTime)
             Mesi97 = (Fine97Anni * 12) + Fine97Mesi
-            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, #12/31/2011#, _PensioneGiorniFine2011, _PensioneMesiFine2011, _PensioneAnniFine2011, Fine2011Mesi, Fine2011Anni, 0, _CKPartTime)
+            Call MesiUtiliPensione2019(_DataFigurativaInizioPreruolo, DataFine2011, _PensioneGiorniFine2011, _PensioneMesiFine2011, _PensioneAnniFine2011, Fine2011Mesi, Fine2011Anni, 0, _CKPartTime)
             Anni2011 = (Fine2011Anni * 12) + Fine2011Mesi
             If Anni2011 < 0 Then Anni2011 = 0
 
@@ -784,7 +784,7 @@ Public Class ClsPensione_CalcoloDatiUtili
             Call DividiGiorni(GiorniTotaliArten, AnniArrot, MesiArrot, GiorniTotaliArrott, 0)
             ' Leftover days over 15 round up a month only for periods ending before 31/12/2011. A
             ' period ending exactly on that date is not rounded.
-            If DataFine < #12/31/2011# And GiorniTotaliArrott > 15 Then
+            If DataFine < DataFine2011 And GiorniTotaliArrott > 15 Then
                 MesiArrot = MesiArrot + 1
             End If
             ' Carries after rounding. For example, 11 months 20 days ending in 2010 becomes 12

@@ -212,7 +212,7 @@ Public Class FrmAnagrafe
 
         ' For pension dates after 2011 the code "Anz" is rewritten to "Ant" before the combo is
         ' set.
-        If DatiAnagrafe.DataPensione > #12/31/2011# Then
+        If DatiAnagrafe.DataPensione > DataFine2011 Then
             If DatiAnagrafe.CodiceTipoPensione = "Anz" Then DatiAnagrafe.CodiceTipoPensione = "Ant"
         End If
         TxtCognome.Text = DatiAnagrafe.Cognome

@@ -283,7 +283,7 @@ Module VBCalcoliPensione
             ' For R before 31/12/2011 the missing months are credited as service and the total
             ' is capped at 480 months. So 300 + 90 = 390 stays, while 420 + 90 = 510 becomes
             ' 480. No contributory inability amount is added in this case.
-            If TipoCalcoloPensionef = "R" And DataPensione < #12/31/2011# Then
+            If TipoCalcoloPensionef = "R" And DataPensione < DataFine2011 Then
                 MesiTotalePensione = MesiTotalePensione + LavoraFinoA65
                 If MesiTotalePensione > MesiTotPensOrd Then
                     MesiTotalePensione = MesiTotPensOrd
@@ -605,7 +605,7 @@ Module VBCalcoliPensione
         ' When the retributivo period ends after 2011 and ImpPensQuotaB1 is positive, the
         ' smaller of ImpPensQuotaB1 and the contributory share is added. Otherwise the
         ' contributory share is added.
-        If DataFineR > #12/31/2011# Then
+        If DataFineR > DataFine2011 Then
             If ImpPensQuotaB1 > 0 And ImpLordoPensContributivo > ImpPensQuotaB1 Then
                 ImpNettoPensContributivo = ImpNettoPensContributivo + ImpPensQuotaB1
             Else
@@ -1240,7 +1240,7 @@ Errore:
         ' Leftover days over 15 round up to a month only for periods ending before 31/12/2011,
         ' so 10 years 3 months 20 days becomes 10 years 4 months. For later end dates the days
         ' are dropped.
-        If DataFine < #12/31/2011# And GiorniUtili > 15 Then
+        If DataFine < DataFine2011 And GiorniUtili > 15 Then
 
             MesiArrot = MesiArrot + 1
 
@@ -2347,7 +2347,7 @@ errore:
 
             ' Age is capped at 65 for dates before 31/12/2011 and at 70 from then on, and
             ' raised to 57 below that. In both cases the months become 0.
-            If DataCalcolo < #12/31/2011# Then EtaMasch = 65
+            If DataCalcolo < DataFine2011 Then EtaMasch = 65
 
             Select Case AnniEta
 

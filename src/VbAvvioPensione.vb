@@ -797,7 +797,7 @@ TrovaArcpens:
             MostraErrore(ex, "Carica Tabella Motivazione _  Avvio")
         End Try
         Try
-            CaricaTabellePensione(#12/31/2011#)
+            CaricaTabellePensione(DataFine2011)
         Catch ex As Exception
             MostraErrore(ex, "Carica Tabelle Pensioni _  Avvio")
         End Try
@@ -1410,7 +1410,7 @@ TrovaArcpens:
                 System.IO.File.Delete("Archivi.xml")
                 DsArchivi.ReadXml("Archivi.xml")
             Catch ex As Exception
-                CaricaTabellePensione(#12/31/2011#)
+                CaricaTabellePensione(DataFine2011)
                 DsArchivi.Settaggio.WriteXml(Application.StartupPath & "\Archivi_Settaggio.xml")
             End Try
         Catch ex As Exception

@@ -157,7 +157,7 @@ Module VbCarriera
         ' matches nothing. If cessation falls on one of the two fixed dates, the earlier Case
         ' wins.
         Select Case DataFineRetributivo
-            Case #12/31/2011#
+            Case DataFine2011
                 MesiBuonuscita = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine2011Mesi
                 AnniBuonFine2011 = VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.Fine2011Anni
                 PercContributivo = PercPensRetFin2011
