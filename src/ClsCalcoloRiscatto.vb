@@ -15,7 +15,7 @@ Public Class ClsCalcoloRiscatto
     ''' Field initializers run in declaration order, so DataErrata and ValoreErrato must stay
     ''' above the fields that copy them. Otherwise those fields would get 1/1/0001 or 0.
     ''' </summary>
-    Public DataErrata As Date = #1/1/1900#
+    Public DataErrata As Date = DataErrataP
     Public ValoreErrato As Integer = -2300
     Friend CalcoloEffettuato As Boolean = False
     Friend DatoErrore As String = ""

@@ -6,7 +6,7 @@ Public Class ClsDatePensionamento
 	Friend C_TabellaDatiUtili As CslTabellaDatiUtiliPensione = VbAvvioPensione.CAV_TabellaDatiUtili
 	Friend C_RequisitiPensioneVecchiaia As DataTable = New DataTable
 	Friend C_RequisitiPensioneAnticipata As DataTable = New DataTable
-	Friend DataErrata As Date = #1/1/1900#
+	Friend DataErrata As Date = DataErrataP
 	Friend CalcoloEffettuato As Boolean = False
 	Friend ValoreErrato As Integer = -1000
 	Friend DatoErrore As String = ""

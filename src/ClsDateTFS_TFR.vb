@@ -21,7 +21,7 @@ Public Class ClsDateTFS_TFR
     ''' Must stay declared above the fields that copy it, because initializers run in
     ''' declaration order.
     ''' </summary>
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
     Private _DataCessazioneLavoro As Date = DataErrata
     Private _DataImmissioneInruoloGiuridica As Date = DataErrata
     Private _DataInizioTFR_Fornita As Date = DataErrata

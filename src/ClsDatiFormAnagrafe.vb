@@ -10,7 +10,7 @@ Public Class ClsDatiFormAnagrafe
     ''' DataErrata marks a date as unknown or invalid. Validity checks compare against it, so real
     ''' dates must be after 01/01/1900.
     ''' </summary>
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
     Friend CalcoloEffettuato As Boolean = False
     ''' <summary>
     ''' ValoreErrato marks an age figure that has not been computed.

@@ -103,7 +103,7 @@ Public Class CslTabellaDatiUtiliPensione
     Private C_Valori(15) As ClsValoriTabellaDatiUtiliPensione 'Accede a DB DatiUtiliPensione-DatiUtiliPensione
     Friend CalcoloEffettuato As Boolean = False
     Friend ValoreErrato As Integer = -1000
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
     Friend DatoErrore As String = ""
     Private _DatoErrore As String = "Dati Utili Pensione: "
     Private _DatoErrore_Routine As String = "Calcola Dati Utili Pensione"

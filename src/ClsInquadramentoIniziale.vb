@@ -350,7 +350,7 @@ Public Class ClsInquadramentoIniziale
         _GiorniTotPreruolo = _GiorniTotPreruolo + (_MesiPreruolo * 30 + _AnniPreruolo * 360)
         ' When the check returns True, the whole pre-role counts as juridical and nothing is
         ' economic.
-        If ControllaAnzianita(_CodiceMansione, _GiorniTotPreruolo, #1/1/1900#) = False Then
+        If ControllaAnzianita(_CodiceMansione, _GiorniTotPreruolo, DataErrata) = False Then
             ValutaPeriodoPreruolo(_GiorniTotPreruolo, _GiorniTotPreruoloGiuridici)
             _GiorniTotPreruoloEconomici = _GiorniTotPreruolo - _GiorniTotPreruoloGiuridici
             If _GiorniTotPreruoloEconomici < 0 Then _GiorniTotPreruoloEconomici = 0
@@ -718,7 +718,7 @@ Public Class ClsInquadramentoIniziale
         If GiorniEconomici > 0 Then
             ' If the check passes on the counted days, every day counts and GiorniEconomici is
             ' cleared. Because it is ByRef, this also resets the caller's economic total.
-            If ControllaAnzianita(Mansione, GiorniTotali - GiorniEconomici, #1/1/1900#) Then
+            If ControllaAnzianita(Mansione, GiorniTotali - GiorniEconomici, DataErrata) Then
                 OldG = GiorniTotali
                 GiorniEconomici = 0
 

@@ -11,7 +11,7 @@ Public Class ClsStampaRicostruzione
     ''' Sentinel date. Dates on or before it are treated as "not set" and printed as blank, or
     ''' replaced by a fallback date.
     ''' </summary>
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
     Private StampaTabella As New PrintDocument
     Friend TabellaDati As New DataTable
     Private frmAnteprima As New ClsPrintPreviewDialogSelectPrinter

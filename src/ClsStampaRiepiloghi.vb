@@ -1,5 +1,5 @@
 Public Class ClsStampaRiepiloghi
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
     Private StampaTabella As New Printing.PrintDocument
     Friend TabellaDati As New DataTable
     Private frmAnteprima As New ClsPrintPreviewDialogSelectPrinter

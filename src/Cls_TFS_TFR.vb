@@ -18,7 +18,7 @@ Public Class Cls_TFS_TFR
   ''' 1 January 1900 marks a date that was never set. CalcolaIlTFR returns True without working
   ''' anything out when its start or end date still holds this value.
   ''' </summary>
-  Friend DataErrata As Date = #01/01/1900#
+  Friend DataErrata As Date = DataErrataP
   Friend CodiceDipende As String = "Nessuno"
 
 

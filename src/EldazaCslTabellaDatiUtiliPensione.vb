@@ -16,7 +16,7 @@ Partial Module VbClassiPensione
         ''' Sentinel for an unset date. A date counts as set only when it is strictly later than
         ''' this.
         ''' </summary>
-        Friend DataErrata As Date = #1/1/1900#
+        Friend DataErrata As Date = DataErrataP
         Friend DatoErrore As String = ""
         Private _DatoErrore As String = "Dati Utili Pensione: "
         Private _DatoErrore_Routine As String = "Calcola Dati Utili Pensione"

@@ -642,7 +642,7 @@ ErrorHandler:
 
     End Sub
 
-    Friend Function AggiornaEtichetta(ByRef Nome As System.Windows.Forms.Label, Optional ByVal Valore As Single = -1000, Optional ByVal DataValore As Date = #1/1/1900#, Optional ByVal NumeroDecimali As Integer = -1000) As Boolean
+    Friend Function AggiornaEtichetta(ByRef Nome As System.Windows.Forms.Label, Optional ByVal Valore As Single = -1000, Optional ByVal DataValore As Date = DataErrataP, Optional ByVal NumeroDecimali As Integer = -1000) As Boolean
         Try
             If Valore <= -200 Then
                 Nome.Text = ""
@@ -679,7 +679,7 @@ ErrorHandler:
         Return (True)
     End Function
 
-    Friend Function EldazaControllaData(ByRef DataCorrente As String, Optional ByVal DataPrecedente As Date = #1/1/1900#, Optional ByVal DataSuccessiva As Date = #1/1/1900#) As Boolean
+    Friend Function EldazaControllaData(ByRef DataCorrente As String, Optional ByVal DataPrecedente As Date = DataErrataP, Optional ByVal DataSuccessiva As Date = DataErrataP) As Boolean
         Dim GiorCor, MeseCor, AnnoCor As Integer
 
         GiorCor = 0

@@ -840,7 +840,7 @@ TerminaloFasce:
     ''' </summary>
     Public Function ControllaAnzianita(ByVal Mansione As Integer, _
                                        ByVal GiorniGiuridici As Integer, _
-                                       Optional ByVal DataCalcolo As Date = #1/1/1900#) As Boolean
+                                       Optional ByVal DataCalcolo As Date = DataErrataP) As Boolean
         Dim AnneminGestOriginari As Integer, GiorniMin As Integer
         ' mesi minimi di anzianità per mansione
         Select Case Mansione

@@ -15,7 +15,7 @@ Module VbStampaFunzioni
     ''' Sentinel for an unset date: StampaInizioReport prints the early-retirement date only when it
     ''' is later than this.
     ''' </summary>
-    Friend DataErrata As Date = #1/1/1900#
+    Friend DataErrata As Date = DataErrataP
 
     ''' <summary>
     ''' Stores no page data besides AltezzaIntestazione; every function re-reads
