@@ -26,7 +26,7 @@ Public Class ClsImportiStipendi
     ''' This is the marker for amounts not yet found. It must stay declared above the fields that
     ''' use it as their initial value.
     ''' </summary>
-    Private Datoerrato As Integer = -2000
+    Private Datoerrato As Integer = ValoreErratoP
     Friend ImportoStip As Decimal = Datoerrato, ImportoAumentiStip As Decimal = Datoerrato
     Friend ImportoCont As Decimal = Datoerrato
 
@@ -64,7 +64,7 @@ Public Class ClsPensione
     ''' This must stay above _EtaGiorniFineAnno and _EtaGiorniPensione, which take it as their
     ''' initial value.
     ''' </summary>
-    Friend DatoErrato As Integer = -2000
+    Friend DatoErrato As Integer = ValoreErratoP
 
     Private _DataNascita As Date = DataErrata
     Private _DataPensioneVecchiaia As Date = DataErrata

@@ -3,7 +3,7 @@
 ''' carries flags for whether the row counts toward pension and toward severance.
 ''' </summary>
 Public Class ClsValoriTabellaDatiUtiliPensione
-    Friend ValoreErrato As Integer = -2000
+    Friend ValoreErrato As Integer = ValoreErratoP
     Friend DatoErrore As String = ""
     Friend CalcoloEffettuato As Boolean = False
     Dim _Anni As Integer = 0

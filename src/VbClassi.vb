@@ -285,7 +285,7 @@ Module VbClassi
     Friend Class ClsImportiEmolumenti
         Private _DataCorrente As Date
         Private _Mansione As Integer
-        Private Datoerrato As Integer = -2000
+        Private Datoerrato As Integer = ValoreErratoP
 
         Friend Stipendio As Decimal = 0
         Friend ElementoPerequativo As Decimal = 0
