@@ -350,7 +350,7 @@ Partial Public Class ClsAnagrafe
         '***************************************************************  PARAMETRI PER LA SIMULAZIONE **********************************************************
         'FINESTRA STRUTTURA DELLA CONTRIBUZIONE DI CUI AL MENU STRUMENTI / ASSEGNAZIONE SUPERIORI LIVELLI
         '*****************************************************************************************************************************************************************
-        DatiAnagrafe.CodiceMansioneImmissione = 8         'PER EVITARE DI PASSARE UNO NON PREVISTO DEBBO METTERE 8 (NELLA SIMULAZIONE NON USATO) 
+        DatiAnagrafe.CodiceMansioneImmissione = Secon         'PER EVITARE DI PASSARE UNO NON PREVISTO DEBBO METTERE 8 (NELLA SIMULAZIONE NON USATO) 
 
     End Sub
 

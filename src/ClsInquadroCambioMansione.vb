@@ -360,7 +360,7 @@ Public Class ClsInquadroCambioMansione
         End If
 
         ' Moving from role 7 to role 8 has no timing, so the run stops here.
-        If _MansioneVecchia = 7 And _MansioneNuova = 8 Then
+        If _MansioneVecchia = Media And _MansioneNuova = Secon Then
             DatoErrore = "Il cambio da media a secondaria non prevede temporizzazione"
             Return False
         End If

@@ -680,7 +680,7 @@ Public Class Clscarriera
         contaUscita = 0
         ContaLiberaDSGA = True
         DatoVecchio = 0
-        CodiceMansioneDSGA = 12
+        CodiceMansioneDSGA = DSGA
         CodiceMotivazione = 115
 
         TabellaCarriera.Clear()

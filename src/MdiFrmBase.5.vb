@@ -355,7 +355,7 @@ Errore:
             End If
             ' Non-school sectors all get job code 14; the school sector takes the code selected in
             ' the job combo box.
-            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 14
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = AltraAmm
         Else
             TlpScuola.Visible = True
             VbAvvioPensione.FlagSettoreLavoro = "Scuola"
@@ -368,13 +368,13 @@ Errore:
         ' button; both calls read the current checked state, so the result is the same.
         If sender.focused = False Then Exit Sub
         If CkSettorePubblico.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 30
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = SetPub
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Pubblico"
         ElseIf CkSettorePrivato.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 31
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = SetPri
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Privato"
         ElseIf CkSettoreAutonomo.Checked = True Then
-            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = 32
+            VbAvvioPensione.DatiAnagrafe.CodiceMansioneImmissione = SetAut
             VbAvvioPensione.DatiAnagrafe.NomeMansione = "Settore Autonomo"
         End If
 

@@ -2089,7 +2089,7 @@ Err_:
                 RigaUltimoStipendio.Item("etiimp06") = "Assegno L. 438"
                 RigaUltimoStipendio.Item("imp06") = Assegno438
             ElseIf DataRiferimentoStipendio >= DateSerial(2002, 12, 31) Then
-                If Mansione = 12 Then
+                If Mansione = DSGA Then
                     RigaUltimoStipendio.Item("etiimp06") = "Recupero 30%"
                     RigaUltimoStipendio.Item("imp06") = Assegno438
                 End If

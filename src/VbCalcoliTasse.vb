@@ -649,7 +649,7 @@ Module VbCalcoliTasse
             ' Collection.
             Riduz.Add(RiduzCorrente)
             'azzera le riduzioni di tipo ente se il compenso non è di tipo amministratore
-            If RiduzCorrente.TipoRiduzione = "ENA" And Not (Mansione = 4 Or Mansione = 5 Or Mansione = 10) Then
+            If RiduzCorrente.TipoRiduzione = "ENA" And Not (Mansione = Mater Or Mansione = Eleme Or Mansione = Diret) Then
                 NumRec = Riduz.Count
                 Riduz.Remove(NumRec)
                 TotaleRid = TotaleRid - (RiduzCorrente.TotaleRiduz)

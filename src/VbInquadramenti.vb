@@ -964,7 +964,7 @@ TerminaloFasce:
         ' controlla se le mansioni sono inserite
         If MesiRuoloForniti < 0 Then Exit Sub
 
-        If MansioneVecchia <> 3 Then
+        If MansioneVecchia <> RespAm Then
             TestoErrore = "Errore: le Mansioni sono errate"
             MsgBar(TestoErrore, 0)
             Stato = -1
