@@ -1,4 +1,0 @@
-Partial Class FrmArchiviIrpef
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class FrmResoconti
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class FrmRiepilogoPensione
-    Inherits System.Windows.Forms.Form
-
-End Class
