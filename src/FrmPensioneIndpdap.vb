@@ -86,7 +86,7 @@ L0:
 #Region " Printing Code (non modificare) "
   Private WithEvents mPrintDocument As New System.Drawing.Printing.PrintDocument
   Private mPrintBitMap As Bitmap
-  Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
+  Private Sub CmdStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStampa.Click
     ' The bitmap is square (Width by Width) so the form's full height, which is smaller than its
     ' width, fits inside it.
     If mPrintBitMap IsNot Nothing Then mPrintBitMap.Dispose()
