@@ -42,7 +42,7 @@ Public Class AnagrafeTests
         DatiAnagrafe.DataImmissioneEconomicaP = Immissione.ToShortDateString
     End Sub
 
-    ''' <summary>Job 17: Emolumenti opens without an error for an employee whose code holds a quote.</summary>
+    ''' <summary>Emolumenti opens without an error for an employee whose code holds a quote.</summary>
     <Fact>
     Public Sub EmolumentiCodiceConApostrofo()
         Programma.Avvia()
@@ -54,7 +54,7 @@ Public Class AnagrafeTests
         CancellaDipende("J9E'API")
     End Sub
 
-    ''' <summary>Job 2: with no salary date, a January pension takes December of the year before.</summary>
+    ''' <summary>With no salary date, a January pension takes December of the year before.</summary>
     <Fact>
     Public Sub PensioneGennaioDaStipendioDicembrePrima()
         Programma.Avvia()
@@ -67,7 +67,7 @@ Public Class AnagrafeTests
         Assert.Equal("2026", DatiAnagrafe.AnnoCalcoloStipendio)
     End Sub
 
-    ''' <summary>Job 6: finding the save code leaves the typed surname and name as they are.</summary>
+    ''' <summary>Finding the save code leaves the typed surname and name as they are.</summary>
     <Fact>
     Public Sub CodiceDiSalvataggioLasciaIlCognome()
         Programma.Avvia()
@@ -77,7 +77,7 @@ Public Class AnagrafeTests
         Assert.Equal("D'AMICO NOVE", DatiAnagrafe.Cognome)
     End Sub
 
-    ''' <summary>Jobs 5 and 6: a supplied cessation date, saved, is supplied again when the employee is read back.</summary>
+    ''' <summary>A supplied cessation date, saved, is supplied again when the employee is read back.</summary>
     <Fact>
     Public Sub CessazioneFornitaTornaConLeggi()
         Programma.Avvia()
@@ -91,7 +91,7 @@ Public Class AnagrafeTests
         Assert.Equal(DateSerial(Prima.Year, Prima.Month + 1, 1).AddDays(-1), DatiAnagrafe.DataCessazioneLavoro)
     End Sub
 
-    ''' <summary>Job 5: Elimina removes an employee whose code holds a quote.</summary>
+    ''' <summary>Elimina removes an employee whose code holds a quote.</summary>
     <Fact>
     Public Sub CancellaCodiceConApostrofo()
         Programma.Avvia()
@@ -101,7 +101,7 @@ Public Class AnagrafeTests
         Assert.Equal(0, RigheInArchivio("Anagrafe", "J9D'API"))
     End Sub
 
-    ''' <summary>Job 2: typed personal data bring the pension dates into the status bar.</summary>
+    ''' <summary>Typed personal data bring the pension dates into the status bar.</summary>
     <Fact>
     Public Sub DatiDigitatiMostranoDatePensioneInBarra()
         Programma.Avvia()
@@ -112,7 +112,7 @@ Public Class AnagrafeTests
         Assert.Equal("V - " & #2/15/2030#.ToShortDateString, Base.BarraStato.Panels.Item("BpDataPensioneVecchiaia").Text)
     End Sub
 
-    ''' <summary>Job 3: FrmScegliRegione lists Irpef.Regioni; Scegli and Azzera write PensSET.dat.</summary>
+    ''' <summary>FrmScegliRegione lists Irpef.Regioni; Scegli and Azzera write PensSET.dat.</summary>
     <Fact>
     Public Sub RegioneScegliEAzzeraScrivonoPensSET()
         Programma.Avvia()
@@ -132,7 +132,7 @@ Public Class AnagrafeTests
         End Try
     End Sub
 
-    ''' <summary>Job 4: Nuovo empties the employee and deletes the stored NESSUNO data.</summary>
+    ''' <summary>Nuovo empties the employee and deletes the stored NESSUNO data.</summary>
     <Fact>
     Public Sub NuovoAzzeraDipendeECancellaNessuno()
         Programma.Avvia()
@@ -146,7 +146,7 @@ Public Class AnagrafeTests
     End Sub
 
     ''' <summary>
-    ''' Jobs 5 and 6: two employees typed and saved under their codes; FrmScegliDipende lists
+    ''' Two employees typed and saved under their codes; FrmScegliDipende lists
     ''' them, the filter box narrows the list, Scegli loads the chosen one.
     ''' </summary>
     <Fact>
@@ -184,7 +184,7 @@ Public Class AnagrafeTests
         Assert.Equal(1, CInt(Anagrafe.CmbMansione.SelectedValue))
     End Sub
 
-    ''' <summary>Job 5: Elimina, confirmed, removes the chosen employee from the archive.</summary>
+    ''' <summary>Elimina, confirmed, removes the chosen employee from the archive.</summary>
     <Fact>
     Public Sub EliminaCancellaDipendeDallArchivio()
         Programma.Avvia()
@@ -203,7 +203,7 @@ Public Class AnagrafeTests
     End Sub
 
     ''' <summary>
-    ''' Job 6: the employee typed in as NESSUNO keeps its periods and pay items under the code it
+    ''' The employee typed in as NESSUNO keeps its periods and pay items under the code it
     ''' is saved with, in the archive.
     ''' </summary>
     <Fact>
@@ -232,7 +232,7 @@ Public Class AnagrafeTests
     End Sub
 
     ''' <summary>
-    ''' Job 6, the save checks: a missing birth date, a missing pension type and a code that is not
+    ''' The save checks: a missing birth date, a missing pension type and a code that is not
     ''' 7 characters long are refused with their messages; complete data pass.
     ''' </summary>
     <Fact>
@@ -263,7 +263,7 @@ Public Class AnagrafeTests
     End Sub
 
     ''' <summary>
-    ''' Job 7: Salva quando Chiude turns the save-at-exit flag off and on and writes it to PensSET.dat,
+    ''' Salva quando Chiude turns the save-at-exit flag off and on and writes it to PensSET.dat,
     ''' with the employee code the next start shows only while it is on.
     ''' </summary>
     <Fact>
@@ -280,7 +280,7 @@ Public Class AnagrafeTests
         Assert.Equal({"S", DatiAnagrafe.CodiceDipende}, IO.File.ReadAllLines(PensSET).Skip(6).Take(2).ToArray())
     End Sub
 
-    ''' <summary>Job 11: Cancella Dati "Nessuno", confirmed, deletes the stored NESSUNO data.</summary>
+    ''' <summary>Cancella Dati "Nessuno", confirmed, deletes the stored NESSUNO data.</summary>
     <Fact>
     Public Sub CancellaDatiNessunoConfermato()
         Programma.Avvia()

@@ -2,7 +2,7 @@ Imports Pensioni_2021
 Imports Pensioni_2021.VbAvvioPensione
 Imports Xunit
 
-''' <summary>Jobs 47-59: the Archivi menu's tables, through the program's own forms.</summary>
+''' <summary>The Archivi menu's tables, through the program's own forms.</summary>
 Public Class ArchiviTests
 
     ''' <summary>Percentuali Contributivo: a row deleted in the table and saved is gone from the archive, with no error.</summary>

@@ -65,7 +65,7 @@ Public Class CalcolaTests
         Return Ds.Tables(Tabella).Rows(0)
     End Function
 
-    ''' <summary>Job 23: before 2004 the deductions that ImpDetrazioni finds reach its caller (2003, income 20000: 537 a year for work).</summary>
+    ''' <summary>Before 2004 the deductions that ImpDetrazioni finds reach its caller (2003, income 20000: 537 a year for work).</summary>
     <Fact>
     Public Sub DetrazioniPrima2004()
         Programma.Avvia()
@@ -74,7 +74,7 @@ Public Class CalcolaTests
         Assert.Equal(537 / 12, Lav, 2)
     End Sub
 
-    ''' <summary>Job 23: a teacher on 12 of 24 hours keeps 12 hours on the salary date and the end of work, which carry no hours of their own.</summary>
+    ''' <summary>A teacher on 12 of 24 hours keeps 12 hours on the salary date and the end of work, which carry no hours of their own.</summary>
     <Fact>
     Public Sub AggiornaCarriera_PartTimeSulleDateSenzaOre()
         Programma.Avvia()
@@ -96,7 +96,7 @@ Public Class CalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 23: 66 years 11 months and 21 days at the pension date round to 67 years 0 months, so the
+    ''' 66 years 11 months and 21 days at the pension date round to 67 years 0 months, so the
     ''' contributory coefficient is the 2023 table's one for 67 years, not 66 years 11 months.
     ''' </summary>
     <Fact>
@@ -106,7 +106,7 @@ Public Class CalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 23: retiring in 2027 a man needs 531 months; the top retributive percentage is 80 plus 2
+    ''' Retiring in 2027 a man needs 531 months; the top retributive percentage is 80 plus 2
     ''' a year for the 51 months over 40 years.
     ''' </summary>
     <Fact>
@@ -115,7 +115,7 @@ Public Class CalcolaTests
         Assert.Equal(88.5, CDbl(VbAvvioPensione.DatiAnagrafe.C_Pensione_CalcoliDatiUtili.PercentualeMassimaRetributivo), 2)
     End Sub
 
-    ''' <summary>Job 23: pre-tenure months of 1995-1998, before any additional pay existed, carry no additional pay.</summary>
+    ''' <summary>Pre-tenure months of 1995-1998, before any additional pay existed, carry no additional pay.</summary>
     <Fact>
     Public Sub PreruoloSenzaCompensiAggiuntivi()
         CalcolaDocente1998()
@@ -123,7 +123,7 @@ Public Class CalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 23: a primary teacher born 1 May 1960, hired 1 September 1985, retiring 1 September 2025.
+    ''' A primary teacher born 1 May 1960, hired 1 September 1985, retiring 1 September 2025.
     ''' Calcola fills career, salary, TFS and pension, and the figures follow the rules.
     ''' </summary>
     <Fact>
@@ -148,7 +148,7 @@ Public Class CalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 23, second employee: hired 1998 after three years of pre-tenure service, part-time from
+    ''' Second employee: hired 1998 after three years of pre-tenure service, part-time from
     ''' 2010, retiring 2032. All contributory; the pre-tenure months build their own balance.
     ''' </summary>
     <Fact>
@@ -167,7 +167,7 @@ Public Class CalcolaTests
         Assert.Equal(34, CInt(Riga(VbAvvioPensione.DsResoconti, "TFS")!AnniBuonuscita))
     End Sub
 
-    ''' <summary>Job 24: the Quadri menus turn the main window's FrmResoconti to its tabs, which show the computed figures.</summary>
+    ''' <summary>The Quadri menus turn the main window's FrmResoconti to its tabs, which show the computed figures.</summary>
     <Fact>
     Public Sub QuadriMostranoICalcoli()
         Dim Base = Pensioni_2021.My.MyProject.Forms.MdiFrmBase
@@ -200,7 +200,7 @@ Public Class CalcolaTests
         Return F
     End Function
 
-    ''' <summary>Jobs 26 and 30: the salary summaries list the computed yearly and monthly rows.</summary>
+    ''' <summary>The salary summaries list the computed yearly and monthly rows.</summary>
     <Fact>
     Public Sub RiepiloghiStipendiMostranoLeRighe()
         CalcolaDocente1985()
@@ -214,7 +214,7 @@ Public Class CalcolaTests
         M.Close()
     End Sub
 
-    ''' <summary>Jobs 27 and 31: average salary and yearly amounts shown as computed.</summary>
+    ''' <summary>Average salary and yearly amounts shown as computed.</summary>
     <Fact>
     Public Sub RiepilogoPensioneEImportiAnnuali()
         CalcolaDocente1985()
@@ -229,7 +229,7 @@ Public Class CalcolaTests
         I.Close()
     End Sub
 
-    ''' <summary>Jobs 28 and 29: days and hours and TFR open on the computed data.</summary>
+    ''' <summary>Days and hours and TFR open on the computed data.</summary>
     <Fact>
     Public Sub GiorniOreETFR()
         CalcolaDocente1985()
@@ -254,7 +254,7 @@ Public Class CalcolaTests
         Assert.False(E.CalcoloEffettuato)
     End Sub
 
-    ''' <summary>Issue 26, item 5: a teacher hired 1 September 1995 at position 0, again 0 from 1996: Calcola gives no box, no 31/12/1995 row, and results.</summary>
+    ''' <summary>A teacher hired 1 September 1995 at position 0, again 0 from 1996: Calcola gives no box, no 31/12/1995 row, and results.</summary>
     <Fact>
     Public Sub Assunto1995()
         Programma.Avvia()

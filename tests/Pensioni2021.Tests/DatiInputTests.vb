@@ -49,7 +49,7 @@ Public Class DatiInputTests
         Return Nomi
     End Function
 
-    ''' <summary>Job 14: Gradoni's Calcola from the top position 40 in 1995 stays there.</summary>
+    ''' <summary>Gradoni's Calcola from the top position 40 in 1995 stays there.</summary>
     <Fact>
     Public Sub CalcolaDateGradoni_PosizioneMassima1995()
         Dipendente()
@@ -64,7 +64,7 @@ Public Class DatiInputTests
         g.Close()
     End Sub
 
-    ''' <summary>Job 14: a stored row shows its pay position again, so a row change keeps it.</summary>
+    ''' <summary>A stored row shows its pay position again, so a row change keeps it.</summary>
     <Fact>
     Public Sub ServiziRuolo_PosizioneRestaAlCambioRiga()
         Dipendente()
@@ -90,7 +90,7 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
-    ''' <summary>Job 14: a new period starts on the employee's role and position 0, and Salva stores both as shown.</summary>
+    ''' <summary>A new period starts on the employee's role and position 0, and Salva stores both as shown.</summary>
     <Fact>
     Public Sub ServiziRuolo_SalvaPeriodoConLaMansione()
         Dipendente()
@@ -113,7 +113,7 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
-    ''' <summary>Job 14: with no periods the cursor sits in the empty date box; a click on Salva (which first takes the focus) asks for the date.</summary>
+    ''' <summary>With no periods the cursor sits in the empty date box; a click on Salva (which first takes the focus) asks for the date.</summary>
     <Fact>
     Public Sub ServiziRuolo_DataVuotaChiedeLaData()
         Dipendente()
@@ -127,7 +127,7 @@ Public Class DatiInputTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ''' <summary>Job 14: Utili Stipendio from the Tipo menu, a period saved, Nuovo and Chiudi: opened again, Nuovo and Elimina are enabled.</summary>
+    ''' <summary>Utili Stipendio from the Tipo menu, a period saved, Nuovo and Chiudi: opened again, Nuovo and Elimina are enabled.</summary>
     <Fact>
     Public Sub ServiziRuolo_ChiudiDopoNuovoRiapreConNuovo()
         Dipendente()
@@ -159,7 +159,7 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
-    ''' <summary>Job 14: Gradoni's Calcola gives the next step from a date and position, and Inserisci stores it for the saved employee.</summary>
+    ''' <summary>Gradoni's Calcola gives the next step from a date and position, and Inserisci stores it for the saved employee.</summary>
     <Fact>
     Public Sub CalcolaDateGradoni_CalcolaEInserisci()
         Dipendente()
@@ -183,7 +183,7 @@ Public Class DatiInputTests
         CancellaServiziRuolo()
     End Sub
 
-    ''' <summary>Job 15: a period typed in a row adds to the totals (30-day months) and Salva writes it.</summary>
+    ''' <summary>A period typed in a row adds to the totals (30-day months) and Salva writes it.</summary>
     <Fact>
     Public Sub ServiziUtiliPensione_SommaPeriodoESalva()
         Dipendente()
@@ -205,7 +205,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 15: the war-orphan box, now joined, sets the employee's flag on a user click.</summary>
+    ''' <summary>The war-orphan box, now joined, sets the employee's flag on a user click.</summary>
     <Fact>
     Public Sub ServiziUtiliPensione_OrfanoDiGuerra()
         Dipendente()
@@ -220,7 +220,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 15: the cell level with Militare's ticked Bu box is Militare's, saved as valid for severance; Azzera clears it.</summary>
+    ''' <summary>The cell level with Militare's ticked Bu box is Militare's, saved as valid for severance; Azzera clears it.</summary>
     <Fact>
     Public Sub ServiziUtiliPensione_MilitareEAzzera()
         Dipendente()
@@ -245,7 +245,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 16: a new pre-role period takes the selected role and Salva stores it.</summary>
+    ''' <summary>A new pre-role period takes the selected role and Salva stores it.</summary>
     <Fact>
     Public Sub ServiziPreruolo_SalvaEInserisci()
         Dipendente()
@@ -269,7 +269,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 16: a click on a period enables Elimina, which removes the period from the archive.</summary>
+    ''' <summary>A click on a period enables Elimina, which removes the period from the archive.</summary>
     <Fact>
     Public Sub ServiziPreruolo_EliminaRigaScelta()
         Dipendente()
@@ -292,7 +292,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 16: with the new period's dates empty, a click on Salva (which first takes the focus) says the date is wrong and Annulla works.</summary>
+    ''' <summary>With the new period's dates empty, a click on Salva (which first takes the focus) says the date is wrong and Annulla works.</summary>
     <Fact>
     Public Sub ServiziPreruolo_DataVuotaSalvaEAnnulla()
         Dipendente()
@@ -308,7 +308,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 16: Preruolo from the Tipo menu, Nuovo, the window closed without Chiudi: opened again, it loads and Nuovo is enabled.</summary>
+    ''' <summary>Preruolo from the Tipo menu, Nuovo, the window closed without Chiudi: opened again, it loads and Nuovo is enabled.</summary>
     <Fact>
     Public Sub ServiziPreruolo_ChiusoSenzaChiudiRiapreConNuovo()
         Dipendente()
@@ -331,7 +331,7 @@ Public Class DatiInputTests
         Forms.FrmServiziPreruolo = Nothing
     End Sub
 
-    ''' <summary>Job 16: Preruolo shown for an employee with a period, then another employee with none read: opened again, every total reads 0.</summary>
+    ''' <summary>Preruolo shown for an employee with a period, then another employee with none read: opened again, every total reads 0.</summary>
     <Fact>
     Public Sub ServiziPreruolo_TotaliAZeroPerAltroDipendente()
         Dipendente()
@@ -368,7 +368,7 @@ Public Class DatiInputTests
         Assert.Equal({Totali(0), Zeri}, Totali)
     End Sub
 
-    ''' <summary>Job 17: a pay month added with the navigator takes the worker's defaults, Salva stores it and Ricalcola totals its year.</summary>
+    ''' <summary>A pay month added with the navigator takes the worker's defaults, Salva stores it and Ricalcola totals its year.</summary>
     <Fact>
     Public Sub Emolumenti_SalvaERicalcola()
         Dipendente()
@@ -391,7 +391,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 17: two months picked in the month combo of one year are stored as two rows; Stampa opens the preview with the grid focused.</summary>
+    ''' <summary>Two months picked in the month combo of one year are stored as two rows; Stampa opens the preview with the grid focused.</summary>
     <Fact>
     Public Sub Emolumenti_DueMesiEStampa()
         Dipendente()
@@ -420,7 +420,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 18: Dati Prova of the pre-July-1997 buy-back reads its lire salary (the mask swap keeps it) and computes the sum.</summary>
+    ''' <summary>Dati Prova of the pre-July-1997 buy-back reads its lire salary (the mask swap keeps it) and computes the sum.</summary>
     <Fact>
     Public Sub Riscatto8297_DatiProva()
         Dipendente()
@@ -442,7 +442,7 @@ Public Class DatiInputTests
         End Try
     End Sub
 
-    ''' <summary>Job 19: the survivor share comes from Irpef.MisuraPensioneSuperstiti and is stored when checked.</summary>
+    ''' <summary>The survivor share comes from Irpef.MisuraPensioneSuperstiti and is stored when checked.</summary>
     <Fact>
     Public Sub TipoPensione_QuotaSuperstiti()
         Dipendente()
@@ -458,7 +458,7 @@ Public Class DatiInputTests
         f.Close()
     End Sub
 
-    ''' <summary>Job 36: a Docente scuola media opens Temporizzazione with no box for the values Load sets; a typed change recalculates.</summary>
+    ''' <summary>A Docente scuola media opens Temporizzazione with no box for the values Load sets; a typed change recalculates.</summary>
     <Fact>
     Public Sub CambioMansione_AperturaSenzaMessaggi()
         Dipendente()
@@ -470,7 +470,7 @@ Public Class DatiInputTests
         End Using
     End Sub
 
-    ''' <summary>Job 20: Tipo Buonuscita items toggle each other and set the severance type.</summary>
+    ''' <summary>Tipo Buonuscita items toggle each other and set the severance type.</summary>
     <Fact>
     Public Sub TipoBuonuscita_TuttoTFSEAutomatico()
         Dipendente()

@@ -4,7 +4,7 @@ Imports Xunit
 
 Public Class EmolumentiCalcolaTests
     ''' <summary>
-    ''' Job 22: with pay items entered (January 1996 and January 2011) and the side panel's
+    ''' With pay items entered (January 1996 and January 2011) and the side panel's
     ''' Emolumenti on, Calcola builds the monthly salaries from the pay items and goes on to the pension.
     ''' </summary>
     <Fact>
@@ -30,7 +30,7 @@ Public Class EmolumentiCalcolaTests
         Base.CalcolaStipPensTFR()
         Base.CkEmolumenti.Checked = False
         ' The 1996 item fills the months up to the next one (lire into euro); the 2011 item fills its
-        ' own month (issue 26), and those after it repeat it.
+        ' own month, and those after it repeat it.
         Dim Mesi = VbAvvioPensione.DsCalcoli.Tables("ImportiStipendiMensili")
         Assert.Equal(1500.0, CDbl(Mesi.Select("Anno = 2005 And Mese = 5")(0)!Stipendio), 2)
         Assert.Equal(1900.0, CDbl(Mesi.Select("Anno = 2011 And Mese = 1")(0)!Stipendio), 2)
@@ -69,7 +69,7 @@ Public Class EmolumentiCalcolaTests
     End Function
 
     ''' <summary>
-    ''' Job 22: a worker hired in September 2011 with a single pay item (September 2011): Calcola with
+    ''' A worker hired in September 2011 with a single pay item (September 2011): Calcola with
     ''' the side panel's Emolumenti on builds the months from it without an error box and reaches the pension.
     ''' </summary>
     <Fact>
@@ -98,7 +98,7 @@ Public Class EmolumentiCalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 24: with the TFS TFR tab shown before Calcola, its labels show the net TFS, its tax and
+    ''' With the TFS TFR tab shown before Calcola, its labels show the net TFS, its tax and
     ''' the totals of that Calcola, and again after a second one.
     ''' </summary>
     <Fact>
@@ -121,8 +121,8 @@ Public Class EmolumentiCalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 19: Tipo Pensione, TFR from January 2012: Calcola accrues the TFR from 2012 and the TFS TFR
-    ''' tab shows it; the TFS counts the years up to then (issue 26). Back to Automatico there is no
+    ''' Tipo Pensione, TFR from January 2012: Calcola accrues the TFR from 2012 and the TFS TFR
+    ''' tab shows it; the TFS counts the years up to then. Back to Automatico there is no
     ''' TFR part again and the TFS counts the whole career.
     ''' </summary>
     <Fact>
@@ -152,7 +152,7 @@ Public Class EmolumentiCalcolaTests
     End Sub
 
     ''' <summary>
-    ''' Job 20: Tipo Buonuscita, TFR: FrmSceltaData refuses 31/02/2012 and takes 01/01/2012, and
+    ''' Tipo Buonuscita, TFR: FrmSceltaData refuses 31/02/2012 and takes 01/01/2012, and
     ''' Calcola then accrues the TFR from 2012; Automatico drops it again.
     ''' </summary>
     <Fact>
@@ -175,7 +175,7 @@ Public Class EmolumentiCalcolaTests
         VBLeggeArchivi.LeggeDipende("ATA2001")
     End Sub
 
-    ''' <summary>Issue 26: after the teacher, for a worker with TFR only the TFS TFR tab's Data Calcolo is his own cessation date.</summary>
+    ''' <summary>After the teacher, for a worker with TFR only the TFS TFR tab's Data Calcolo is his own cessation date.</summary>
     <Fact>
     Public Sub DataCalcoloSoloTFR()
         Programma.Avvia()
@@ -186,7 +186,7 @@ Public Class EmolumentiCalcolaTests
         Assert.Equal(#8/31/2044#, CDate(VbAvvioPensione.DsResoconti.Tables("TFR").Rows(0)!DataTFR))
     End Sub
 
-    ''' <summary>Issue 26: Calcola with Automatico (TFR), then Tipo Buonuscita, Tutto TFS and Calcola: no TFR is left over.</summary>
+    ''' <summary>Calcola with Automatico (TFR), then Tipo Buonuscita, Tutto TFS and Calcola: no TFR is left over.</summary>
     <Fact>
     Public Sub TuttoTFSDopoTFR()
         Programma.Avvia()

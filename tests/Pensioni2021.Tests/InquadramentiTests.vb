@@ -2,7 +2,7 @@ Imports Pensioni_2021
 Imports Xunit
 
 ''' <summary>
-''' Jobs 34-39 (menu Inquadramenti): career reconstruction, 1996 placement, change of role, DSGA
+''' Menu Inquadramenti: career reconstruction, 1996 placement, change of role, DSGA
 ''' timing and reconstruction, initial career data; the forms are shown modeless and clicked.
 ''' </summary>
 Public Class InquadramentiTests
@@ -45,7 +45,7 @@ Public Class InquadramentiTests
         Assert.Equal("15-20", Riga(Carriera, 137, DateSerial(AnnoClasse9 + 6, MeseClasse9, 1))("NomeClasseStip"))
     End Sub
 
-    ''' <summary>Job 34: an employee read from the archive with 6 months of military service; Ricostruzione Carriera shows them in its Servizio Militare boxes.</summary>
+    ''' <summary>An employee read from the archive with 6 months of military service; Ricostruzione Carriera shows them in its Servizio Militare boxes.</summary>
     <Fact>
     Public Sub RicostruzioneCarriera_MostraIlServizioMilitareLetto()
         Programma.Avvia()
@@ -58,7 +58,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 34 and the class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001.</summary>
+    ''' <summary>The class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraDateDiClasse()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -72,7 +72,7 @@ Public Class InquadramentiTests
         Assert.Equal(9, Carriera.Rows.Count)
     End Sub
 
-    ''' <summary>Job 34, hired 1/9/1995 and confirmed 1/11/1995: still in the first year at the end of 1995, so no 1996 placement; the career goes on in the classes.</summary>
+    ''' <summary>Hired 1/9/1995 and confirmed 1/11/1995: still in the first year at the end of 1995, so no 1996 placement; the career goes on in the classes.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraConfermaNel1995()
         Dipendente(DateSerial(1995, 9, 1), 1)
@@ -86,7 +86,7 @@ Public Class InquadramentiTests
         Assert.Empty(Carriera.Select("CodiceMotivazione = 110"))
     End Sub
 
-    ''' <summary>Job 35: 12 years 6 months at 31/12/1995 place an administrative assistant at the 1996 salary, next class 15 on 1/1/1998.</summary>
+    ''' <summary>12 years 6 months at 31/12/1995 place an administrative assistant at the 1996 salary, next class 15 on 1/1/1998.</summary>
     <Fact>
     Public Sub Inquadramento96Calcola()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -103,7 +103,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 36: the form's Load fills both roles and its 29 years 8 months; Calcola runs the timing.</summary>
+    ''' <summary>The form's Load fills both roles and its 29 years 8 months; Calcola runs the timing.</summary>
     <Fact>
     Public Sub CambioMansioneCaricaECalcola()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -116,7 +116,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 37 and the DSGA timing: 14 years at 1/9/2000 give class 9 and 28,650,333 assigned.</summary>
+    ''' <summary>The DSGA timing: 14 years at 1/9/2000 give class 9 and 28,650,333 assigned.</summary>
     <Fact>
     Public Sub TemporizzazioneDSGA2000()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -130,7 +130,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 38: the DSGA reconstruction from 1/9/2000 with 14 years starts in class 9-14 and moves to 15-20.</summary>
+    ''' <summary>The DSGA reconstruction from 1/9/2000 with 14 years starts in class 9-14 and moves to 15-20.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraDSGA()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -142,7 +142,7 @@ Public Class InquadramentiTests
         Assert.Equal("15-20", Carriera.Select("NomeClasseStip = '15-20'").Single()("NomeClasseStip"))
     End Sub
 
-    ''' <summary>Job 39: Inserisci hands the typed years and months back in DatiInserimento.</summary>
+    ''' <summary>Inserisci hands the typed years and months back in DatiInserimento.</summary>
     <Fact>
     Public Sub DatiInizialiInserisci()
         Programma.Avvia()
@@ -159,7 +159,7 @@ Public Class InquadramentiTests
         Assert.Equal(1, VBStrutture.DatiInserimento.AnniEcon)
     End Sub
 
-    ''' <summary>Job 35 with no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels, the monthly ones at the annual figure / 12.</summary>
+    ''' <summary>With no placement row from before (a session without Ricostruzione Carriera): Calcola shows its row in the labels, the monthly ones at the annual figure / 12.</summary>
     <Fact>
     Public Sub Inquadramento96EtichetteSenzaRicostruzione()
         Dipendente(DateSerial(1986, 9, 1), 2)
@@ -175,7 +175,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>Job 37 with 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role; Inserisci writes its two rows to the archive.</summary>
+    ''' <summary>With 18 years 6 months and 1 economic year: the band search ends, band 15-21 of the new role; Inserisci writes its two rows to the archive.</summary>
     <Fact>
     Public Sub TemporizzazioneDSGA2000ConAnnoEconomico()
         Dipendente(DateSerial(1985, 9, 1), 2)

@@ -4,7 +4,7 @@ Imports Pensioni_2021
 Imports Xunit
 
 ''' <summary>
-''' Issue 19 and item 6 of issue 20: the career rows the program writes show a motivation name from
+''' The career rows the program writes show a motivation name from
 ''' the archive, the Stipendio tab lists every deduction of its total, and the Ricostruzione Carriera
 ''' print of a Responsabile amministrativo (DSGA placement on 1 September 2000) comes out whole.
 ''' </summary>

@@ -8,7 +8,7 @@ Public Class PrevisioniSettoreTests
         End Get
     End Property
 
-    ''' <summary>Job 18: Riscatto dal 1997 with the euro mask reads the salary as the box shows it, cents included (300 000.00 is 300000).</summary>
+    ''' <summary>Riscatto dal 1997 with the euro mask reads the salary as the box shows it, cents included (300 000.00 is 300000).</summary>
     <Fact>
     Public Sub RiscattoDal97StipendioInEuro()
         Programma.Avvia()
@@ -23,7 +23,7 @@ Public Class PrevisioniSettoreTests
         F.Close()
     End Sub
 
-    ''' <summary>Job 25: Calcola of FrmPrevisioni starts from the employee's own year and net pension, adds the all-contributory block, enables Stampa and restores the settings.</summary>
+    ''' <summary>Calcola of FrmPrevisioni starts from the employee's own year and net pension, adds the all-contributory block, enables Stampa and restores the settings.</summary>
     <Fact>
     Public Sub PrevisioniAnnoPerAnno()
         Programma.Avvia()
@@ -49,7 +49,7 @@ Public Class PrevisioniSettoreTests
         VbAvvioPensione.DatiAnagrafe.OpzioneTuttoContributivo = False
         F.Close()
     End Sub
-    ''' <summary>Job 18: Riscatto dal 1997 with Dati Prova and the employee's real birth date gives rate 33%, contribution and instalment.</summary>
+    ''' <summary>Riscatto dal 1997 with Dati Prova and the employee's real birth date gives rate 33%, contribution and instalment.</summary>
     <Fact>
     Public Sub RiscattoDal97DatiProva()
         Programma.Avvia()
@@ -64,7 +64,7 @@ Public Class PrevisioniSettoreTests
         Assert.Equal(446.88D, CDec(F.EtiImportoRata.Text))
         F.Close()
     End Sub
-    ''' <summary>Job 22: with Tutto Contributivo set, Calcola drops quotas A and B and pays the contributory share alone.</summary>
+    ''' <summary>With Tutto Contributivo set, Calcola drops quotas A and B and pays the contributory share alone.</summary>
     <Fact>
     Public Sub TuttoContributivoCambiaCalcola()
         Programma.Avvia()

@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class RisultatiTests
     ''' <summary>
-    ''' Job 32: after the teacher born 1 May 1960 is read, the old-age table fills every cell with
+    ''' After the teacher born 1 May 1960 is read, the old-age table fills every cell with
     ''' the date the requirements give for that birth month (men, the panel's default).
     ''' </summary>
     <Fact>
@@ -20,7 +20,7 @@ Public Class RisultatiTests
     End Sub
 
     ''' <summary>
-    ''' Job 30: with the Preruolo filter the grid shows each pre-tenure column under its own header.
+    ''' With the Preruolo filter the grid shows each pre-tenure column under its own header.
     ''' </summary>
     <Fact>
     Public Sub StipendiMensiliPreruoloAlProprioPosto()
@@ -42,7 +42,7 @@ Public Class RisultatiTests
         T.Clear()
     End Sub
 
-    ''' <summary>Job 32 from the Quadri menu twice: the reused window shows its 13 columns once each time.</summary>
+    ''' <summary>From the Quadri menu twice: the reused window shows its 13 columns once each time.</summary>
     <Fact>
     Public Sub DatePensioneVecchiaiaRiapertaUnaVolta()
         Programma.Avvia()

@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class SettaggioTests
     ''' <summary>
-    ''' Job 13: Aggiorna Settaggio, run in the program's own folder as the start command runs it, drops
+    ''' Aggiorna Settaggio, run in the program's own folder as the start command runs it, drops
     ''' PensSET.dat, finds the archives again, names them anew and reloads the tables. Runs last: the
     ''' reload leaves some start-up tables empty.
     ''' </summary>
