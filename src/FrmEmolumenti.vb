@@ -549,13 +549,6 @@ Public Class FrmEmolumenti
         Dim Anno As Integer
         Dim NumeroMese As Integer
 
-        ' Rows.Find takes these values in primary-key order, so the table's key must be worker,
-        ' year and month in that order.
-        Dim serchkey(2) As Object
-        serchkey(0) = Riga("CodiceLavoratore")
-        serchkey(1) = Riga("Anno")
-        serchkey(2) = Riga("NumeroMese")
-
         CodiceLavoratore = Riga("CodiceLavoratore")
         Anno = Riga("Anno")
         NumeroMese = Riga("NumeroMese")
@@ -564,7 +557,6 @@ Public Class FrmEmolumenti
         If CnPensDip.State = ConnectionState.Closed Then
             CnPensDip.Open()
         End If
-        Dim Presente As DataRow
         Dim RigheAggiornate As Integer = 0
         Try
             Comando = New OleDb.OleDbCommand
@@ -618,7 +610,6 @@ Public Class FrmEmolumenti
         Catch ex As Exception
             VBGenerali.MostraErrore(ex, "Salva Riga con concorrenza", "")
         End Try
-        Presente = DsArcPensDip.Tables("CompensiMensiliTotali").Rows.Find(serchkey)
         If RigheAggiornate = 0 Then
             VBGenerali.MsgBar("Savataggio non effettuato", 0)
         End If
