@@ -326,8 +326,7 @@ L0:
         dataInizio = rows.Last()("dataInizio")
         TipoAum = rows.Last()("TipoAumento")
 
-        ' Multiplying by DSGA multiplies the table amount by 12.
-        PercentoAUcc = rows.Last()("Importo") * DSGA
+        PercentoAUcc = rows.Last()("Importo") * 12
 
         Select Case TipoAum
             Case "Au"
@@ -382,8 +381,7 @@ L0:
             Dim i As Integer
             dds.Sort = "DataInizio"
             i = dds.Count
-            ' The table amount is multiplied by 12, since DSGA is 12.
-            Return dds(i - 1)("Importo") * DSGA
+            Return dds(i - 1)("Importo") * 12
         End If
         Return 0
 
@@ -551,8 +549,7 @@ L0:
 
         ' Select Detrazioni Lavoro e Pensione
         rowLav = DsDetrazioni.Tables("DetrazioniLav").Select(DeterminazioneWhere)
-        ' Dividing by DSGA divides by 12.
-        If rowLav.Length > 0 Then DetLav = rowLav.Last()("importodetrazione") / DSGA
+        If rowLav.Length > 0 Then DetLav = rowLav.Last()("importodetrazione") / 12
 
         ' Select Detrazione Coniuge
         RowMoglie = DsDetrazioni.Tables("DetrazioniMoglie").Select(DeterminazioneWhere)
@@ -564,7 +561,7 @@ L0:
         ' Only applied when the other-dependants table has rows.
         If DsDetrazioni.Tables("DetrazioniAltriFam").Rows.Count > 0 Then
             rowdettAltriFami = DsDetrazioni.Tables("DetrazioniAltriFam").Select(DeterminazioneWhere)
-            If rowdettAltriFami.Length > 0 Then detabt = rowdettAltriFami.Last()("importodetrazione") / DSGA
+            If rowdettAltriFami.Length > 0 Then detabt = rowdettAltriFami.Last()("importodetrazione") / 12
             AltriFam = DatiAnagrafe.NumeroAltriFam
             DetFam = AltriFam * detabt
         End If
