@@ -498,6 +498,11 @@ Module VBCalcoliPensione
                     RetribuzioneFinale = RecStip(0)("Totale") * 12
                     ContingenzaFinale = RecStip(0)("Contingenza") * 12
 
+                    If DataCessaz < DataCambioLireEuro Then
+                        RetribuzioneFinale = RetribuzioneFinale * 1936.27
+                        ContingenzaFinale = ContingenzaFinale * 1936.27
+                    End If
+
                     ' After 2001, a contingency above 1,000,000 is divided by the same 1936.27
                     ' factor, which brings it onto the scale of the other amounts.
                     If DataFineR > DataCambioLireEuro And ContingenzaFinale > 1000000 Then
