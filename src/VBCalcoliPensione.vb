@@ -670,6 +670,7 @@ Module VBCalcoliPensione
         Select Case TipoPensione
 
             Case "Pr1", "Pr2"
+                PensioneNettaGP = PercentualeAssegnoBasePension
 
             Case "InT"
                 ' InT takes the gross total with no age reduction and no orphan addition.
