@@ -533,7 +533,7 @@ Module VbCalcoliTasse
     End Function
 
     Public Function CalcoloRiduzioni(ByVal stipendio As Decimal, ByVal Contingenza As Decimal, ByVal RetribuzProfessionale As Decimal, ByVal Aggiunte As Decimal, _
-                                     ByVal Mansione As Integer, ByVal DataCalcolo As Date, ByRef Riduz As Collection, ByRef TotaleRid As Decimal, ByRef TotaleRitAggiunte As Decimal, ByVal TotaleRid13 As Decimal) As Boolean
+                                     ByVal Mansione As Integer, ByVal DataCalcolo As Date, ByRef Riduz As Collection, ByRef TotaleRid As Decimal, ByRef TotaleRitAggiunte As Decimal, ByRef TotaleRid13 As Decimal) As Boolean
         Dim StipendioDiRiduzione As Decimal, ContingenzaDiRiduzione As Decimal, StipendioSuRiduzione As Decimal, ContingenzaSuRiduzione As Decimal
         Dim StipendioSuAggiunte As Decimal, ContingenzaSuAggiunte As Decimal, StipendioSuRiduzione0 As Decimal
         Dim CmdQRiduz As OleDbCommand, DaQRiduz As OleDbDataAdapter
