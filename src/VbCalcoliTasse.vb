@@ -218,7 +218,10 @@ Module VbCalcoliTasse
                         If TotFigli < 0 Then TotFigli = 0
                     End If
                 End If
-                ' Children over and under three are priced from separate columns.
+                ' Children over and under three are priced from separate columns, on the
+                ' count left above: those under three first, the rest as over three.
+                NumFigliDet = Math.Min(NumFigliDet, TotFigli)
+                TotFigliNonMag3 = TotFigli - NumFigliDet
                 DetPerFigli = DetPerFigli + (TotFigliNonMag3 * DataTrovata.Last.Item("Deduzioneperfiglio"))
                 DetPerFigli = DetPerFigli + (NumFigliDet * DataTrovata.Last.Item("Deduzionefigliomenotreanni"))
                 DetNoFigli = DataTrovata.Last.Item("Deduzionealtrifamiliari") * NumAltriFam
