@@ -720,7 +720,7 @@ Module VBCalcoliPensione
                 VBLeggeImporti.ImpDetrazioni(DataPensione, ImponibileIRPEF, ImpDetrazConiuge, ImpDetrazFam, ImpDetrazAltri, ImpDetrazLavDip)
 
             Case DateSerial(2004, 1, 1) To DateSerial(2006, 12, 31)
-                ImpDeduzBase = VbCalcoliTasse.CalcoloNoTaxArea(ImponibileIRPEF, DataPensione, 365, 1, CodFam)
+                ImpDeduzBase = VbCalcoliTasse.CalcoloNoTaxArea(ImponibileIRPEF, DataPensione, 365, 2, CodFam)
 
                 ImpDeduzFam = VbCalcoliTasse.CalcoloNoFamiliArea(ImponibileIRPEF, 0, DataPensione, 365, 1, Stato)
 
