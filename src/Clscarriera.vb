@@ -184,12 +184,12 @@ Public Class Clscarriera
             End If
 
             ' Each extra pair of parentheses turns a ByRef argument into a copy. The loop can
-            ' therefore change its day counts without altering GiorniTotConfermaRuolo or
-            ' GiorniTotEconomiciConfermaRuolo. DataSupporto and _DataProssimoCambioClasse are
+            ' therefore change its day counts without altering GiorniTotConfERuolo or
+            ' GiorniEconomici. DataSupporto and _DataProssimoCambioClasse are
             ' passed directly, so they do come back updated.
             If DataSupporto < New Date(1995, 12, 31).AddDays(1) Then
 
-                CalcolaCarrieraPrima96(DataSupporto, _DataProssimoCambioClasse, (GiorniTotConfermaRuolo), (GiorniTotEconomiciConfermaRuolo))
+                CalcolaCarrieraPrima96(DataSupporto, _DataProssimoCambioClasse, (GiorniTotConfERuolo), (GiorniEconomici))
             End If
 
             '###################################################
