@@ -1373,10 +1373,10 @@ Public Class Clscarriera
         Exit Sub
 errorToDeath:
         Select Case Err.Number
-            ' Resume runs the failing statement again.
+            ' Error 5 is shown and ends the routine, as 430 and 91 do.
             Case 5
                 VBGenerali.ShowError()
-                Resume
+                Exit Sub
             Case 430, 91
                 VBGenerali.ShowError()
 
