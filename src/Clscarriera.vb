@@ -728,7 +728,7 @@ Public Class Clscarriera
                     VBGenerali.DividiGiorni(GiorniTotali - Giornieconomici, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, SupportoGiorni)
                     VBGenerali.DividiGiorni(Giornieconomici, AnniEcon, MesiEcon, Giorni, SupportoGiorni)
 
-                    SalvaCarrieraRuolo(DataRecuperoAnzianita, CodiceMansione, AnnoClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Contadoppi, SupportoAdPerson, CodiceMotivazione)
+                    SalvaCarrieraRuolo(DataRecuperoAnzianita, CodiceMansioneDSGA, AnnoClasse95, NomeClasseStip, AnniGiuridPrer, MesiGiuridPrer, GiorniGiuridPrer, AnniEcon, MesiEcon, Contadoppi, SupportoAdPerson, CodiceMotivazione)
                     DataRecuperoAnzianita = DataErrata
                     CodiceMotivazione = 137
                 End If
