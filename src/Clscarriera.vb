@@ -619,7 +619,7 @@ Public Class Clscarriera
 
                         CodiceMotivazione = 107
                         DataCalcolo = DataRecuperoAnzianita
-                        GiorniTotali = GiorniCompletaAnzianita(Anni95)
+                        GiorniTotali = GiorniCompletaAnzianita(CodiceMansione)
                         Giornieconomici = 0
                         AnnoClasse95 = CalcolaClasseDopo95(DataRecuperoAnzianita, GiorniTotali, Giornieconomici, Anni95, MesiDifferenza, AnniNellaClasse, _DataProssimoCambioClasse, DurataScatto, NomeClasseStip)
 
