@@ -896,7 +896,7 @@ TerminaloFasce:
                 GestNonOrdGiorniMin = 3 * 96
         End Select
 
-        If GiorniGiuridici > GestNonOrdGiorniMin Then
+        If GiorniGiuridici > GestNonOrdGiorniMin * 30 Then
             FDataRecuperoAnzianita = DataImGiuridica
             Exit Function
         End If
