@@ -903,7 +903,7 @@ TerminaloFasce:
 
         PosDatacalcolo = 0 : MeseZeroDiMarzo = 0 : AnniGiur = 0 : GiorniPerClasse = 0
 
-        DividiGiorni(AnniGiur, MeseZeroDiMarzo, PosDatacalcolo, AnniGiur, GiorniPerClasse)
+        DividiGiorni(GiorniGiuridici, MeseZeroDiMarzo, PosDatacalcolo, AnniGiur, GiorniPerClasse)
 
         If AnniGiur > 15 Then
             PosDatacalcolo = PosDatacalcolo + 1
