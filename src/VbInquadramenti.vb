@@ -390,14 +390,13 @@ Module VbInquadramenti
         End Select
         Exit Sub
 
-' Error 5 is reported and the failing statement runs again. Errors 430 and 91 are reported and end
-' the routine. Error 3021 ends it silently. Any other error is reported, and the routine ends
-' after the Select.
+' Errors 5, 430 and 91 are reported and end the routine. Error 3021 ends it silently. Any other
+' error is reported, and the routine ends after the Select.
 ErrInq96:
         Select Case Err.Number
             Case 5
                 ShowError()
-                Resume
+                Exit Sub
             Case 430, 91
                 ShowError()
                 Exit Sub
