@@ -382,8 +382,8 @@ Public Class ClsInquadroCambioMansione
         If GiorniFunzione > 15 Then MesiTotaliFunzione = MesiTotaliFunzione + 1
 
         DataProssimaClasse = _DataCalcolo
-        CodMansPrecedente = CodiceMansionePrecedente
-        CodMansSuccessiva = CodiceMansioneSuccessiva
+        CodMansPrecedente = _MansioneVecchia
+        CodMansSuccessiva = _MansioneNuova
         ClasseSuccessiva = 0
 
         ' Dates before 31 Dec 1995 use CalcolaPosizStipGiorni. Later dates use
