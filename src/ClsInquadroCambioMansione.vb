@@ -453,6 +453,7 @@ Public Class ClsInquadroCambioMansione
         Dim StipSupClasseSucc As Decimal
         StipSupClasseSucc = Nothing
         ' SCLASSE SUCCESSIVA NELLA NUOVA MANSIONE 
+        FrmInquadramentoCambioMansione.TrovaClassePosizioneStipendiale(ClasseSuccessiva, ClasseSuccMaturata, StipInizMansSucc2, StipSupClasseSucc, fRow, StipMaturMansSuccess)
 
         ClasseAssegnataNuovaMansione = ClasseSuccessiva
         ClasseSuccessivaNuovamansione = ClasseSuccMaturata

@@ -514,7 +514,7 @@ ChkErr:
     ''' Finds the highest class in DVStipendi whose amount does not exceed ImportoCorrente, and the
     ''' class just above it. The results come back through the ByRef arguments.
     ''' </summary>
-    Private Function TrovaClassePosizioneStipendiale(ByRef ClasseAssegnata As Integer, ByRef ClasseSuccessiva As Integer, ByRef ImportoStipClasse As Decimal, ByRef ImportoStipClasseSup As Decimal, ByRef DVStipendi As DataView, ByVal ImportoCorrente As Decimal) As Boolean
+    Friend Shared Function TrovaClassePosizioneStipendiale(ByRef ClasseAssegnata As Integer, ByRef ClasseSuccessiva As Integer, ByRef ImportoStipClasse As Decimal, ByRef ImportoStipClasseSup As Decimal, ByRef DVStipendi As DataView, ByVal ImportoCorrente As Decimal) As Boolean
 
         Dim Messaggio As String
         If DVStipendi.Count = 0 Then
