@@ -476,6 +476,7 @@ Public Class ClsInquadroCambioMansione
 
         ' The same 360/30 split into years, months and days.
         AnniMaturatiMansSuccessiva = DifferenzaGiorni \ 360
+        AnniNellaClasse = AnniMaturatiMansSuccessiva
         MesiMaturatiMansSuccessiva = (DifferenzaGiorni - AnniMaturatiMansSuccessiva * 360) \ 30
         GiorniMaturatiMansSuccessiva = DifferenzaGiorni - AnniMaturatiMansSuccessiva * 360 - MesiMaturatiMansSuccessiva * 30
 
