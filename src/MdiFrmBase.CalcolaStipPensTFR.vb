@@ -161,12 +161,12 @@ Partial Public Class MdiFrmBase
         MsgBar("", 0)
         Exit Sub
 Errore:
-        ' Error 424 shows the message and retries the same statement; any other error shows it and
-        ' continues with the statement after the one that failed, so later steps still run.
+        ' Any error, 424 included, shows the message and continues with the statement after the one
+        ' that failed, so later steps still run.
         Select Case Err.Number
             Case 424
                 ShowError()
-                Resume
+                Resume Next
             Case Else
                 ShowError()
                 Resume Next
