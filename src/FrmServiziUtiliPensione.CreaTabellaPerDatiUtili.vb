@@ -392,7 +392,7 @@ Partial Public Class FrmServiziUtiliPensione
         Process.Start(startInfo3)
     End Sub
 
-    Private Sub MtxtAnni_16_TextChanged(sender As Object, e As EventArgs) Handles MtxtAnni_In.TextChanged
+    Private Sub MtxtAnni_16_DoubleClick(sender As Object, e As EventArgs) Handles MtxtAnni_In.DoubleClick
         Dim startInfo3 As New ProcessStartInfo("Calc.exe")
         startInfo3.Arguments = 1
 
