@@ -82,7 +82,7 @@ Partial Public Class ClsStampaCorpoReporter
         TestoColonne(2) = "C_Mansione"
         TestoColonne(3) = "Giorni"
         TestoColonne(4) = "PossessoTitolo"
-        TestoColonne(5) = "ValidoCarriera"
+        TestoColonne(5) = "RagioniStrutturali"
         TestoColonne(6) = "C_ValidoCarriera"
 
 
