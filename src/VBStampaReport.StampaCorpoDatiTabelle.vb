@@ -317,8 +317,11 @@ Partial Module VBStampaReport
         ' RapportoAltezzaRiga.
         PosizioneY = PosizioneY + Altezza * 2.5
         k = k + 1
+        ' Grid rows from IndiceCor fill rows 2 on; IndiceCor returns the last one that fitted.
+        Dim LimiteInferiore As Integer = Min(IndiceCor + UBound(DatiStampa, 1) - k, DatiGriglia.Rows.Count - 1)
         Try
-            For Each row As DataGridViewRow In DatiGriglia.Rows
+            For i = IndiceCor To LimiteInferiore
+                Dim row As DataGridViewRow = DatiGriglia.Rows(i)
                 For j = 1 To (NumeroColonneTesto - 1)
 
                     Dim Cellat As DataGridViewCell = row.Cells(j)
@@ -366,6 +369,7 @@ Partial Module VBStampaReport
             MostraErrore(ex, "", "")
             Return False
         End Try
+        IndiceCor = LimiteInferiore
         Return True
     End Function
 
