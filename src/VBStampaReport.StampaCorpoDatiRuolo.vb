@@ -628,8 +628,8 @@ Partial Module VBStampaReport
                 '******************************
                 Dim a As Integer
                 For a = 1 To 10
-                    ' A field that fails to convert, or an index outside DatiStampa, is swallowed
-                    ' for that cell only.
+                    ' Fields read with ToString turn DBNull into empty text. An index outside
+                    ' DatiStampa is swallowed for that cell only.
                     Try
                         Select Case a
                             Case 1 'CodiceMotivazione
@@ -637,21 +637,21 @@ Partial Module VBStampaReport
                             Case 2 'Data inizio
                                 DatiStampa(2, ii).Testo = r1("DataInizio").ToString
                             Case 3 'Mansione
-                                DatiStampa(3, ii).Testo = r1("NomeMansione")
+                                DatiStampa(3, ii).Testo = r1("NomeMansione").ToString
                             Case 4 'Anno
-                                DatiStampa(4, ii).Testo = r1("AnnoClasseStipendio")
+                                DatiStampa(4, ii).Testo = r1("AnnoClasseStipendio").ToString
                             Case 5 'Nome
-                                DatiStampa(5, ii).Testo = r1("NomeClasseStipendio")
+                                DatiStampa(5, ii).Testo = r1("NomeClasseStipendio").ToString
                             Case 6 'Posizione
-                                DatiStampa(6, ii).Testo = r1("PosizioneStipendio")
+                                DatiStampa(6, ii).Testo = r1("PosizioneStipendio").ToString
                             Case 7 'Ore fatte
-                                DatiStampa(7, ii).Testo = r1("OrarioSvolto")
+                                DatiStampa(7, ii).Testo = r1("OrarioSvolto").ToString
                             Case 8 'Ore aggiuntive
-                                DatiStampa(8, ii).Testo = r1("OreAggiuntive")
+                                DatiStampa(8, ii).Testo = r1("OreAggiuntive").ToString
                             Case 9 'Ore mansione
-                                DatiStampa(9, ii).Testo = r1("OreMansione")
+                                DatiStampa(9, ii).Testo = r1("OreMansione").ToString
                             Case 10 'Importo ad personam
-                                DatiStampa(10, ii).Testo = r1("ImportoAdpersonam")
+                                DatiStampa(10, ii).Testo = r1("ImportoAdpersonam").ToString
                         End Select
                         '******************************************************
                         'Stampa
