@@ -85,11 +85,11 @@ Partial Module VBStampaReport
         VettoreTitoli(2) = "Data"
         VettoreTitoli(3) = "Mansione"
         VettoreTitoli(4) = "Posiz Retrib."
-        VettoreTitoli(5) = "Scatto"
-        VettoreTitoli(6) = "Ore Fatte"
-        VettoreTitoli(7) = "Ore Mansione"
-        VettoreTitoli(8) = "Posiz Retrib."
-        VettoreTitoli(9) = "Posiz Retrib."
+        VettoreTitoli(5) = "Classe"
+        VettoreTitoli(6) = "Scatto"
+        VettoreTitoli(7) = "Ore Fatte"
+        VettoreTitoli(8) = "Ore Agg."
+        VettoreTitoli(9) = "Ore Mansione"
         VettoreTitoli(10) = "Imp. ad Pers."
 
         '*********************************
@@ -198,9 +198,7 @@ Partial Module VBStampaReport
                         'Stampa
                         '******************************************************
                         With DatiStampa(a, ii)
-                            ' The body cell takes its column title as its name. Columns 4, 8 and 9
-                            ' all have the title "Posiz Retrib.", so their cells share the same
-                            ' Nome.
+                            ' The body cell takes its column title as its name.
                             .Nome = VettoreTitoli(a)
                             .Font = TypeFontStampa
                             .Coloretesto = Brushes.Black
@@ -554,11 +552,11 @@ Partial Module VBStampaReport
         VettoreTitoli(2) = "Data"
         VettoreTitoli(3) = "Mansione"
         VettoreTitoli(4) = "Posiz Retrib."
-        VettoreTitoli(5) = "Scatto"
-        VettoreTitoli(6) = "Ore Fatte"
-        VettoreTitoli(7) = "Ore Mansione"
-        VettoreTitoli(8) = "Posiz Retrib."
-        VettoreTitoli(9) = "Posiz Retrib."
+        VettoreTitoli(5) = "Classe"
+        VettoreTitoli(6) = "Scatto"
+        VettoreTitoli(7) = "Ore Fatte"
+        VettoreTitoli(8) = "Ore Agg."
+        VettoreTitoli(9) = "Ore Mansione"
         VettoreTitoli(10) = "Imp. ad Pers."
 
         '*********************************
