@@ -35,10 +35,10 @@ Partial Public Class MdiFrmBase
 
         Dim Colonne As Integer = DsCarriera.Tables("DatiCarriera").Columns.Count
 
-        ' The body array has five more rows than the table. Loops start at 1, so index 0 is never
-        ' printed.
+        ' The body array has five more rows than the table and is indexed (row, column), as
+        ' StampaCorpoCarriera fills it. Loops start at 1, so index 0 is never printed.
         Dim Righe As Integer = DsCarriera.Tables("DatiCarriera").Rows.Count + 5
-        Dim StpCorpo(Colonne, Righe) As TipoDatiStampa
+        Dim StpCorpo(Righe, Colonne) As TipoDatiStampa
 
         Dim KTr, KRg As Integer
 
@@ -54,6 +54,7 @@ Partial Public Class MdiFrmBase
 
 
         StampaInizioReport(Stp, "Dati carrriera", "Forniti", e)
+        Call New ClsStampaCorpoReporter().StampaCorpoCarriera(StpCorpo, GrdStampa, KTr, e)
 
         StampaNotaBene(StpCN)
 
@@ -67,7 +68,7 @@ Partial Public Class MdiFrmBase
         'Stampo l'area del corpo
         For KRighe = 1 To Righe
             For KCol = 1 To Colonne
-                Dim DatoSTampa As TipoDatiStampa = StpCorpo(KCol, KRighe)
+                Dim DatoSTampa As TipoDatiStampa = StpCorpo(KRighe, KCol)
                 If DatoSTampa.Nome > "" Then StampaTestoCor(DatoSTampa, e)
             Next
         Next
