@@ -42,7 +42,7 @@ Partial Public Class MdiFrmBase
 
         Dim KTr, KRg As Integer
 
-        Dim StpCN(6) As TipoDatiStampa
+        Dim StpCN(7) As TipoDatiStampa
         Dim KBn As Integer = 0
 
         'Definizione delle colonne di stampa
@@ -75,7 +75,7 @@ Partial Public Class MdiFrmBase
 
 
         'Stampa Note
-        For KBn = 1 To 6
+        For KBn = 1 To 7
             Dim DatoSTampa As TipoDatiStampa = StpCN(KBn)
             If DatoSTampa.Nome > "" Then StampaTestoCor(DatoSTampa, e)
         Next
