@@ -710,8 +710,7 @@ Module VbStampaFunzioni
             End With
         Next
 
-        ' Title row two lines below the print-area top. EtiSpiegazione below is placed at the same
-        ' Y.
+        ' Title row two lines below the print-area top.
         Criga = PuntoC.Y + AltezzaCarattere * 2
         Nr = 1
 
@@ -732,6 +731,8 @@ Module VbStampaFunzioni
             .AllineamentoF = StringAlignment.Far
             .RapportoAltezzaRiga = 2
         End With
+        ' The explanation starts 1.3 title heights down, below the 1.1-height title box.
+        Criga = CInt(CSng(Criga) + 1.3 * FTitbi.Height)
 
         Nr = Nr + 1
         With DatiStampaInizioReport(Nr)
