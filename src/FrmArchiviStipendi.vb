@@ -217,6 +217,8 @@ Public Class FrmArchiviStipendi
         Dim Livello As String
         y = 0
         For Each Riga In DvImportiVariaTabelle.ToTable.Rows
+            ' The rows of the year just written were already taken by the inner loop.
+            If y > 0 AndAlso Anno = Riga.Item("Anno") Then Continue For
             RigaImporti = DataSetImporti.Tables("ImportiSet").NewRow()
             Anno = CType(Riga.Item("Anno"), Integer)
             DataTabella = CType(Riga.Item("Datainizio"), Date)
@@ -231,11 +233,12 @@ Public Class FrmArchiviStipendi
                 RigaImporti.Item(Livello) = Importo
                 ColCorrente = Livello
                 y = y + 1
-                ' A change of year ends the current grid row.
-                If Anno <> Riga.Item("Anno") Then
+                ' A change of year, or the end of the rows, ends the current grid row.
+                If y > DvImportiVariaTabelle.ToTable.Rows.Count - 1 OrElse Anno <> DvImportiVariaTabelle.ToTable.Rows.Item(y).Item("Anno") Then
                     Exit Do
                 End If
-            Loop Until y >= DvImportiVariaTabelle.ToTable.Rows.Count - 1
+                Riga = DvImportiVariaTabelle.ToTable.Rows.Item(y)
+            Loop Until y > DvImportiVariaTabelle.ToTable.Rows.Count - 1
             DataSetImporti.Tables("ImportiSet").Rows.Add(RigaImporti)
         Next
 
