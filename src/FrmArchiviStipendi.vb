@@ -196,7 +196,7 @@ Public Class FrmArchiviStipendi
         'svuoto la dataview corrente per evitare errore di fire index
         DvImportiVariaTabelle.RowFilter = Nothing
         'imposto una tenporary tables per avere solo quella data
-        DvImportiVariaTabelle.RowFilter = "DataInizio = '#" & DataCorrente & "#' and Importo >=0"
+        DvImportiVariaTabelle.RowFilter = "DataInizio = #" & DataCorrente.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Importo >=0"
 
         If NomeCorrente = "VacaAumentiInLire" Then
             AnnoMin = 2
