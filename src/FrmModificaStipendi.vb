@@ -165,7 +165,7 @@ Public Class FrmModificaStipendi
 
         DvImportiVariaTabelle.RowFilter = Nothing
         ' Shows only the rows whose DataInizio equals the chosen start date.
-        DvImportiVariaTabelle.RowFilter = "DataInizio = '#" & DataCorrente & "#'"
+        DvImportiVariaTabelle.RowFilter = "DataInizio = #" & DataCorrente.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         ' Grades are listed in ascending Livello order.
         DvImportiVariaTabelle.Sort = "Livello asc"
         Exit Sub
