@@ -243,8 +243,10 @@ errori:
 
     Private Sub CmdElimina_Click(sender As System.Object, e As System.EventArgs) Handles CmdElimina.Click
         Dim Riga As Integer
-        Riga = 0
-        DvImportiVariaTabelle.Delete(Riga)
+        Riga = -1
+        If Not GrdVariaImporti.CurrentRow Is Nothing Then Riga = GrdVariaImporti.CurrentRow.Index
+        ' The grid's empty row for a new entry is not in the view and is not deleted.
+        If Riga >= 0 AndAlso Riga < DvImportiVariaTabelle.Count Then DvImportiVariaTabelle.Delete(Riga)
 
     End Sub
 End Class
