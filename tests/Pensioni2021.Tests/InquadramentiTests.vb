@@ -28,6 +28,52 @@ Public Class InquadramentiTests
         Return Tabella.Select("CodiceMotivazione = " & Motivazione & " AND DataCorrente = #" & Data.ToString("M/d/yyyy") & "#").Single()
     End Function
 
+    ''' <summary>A code 3 employee hired 1/9/1999 with 6 years of pre-role recovers them on 1/9/2011, after the move to code 12: 18 years, class 15-20, code 12, in the career and in the rebuild from 2000.</summary>
+    <Fact>
+    Public Sub RicostruzioneCarrieraRecuperoDopoIlCodice12()
+        Dipendente(DateSerial(1999, 9, 1), 3)
+        Dim Carriera = VbAvvioPensione.DsCarriera.Tables("CarrieraRuolo")
+        With VbAvvioPensione.DatiAnagrafe.C_Carriera
+            .TabellaCarriera = Carriera
+            .AnniPreruolo = 6
+            Try
+                .CalcolaCarrieraDSGA_2000(7 * 360, 0)
+                Dim Recupero = Riga(Carriera, 107, DateSerial(2011, 9, 1))
+                Assert.Equal({"15-20", "18", "12"}, {CStr(Recupero("NomeClasseStip")), CStr(Recupero("AnniGiuridici")), CStr(Recupero("MansioneStipendio"))})
+                .CalcolaCarriera()
+                Recupero = Riga(Carriera, 107, DateSerial(2011, 9, 1))
+                Assert.Equal({"15-20", "18", "12"}, {CStr(Recupero("NomeClasseStip")), CStr(Recupero("AnniGiuridici")), CStr(Recupero("MansioneStipendio"))})
+            Finally
+                .AnniPreruolo = 0
+            End Try
+        End With
+    End Sub
+
+    ''' <summary>8 years 4 months of legal service, under the 18-year minimum of code 3, move the recovery date 100 months on from the legal date.</summary>
+    <Fact>
+    Public Sub DataRecuperoAnzianitaSottoIlMinimo()
+        Programma.Avvia()
+        Assert.Equal(DateSerial(1999, 1, 1), VbInquadramenti.FDataRecuperoAnzianita(DateSerial(1990, 9, 1), 3, 3000))
+    End Sub
+
+    ''' <summary>
+    ''' The change-of-role class on the form's input (assistant to secondary teacher, 10 years at
+    ''' 1/9/2007) gives the form's timing: class 3 to 9 (2160 days), 1483 days in it, that is 4
+    ''' years 1 month 13 days, role years 7, next change 1/8/2009.
+    ''' </summary>
+    <Fact>
+    Public Sub CambioMansioneClasse_TemporizzazioneComeIlQuadro()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        Dim C As New ClsInquadroCambioMansione
+        C.DataCalcolo = DateSerial(2007, 9, 1)
+        C.MansioneVecchia = 2
+        C.MansioneNuova = 8
+        C.AnniGiuridici = 10
+        Assert.True(C.CalcoloEffettuato)
+        Assert.Equal({2160, 1483, 1, 13, 7}, {C.GiorniTotaliClasse(), C.GiorniPassati(), C.MesiNellaClasse(), C.GiorniNellaClasse(), C.AnniruoloMansioneSuccessiva()})
+        Assert.Equal(DateSerial(2009, 8, 1), C.DataProssimoCambio())
+    End Sub
+
     ''' <summary>2013 left out once: confirmed before, in and after 2013, or hired in 2013; class 9-14 on the given date and 15-20 six years later.</summary>
     <Theory>
     <InlineData(2010, 9, 2011, 9, 2020, 9)>
@@ -58,7 +104,7 @@ Public Class InquadramentiTests
         End Using
     End Sub
 
-    ''' <summary>The class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001.</summary>
+    ''' <summary>The class dates: hired 1/9/1985, confirmed 1/1/1986, class 9 from 1996, 15 from 2001; at 31/12/1995 the rows hold 10 years 4 months.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraDateDiClasse()
         Dipendente(DateSerial(1985, 9, 1), 2)
@@ -69,7 +115,9 @@ Public Class InquadramentiTests
         Riga(Carriera, 104, DateSerial(1986, 1, 1))
         Assert.Equal("9-14", Riga(Carriera, 110, DateSerial(1996, 1, 1))("NomeClasseStip"))
         Assert.Equal("15-20", Riga(Carriera, 137, DateSerial(2001, 1, 1))("NomeClasseStip"))
-        Assert.Equal(9, Carriera.Rows.Count)
+        Dim Fine95 = Riga(Carriera, 109, DateSerial(1995, 12, 31))
+        Assert.Equal({10, 4}, {CInt(Fine95("AnniGiuridici")), CInt(Fine95("MesiGiuridici"))})
+        Assert.Equal(10, Carriera.Rows.Count)
     End Sub
 
     ''' <summary>Hired 1/9/1995 and confirmed 1/11/1995: still in the first year at the end of 1995, so no 1996 placement; the career goes on in the classes.</summary>
