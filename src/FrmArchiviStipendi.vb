@@ -233,11 +233,11 @@ Public Class FrmArchiviStipendi
                 RigaImporti.Item(Livello) = Importo
                 ColCorrente = Livello
                 y = y + 1
-                ' A change of year, or the end of the rows, ends the current grid row.
-                If y > DvImportiVariaTabelle.ToTable.Rows.Count - 1 OrElse Anno <> DvImportiVariaTabelle.ToTable.Rows.Item(y).Item("Anno") Then
+                If y <= DvImportiVariaTabelle.ToTable.Rows.Count - 1 Then Riga = DvImportiVariaTabelle.ToTable.Rows.Item(y)
+                ' A change of year ends the current grid row.
+                If Anno <> Riga.Item("Anno") Then
                     Exit Do
                 End If
-                Riga = DvImportiVariaTabelle.ToTable.Rows.Item(y)
             Loop Until y > DvImportiVariaTabelle.ToTable.Rows.Count - 1
             DataSetImporti.Tables("ImportiSet").Rows.Add(RigaImporti)
         Next
