@@ -280,11 +280,11 @@ Module VBCalcoliPensione
             ' turns negative.
             LavoraFinoA65 = MesiTotPensInab - (EtaAnni * 12 + EtaMesi)
 
-            ' For R before 31/12/2011 the missing months are credited as service and the total
-            ' is capped at 480 months. So 300 + 90 = 390 stays, while 420 + 90 = 510 becomes
-            ' 480. No contributory inability amount is added in this case.
+            ' For R before 31/12/2011 the missing months (none past age 60) are credited as
+            ' service and the total is capped at 480 months. So 300 + 90 = 390 stays, while
+            ' 420 + 90 = 510 becomes 480. No contributory inability amount is added in this case.
             If TipoCalcoloPensionef = "R" And DataPensione < DataFine2011 Then
-                MesiTotalePensione = MesiTotalePensione + LavoraFinoA65
+                MesiTotalePensione = MesiTotalePensione + Math.Max(LavoraFinoA65, 0)
                 If MesiTotalePensione > MesiTotPensOrd Then
                     MesiTotalePensione = MesiTotPensOrd
                 End If
