@@ -543,7 +543,7 @@ Module VBCalcoliPensione
                     RecordPens("PercIIS") = PercBmass
                     RecordPens("PercentualeIIS") = PercBmass
                     RecordPens("PercStipTotale") = PercBmass
-                    RecordPens("ImpPensIIS") = ContingenzaFinale * PercBmass
+                    RecordPens("ImpPensIIS") = ContingenzaFinale * PercBmass / 100
 
             End Select
 
