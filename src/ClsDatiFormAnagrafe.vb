@@ -74,6 +74,7 @@ Public Class ClsDatiFormAnagrafe
 
     Friend EtaGiorniFineAnnoPensione As Integer = ValoreErrato
     Friend EtaGiorniTotaliFineAnnoPensione As Integer = ValoreErrato
+    Friend DataPensioneVecchiaiaCalcolata As Date = DataErrata
 
     Friend MesiRuoloPensione As Integer = 0
     Friend AnniRuoloPensione As Integer = 0
@@ -534,6 +535,7 @@ Public Class ClsDatiFormAnagrafe
 
     Friend Overridable Function EldazaTrovaDataPensioneVecchiaia() As Boolean
         EldazaTrovaDataPensioneVecchiaia = False
+        DataPensioneVecchiaiaCalcolata = DataErrata
         Dim DataPensione As Date = DataErrata
         Try
             ' A birth date on or before 01/01/1930 is rejected. This includes DataErrata, so an
@@ -687,6 +689,7 @@ Public Class ClsDatiFormAnagrafe
                 End If
 
             End If
+            DataPensioneVecchiaiaCalcolata = DataPensione
             Return True
         Catch ex As Exception
             _DatoErrore = "Errore nel calcolo della data della pensione di vecchiaia"
