@@ -343,9 +343,9 @@ Public Class ClsInquadramentoIniziale
 
 
         _GiorniTotPreruolo = _GiorniPreruolo
-        ' Any remainder over 15 days adds another 30 days before months and years are added. For
-        ' example, 2 years 3 months 20 days gives 20 + 30 + 90 + 720 = 860.
-        If _GiorniTotPreruolo > 15 Then _GiorniTotPreruolo = _GiorniTotPreruolo + 30
+        ' A remainder over 15 days counts as one whole month of 30 days before months and years are
+        ' added. For example, 2 years 3 months 20 days gives 30 + 90 + 720 = 840.
+        If _GiorniTotPreruolo > 15 Then _GiorniTotPreruolo = 30
 
         _GiorniTotPreruolo = _GiorniTotPreruolo + (_MesiPreruolo * 30 + _AnniPreruolo * 360)
         ' When the check returns True, the whole pre-role counts as juridical and nothing is
