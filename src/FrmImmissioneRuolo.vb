@@ -238,13 +238,16 @@ Public Class FrmImmissioneRuolo
       Next
       'update
       Try
-        ' The connection is closed in Finally even when Update fails.
+        ' The connection is closed in Finally even when Update fails; the save then stops and
+        ' the deletions stay pending.
         CnPensDip.Open()
         DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
       Catch ex As System.Data.DuplicateNameException
         MostraErrore(ex)
+        Exit Sub
       Catch ex As Exception
         MostraErrore(ex)
+        Exit Sub
       Finally
         CnPensDip.Close()
       End Try
