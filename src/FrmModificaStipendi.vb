@@ -18,7 +18,7 @@ Public Class FrmModificaStipendi
         TabellaScelta = Nometabella(DbcTabelle.Text)
         DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(TabellaScelta)
         InizializzaBinding()
-        Call AggiornaDate(TabellaScelta)
+        If Not AggiornaDate(TabellaScelta) Then Exit Sub
         DataCorrente = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(TabellaScelta, DataCorrente)
     End Sub
@@ -50,14 +50,14 @@ Public Class FrmModificaStipendi
         GrdVariaImporti.DataSource = Nothing
         DvImportiVariaTabelle.Table = VbAvvioPensione.DsStipendi.Tables(NomeInterno)
         GrdVariaImporti.DataSource = DvImportiVariaTabelle
-        Call AggiornaDate(NomeInterno)
+        If Not AggiornaDate(NomeInterno) Then Exit Sub
         DataCorrente = Convert.ToDateTime(DbcDate.Text)
         Call AggiornaImporti(NomeInterno, DataCorrente)
     End Sub
 
     ''' <summary>
     ''' Loads the distinct start dates of the table into DbcDate. Returns False for an empty name or
-    ''' a failed query.
+    ''' a failed query, whose error is shown.
     ''' </summary>
     Public Function AggiornaDate(ByRef CodiceTabella As String) As Boolean
         Dim cmdSelect As OleDb.OleDbCommand
@@ -84,6 +84,7 @@ Public Class FrmModificaStipendi
             VbAvvioPensione.CnStipendi.Open()
             DaStipendi.Fill(DataSetImporti, "DateTabella")
         Catch es As Exception
+            VBGenerali.MostraErrore(es, "Errore in lettura date", "")
             Return False
         Finally
             ' The shared connection is closed on every path, so the next Open does not find it
