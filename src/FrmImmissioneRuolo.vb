@@ -330,8 +330,10 @@ Public Class FrmImmissioneRuolo
       DaServiziRuolo.Update(DsArcPensDip, "ServiziRuolo")
     Catch ex As System.Data.DuplicateNameException
       MostraErrore(ex)
+      Exit Sub
     Catch ex As Exception
       MostraErrore(ex)
+      Exit Sub
     Finally
       CnPensDip.Close()
     End Try
