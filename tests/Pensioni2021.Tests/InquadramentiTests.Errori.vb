@@ -31,6 +31,9 @@ Partial Public Class InquadramentiTests
                 Altra.Clear()
                 VbAvvioPensione.DaServiziRuolo.Fill(Altra, "ServiziRuolo")
                 Assert.Equal(Salvate.Length - 1, Altra.Tables("ServiziRuolo").Select(Filtro).Length)
+                ' Inserisci again: the new rows fail to go out too, and stay pending rather than shown as saved.
+                Programma.Rispondi(DialogResult.OK, AddressOf F.CmdInserisci.PerformClick)
+                Assert.Equal(New DataRowState() {DataRowState.Added}, VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select(Filtro).Select(Function(R) R.RowState).Distinct().ToArray())
             Finally
                 ' The employee leaves the archive and the program's tables.
                 Altra.Clear()
