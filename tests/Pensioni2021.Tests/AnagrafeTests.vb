@@ -42,6 +42,16 @@ Public Class AnagrafeTests
         DatiAnagrafe.DataImmissioneEconomicaP = Immissione.ToShortDateString
     End Sub
 
+    ''' <summary>The old-age date found from birth and sex is kept in the employee's data.</summary>
+    <Fact>
+    Public Sub PensioneVecchiaiaTrovataRestaNeiDati()
+        Programma.Avvia()
+        Digita("NOVEVECCHI", "M", #6/15/1946#, 1, #9/1/1970#)
+        Assert.True(DatiAnagrafe.EldazaTrovaDataPensioneVecchiaia())
+        ' 780 months from 15 June 1946 fall within 2011.
+        Assert.Equal(#6/15/2011#, DatiAnagrafe.DataPensioneVecchiaiaCalcolata)
+    End Sub
+
     ''' <summary>Emolumenti opens without an error for an employee whose code holds a quote.</summary>
     <Fact>
     Public Sub EmolumentiCodiceConApostrofo()

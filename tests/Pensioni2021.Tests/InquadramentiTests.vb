@@ -28,6 +28,73 @@ Public Class InquadramentiTests
         Return Tabella.Select("CodiceMotivazione = " & Motivazione & " AND DataCorrente = #" & Data.ToString("M/d/yyyy") & "#").Single()
     End Function
 
+    ''' <summary>
+    ''' Ricostruzione Carriera's Inserisci over a stored career whose first row another workstation
+    ''' has already removed: the deletion fails, and the save stops without writing the new rows.
+    ''' </summary>
+    <Fact>
+    Public Sub RicostruzioneCarrieraInserisciSiFermaSeLaCancellazioneFallisce()
+        Dipendente(DateSerial(1985, 9, 1), 2)
+        VbAvvioPensione.DatiAnagrafe.CodiceDipende = "RUOLO30"
+        Dim Filtro = "CodiceLavoratore = 'RUOLO30'"
+        Dim Altra As New DataSet
+        Using F As New FrmImmissioneRuolo
+            Try
+                ' The employee is stored first, in the program's tables and in the archive.
+                CalcolaTests.Inserisci("RUOLO30", DateSerial(1960, 3, 15), "F", 2, DateSerial(1985, 9, 1), DateSerial(2025, 9, 1), New Object()() {})
+                VbAvvioPensione.DaAnagrafe.Fill(Altra, "Anagrafe")
+                Altra.Tables("Anagrafe").ImportRow(VbAvvioPensione.DsArcPensDip.Tables("Anagrafe").Rows.Find("RUOLO30"))
+                Altra.Tables("Anagrafe").Rows.Find("RUOLO30").SetAdded()
+                VbAvvioPensione.DaAnagrafe.Update(Altra, "Anagrafe")
+                Programma.Rispondi(DialogResult.OK, AddressOf F.Show)
+                Programma.Rispondi(DialogResult.Yes, AddressOf F.CmdInserisci.PerformClick)
+                VbAvvioPensione.DaServiziRuolo.Fill(Altra, "ServiziRuolo")
+                Dim Salvate = Altra.Tables("ServiziRuolo").Select(Filtro, "DataInizio")
+                Salvate(0).Delete()
+                VbAvvioPensione.DaServiziRuolo.Update(Altra, "ServiziRuolo")
+                Programma.Rispondi(DialogResult.Yes, AddressOf F.CmdInserisci.PerformClick)
+                Altra.Clear()
+                VbAvvioPensione.DaServiziRuolo.Fill(Altra, "ServiziRuolo")
+                Assert.Equal(Salvate.Length - 1, Altra.Tables("ServiziRuolo").Select(Filtro).Length)
+                ' Inserisci again: the new rows fail to go out too, and stay pending rather than shown as saved.
+                Programma.Rispondi(DialogResult.OK, AddressOf F.CmdInserisci.PerformClick)
+                Assert.Equal(New DataRowState() {DataRowState.Added}, VbAvvioPensione.DsArcPensDip.Tables("ServiziRuolo").Select(Filtro).Select(Function(R) R.RowState).Distinct().ToArray())
+            Finally
+                ' The employee leaves the archive and the program's tables.
+                Altra.Clear()
+                VbAvvioPensione.DaServiziRuolo.Fill(Altra, "ServiziRuolo")
+                VbAvvioPensione.DaAnagrafe.Fill(Altra, "Anagrafe")
+                For Each Tabella As String In {"ServiziRuolo", "Anagrafe"}
+                    For Each R In Altra.Tables(Tabella).Select(Filtro) : R.Delete() : Next
+                    For Each R In VbAvvioPensione.DsArcPensDip.Tables(Tabella).Select(Filtro, "", DataViewRowState.CurrentRows Or DataViewRowState.Deleted)
+                        If R.RowState <> DataRowState.Deleted Then R.Delete()
+                        If R.RowState <> DataRowState.Detached Then R.AcceptChanges()
+                    Next
+                Next
+                VbAvvioPensione.DaServiziRuolo.Update(Altra, "ServiziRuolo")
+                VbAvvioPensione.DaAnagrafe.Update(Altra, "Anagrafe")
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>2 years 3 months 20 days of pre-role: the 20 days count as one month, 840 days, that is 2 years 4 months.</summary>
+    <Fact>
+    Public Sub PreruoloRestoOltre15GiorniContaUnMese()
+        Dipendente(DateSerial(1999, 9, 1), 3)
+        With VbAvvioPensione.DatiAnagrafe.C_Carriera
+            Try
+                .AnniPreruolo(False) = 2
+                .MesiPreruolo(False) = 3
+                .GiorniPreruolo(False) = 20
+                Assert.Equal({840, 2, 4, 0}, {.GiorniTotaliPreruolo, .AnniPreRuoloGiur, .MesiPreRuoloGiur, .GiorniPreRuoloGiur})
+            Finally
+                .AnniPreruolo(False) = 0
+                .MesiPreruolo(False) = 0
+                .GiorniPreruolo(False) = 0
+            End Try
+        End With
+    End Sub
+
     ''' <summary>A code 3 employee hired 1/9/1999 with 6 years of pre-role recovers them on 1/9/2011, after the move to code 12: 18 years, class 15-20, code 12, in the career and in the rebuild from 2000.</summary>
     <Fact>
     Public Sub RicostruzioneCarrieraRecuperoDopoIlCodice12()
