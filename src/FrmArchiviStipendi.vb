@@ -233,7 +233,7 @@ Public Class FrmArchiviStipendi
                 RigaImporti.Item(Livello) = Importo
                 ColCorrente = Livello
                 y = y + 1
-                If y <= DvImportiVariaTabelle.ToTable.Rows.Count - 1 Then Riga = DvImportiVariaTabelle.ToTable.Rows.Item(y)
+                If y < DvImportiVariaTabelle.Count Then Riga = DvImportiVariaTabelle(y).Row
                 ' A change of year ends the current grid row.
                 If Anno <> Riga.Item("Anno") Then
                     Exit Do
